@@ -1,0 +1,53 @@
+Partial Class CardDisgn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button24 As Button
+    Friend WithEvents Button25 As Button
+    Friend WithEvents LogoPic As PictureBox
+    Friend WithEvents LogoPicV As PictureBox
+    Friend WithEvents SignNameHight As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents EmploJobHight As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents EmploNameHight As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents MemoHight As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents MemoBold As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents SignNameBold As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents EmploJobBold As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents EmploNameBold As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents SignNameWidth As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents EmploJobWidth As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents EmploNameWidth As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents MemoWidth As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents ImageList2 As ImageList
+    Friend WithEvents Button7 As Button
+    Friend WithEvents EmploPhotoWidth As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents EmploPhotoHight As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Label10 As Label
+    Friend WithEvents EmploPhotoTop As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents EmploPhotoZoom As ComboBox
+    Friend WithEvents SignWidth As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SignHight As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Label17 As Label
+    Friend WithEvents SignTop As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PlusToTop As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SignView As CheckBox
+    Friend WithEvents SignNameView As CheckBox
+    Friend WithEvents EmploJobView As CheckBox
+    Friend WithEvents EmploNameView As CheckBox
+    Friend WithEvents EmploPhotoView As CheckBox
+    Friend WithEvents MemoView As CheckBox
+    Friend WithEvents LogoView As CheckBox
+    Friend WithEvents Label19 As Label
+    Friend WithEvents SeparatorControl1 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents CardSignText As TextBox
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents SignText As TextBox
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents SignPic As PictureBox
+    Friend WithEvents SeparatorControl2 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents Label16 As Label
+    Friend WithEvents SignNameColor As DevExpress.XtraEditors.ColorEdit
+    Friend WithEvents EmploJobColor As DevExpress.XtraEditors.ColorEdit
+End Class

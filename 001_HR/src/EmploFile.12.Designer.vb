@@ -1,0 +1,71 @@
+Imports DevExpress.XtraBars.Navigation
+
+Partial Class EmploFile
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OvertimeID_oto As TextBox
+    Friend WithEvents Button11 As Button
+    Friend WithEvents Button22 As Button
+    Friend WithEvents Button24 As Button
+    Friend WithEvents Button25 As Button
+    Friend WithEvents ListOvertime As ListView
+    Friend WithEvents ColumnHeader11 As ColumnHeader
+    Friend WithEvents ColumnHeader12 As ColumnHeader
+    Friend WithEvents ColumnHeader13 As ColumnHeader
+    Friend WithEvents ColumnHeader14 As ColumnHeader
+    Friend WithEvents ColumnHeader17 As ColumnHeader
+    Friend WithEvents NavP8 As NavigationPage
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ColumnHeader30 As ColumnHeader
+    Friend WithEvents ColumnHeader16 As ColumnHeader
+    Friend WithEvents ColumnHeader18 As ColumnHeader
+    Friend WithEvents NavP9 As NavigationPage
+    Friend WithEvents NavP10 As NavigationPage
+    Friend WithEvents NavP12 As NavigationPage
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Decision_DecisionID As TextBox
+    Friend WithEvents Decision_oto As TextBox
+    Friend WithEvents Button30 As Button
+    Friend WithEvents Button31 As Button
+    Friend WithEvents Button32 As Button
+    Friend WithEvents Button33 As Button
+    Friend WithEvents ListDecision As ListView
+    Friend WithEvents ColumnHeader19 As ColumnHeader
+    Friend WithEvents ColumnHeader20 As ColumnHeader
+    Friend WithEvents ColumnHeader21 As ColumnHeader
+    Friend WithEvents ColumnHeader31 As ColumnHeader
+    Friend WithEvents ColumnHeader32 As ColumnHeader
+    Friend WithEvents ColumnHeader33 As ColumnHeader
+    Friend WithEvents ColumnHeader34 As ColumnHeader
+    Friend WithEvents Custody_oto As TextBox
+    Friend WithEvents Custody_CustodyID As TextBox
+    Friend WithEvents Button34 As Button
+    Friend WithEvents Button35 As Button
+    Friend WithEvents Button36 As Button
+    Friend WithEvents Button39 As Button
+    Friend WithEvents ListCustody As ListView
+    Friend WithEvents ColumnHeader37 As ColumnHeader
+    Friend WithEvents ColumnHeader38 As ColumnHeader
+    Friend WithEvents ColumnHeader39 As ColumnHeader
+    Friend WithEvents ColumnHeader40 As ColumnHeader
+    Friend WithEvents ColumnHeader41 As ColumnHeader
+    Friend WithEvents ColumnHeader42 As ColumnHeader
+    Friend WithEvents ColumnHeader43 As ColumnHeader
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Reward_RewardID As TextBox
+    Friend WithEvents Reward_oto As TextBox
+    Friend WithEvents Button40 As Button
+    Friend WithEvents Button41 As Button
+    Friend WithEvents Button42 As Button
+    Friend WithEvents Button43 As Button
+    Friend WithEvents ListReward As ListView
+    Friend WithEvents ColumnHeader44 As ColumnHeader
+    Friend WithEvents ColumnHeader45 As ColumnHeader
+    Friend WithEvents ColumnHeader46 As ColumnHeader
+    Friend WithEvents ColumnHeader47 As ColumnHeader
+    Friend WithEvents ColumnHeader48 As ColumnHeader
+    Friend WithEvents ColumnHeader49 As ColumnHeader
+End Class
