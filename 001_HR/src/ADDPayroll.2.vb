@@ -1,7 +1,7 @@
 Partial Public Class ADDPayroll
     Inherits System.Windows.Forms.Form
 
-    Private Sub all_acounts_Load(sender As Object, e As EventArgs)
+    Private Sub all_acounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ComboBoxData_non2(S_Year, "PropYears", "PropYear", "PropYear")
         ComboBoxData_non_orderby(S_MonthName, "propMonthes", "PropMonthName", "PropMonthID")
     End Sub

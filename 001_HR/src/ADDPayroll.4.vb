@@ -39,7 +39,7 @@ Partial Public Class ADDPayroll
             ' DateDiff gives whole days between the two dates and the loop below runs 0 to
             ' NumDayes, so both end days are listed. Example: 28 Jan to 3 Feb gives 6, so seven
             ' days are built, and with m = 2 only 1, 2 and 3 Feb are kept.
-            Dim NumDayes As Long = DateDiff(DateInterval.Day, dbDataSet.Tables(0).Rows(i)("VacationFromDate").ToString, dbDataSet.Tables(0).Rows(i)("VacationToDate").ToString)
+            Dim NumDayes As Long = DateDiff(DateInterval.Day, CDate(dbDataSet.Tables(0).Rows(i)("VacationFromDate").ToString), CDate(dbDataSet.Tables(0).Rows(i)("VacationToDate").ToString))
             For g = 0 To NumDayes
                 Dim row As String() = New String(2) {}
                 row(0) = dbDataSet.Tables(0).Rows(i)("EmploGID").ToString
@@ -83,7 +83,7 @@ Partial Public Class ADDPayroll
             ' and a return of 14 Mar give DateFrom 11 Mar and DateDiff 3, so the loop runs 0 to 2
             ' and lists 11, 12 and 13 Mar. A return on DateFrom itself makes the loop run zero
             ' times.
-            Dim NumDayes As Long = DateDiff(DateInterval.Day, dbDataSet2.Tables(0).Rows(i2)("DateFrom").ToString, dbDataSet2.Tables(0).Rows(i2)("VacationReturnDate").ToString) - 1
+            Dim NumDayes As Long = DateDiff(DateInterval.Day, CDate(dbDataSet2.Tables(0).Rows(i2)("DateFrom").ToString), CDate(dbDataSet2.Tables(0).Rows(i2)("VacationReturnDate").ToString)) - 1
             For g = 0 To NumDayes
                 Dim row As String() = New String(2) {}
                 row(0) = dbDataSet2.Tables(0).Rows(i2)("EmploGID").ToString

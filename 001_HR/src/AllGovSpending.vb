@@ -186,7 +186,11 @@ Public Class AllGovSpending
         Next
     End Sub
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-
+        Dim p_dsa As New DataTable
+        FromListView(p_dsa, ListView1)
+        dsa.Tables.Clear()
+        dsa.Tables.Add(p_dsa)
+        print_report()
     End Sub
     Sub print_report()
         Dim rp2 As New EmploAll_03

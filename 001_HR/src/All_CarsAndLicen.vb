@@ -472,7 +472,11 @@ Public Class All_CarsAndLicen
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-
+        Dim dt As New DataTable
+        FromListView(dt, ListView1)
+        dsa.Tables.Clear()
+        dsa.Tables.Add(dt)
+        print_reportGr()
     End Sub
 
     Sub print_reportGr()

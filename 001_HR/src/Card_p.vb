@@ -2,6 +2,9 @@ Imports System.Text
 Imports DevExpress.XtraReports.UI
 
 Public Class Card_p
+    Public Sub New()
+        InitializeComponent()
+    End Sub
     Private Sub enw_3_Draw(sender As Object, e As DevExpress.XtraReports.UI.DrawEventArgs)
 
     End Sub

@@ -203,6 +203,17 @@ Public Class DocsImage
 
     End Sub
 
+    ''' <summary>
+    ''' A double-click on the shown document prints it on one A4 page (report print_k).
+    ''' </summary>
+    Private Sub Pic1_DoubleClick(sender As Object, e As EventArgs) Handles Pic1.DoubleClick
+        If Pic1.Image Is Nothing Then Exit Sub
+        Dim rep As New print_k
+        rep.Pic.Image = Pic1.Image
+        rep.us.Text = U_UserName
+        rep.ShowPreview()
+    End Sub
+
     Sub picedit()
 
         Dim extension As String

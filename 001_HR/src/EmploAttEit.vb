@@ -85,7 +85,7 @@ Public Class EmploAttEit
 
             ' DateAdd clamps to the month's last day: 31/01 plus 1 month gives 28/02, or 29/02 in
             ' a leap year.
-            NewEndDate.Text = Format(DateAdd(DateInterval.Month, CInt(MonthAdd.Text), EndDate.Text), "dd/MM/yyyy")
+            NewEndDate.Text = Format(DateAdd(DateInterval.Month, CInt(MonthAdd.Text), CDate(EndDate.Text)), "dd/MM/yyyy")
             If IsDate(NewEndDate.Text) Then
                 Dim DateText As String = CStr(CDate(NewEndDate.Text))
                 Dim YearText As String = CStr(Year(CDate(DateText)))

@@ -527,6 +527,17 @@ Partial Public Class EmploFile
     End Sub
 
     ''' <summary>
+    ''' A double-click on the shown document prints it on one A4 page (report print_k).
+    ''' </summary>
+    Private Sub Pic1_DoubleClick(sender As Object, e As EventArgs) Handles Pic1.DoubleClick
+        If Pic1.Image Is Nothing Then Exit Sub
+        Dim rep As New print_k
+        rep.Pic.Image = Pic1.Image
+        rep.us.Text = U_UserName
+        rep.ShowPreview()
+    End Sub
+
+    ''' <summary>
     ''' The caption holds the state: each click switches the size mode and swaps the caption.
     ''' </summary>
     Private Sub zoom_Click(sender As Object, e As EventArgs) Handles zoom.Click

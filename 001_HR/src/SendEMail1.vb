@@ -45,7 +45,7 @@ Public Class SendEMail1
         Dim FilesFolderPath As String = ""
         FilesFolderPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "etsalat"
         Dim dirs As String() = Directory.GetFiles(FilesFolderPath)
-        For Each dir In dirs
+        For Each dir As String In dirs
             Try
                 Dim fi As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(dir)
                 fi.IsReadOnly = False

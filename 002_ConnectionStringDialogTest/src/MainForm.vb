@@ -34,7 +34,7 @@ Public Class MainForm
     Return Convert.ToBase64String(encryptedArray)
   End Function
 
-  Private Shared Function DecryptConnection(ByVal connectionString As String) As String
+  Public Shared Function DecryptConnection(ByVal connectionString As String) As String
     Dim s As New UTF8Encoding
     Dim md5 As New MD5CryptoServiceProvider
     Dim byteHash As Byte() = md5.ComputeHash(s.GetBytes(passphrase))

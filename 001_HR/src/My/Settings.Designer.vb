@@ -207,6 +207,18 @@ Namespace My
                 Me("UUser") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property contodb() As String
+            Get
+                Return CType(Me("contodb"),String)
+            End Get
+            Set
+                Me("contodb") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,309 @@
+Public Class EmploLoans
+
+    Dim txt_Descriptions As String
+    Dim txt_FileNameUniques As String
+    Dim txt_FileName As String
+    Dim fill_full_Path As String
+
+    Public Sub maxid_LoanID()
+        Try
+            Dim selctstr As String = "SELECT max(CONVERT(INT, LoanID)) as LoanID FROM EmploLoans"
+            Dim Cmd As New SqlClient.SqlCommand(selctstr, Conn)
+            Conn.Open()
+            Dim rder As SqlClient.SqlDataReader = Cmd.ExecuteReader
+            rder.Read()
+            LoanID.Text = NZ(rder("LoanID")) + 1
+            rder.Close()
+            Conn.Close()
+        Catch ex As Exception
+            Conn.Close()
+        End Try
+    End Sub
+    Public Sub maxid_LoanEmploSeq()
+        Try
+            ' The sequence counts per employee, so EmploGID must be filled first.
+            Dim selctstr As String = "SELECT max(CONVERT(INT, LoanEmploSeq)) as Seq FROM EmploLoans where EmploGID=@EmploGID"
+            Dim Cmd As New SqlClient.SqlCommand(selctstr, Conn)
+            Cmd.Parameters.AddWithValue("@EmploGID", EmploGID.Text)
+            Conn.Open()
+            Dim rder As SqlClient.SqlDataReader = Cmd.ExecuteReader
+            rder.Read()
+            LoanEmploSeq.Text = NZ(rder("Seq")) + 1
+            rder.Close()
+            Conn.Close()
+        Catch ex As Exception
+            Conn.Close()
+        End Try
+    End Sub
+    Public Sub t_Open_EmploLoan()
+        Try
+            Dim Ds As New DataSet()
+            Dim Da As New SqlClient.SqlDataAdapter(SQLstr_EmploLoan, Conn)
+            Da.Fill(Ds, "Tble1")
+            oto.DataBindings.Add("Text", Ds, "Tble1.oto")
+            EmploGID.DataBindings.Add("Text", Ds, "Tble1.EmploGID")
+            ArName.DataBindings.Add("Text", Ds, "Tble1.ArName")
+            LoanID.DataBindings.Add("Text", Ds, "Tble1.LoanID")
+            LoanEmploSeq.DataBindings.Add("Text", Ds, "Tble1.LoanEmploSeq")
+            LoanRequestID.DataBindings.Add("Text", Ds, "Tble1.LoanRequestID")
+            LoanDate.DataBindings.Add("Text", Ds, "Tble1.LoanDate", True, DataSourceUpdateMode.Never, "", "dd/MM/yyyy")
+            LoanType.DataBindings.Add("Text", Ds, "Tble1.LoanType")
+            LoanDebitM.DataBindings.Add("Text", Ds, "Tble1.LoanDebitM")
+            LoanCreditD.DataBindings.Add("Text", Ds, "Tble1.LoanCreditD")
+            LoanPaymentMethod.DataBindings.Add("Text", Ds, "Tble1.LoanPaymentMethod")
+            LoanMemo.DataBindings.Add("Text", Ds, "Tble1.LoanMemo")
+        Catch ex As SqlClient.SqlException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "SQL Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        End Try
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.DialogResult = DialogResult.OK
+        Me.Close()
+        Me.Dispose()
+    End Sub
+
+    Private Sub EmploLoans_Load(sender As Object, e As EventArgs) Handles Me.Load
+        lok_docs()
+    End Sub
+
+    Sub lok_docs()
+        ' Attachments are keyed by the record id, so they stay disabled until the record is saved.
+        Select Case hala.Text
+            Case "view", "edit"
+                Button16.Enabled = True
+                Button17.Enabled = True
+            Case "new"
+                Button16.Enabled = False
+                Button17.Enabled = False
+        End Select
+    End Sub
+
+    Shared Function FindControlRecursive(list As List(Of Control), parent As Control, ctrlType As System.Type) As List(Of Control)
+        If parent Is Nothing Then Return list
+        If parent.GetType() Is ctrlType Then
+            list.Add(parent)
+        End If
+        For Each child As Control In parent.Controls
+            FindControlRecursive(list, child, ctrlType)
+        Next
+        Return list
+    End Function
+
+    ''' <summary>
+    ''' Refreshes the fill_list_Loan list of every open employee file showing this employee.
+    ''' </summary>
+    Sub refresh_EmploFile()
+        For Each frm As Form In Application.OpenForms
+            If TypeOf frm Is EmploFile AndAlso CType(frm, EmploFile).GID.Text = EmploGID.Text Then
+                CType(frm, EmploFile).fill_list_Loan()
+            End If
+        Next
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If String.IsNullOrEmpty(EmploGID.Text) Then
+            msgbox_f0("يجب اختيار الموظف أولا")
+            Exit Sub
+        End If
+        If Not IsDate(LoanDate.Text) Then
+            msgbox_f0("يجب تسجيل التاريخ")
+            Exit Sub
+        End If
+        If String.IsNullOrEmpty(LoanType.Text) Then
+            msgbox_f0("يجب تسجيل النوع")
+            Exit Sub
+        End If
+
+        ' Empty number boxes (Tag "Num") become 0, so the Int and Decimal parameters convert.
+        Dim NumTXT As List(Of Control) = New List(Of Control)
+        For Each tb As TextBox In FindControlRecursive(NumTXT, Me, GetType(TextBox))
+            If tb.Tag = "Num" And String.IsNullOrEmpty(tb.Text) Then
+                tb.Text = "0"
+            End If
+        Next
+
+        If hala.Text = "new" Then
+            If U_ULevel = "مستخدم" And U_EmploLoansAdd = False Then
+                msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+                Exit Sub
+            End If
+            Try
+                Dim InsertSQL As String = "INSERT INTO EmploLoans (" &
+                    "EmploGID,ArName,LoanID,LoanEmploSeq,LoanRequestID,LoanDate" &
+                    ",LoanType,LoanDebitM,LoanCreditD,LoanPaymentMethod,LoanMemo,LoanSource" &
+                    ",UserCreated,DateCreated" &
+                    ") values (" &
+                    "@EmploGID,@ArName,@LoanID,@LoanEmploSeq,@LoanRequestID,@LoanDate" &
+                    ",@LoanType,@LoanDebitM,@LoanCreditD,@LoanPaymentMethod,@LoanMemo,@LoanSource" &
+                    ",@UserCreated,@DateCreated" &
+                    ")"
+                Dim cmd As New SqlClient.SqlCommand(InsertSQL, Conn)
+                cmd.Parameters.Add("@EmploGID", SqlDbType.Int).Value = EmploGID.Text
+                cmd.Parameters.Add("@ArName", SqlDbType.NVarChar).Value = ArName.Text
+                cmd.Parameters.Add("@LoanID", SqlDbType.Int).Value = LoanID.Text
+                cmd.Parameters.Add("@LoanEmploSeq", SqlDbType.Int).Value = LoanEmploSeq.Text
+                cmd.Parameters.Add("@LoanRequestID", SqlDbType.Int).Value = LoanRequestID.Text
+                If Not IsDate(LoanDate.Text) Then
+                    cmd.Parameters.Add("@LoanDate", SqlDbType.Date).Value = DBNull.Value
+                Else
+                    cmd.Parameters.Add("@LoanDate", SqlDbType.Date).Value = CDate(LoanDate.Text)
+                End If
+                cmd.Parameters.Add("@LoanType", SqlDbType.NVarChar).Value = LoanType.Text
+                cmd.Parameters.Add("@LoanDebitM", SqlDbType.Decimal).Value = LoanDebitM.Text
+                cmd.Parameters.Add("@LoanCreditD", SqlDbType.Decimal).Value = LoanCreditD.Text
+                cmd.Parameters.Add("@LoanPaymentMethod", SqlDbType.NVarChar).Value = LoanPaymentMethod.Text
+                cmd.Parameters.Add("@LoanMemo", SqlDbType.NVarChar).Value = LoanMemo.Text
+                ' Rows typed in this form are marked as entered by hand.
+                cmd.Parameters.Add("@LoanSource", SqlDbType.NVarChar).Value = "يدوي"
+                cmd.Parameters.Add("@UserCreated", SqlDbType.NVarChar).Value = My.Settings.user_in
+                cmd.Parameters.Add("@DateCreated", SqlDbType.DateTime).Value = Date.Now
+                Conn.Open()
+                If cmd.ExecuteNonQuery() <> 0 Then
+                    ' oto is read back so a second click updates this row instead of adding another.
+                    cmd.CommandText = "SELECT MAX(oto) FROM EmploLoans"
+                    oto.Text = cmd.ExecuteScalar
+                    Conn.Close()
+                    msgbox_save2n("تم الحفظ  بنجاح ")
+                    hala.Text = "edit"
+                    hala2.Text = "تعديل"
+                    Button2.Text = "تحديث"
+                    lok_docs()
+                    refresh_EmploFile()
+                End If
+                Conn.Close()
+            Catch ex As Exception
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                Conn.Close()
+            End Try
+
+        ElseIf hala.Text = "edit" Then
+            If U_ULevel = "مستخدم" And U_EmploLoansEdit = False Then
+                msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+                Exit Sub
+            End If
+            Try
+                Dim UpdateSQL As String = "UPDATE EmploLoans SET " &
+                    "ArName=@ArName,LoanEmploSeq=@LoanEmploSeq,LoanRequestID=@LoanRequestID,LoanDate=@LoanDate" &
+                    ",LoanType=@LoanType,LoanDebitM=@LoanDebitM,LoanCreditD=@LoanCreditD,LoanPaymentMethod=@LoanPaymentMethod" &
+                    ",LoanMemo=@LoanMemo,UserModified=@UserModified,DateModified=@DateModified" &
+                    " WHERE oto=@oto"
+                Dim cmd As New SqlClient.SqlCommand(UpdateSQL, Conn)
+                cmd.Parameters.Add("@oto", SqlDbType.Int).Value = oto.Text
+                cmd.Parameters.Add("@ArName", SqlDbType.NVarChar).Value = ArName.Text
+                cmd.Parameters.Add("@LoanEmploSeq", SqlDbType.Int).Value = LoanEmploSeq.Text
+                cmd.Parameters.Add("@LoanRequestID", SqlDbType.Int).Value = LoanRequestID.Text
+                If Not IsDate(LoanDate.Text) Then
+                    cmd.Parameters.Add("@LoanDate", SqlDbType.Date).Value = DBNull.Value
+                Else
+                    cmd.Parameters.Add("@LoanDate", SqlDbType.Date).Value = CDate(LoanDate.Text)
+                End If
+                cmd.Parameters.Add("@LoanType", SqlDbType.NVarChar).Value = LoanType.Text
+                cmd.Parameters.Add("@LoanDebitM", SqlDbType.Decimal).Value = LoanDebitM.Text
+                cmd.Parameters.Add("@LoanCreditD", SqlDbType.Decimal).Value = LoanCreditD.Text
+                cmd.Parameters.Add("@LoanPaymentMethod", SqlDbType.NVarChar).Value = LoanPaymentMethod.Text
+                cmd.Parameters.Add("@LoanMemo", SqlDbType.NVarChar).Value = LoanMemo.Text
+                cmd.Parameters.Add("@UserModified", SqlDbType.NVarChar).Value = My.Settings.user_in
+                cmd.Parameters.Add("@DateModified", SqlDbType.DateTime).Value = Date.Now
+                Conn.Open()
+                If cmd.ExecuteNonQuery() <> 0 Then
+                    Conn.Close()
+                    msgbox_save2n("تم التعديل  بنجاح ")
+                    refresh_EmploFile()
+                    Me.Close()
+                End If
+                Conn.Close()
+            Catch ex As Exception
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                Conn.Close()
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+        If hala.Text = "view" Then
+            msgbox_f0("لا يمكن الارفاق في وضعية الاستعراض")
+            Exit Sub
+        End If
+        Dim fileDialog As New OpenFileDialog()
+        fileDialog.Filter = "All files (*.*)|*.*|All Pdffiles (*.pdf)|*.pdf|Image Files(*.BMP;*.JPG;*.JPeG;*.tif;*.tiff;*.GIF)|*.BMP;*.JPG;*.JPeG;*.tif;*.tiff;*.GIF"
+        fileDialog.Multiselect = True
+        If fileDialog.ShowDialog() = DialogResult.OK Then
+            For Each fila As String In fileDialog.FileNames
+                ' Each file is stored under a fresh GUID name with its own extension.
+                txt_FileNameUniques = System.Guid.NewGuid().ToString() & IO.Path.GetExtension(fila)
+                txt_Descriptions = IO.Path.GetFileName(fila)
+                txt_FileName = IO.Path.GetFileName(fila)
+                fill_full_Path = fila
+                save()
+            Next
+        End If
+    End Sub
+
+    Sub save()
+        If Trim(txt_FileNameUniques) = "" Then Exit Sub
+        Dim imageData As Byte() = IO.File.ReadAllBytes(fill_full_Path)
+        Dim ext As String = IO.Path.GetExtension(txt_FileNameUniques)
+        Dim txt_FileNameUnique As String = IO.Path.GetFileNameWithoutExtension(txt_FileNameUniques)
+        Try
+            Dim str3 As String = "INSERT INTO [Tb_Files] ([table_name],exctenseions,[folder1],[folder2],[doc_Id],[FileName],[id_ky]" &
+                ",[FileNameUnique],[Descriptions],[tbl_kind],[Files2],[inout]) VALUES (@table_name,@exctenseions,@folder1,@folder2" &
+                ",@doc_Id,@FileName,@id_ky,@FileNameUnique,@Descriptions,@tbl_kind,@Files2,@inout)"
+            Dim cmdA As New SqlClient.SqlCommand(str3, Conn)
+            If Conn.State = ConnectionState.Open Then Conn.Close()
+            ' The keys match the filter built in Button17_Click.
+            cmdA.Parameters.Add("@folder1", SqlDbType.NVarChar).Value = "Emplo"
+            cmdA.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = EmploGID.Text
+            cmdA.Parameters.Add("@folder2", SqlDbType.NVarChar).Value = "Loan"
+            cmdA.Parameters.Add("@doc_Id", SqlDbType.Int).Value = LoanID.Text
+            cmdA.Parameters.Add("@table_name", SqlDbType.NVarChar).Value = ""
+            cmdA.Parameters.Add("@exctenseions", SqlDbType.NVarChar).Value = ext
+            cmdA.Parameters.Add("@FileName", SqlDbType.NVarChar).Value = txt_FileName
+            cmdA.Parameters.Add("@FileNameUnique", SqlDbType.NVarChar).Value = txt_FileNameUnique
+            cmdA.Parameters.Add("@Descriptions", SqlDbType.NVarChar).Value = txt_Descriptions
+            cmdA.Parameters.Add("@tbl_kind", SqlDbType.NVarChar).Value = ""
+            cmdA.Parameters.Add("@Files2", SqlDbType.Image).Value = imageData
+            cmdA.Parameters.Add("@inout", SqlDbType.NVarChar).Value = "in"
+            Conn.Open()
+            If cmdA.ExecuteNonQuery() <> 0 Then
+                Conn.Close()
+                msgbox_save2n("تم حفظ المستند بنجاح")
+                txt_Descriptions = ""
+                txt_FileNameUniques = ""
+                txt_FileName = ""
+                fill_full_Path = ""
+            End If
+            Conn.Close()
+        Catch ex As Exception
+            Conn.Close()
+            MsgBox(ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        Dim MM_viw As New DocsImage
+        MM_viw.folder1.Text = "Emplo"
+        MM_viw.id_ky.Text = EmploGID.Text
+        MM_viw.folder2.Text = "Loan"
+        MM_viw.doc_Id.Text = LoanID.Text
+        MM_viw.hala.Text = hala.Text
+        SQLstr_docs_for_all = "SELECT * FROM Tb_Files WHERE folder1 = 'Emplo' and id_ky='" & EmploGID.Text.Replace("'", "''") & "' and folder2='Loan' and doc_Id='" & LoanID.Text.Replace("'", "''") & "'"
+        MM_viw.Show()
+        If hala.Text = "view" Then MM_viw.Button1.Enabled = False
+        MM_viw.t_open_docs()
+    End Sub
+
+    Private Sub DTP_LoanDate_ValueChanged(sender As Object, e As EventArgs) Handles DTP_LoanDate.ValueChanged
+        LoanDate.Text = Format(DTP_LoanDate.Value, "dd/MM/yyyy")
+    End Sub
+    Private Sub LoanDate_Leave(sender As Object, e As EventArgs) Handles LoanDate.Leave
+        ChekDateFildAndConvert(sender)
+    End Sub
+    Private Sub Num_KeyPress(sender As Object, e As KeyPressEventArgs) Handles LoanDebitM.KeyPress, LoanCreditD.KeyPress
+        If Not IsNumeric(e.KeyChar) AndAlso Not e.KeyChar = Chr(8) AndAlso Not e.KeyChar = "." Then
+            e.Handled = True
+        End If
+    End Sub
+End Class

@@ -1,0 +1,374 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class EmploPunishments
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.hala2 = New System.Windows.Forms.Label()
+        Me.hala = New System.Windows.Forms.TextBox()
+        Me.oto = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.EmploGID = New System.Windows.Forms.TextBox()
+        Me.ArName = New System.Windows.Forms.TextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.PunishmentID = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.PunishmentEmploSeq = New System.Windows.Forms.TextBox()
+        Me.PunishmentRequestID = New System.Windows.Forms.TextBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.PunishmentDate = New System.Windows.Forms.MaskedTextBox()
+        Me.DTP_PunishmentDate = New System.Windows.Forms.DateTimePicker()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.PunishmentAmount = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.PunishmentApprovalDate = New System.Windows.Forms.MaskedTextBox()
+        Me.DTP_PunishmentApprovalDate = New System.Windows.Forms.DateTimePicker()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.PunishmentMemo = New System.Windows.Forms.TextBox()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button16 = New System.Windows.Forms.Button()
+        Me.Button17 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.SteelBlue
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Controls.Add(Me.hala2)
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Size = New System.Drawing.Size(760, 40)
+        Me.Panel1.Name = "Panel1"
+        '
+        'Label1
+        '
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.Label1.ForeColor = System.Drawing.Color.White
+        Me.Label1.Location = New System.Drawing.Point(430, 5)
+        Me.Label1.Size = New System.Drawing.Size(320, 30)
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label1.Text = "جزاء موظف"
+        Me.Label1.Name = "Label1"
+        '
+        'hala2
+        '
+        Me.hala2.Font = New System.Drawing.Font("Tahoma", 12.0!)
+        Me.hala2.ForeColor = System.Drawing.Color.White
+        Me.hala2.Location = New System.Drawing.Point(15, 5)
+        Me.hala2.Size = New System.Drawing.Size(133, 30)
+        Me.hala2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.hala2.Name = "hala2"
+        '
+        'hala
+        '
+        Me.hala.Location = New System.Drawing.Point(10, 45)
+        Me.hala.Size = New System.Drawing.Size(47, 22)
+        Me.hala.Text = "new"
+        Me.hala.Visible = False
+        Me.hala.Name = "hala"
+        '
+        'oto
+        '
+        Me.oto.Location = New System.Drawing.Point(60, 45)
+        Me.oto.Size = New System.Drawing.Size(47, 22)
+        Me.oto.Visible = False
+        Me.oto.Name = "oto"
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(610, 55)
+        Me.Label2.Size = New System.Drawing.Size(140, 18)
+        Me.Label2.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label2.Text = "الموظف"
+        Me.Label2.Name = "Label2"
+        '
+        'EmploGID
+        '
+        Me.EmploGID.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.EmploGID.BackColor = System.Drawing.SystemColors.Control
+        Me.EmploGID.ReadOnly = True
+        Me.EmploGID.TabStop = False
+        Me.EmploGID.Location = New System.Drawing.Point(520, 52)
+        Me.EmploGID.Size = New System.Drawing.Size(80, 22)
+        Me.EmploGID.Name = "EmploGID"
+        '
+        'ArName
+        '
+        Me.ArName.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.ArName.BackColor = System.Drawing.SystemColors.Control
+        Me.ArName.ReadOnly = True
+        Me.ArName.TabStop = False
+        Me.ArName.Location = New System.Drawing.Point(240, 52)
+        Me.ArName.Size = New System.Drawing.Size(270, 22)
+        Me.ArName.Name = "ArName"
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(610, 87)
+        Me.Label3.Size = New System.Drawing.Size(140, 18)
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label3.Text = "الرقم"
+        Me.Label3.Name = "Label3"
+        '
+        'PunishmentID
+        '
+        Me.PunishmentID.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.PunishmentID.BackColor = System.Drawing.SystemColors.Control
+        Me.PunishmentID.ReadOnly = True
+        Me.PunishmentID.TabStop = False
+        Me.PunishmentID.Location = New System.Drawing.Point(400, 84)
+        Me.PunishmentID.Size = New System.Drawing.Size(200, 22)
+        Me.PunishmentID.Tag = "Num"
+        Me.PunishmentID.Name = "PunishmentID"
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(240, 87)
+        Me.Label4.Size = New System.Drawing.Size(150, 18)
+        Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label4.Text = "مسلسل الموظف"
+        Me.Label4.Name = "Label4"
+        '
+        'PunishmentEmploSeq
+        '
+        Me.PunishmentEmploSeq.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.PunishmentEmploSeq.BackColor = System.Drawing.SystemColors.Control
+        Me.PunishmentEmploSeq.ReadOnly = True
+        Me.PunishmentEmploSeq.TabStop = False
+        Me.PunishmentEmploSeq.Location = New System.Drawing.Point(30, 84)
+        Me.PunishmentEmploSeq.Size = New System.Drawing.Size(200, 22)
+        Me.PunishmentEmploSeq.Tag = "Num"
+        Me.PunishmentEmploSeq.Name = "PunishmentEmploSeq"
+        '
+        'PunishmentRequestID
+        '
+        Me.PunishmentRequestID.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.PunishmentRequestID.Location = New System.Drawing.Point(110, 45)
+        Me.PunishmentRequestID.Size = New System.Drawing.Size(30, 22)
+        Me.PunishmentRequestID.Tag = "Num"
+        Me.PunishmentRequestID.Text = "0"
+        Me.PunishmentRequestID.Visible = False
+        Me.PunishmentRequestID.Name = "PunishmentRequestID"
+        '
+        'Label5
+        '
+        Me.Label5.Location = New System.Drawing.Point(610, 119)
+        Me.Label5.Size = New System.Drawing.Size(140, 18)
+        Me.Label5.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label5.Text = "تاريخ الجزاء"
+        Me.Label5.Name = "Label5"
+        '
+        'PunishmentDate
+        '
+        Me.PunishmentDate.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.PunishmentDate.Location = New System.Drawing.Point(424, 116)
+        Me.PunishmentDate.Size = New System.Drawing.Size(176, 24)
+        Me.PunishmentDate.Mask = "00/00/0000"
+        Me.PunishmentDate.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.PunishmentDate.ValidatingType = GetType(Date)
+        Me.PunishmentDate.Name = "PunishmentDate"
+        '
+        'DTP_PunishmentDate
+        '
+        Me.DTP_PunishmentDate.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.DTP_PunishmentDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DTP_PunishmentDate.Location = New System.Drawing.Point(400, 116)
+        Me.DTP_PunishmentDate.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.DTP_PunishmentDate.Size = New System.Drawing.Size(20, 24)
+        Me.DTP_PunishmentDate.TabStop = False
+        Me.DTP_PunishmentDate.Name = "DTP_PunishmentDate"
+        '
+        'Label6
+        '
+        Me.Label6.Location = New System.Drawing.Point(240, 119)
+        Me.Label6.Size = New System.Drawing.Size(150, 18)
+        Me.Label6.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label6.Text = "مبلغ الخصم"
+        Me.Label6.Name = "Label6"
+        '
+        'PunishmentAmount
+        '
+        Me.PunishmentAmount.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.PunishmentAmount.Location = New System.Drawing.Point(30, 116)
+        Me.PunishmentAmount.Size = New System.Drawing.Size(200, 22)
+        Me.PunishmentAmount.Tag = "Num"
+        Me.PunishmentAmount.Text = "0"
+        Me.PunishmentAmount.Name = "PunishmentAmount"
+        '
+        'Label7
+        '
+        Me.Label7.Location = New System.Drawing.Point(610, 151)
+        Me.Label7.Size = New System.Drawing.Size(140, 18)
+        Me.Label7.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label7.Text = "شهر الخصم (تاريخ الاعتماد)"
+        Me.Label7.Name = "Label7"
+        '
+        'PunishmentApprovalDate
+        '
+        Me.PunishmentApprovalDate.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.PunishmentApprovalDate.Location = New System.Drawing.Point(424, 148)
+        Me.PunishmentApprovalDate.Size = New System.Drawing.Size(176, 24)
+        Me.PunishmentApprovalDate.Mask = "00/00/0000"
+        Me.PunishmentApprovalDate.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.PunishmentApprovalDate.ValidatingType = GetType(Date)
+        Me.PunishmentApprovalDate.Name = "PunishmentApprovalDate"
+        '
+        'DTP_PunishmentApprovalDate
+        '
+        Me.DTP_PunishmentApprovalDate.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.DTP_PunishmentApprovalDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DTP_PunishmentApprovalDate.Location = New System.Drawing.Point(400, 148)
+        Me.DTP_PunishmentApprovalDate.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.DTP_PunishmentApprovalDate.Size = New System.Drawing.Size(20, 24)
+        Me.DTP_PunishmentApprovalDate.TabStop = False
+        Me.DTP_PunishmentApprovalDate.Name = "DTP_PunishmentApprovalDate"
+        '
+        'Label8
+        '
+        Me.Label8.Location = New System.Drawing.Point(610, 183)
+        Me.Label8.Size = New System.Drawing.Size(140, 18)
+        Me.Label8.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label8.Text = "سبب الجزاء / ملاحظات"
+        Me.Label8.Name = "Label8"
+        '
+        'PunishmentMemo
+        '
+        Me.PunishmentMemo.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.PunishmentMemo.Multiline = True
+        Me.PunishmentMemo.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.PunishmentMemo.Location = New System.Drawing.Point(30, 180)
+        Me.PunishmentMemo.Size = New System.Drawing.Size(570, 56)
+        Me.PunishmentMemo.Name = "PunishmentMemo"
+        '
+        'Button2
+        '
+        Me.Button2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Button2.Location = New System.Drawing.Point(600, 254)
+        Me.Button2.Size = New System.Drawing.Size(120, 34)
+        Me.Button2.Text = "حفظ"
+        Me.Button2.UseVisualStyleBackColor = True
+        Me.Button2.Name = "Button2"
+        '
+        'Button16
+        '
+        Me.Button16.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Button16.Location = New System.Drawing.Point(470, 254)
+        Me.Button16.Size = New System.Drawing.Size(120, 34)
+        Me.Button16.Text = "إرفاق مستند"
+        Me.Button16.UseVisualStyleBackColor = True
+        Me.Button16.Name = "Button16"
+        '
+        'Button17
+        '
+        Me.Button17.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Button17.Location = New System.Drawing.Point(340, 254)
+        Me.Button17.Size = New System.Drawing.Size(120, 34)
+        Me.Button17.Text = "عرض المستندات"
+        Me.Button17.UseVisualStyleBackColor = True
+        Me.Button17.Name = "Button17"
+        '
+        'Button1
+        '
+        Me.Button1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Button1.Location = New System.Drawing.Point(30, 254)
+        Me.Button1.Size = New System.Drawing.Size(120, 34)
+        Me.Button1.Text = "إغلاق"
+        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button1.Name = "Button1"
+        '
+        'EmploPunishments
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(760, 304)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.hala)
+        Me.Controls.Add(Me.oto)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.EmploGID)
+        Me.Controls.Add(Me.ArName)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.PunishmentID)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.PunishmentEmploSeq)
+        Me.Controls.Add(Me.PunishmentRequestID)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.PunishmentDate)
+        Me.Controls.Add(Me.DTP_PunishmentDate)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.PunishmentAmount)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.PunishmentApprovalDate)
+        Me.Controls.Add(Me.DTP_PunishmentApprovalDate)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.PunishmentMemo)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Button16)
+        Me.Controls.Add(Me.Button17)
+        Me.Controls.Add(Me.Button1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "EmploPunishments"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "جزاء موظف"
+        Me.Panel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents hala2 As System.Windows.Forms.Label
+    Friend WithEvents hala As System.Windows.Forms.TextBox
+    Friend WithEvents oto As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents EmploGID As System.Windows.Forms.TextBox
+    Friend WithEvents ArName As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents PunishmentID As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents PunishmentEmploSeq As System.Windows.Forms.TextBox
+    Friend WithEvents PunishmentRequestID As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents PunishmentDate As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents DTP_PunishmentDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents PunishmentAmount As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents PunishmentApprovalDate As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents DTP_PunishmentApprovalDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents PunishmentMemo As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+End Class

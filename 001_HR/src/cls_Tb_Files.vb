@@ -1,0 +1,5 @@
+''' <summary>
+''' EmploFile only creates this; no member of it is called.
+''' </summary>
+Public Class cls_Tb_Files
+End Class

@@ -1,0 +1,25 @@
+#!/usr/bin/env bash
+# ./run.sh test  - builds everything, starts PostgreSQL and the SQL Server stand-in, runs the tests under Xvfb
+# ./run.sh hr    - builds and starts HR (the stand-in database is started first)
+# ./run.sh conn  - builds and starts ConnectionStringDialogTest, which writes bin/conn.txt for HR
+set -euo pipefail
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+build() { dotnet build "$1" -nologo -v q -clp:NoSummary; }
+case "${1:-test}" in
+  test)
+    build tests/HR.Tests.vbproj
+    build stubs/Scanner/Scanner.vbproj
+    stubs/SqlServer/start-db.sh
+    xvfb-run -a dotnet test tests/HR.Tests.vbproj --no-build -nologo -v q ;;
+  hr)
+    build 001_HR/src/HR.vbproj
+    build stubs/Scanner/Scanner.vbproj
+    stubs/SqlServer/start-db.sh
+    mono bin/HR.exe ;;
+  conn)
+    build 002_ConnectionStringDialogTest/src/ConnectionStringDialogTest.vbproj
+    stubs/SqlServer/start-db.sh
+    mono bin/ConnectionStringDialogTest.exe ;;
+  *) echo "usage: $0 [test|hr|conn]"; exit 2 ;;
+esac

@@ -1,3 +1,0 @@
-' Stand-in for DevExpress: namespace placeholder until the controls land.
-Namespace DevExpress.XtraEditors
-End Namespace
