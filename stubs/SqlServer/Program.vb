@@ -9,6 +9,7 @@ Module Program
     Public PgBase As String = "Host=127.0.0.1;Port=5433;Username=postgres"
     Public Verbose As Boolean
     Private Const Template As String = "aspemplo_template"
+    Private Const TranslatorVersion As String = "1"   ' raise when the translation of the schema changes
     Private ReadOnly NameCache As New Concurrent.ConcurrentDictionary(Of String, Dictionary(Of String, String))
     Private ReadOnly CreateLock As New Object
 
@@ -66,6 +67,12 @@ Module Program
     ' Opens the PostgreSQL database for a login's Initial Catalog; a missing one is made from the template.
     Public Function OpenDatabase(name As String) As NpgsqlConnection
         Dim pgName = PgDbName(name)
+        Dim conn As New NpgsqlConnection(ConnString(pgName, False))
+        Try
+            conn.Open()
+            Return conn
+        Catch ex As PostgresException When ex.SqlState = "3D000"
+        End Try
         SyncLock CreateLock
             Using admin As New NpgsqlConnection(ConnString("postgres", False))
                 admin.Open()
@@ -75,7 +82,7 @@ Module Program
                 End If
             End Using
         End SyncLock
-        Dim conn As New NpgsqlConnection(ConnString(pgName, False))
+        conn = New NpgsqlConnection(ConnString(pgName, False))
         conn.Open()
         Return conn
     End Function
@@ -112,7 +119,7 @@ Module Program
 
     Private Function InitDatabase(schemaPath As String, db As String, fresh As Boolean) As Integer
         Dim text = File.ReadAllText(schemaPath)
-        Dim hash = Convert.ToHexString(Security.Cryptography.SHA256.HashData(Encoding.UTF8.GetBytes(text & SupportSql & File.GetLastWriteTimeUtc(Reflection.Assembly.GetExecutingAssembly().Location).Ticks.ToString())))
+        Dim hash = Convert.ToHexString(Security.Cryptography.SHA256.HashData(Encoding.UTF8.GetBytes(text & SupportSql & TranslatorVersion)))
         Dim errors = 0
         Using admin As New NpgsqlConnection(ConnString("postgres", False))
             admin.Open()

@@ -444,7 +444,8 @@ Public Class TdsSession
         Dim s = Convert.ToString(v, CultureInfo.InvariantCulture)
         If TypeOf v Is Double Then s = CDbl(v).ToString("R", CultureInfo.InvariantCulture)
         If TypeOf v Is Single Then s = CSng(v).ToString("R", CultureInfo.InvariantCulture)
-        If s.StartsWith("-") OrElse s.Contains("E") OrElse s = "NaN" OrElse s.Contains("Infinity") Then Return "(CAST('" & s & "' AS " & If(TypeOf v Is Double OrElse TypeOf v Is Single, "double precision", "numeric") & "))"
+        If TypeOf v Is Double OrElse TypeOf v Is Single Then Return "CAST('" & s & "' AS double precision)"
+        If s.StartsWith("-") Then Return "(" & s & ")"
         Return s
     End Function
     Private Shared Function DateLit(d As DateTime) As String
@@ -665,7 +666,7 @@ Public Class TdsSession
         W(&H81) : W16(cols.Count)
         For Each c In cols
             W32(0)
-            Dim flags = If(c.Nullable, 1, 0)
+            Dim flags = 1
             If Not c.Expr Then flags = flags Or &H8
             If c.Identity Then flags = flags Or &H10
             W16(flags)

@@ -170,9 +170,22 @@ End Namespace
 
 Namespace DevExpress.Utils.Svg
 
-    ''' <summary>An SVG picture; kept, not drawn.</summary>
+    ''' <summary>An SVG picture; kept, not drawn. The forms' resources hold it as the SVG file's bytes.</summary>
+    <System.ComponentModel.TypeConverter(GetType(SvgImageConverter))>
     Public Class SvgImage
         Public Property Address As String
+        Public Property Data As Byte()
+    End Class
+
+    Public Class SvgImageConverter
+        Inherits System.ComponentModel.TypeConverter
+        Public Overrides Function CanConvertFrom(context As System.ComponentModel.ITypeDescriptorContext, sourceType As Type) As Boolean
+            Return sourceType Is GetType(Byte()) OrElse MyBase.CanConvertFrom(context, sourceType)
+        End Function
+        Public Overrides Function ConvertFrom(context As System.ComponentModel.ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object) As Object
+            If TypeOf value Is Byte() Then Return New SvgImage With {.Data = CType(value, Byte())}
+            Return MyBase.ConvertFrom(context, culture, value)
+        End Function
     End Class
 
 End Namespace
