@@ -5,12 +5,13 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+export LANG=${HR_LANG:-en_GB.UTF-8}   # dates are typed and shown day first (dd/MM/yyyy)
 build() { dotnet build "$1" -nologo -v q -clp:NoSummary; }
 case "${1:-test}" in
   test)
     build tests/HR.Tests.vbproj
     build stubs/Scanner/Scanner.vbproj
-    stubs/SqlServer/start-db.sh
+    stubs/SqlServer/start-db.sh --fresh AspEmplo_test
     xvfb-run -a dotnet test tests/HR.Tests.vbproj --no-build -nologo -v q ;;
   hr)
     build 001_HR/src/HR.vbproj

@@ -42,7 +42,7 @@ Module Mod2
 #Region "Combo fills"
     Private Sub FillCombo(ByVal cbo As ComboBox, ByVal sql As String)
         cbo.Items.Clear()
-        Using cn As New SqlConnection(Conn.ConnectionString), cmd As New SqlCommand(sql, cn)
+        Using cn As New SqlConnection(ConnString), cmd As New SqlCommand(sql, cn)
             cn.Open()
             Using rd As SqlDataReader = cmd.ExecuteReader()
                 While rd.Read()
@@ -81,7 +81,7 @@ Module Mod2
     ''' </summary>
     Public Sub devLoadComboBoxData(ByVal lookUp As DevExpress.XtraEditors.LookUpEdit, ByVal fields As String, ByVal table As String, ByVal displayMember As String, ByVal valueMember As String)
         Dim dt As New DataTable
-        Using da As New SqlDataAdapter("SELECT " & fields & " FROM " & table & " ORDER BY " & displayMember, Conn.ConnectionString)
+        Using da As New SqlDataAdapter("SELECT " & fields & " FROM " & table & " ORDER BY " & displayMember, ConnString)
             da.Fill(dt)
         End Using
         lookUp.Properties.DataSource = dt
@@ -98,7 +98,7 @@ Module Mod2
     End Function
 
     Private Function Scalar(ByVal sql As String) As Object
-        Using cn As New SqlConnection(Conn.ConnectionString), cmd As New SqlCommand(sql, cn)
+        Using cn As New SqlConnection(ConnString), cmd As New SqlCommand(sql, cn)
             cn.Open()
             Dim v As Object = cmd.ExecuteScalar()
             If v Is Nothing Then Return DBNull.Value

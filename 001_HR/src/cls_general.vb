@@ -14,6 +14,7 @@ Public Class cls_general
             End If
             Dim cs As String = DecryptConnection(text)
             If Conn.State = ConnectionState.Open Then Conn.Close()
+            ConnString = cs
             Conn.ConnectionString = cs
             Conn2.ConnectionString = cs
             Conn3.ConnectionString = cs

@@ -117,6 +117,26 @@ Module Program
                                                   End Function)
     End Function
 
+    ' Column name -> kind ("int", "date", "bool" or "" when the tables disagree), for empty-string parameters.
+    Private ReadOnly ColumnCache As New Concurrent.ConcurrentDictionary(Of String, Dictionary(Of String, String))
+    Public Function ColumnKindsOf(conn As NpgsqlConnection) As Dictionary(Of String, String)
+        Return ColumnCache.GetOrAdd(conn.Database, Function(k)
+                                                       Dim d As New Dictionary(Of String, String)
+                                                       Using c As New NpgsqlCommand("SELECT column_name::text, data_type::text FROM information_schema.columns WHERE table_schema = 'public'", conn)
+                                                           Using r = c.ExecuteReader()
+                                                               While r.Read()
+                                                                   Dim t = r.GetString(1)
+                                                                   Dim kind = If(t = "integer" OrElse t = "smallint" OrElse t = "bigint", "int", If(t.StartsWith("timestamp") OrElse t = "date", "date", If(t = "boolean", "bool", "other")))
+                                                                   Dim old As String = Nothing
+                                                                   If d.TryGetValue(r.GetString(0), old) AndAlso old <> kind Then kind = ""
+                                                                   d(r.GetString(0)) = kind
+                                                               End While
+                                                           End Using
+                                                       End Using
+                                                       Return d
+                                                   End Function)
+    End Function
+
     Private Function InitDatabase(schemaPath As String, db As String, fresh As Boolean) As Integer
         Dim text = File.ReadAllText(schemaPath)
         Dim hash = Convert.ToHexString(Security.Cryptography.SHA256.HashData(Encoding.UTF8.GetBytes(text & SupportSql & TranslatorVersion)))

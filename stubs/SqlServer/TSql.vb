@@ -22,6 +22,8 @@ Public Class TSqlTranslator
 
     ' Lower-case name -> spelling, from the schema; used for result column names.
     Public Names As Dictionary(Of String, String)
+    ' Rows affected by the session's last statement, for @@ROWCOUNT.
+    Public LastRowCount As Long
 
     Public Shared Function Tokenize(sql As String) As List(Of Tok)
         Dim r As New List(Of Tok)
@@ -242,7 +244,7 @@ Public Class TSqlTranslator
                     If k.Text.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase) Then
                         out.Add("scope_identity()")
                     ElseIf k.Text.Equals("@@ROWCOUNT", StringComparison.OrdinalIgnoreCase) Then
-                        out.Add("0")
+                        out.Add(LastRowCount.ToString())
                     Else
                         out.Add(k.Text)
                     End If
@@ -259,6 +261,10 @@ Public Class TSqlTranslator
                 Case Else ' word
                     Dim isCall = nxt IsNot Nothing AndAlso nxt.IsOp("(")
                     Dim w = k.Text.ToUpperInvariant()
+                    If w = "SYS" AndAlso nxt IsNot Nothing AndAlso nxt.IsOp(".") AndAlso i + 2 < e AndAlso t(i + 2).IsWord("databases") Then
+                        out.Add("(SELECT datname::text AS name FROM pg_database WHERE NOT datistemplate AND datname NOT IN ('postgres', 'aspemplo_template')) AS databases")
+                        i += 3 : Continue While
+                    End If
                     If w = "DBO" AndAlso nxt IsNot Nothing AndAlso nxt.IsOp(".") Then
                         i += 2 : Continue While
                     End If
@@ -309,6 +315,8 @@ Public Class TSqlTranslator
                                 If args.Count = 3 Then r = "(CASE WHEN " & Emit(t, args(0)(0), args(0)(1)) & " THEN " & Emit(t, args(1)(0), args(1)(1)) & " ELSE " & Emit(t, args(2)(0), args(2)(1)) & " END)"
                             Case "GETDATE", "SYSDATETIME", "CURRENT_TIMESTAMP"
                                 r = "LOCALTIMESTAMP(3)"
+                            Case "DB_NAME"
+                                r = "current_database()"
                             Case "SCOPE_IDENTITY"
                                 r = "scope_identity()"
                             Case "IDENTITY"

@@ -4,7 +4,6 @@ Public Class ColInfo
     Public Name As String
     Public Kind As String   ' int1 int2 int4 int8 bit dec flt4 flt8 str bin dt2 date time guid
     Public Scale As Integer
-    Public Nullable As Boolean = True
     Public Identity, Key, Expr As Boolean
     Public BaseTable, BaseColumn As String
 End Class
@@ -227,7 +226,7 @@ Public Class TdsSession
         FmtOnly = False : Browse = False
         If Pg Is Nothing Then Return
         Try
-            If InTran OrElse Pg.FullState <> ConnectionState.Open Then
+            If InTran Then
                 Using c As New NpgsqlCommand("ROLLBACK", Pg) : c.ExecuteNonQuery() : End Using
             End If
             Using c As New NpgsqlCommand("RESET DateStyle", Pg) : c.ExecuteNonQuery() : End Using
@@ -408,7 +407,7 @@ Public Class TdsSession
                 If t = &H29 Then Return "'" & New TimeSpan(ticks).ToString("c", CultureInfo.InvariantCulture) & "'"
                 Dim d = New DateTime(1, 1, 1).AddDays(r.UInt(3)).AddTicks(ticks)
                 If t = &H2B Then
-                    Dim offs = BitConverter.ToInt16(r.Bytes(2), 0)
+                    r.Bytes(2) ' offset: the value itself is UTC
                     Return "'" & d.ToString("yyyy-MM-dd HH:mm:ss.fffffff", CultureInfo.InvariantCulture) & "+00'::timestamptz"
                 End If
                 Return DateLit(d)
@@ -518,10 +517,15 @@ Public Class TdsSession
         If Program.Verbose Then Console.Error.WriteLine("[" & Spid & "] T-SQL: " & sql)
         Dim toks = TSqlTranslator.Tokenize(sql)
         If pars IsNot Nothing Then
+            Dim empty As New List(Of Integer)
             For i = 0 To toks.Count - 1
                 Dim lit As String = Nothing
-                If toks(i).Kind = "P"c AndAlso pars.TryGetValue(toks(i).Text, lit) Then toks(i) = New Tok("R"c, lit)
+                If toks(i).Kind = "P"c AndAlso pars.TryGetValue(toks(i).Text, lit) Then
+                    toks(i) = New Tok("R"c, lit)
+                    If lit = "''" Then empty.Add(i)
+                End If
             Next
+            If empty.Count > 0 Then EmptyStrings(toks, empty)
         End If
         Dim qnames = TSqlTranslator.QueryNames(toks)
         Dim stmts = TSqlTranslator.SplitStatements(toks)
@@ -557,6 +561,42 @@ Public Class TdsSession
         End If
     End Sub
 
+    ' T-SQL turns '' into 0 for an int column and 1900-01-01 for a date column: find the column each empty
+    ' string parameter is compared with or stored in, and give PostgreSQL that value.
+    Private Sub EmptyStrings(toks As List(Of Tok), at As List(Of Integer))
+        Dim kinds = Program.ColumnKindsOf(Pg)
+        For Each j In at
+            Dim col As Tok = Nothing
+            Dim cmp = Function(k As Integer) k >= 0 AndAlso k < toks.Count AndAlso toks(k).Kind = "O"c AndAlso "= <> != < > <= >=".Split(" "c).Contains(toks(k).Text)
+            If cmp(j - 1) AndAlso j >= 2 Then col = toks(j - 2)
+            If col Is Nothing AndAlso cmp(j + 1) AndAlso j + 2 < toks.Count Then col = toks(j + 2)
+            If col Is Nothing Then
+                ' INSERT INTO t (a, b) VALUES (@a, @b): the column at the same place in the list
+                Dim v = toks.FindLastIndex(j, Function(x) x.IsWord("VALUES"))
+                Dim ins = toks.FindLastIndex(j, Function(x) x.IsWord("INSERT"))
+                If v > 0 AndAlso ins >= 0 AndAlso ins < v Then
+                    Dim pos = 0, d = 0
+                    For k = v + 1 To j - 1
+                        If toks(k).IsOp("(") Then d += 1
+                        If toks(k).IsOp(")") Then d -= 1
+                        If d = 1 AndAlso toks(k).IsOp(",") Then pos += 1
+                    Next
+                    Dim open = toks.FindIndex(ins, Function(x) x.IsOp("("))
+                    Dim n = 0
+                    For k = open + 1 To v - 1
+                        If toks(k).IsOp(",") Then n += 1
+                        If n = pos AndAlso (toks(k).Kind = "W"c OrElse toks(k).Kind = "Q"c) Then col = toks(k) : Exit For
+                    Next
+                End If
+            End If
+            If col Is Nothing OrElse (col.Kind <> "W"c AndAlso col.Kind <> "Q"c) Then Continue For
+            Dim kind As String = Nothing
+            If Not kinds.TryGetValue(col.Text.ToLowerInvariant(), kind) Then Continue For
+            If kind = "int" OrElse kind = "bool" Then toks(j) = New Tok("R"c, "'0'")
+            If kind = "date" Then toks(j) = New Tok("R"c, "'1900-01-01'")
+        Next
+    End Sub
+
     Private Sub ExecStatement(pgSql As String, st As List(Of Tok), qnames As Dictionary(Of String, String), doneKind As Byte)
         If Program.Verbose Then Console.Error.WriteLine("[" & Spid & "] " & pgSql)
         Dim verb = st(0).Text.ToUpperInvariant()
@@ -576,6 +616,7 @@ Public Class TdsSession
             Using rd = cmd.ExecuteReader(If(FmtOnly, CommandBehavior.SchemaOnly, CommandBehavior.Default) Or If(Browse, CommandBehavior.KeyInfo, CommandBehavior.Default))
                 If rd.FieldCount = 0 Then
                     Dim ra = rd.RecordsAffected
+                    Tr.LastRowCount = Math.Max(ra, 0)
                     Done(doneKind, 1 Or If(ra >= 0, &H10, 0), curCmd, Math.Max(ra, 0))
                     Return
                 End If
@@ -619,13 +660,11 @@ Public Class TdsSession
                     End If
                     If Browse Then
                         Dim s = schema(i)
-                        If Program.Verbose Then Console.Error.WriteLine("   col " & s.ColumnName & " table=" & s.BaseTableName & " base=" & s.BaseColumnName & " key=" & s.IsKey.ToString() & " auto=" & s.IsAutoIncrement.ToString())
                         If s.BaseTableName IsNot Nothing AndAlso s.BaseColumnName IsNot Nothing Then
                             c.BaseTable = Tr.ColumnName(s.BaseTableName, qnames)
                             c.BaseColumn = Tr.ColumnName(s.BaseColumnName, qnames, s.BaseTableName)
                             c.Key = s.IsKey.GetValueOrDefault()
                             c.Identity = s.IsAutoIncrement.GetValueOrDefault() OrElse s.IsIdentity.GetValueOrDefault()
-                            c.Nullable = s.AllowDBNull.GetValueOrDefault(True)
                         Else
                             c.Expr = True
                         End If
@@ -652,10 +691,13 @@ Public Class TdsSession
                         For Each v In rows
                             If TypeOf v(i) Is Decimal Then c.Scale = Math.Max(c.Scale, CInt(CDec(v(i)).Scale))
                         Next
-                    ElseIf c.Kind = "int8" AndAlso c.BaseTable Is Nothing Then
-                        If rows.TrueForAll(Function(v) Not TypeOf v(i) Is Long OrElse (CLng(v(i)) >= Integer.MinValue AndAlso CLng(v(i)) <= Integer.MaxValue)) Then c.Kind = "int4"
+                    ElseIf c.Kind = "int8" AndAlso schema(i).TableOID = 0 Then
+                        ' COUNT(*) and SUM(int) are int in T-SQL
+                        Dim n = i
+                        If rows.TrueForAll(Function(v) Not TypeOf v(n) Is Long OrElse (CLng(v(n)) >= Integer.MinValue AndAlso CLng(v(n)) <= Integer.MaxValue)) Then c.Kind = "int4"
                     End If
                 Next
+                Tr.LastRowCount = rows.Count
                 WriteResults(cols, rows)
                 Done(doneKind, 1 Or &H10, &HC1, rows.Count)
             End Using
@@ -666,7 +708,7 @@ Public Class TdsSession
         W(&H81) : W16(cols.Count)
         For Each c In cols
             W32(0)
-            Dim flags = 1
+            Dim flags = 1   ' always nullable: the client reads non-nullable columns as fixed-length types
             If Not c.Expr Then flags = flags Or &H8
             If c.Identity Then flags = flags Or &H10
             W16(flags)
