@@ -5,7 +5,7 @@ Imports System.Drawing
 ''' writes it, and answers for the modal windows the forms open while a test drives them.
 ''' </summary>
 Public Module Support
-    Public Const TestConnection As String = "Data Source=127.0.0.1,1433;Initial Catalog=AspEmplo_test;User ID=sa;Password=HrSql2024"
+    Public ReadOnly TestConnection As String = "Data Source=127.0.0.1,1433;Initial Catalog=" & If(Environment.GetEnvironmentVariable("HR_TEST_DB"), "AspEmplo_test") & ";User ID=sa;Password=HrSql2024"
     Private connected As Boolean
     ''' <summary>Texts of the modal windows answered so far.</summary>
     Public Shown As New List(Of String)

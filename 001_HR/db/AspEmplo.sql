@@ -415,6 +415,7 @@ CREATE TABLE [dbo].[EmploMain] (
     [Emplo_oto] int IDENTITY(1,1) NOT NULL,
     [GID] int NULL,
     [SpecialID] nvarchar(50) NULL,
+    [IDNumber] nvarchar(50) NULL,
     [ArName] nvarchar(255) NULL,
     [EnName] nvarchar(255) NULL,
     [BirthDate] date NULL,

@@ -43,7 +43,7 @@ Partial Public Class EmploFile
                 Y = Y & " and PayrollYear =@PayrollYear"
             End If
             If Not String.IsNullOrEmpty(SearchMonth.Text) Then
-                Y = Y & " and PayrollMonth =@PayrollMonth"
+                Y = Y & " and PayrollMonthName =@PayrollMonth"
             End If
             If Not String.IsNullOrEmpty(S_GropID.Text) Then
                 Y = Y & " and PayrollCostCenterID =@PayrollCostCenterID"
