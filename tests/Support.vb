@@ -1,4 +1,3 @@
-Imports System.Drawing
 ''' <summary>
 ''' What the tests share: HR connected to a fresh copy of the schema (database AspEmplo_test, made by
 ''' run.sh through the SQL Server stand-in), the conn.txt written the way ConnectionStringDialogTest

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Globalization
 ''' <summary>
 ''' The program's message boxes, combo fills and table lookups. Table, column and criteria text
 ''' come from the callers as they write them. Each lookup runs on its own connection with Conn's
@@ -157,8 +155,8 @@ Module Mod2
     ''' </summary>
     Public Function DateConvert(ByVal gregorianDate As String) As String
         Dim d As Date = CDate(gregorianDate)
-        If d.Year < 1800 Then Return d.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)
-        Dim h As New UmAlQuraCalendar
+        If d.Year < 1800 Then Return d.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
+        Dim h As New Globalization.UmAlQuraCalendar
         Return h.GetDayOfMonth(d).ToString("00") & "/" & h.GetMonth(d).ToString("00") & "/" & h.GetYear(d).ToString("0000")
     End Function
 
@@ -169,12 +167,12 @@ Module Mod2
     ''' </summary>
     Public Sub ChekDateFildAndConvert(ByVal txt As MaskedTextBox)
         ' The mask shows its "/" as the culture's date separator.
-        Dim sep As String = CultureInfo.CurrentCulture.DateTimeFormat.DateSeparator
+        Dim sep As String = Globalization.CultureInfo.CurrentCulture.DateTimeFormat.DateSeparator
         Dim s As String = txt.Text.Replace(" ", "").Replace(sep, "/")
         If s.Replace("/", "") = "" Then Exit Sub
         Dim d As Date
-        If Date.TryParseExact(s, "d/M/yyyy", CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then
-            txt.Text = d.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture).Replace("/", sep)
+        If Date.TryParseExact(s, "d/M/yyyy", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then
+            txt.Text = d.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture).Replace("/", sep)
         Else
             msgbox_f0("التاريخ المدخل غير صحيح، يرجى إدخاله بالصيغة يوم/شهر/سنة")
             txt.Text = ""

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Public Class cls_general
     ''' <summary>
     ''' Takes the encrypted text that ConnectionStringDialogTest writes into conn.txt. An empty

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Partial Class props
 
     ''' <summary>

@@ -1,8 +1,4 @@
 ' Stand-in for DevExpress XtraReports report controls and bands, written from HR's report designers and forms.
-Imports System.ComponentModel
-Imports System.Drawing.Printing
-Imports DevExpress.Utils
-Imports DevExpress.XtraPrinting
 
 Namespace DevExpress.XtraReports
     Public Enum ScriptLanguage

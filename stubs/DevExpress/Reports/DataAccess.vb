@@ -1,5 +1,4 @@
 ' Stand-in for DevExpress DataAccess (SqlDataSource and its query description), written from HR's report designers.
-Imports System.ComponentModel
 
 Namespace DevExpress.DataAccess.Sql
     ''' <summary>Keeps the designer's query description; the forms hand the reports their own DataSet.</summary>

@@ -1,10 +1,4 @@
 ' Stand-in for DevExpress report output (page drawing, PDF export, print preview window), written from HR's callers.
-Imports System.Drawing.Imaging
-Imports System.Drawing.Printing
-Imports System.Globalization
-Imports System.IO
-Imports System.Text
-Imports DevExpress.XtraPrinting
 
 Namespace DevExpress.XtraReports.UI
     ''' <summary>Draws built pages with System.Drawing.</summary>

@@ -1,7 +1,4 @@
 ' Stand-in for DevExpress XtraReport, written from HR's report classes and the forms that fill and show them.
-Imports System.ComponentModel
-Imports System.Drawing.Printing
-Imports DevExpress.XtraPrinting
 
 Namespace DevExpress.XtraReports.UI
     Public Class XtraReport
