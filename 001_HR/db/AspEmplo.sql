@@ -1219,10 +1219,11 @@ SELECT a.[oto], m.[GID], a.[AttentionType], m.[SpecialID], m.[ArName], m.[EnName
     m.[EOrgID], m.[EOrgArName], m.[EmploStatus], m.[GropID],
     a.[AttentionNum], a.[AttentionToDate],
     DATEDIFF(day, GETDATE(), a.[AttentionToDate]),
-    DATEDIFF(day, GETDATE(), a.[AttentionToDate]) - ISNULL(a.[AttentionDays], 0),
+    DATEDIFF(day, GETDATE(), a.[AttentionToDate]) - ISNULL(a.[AttentionDays], ISNULL(k.[DocAttDayes], 0)),
     CAST(CASE WHEN a.[AttentionStop] = 1 OR m.[TurnOffAlerts] = 1 THEN 1 ELSE 0 END AS bit),
     N'EmploAttention'
 FROM [dbo].[EmploAttention] a INNER JOIN [dbo].[EmploMain] m ON m.[GID] = a.[EmploGID]
+    LEFT JOIN [dbo].[PropDocKind] k ON k.[DocName] = a.[AttentionType]
 GO
 
 -- V_CarsAttention: every car or licence with days left (betdayes) and PupUp (days left less its

@@ -217,6 +217,7 @@ Partial Class AllGovSpending
         '
         'GovSpendingCut
         '
+        Me.GovSpendingCut.Tag = "GovSpendingCut"
         Me.GovSpendingCut.Text = "التحميل الشهري"
         Me.GovSpendingCut.Width = 99
         '

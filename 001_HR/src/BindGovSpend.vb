@@ -328,7 +328,7 @@ Public Class BindGovSpend
                     cmd3.Parameters.Add("@GovID", SqlDbType.Int).Value = I.SubItems(13).Text
                     cmd3.Parameters.Add("@GovName", SqlDbType.NVarChar).Value = I.SubItems(6).Text
                     cmd3.Parameters.Add("@AmountSpnM", SqlDbType.Decimal).Value = 0
-                    If I.SubItems(9).Text < I.SubItems(8).Text Then
+                    If Val(I.SubItems(9).Text) > Val(I.SubItems(8).Text) Then
                         cmd3.Parameters.Add("@AmountCutD", SqlDbType.Decimal).Value = I.SubItems(8).Text
                     Else
                         cmd3.Parameters.Add("@AmountCutD", SqlDbType.Decimal).Value = I.SubItems(9).Text

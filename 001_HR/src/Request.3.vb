@@ -191,7 +191,7 @@ Partial Public Class Request
 
         Try
             sqx = 0
-            Dim sqlinsert As String = "INSERT INTO RequestAproves (RequestID,AproveOrder,AproveCase,AprovePositionID,AprovePositionName,AproveGID,AproveArName,AproveDate)values (@RequestID,@AproveOrder,@AproveCase,@AprovePositionID,@AprovePositionName,@AproveGID,@AproveArName,@AproveDate)"
+            Dim sqlinsert As String = "INSERT INTO RequestAproves (RequestID,AproveOrder,AproveCase,AproveCaseID,AprovePositionID,AprovePositionName,AproveGID,AproveArName,AproveDate)values (@RequestID,@AproveOrder,@AproveCase,@AproveCaseID,@AprovePositionID,@AprovePositionName,@AproveGID,@AproveArName,@AproveDate)"
 
             Dim cmdinsert As New SqlCommand(sqlinsert, Conn)
             Conn.Open()

@@ -50,9 +50,10 @@ Partial Class userscontrol
 
     ''' <summary>
     ''' Class-level Dim fields are Private to this form and start as Nothing. Any use before a
-    ''' method assigns them throws a NullReferenceException.
+    ''' method assigns them throws a NullReferenceException. DataSet1 is made here, because
+    ''' t_Open_users fills it without assigning it.
     ''' </summary>
-    Dim DataSet1 As DataSet
+    Dim DataSet1 As New DataSet
     Dim DSetL As DataSet
     Dim DSet12 As DataSet
     ''' <summary>

@@ -229,7 +229,7 @@ Namespace DevExpress.XtraEditors
             DataSource = p.DataSource
             SelectedIndex = -1
             SelectedIndex = -1
-            If _value IsNot Nothing AndAlso DataSource IsNot Nothing Then SelectedValue = _value
+            If _value IsNot Nothing AndAlso Bound Then SelectedValue = _value
             _setting = False
         End Sub
 

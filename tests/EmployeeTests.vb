@@ -1,0 +1,241 @@
+''' <summary>Steps the employee tests share: the signed-in main window, its employee list, an employee saved through EmploFile.</summary>
+Public MustInherit Class EmployeeSteps
+    ''' <summary>g_mainform shown as the program starts it: its Admin window is filled and OK'd.</summary>
+    Protected Shared Function MainWindow() As g_mainform
+        Dim m As g_mainform = Global.HR.My.MyProject.Forms.g_mainform
+        If m.Visible Then Return m
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each a As Admin In Application.OpenForms.OfType(Of Admin)().ToList()
+                                   If a.Visible Then
+                                       a.txt_userName.Text = "admin"
+                                       a.txt_Password.Text = "admin"
+                                       a.btn_ok.PerformClick()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            m.Show()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return m
+    End Function
+
+    ''' <summary>The form that a click opened last.</summary>
+    Protected Shared Function Opened(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    Protected Shared Function OpenAllEmplo() As All_Emplo
+        Dim m As g_mainform = MainWindow()
+        Answering(Sub() m.All_EmploMenu.PerformClick())
+        Return Global.HR.My.MyProject.Forms.All_Emplo
+    End Function
+
+    ''' <summary>A new file from All_Emplo's Button3, saved with EmploFile's Button4; the file stays open in edit mode.</summary>
+    Protected Shared Function SaveNewEmployee(gid As Integer, name As String) As EmploFile
+        Dim list As All_Emplo = OpenAllEmplo()
+        Answering(Sub() list.Button3.PerformClick())
+        Dim f As EmploFile = Opened(Of EmploFile)()
+        list.Close()
+        f.GID.Text = gid
+        f.ArName.Text = name
+        Answering(Sub() f.Button4.PerformClick())
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploMain WHERE GID=" & gid)))
+        Return f
+    End Function
+
+    ''' <summary>Searches All_Emplo by name (Button9) and selects the first row listed.</summary>
+    Protected Shared Sub SearchAndSelect(list As All_Emplo, name As String)
+        list.S_ArName.Text = name
+        Answering(Sub() list.Button9.PerformClick())
+        If list.ListView1.Items.Count > 0 Then list.ListView1.Items(0).Selected = True
+    End Sub
+End Class
+
+''' <summary>All_Emplo: the employee list's search, print and delete.</summary>
+Public Class AllEmploTests
+    Inherits EmployeeSteps
+    <Fact> Public Sub SearchListsSavedEmployee()
+        SignIn()
+        SaveNewEmployee(91001, "موظف بحث 91001").Close()
+        Dim list As All_Emplo = OpenAllEmplo()
+        SearchAndSelect(list, "بحث 91001")
+        Assert.Equal(1, list.ListView1.Items.Count)
+        Assert.Equal("91001", list.ListView1.Items(0).SubItems(1).Text)
+        Assert.Equal("موظف بحث 91001", list.ListView1.Items(0).SubItems(3).Text)
+        Assert.Equal("1", list.coo.Text)
+        list.Close()
+    End Sub
+
+    <Fact> Public Sub PrintListShowsSearchedEmployee()
+        SignIn()
+        SaveNewEmployee(91002, "موظف طباعة 91002").Close()
+        Dim list As All_Emplo = OpenAllEmplo()
+        SearchAndSelect(list, "طباعة 91002")
+        Answering(Sub() list.Button6.PerformClick())
+        Dim preview = Opened(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+        Dim lines As List(Of String) = preview.Report.RenderedPages.SelectMany(Function(p) p).ToList()
+        Assert.Contains(lines, Function(l) l.Contains("91002") AndAlso l.Contains("موظف طباعة 91002"))
+        preview.Close()
+        list.Close()
+    End Sub
+
+    <Fact> Public Sub DeleteAsksFirstNoKeepsYesDeletes()
+        SignIn()
+        SaveNewEmployee(91006, "موظف حذف 91006").Close()
+        Scalar("INSERT INTO EmploAbsence (EmploGID, AbsenceID, AbsenceDays) VALUES (91006, 91006, 1)")
+        Dim list As All_Emplo = OpenAllEmplo()
+        SearchAndSelect(list, "حذف 91006")
+        Shown.Clear()
+        Answering(Sub() list.Button1.PerformClick(), DialogResult.No)
+        Assert.Contains(Shown, Function(s) s.Contains("هل أنت متأكد من هذا الإجراء"))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploMain WHERE GID=91006")))
+        Answering(Sub() list.Button1.PerformClick(), DialogResult.Yes)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM EmploMain WHERE GID=91006")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM EmploAbsence WHERE EmploGID=91006")))
+        Assert.Equal(0, list.ListView1.Items.Count)
+        list.Close()
+    End Sub
+End Class
+
+''' <summary>EmploVacations: a vacation recorded from the employee's file.</summary>
+Public Class EmploVacationsTests
+    Inherits EmployeeSteps
+    <Fact> Public Sub VacationFromEmployeeFileIsSaved()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(91003, "موظف إجازة 91003")
+        file.NavigationPane1.SelectedPage = file.NavP6
+        Answering(Sub() file.Button6.PerformClick())
+        Dim v As EmploVacations = Opened(Of EmploVacations)()
+        Assert.Equal("91003", v.EmploGID.Text)
+        Assert.Equal("1", v.VacationEmploSeq.Text)
+        v.VacationTtype.SelectedItem = "اعتيادية"
+        v.VacationCalculation.SelectedItem = "تخصم من الراتب"
+        v.VacationFromDate.Text = "01/03/2026"
+        v.VacationToDate.Text = "10/03/2026"
+        Answering(Sub() v.Button2.PerformClick())
+        Assert.Equal(New Date(2026, 3, 10), CDate(Scalar("SELECT VacationToDate FROM EmploVacations WHERE EmploGID=91003")))
+        Assert.Equal("موظف إجازة 91003", Scalar("SELECT ArName FROM EmploVacations WHERE EmploGID=91003"))
+        Assert.Equal("edit", v.hala.Text)
+        v.Close()
+        file.Close()
+    End Sub
+End Class
+
+''' <summary>EmploAbsence: an absence added from the employee's file shows in its list, and an edit of it is kept.</summary>
+Public Class EmploAbsenceTests
+    Inherits EmployeeSteps
+    <Fact> Public Sub AbsenceAddedShowsInFileAndEditIsKept()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(91004, "موظف غياب 91004")
+        file.NavigationPane1.SelectedPage = file.NavP7
+        Answering(Sub() file.Button28.PerformClick())
+        Dim a As EmploAbsence = Opened(Of EmploAbsence)()
+        a.AbsenceTtype.SelectedItem = "بعذر"
+        a.AbsenceCalculation.SelectedItem = "تخصم من الراتب"
+        a.AbsenceFromDate.Text = "01/04/2026"
+        a.AbsenceToDate.Text = "02/04/2026"
+        a.AbsenceDays.Text = "2"
+        a.AbsenceMemo.Text = "أول"
+        Answering(Sub() a.Button2.PerformClick())
+        a.Close()
+        Assert.Equal(1, file.ListAbsence.Items.Count)
+        Assert.Equal("أول", file.ListAbsence.Items(0).SubItems(8).Text)
+
+        file.ListAbsence.Items(0).Selected = True
+        Answering(Sub() file.Button27.PerformClick())
+        Dim edit As EmploAbsence = Opened(Of EmploAbsence)()
+        Assert.Equal("بعذر", edit.AbsenceTtype.Text)
+        edit.AbsenceMemo.Text = "معدل"
+        Answering(Sub() edit.Button2.PerformClick())
+        Assert.Equal("معدل", Scalar("SELECT AbsenceMemo FROM EmploAbsence WHERE EmploGID=91004"))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploAbsence WHERE EmploGID=91004")))
+        Assert.Equal("معدل", file.ListAbsence.Items(0).SubItems(8).Text)
+        file.Close()
+    End Sub
+End Class
+
+''' <summary>EmploAttEit: renewing an alert from All_Attention moves the record's end date.</summary>
+Public Class EmploAttEitTests
+    Inherits EmployeeSteps
+    <Fact> Public Sub RenewMovesContractEndDate()
+        SignIn()
+        SaveNewEmployee(91005, "موظف تنبيه 91005").Close()
+        Scalar("INSERT INTO EmploContracts (EmploGID, ArName, ContractID, ContractToDate) VALUES (91005, N'موظف تنبيه 91005', 91005, '2026-06-30')")
+        Dim m As g_mainform = MainWindow()
+        Answering(Sub() m.All_AttentionMenu.PerformClick())
+        Dim alerts As All_Attention = Global.HR.My.MyProject.Forms.All_Attention
+        alerts.S_GID.Text = "91005"
+        alerts.DateFrom.Text = "01/01/2026"
+        alerts.DateTo.Text = "31/12/2026"
+        Answering(Sub() alerts.Button9.PerformClick())
+        Assert.Equal(1, alerts.ListView1.Items.Count)
+        alerts.ListView1.Items(0).Selected = True
+        Answering(Sub() alerts.Button2.PerformClick())
+        Dim renew As EmploAttEit = Opened(Of EmploAttEit)()
+        Assert.Equal("EmploContracts", renew.TblName.Text)
+        renew.NewEndDate.Text = "30/06/2027"
+        Answering(Sub() renew.Button2.PerformClick())
+        Assert.Equal(New Date(2027, 6, 30), CDate(Scalar("SELECT ContractToDate FROM EmploContracts WHERE EmploGID=91005")))
+        alerts.Close()
+    End Sub
+End Class
+
+''' <summary>BulkInput: rows entered for the month are posted to the employee's absence and overtime.</summary>
+Public Class BulkInputTests
+    Inherits EmployeeSteps
+    <Fact> Public Sub PostWritesAbsenceAndOvertime()
+        SignIn()
+        SaveNewEmployee(91007, "موظف مجمع 91007").Close()
+        Dim m As g_mainform = MainWindow()
+        Answering(Sub() m.BulkInputMenu.PerformClick())
+        Dim b As BulkInput = Global.HR.My.MyProject.Forms.BulkInput
+        b.ArNameS.Text = "مجمع 91007"
+        Answering(Sub() b.But7.PerformClick(), DialogResult.OK)
+        Assert.Equal("91007", b.EmploGIDS.Text)
+        b.S_Year.SelectedItem = "2026"
+        b.S_MonthName.SelectedIndex = 2
+        b.S_Day.Text = "5"
+        b.AbsenceDaysS.Text = "2"
+        b.OvertimeHoursS.Text = "4"
+        Answering(Sub() b.SimpleButton2.PerformClick())
+        Assert.Equal(1, b.dg.RowCount)
+        Answering(Sub() b.Button4.PerformClick())
+        Assert.Equal(2D, CDec(Scalar("SELECT AbsenceDays FROM EmploAbsence WHERE EmploGID=91007")))
+        Assert.Equal(New Date(2026, 3, 5), CDate(Scalar("SELECT AbsenceFromDate FROM EmploAbsence WHERE EmploGID=91007")))
+        Assert.Equal(4D, CDec(Scalar("SELECT OvertimeHours FROM EmploOvertime WHERE EmploGID=91007")))
+        Assert.Equal(New Date(2026, 3, 5), CDate(Scalar("SELECT OvertimeDate FROM EmploOvertime WHERE EmploGID=91007")))
+    End Sub
+End Class
+
+''' <summary>Mod2: the lookups and the date check the employee forms rest on.</summary>
+Public Class EmployeeRulesTests
+    Inherits EmployeeSteps
+    <Fact> Public Sub NZDsumAndDLookupOverRealRows()
+        SignIn()
+        Scalar("INSERT INTO EmploOvertime (EmploGID, ArName, OvertimeID, OvertimeHours) VALUES (91008, N'أ 91008', 91008, 3), (91008, N'ب 91008', 91009, 4.5)")
+        Assert.Equal(7.5D, CDec(Dsum("OvertimeHours", "EmploOvertime", "EmploGID=91008")))
+        Assert.Equal("ب 91008", DLookup("ArName", "EmploOvertime", "OvertimeID=91009"))
+        ' No rows: Dsum gives DBNull, which NZ turns into the default.
+        Assert.Equal(0, NZ(Dsum("OvertimeHours", "EmploOvertime", "EmploGID=91999")))
+        Assert.Equal("", NZ(DLookup("ArName", "EmploOvertime", "EmploGID=91999"), ""))
+        Assert.Equal(5, NZ(5))
+    End Sub
+
+    <Fact> Public Sub DateCheckRefusesWrongDateAndRewritesGoodOne()
+        SignIn()
+        Dim box As New MaskedTextBox With {.Mask = "00/00/0000"}
+        box.Text = "31/02/2026"
+        Shown.Clear()
+        Answering(Sub() ChekDateFildAndConvert(box))
+        Assert.Equal("", box.Text.Replace("/", "").Trim())
+        Assert.Single(Shown)
+        box.Text = "5 /3 /2026"
+        Answering(Sub() ChekDateFildAndConvert(box))
+        Assert.Equal("05/03/2026", box.Text)
+    End Sub
+End Class

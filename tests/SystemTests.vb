@@ -1,0 +1,315 @@
+
+''' <summary>Steps the tests of this file share: a value no other test uses, the main window, and a driver for the dialogs a click opens.</summary>
+Public MustInherit Class SystemSteps
+    Private Shared n As Integer
+    ''' <summary>A value only this run's test uses.</summary>
+    Protected Shared Function Unique(prefix As String) As String
+        n += 1
+        Return prefix & (Date.Now.Ticks \ 10000 Mod 100000000).ToString & n
+    End Function
+
+    ''' <summary>
+    ''' Runs action; each modal window it opens goes to handle first (which returns True when it dealt with it);
+    ''' any other is answered with Yes and its texts kept in Support.Shown.
+    ''' </summary>
+    Protected Shared Sub Driving(action As Action, handle As Func(Of Form, Boolean))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.Modal AndAlso f.Visible AndAlso Not handle(f) Then
+                                       Shown.Add(Texts(f))
+                                       f.DialogResult = DialogResult.Yes
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>A window's texts; under Mono a message box draws its message, kept in a private field of its form.</summary>
+    Private Shared Function Texts(c As Control) As String
+        Dim s As String = c.Text
+        If c.GetType().FullName.Contains("MessageBox") Then
+            For Each fi In c.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                If fi.FieldType Is GetType(String) Then s &= " " & CStr(fi.GetValue(c))
+            Next
+        End If
+        For Each child As Control In c.Controls
+            s &= " " & Texts(child)
+        Next
+        Return s
+    End Function
+
+    ''' <summary>The newest open form of a kind (the one a click just opened).</summary>
+    Protected Shared Function Newest(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    Protected Shared Sub CloseAll(Of T As Form)()
+        For Each f In Application.OpenForms.OfType(Of T)().ToList()
+            f.Close()
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>g_mainform shown as the program starts it, its Admin window answered with the administrator.</summary>
+    Protected Shared Function MainForm() As g_mainform
+        Dim m = HR.My.MyProject.Forms.g_mainform
+        If m.Visible Then Return m
+        Driving(Sub() m.Show(),
+                Function(f)
+                    If Not TypeOf f Is Admin Then Return False
+                    CType(f, Admin).txt_userName.Text = "admin"
+                    CType(f, Admin).txt_Password.Text = "admin"
+                    CType(f, Admin).btn_ok.PerformClick()
+                    Return True
+                End Function)
+        Return m
+    End Function
+End Class
+
+''' <summary>ConnectionStringDialogTest: the connection dialog its Build button opens.</summary>
+Public Class ConnectionDialogTests
+    Inherits SystemSteps
+    <Fact> Public Sub WrongPasswordTestReportsFailure()
+        SignIn()
+        Dim main As New ConnectionStringDialogTest.MainForm
+        main.Show()
+        Dim result As String = Nothing
+        Driving(Sub() main.BuildButton.PerformClick(),
+                Function(f)
+                    If f.Name <> "DBConnectionStringDialogForm" Then Return False
+                    f.Controls.Find("PasswordTextBox", True)(0).Text = "wrong"
+                    CType(f.Controls.Find("TestButton", True)(0), Button).PerformClick()
+                    result = f.Controls.Find("TestResultLabel", True)(0).Text
+                    f.DialogResult = DialogResult.Cancel
+                    Return True
+                End Function)
+        Assert.StartsWith("Test connection failed", result)
+        Assert.Contains("Login failed", result)
+        Assert.Equal(TestConnection, main.CnnStrTextBox.Text)
+        main.Close()
+    End Sub
+End Class
+
+''' <summary>Cars and licences: CarsAndLicen's save, All_CarsAndLicen's search and detailed print.</summary>
+Public Class CarsTests
+    Inherits SystemSteps
+    ''' <summary>Adds a car the way All_CarsAndLicen.Button3 opens the entry form; returns the list form and the number.</summary>
+    Shared Function AddCar(list As All_CarsAndLicen, number As String) As CarsAndLicen
+        list.Button3.PerformClick()
+        Dim car = Newest(Of CarsAndLicen)()
+        car.CALType.Text = "سيارات"
+        car.CALName.Text = "تويوتا " & number
+        car.CALNumber.Text = number
+        car.CALEndDate.Text = Date.Today.AddDays(10).ToString("dd/MM/yyyy")
+        car.CALAttentionDays.Text = "30"
+        Answering(Sub() car.Button2.PerformClick())
+        Return car
+    End Function
+
+    <Fact> Public Sub AddedCarIsFoundAndPrintedInDetail()
+        SignIn()
+        Dim number = Unique("C")
+        Dim list As New All_CarsAndLicen
+        list.Show()
+        Dim car = AddCar(list, number)
+        Assert.Equal("edit", car.hala.Text)
+        Assert.Equal(CInt(car.CALID.Text), Scalar("SELECT CALID FROM CarsAndLicenses WHERE CALNumber='" & number & "'"))
+        car.Close()
+
+        list.SearchIn.SelectedIndex = 1
+        list.DateFrom.Text = "01/01/2020"
+        list.DateTo.Text = "31/12/2030"
+        list.S_CALNumber.Text = number
+        Answering(Sub() list.Button9.PerformClick())
+        Assert.Equal(1, list.ListView1.Items.Count)
+        Assert.Equal("10", list.ListView1.Items(0).SubItems(10).Text)
+
+        list.Button5.PerformClick()
+        Dim preview = Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Last()
+        Assert.IsType(Of CarsAll_01Gr)(preview.Report)
+        Assert.Contains(preview.Report.RenderedPages.SelectMany(Function(p) p), Function(l) l.Contains(number))
+        CloseAll(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+        list.Close()
+    End Sub
+
+    ''' <summary>CALID takes a "." as typed; the documents query then fails in the server and DocsImage shows the SqlException.</summary>
+    <Fact> Public Sub RefusedValueReachesCatchAsSqlException()
+        SignIn()
+        Dim list As New All_CarsAndLicen
+        list.Show()
+        Dim car = AddCar(list, Unique("C"))
+        car.CALID.Text = "1.5"
+        Shown.Clear()
+        Driving(Sub() car.Button17.PerformClick(), Function(f) False)
+        Assert.Contains(Shown, Function(s) s.Contains("SqlException"))
+        CloseAll(Of DocsImage)()
+        car.Close()
+        list.Close()
+    End Sub
+End Class
+
+''' <summary>sms_temp: SMS templates edited in the grid and saved by its adapter.</summary>
+Public Class SmsTemplateTests
+    Inherits SystemSteps
+    <Fact> Public Sub EditedTemplateIsSaved()
+        SignIn()
+        Dim text = Unique("نص ")
+        Dim f As New sms_temp
+        f.Show()
+        Dim row = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("temp_id").Value) = "قالب 1")
+        f.DataGridView1.CurrentCell = row.Cells("temp_desc")
+        f.DataGridView1.BeginEdit(True)
+        f.DataGridView1.EditingControl.Text = text
+        f.DataGridView1.EndEdit()
+        f.BindingContext(f.DataGridView1.DataSource, f.DataGridView1.DataMember).EndCurrentEdit()
+        f.Button2.PerformClick()
+        Assert.Equal(text, Scalar("SELECT temp_desc FROM sms_temp WHERE temp_id=N'قالب 1'"))
+    End Sub
+End Class
+
+''' <summary>userscontrol: a user saved without a right is refused that screen's action after signing in.</summary>
+Public Class UserRightsTests
+    Inherits SystemSteps
+    <Fact> Public Sub UserWithoutCarsAddIsRefused()
+        SignIn()
+        Dim name = Unique("u")
+        Dim f = HR.My.MyProject.Forms.userscontrol
+        f.hala.Text = "new"
+        f.hala2.Text = "جديد"
+        f.maxid_UserID()
+        f.Show()
+        f.UserName.Text = name
+        f.Password.Text = "pw"
+        f.ULevel.Text = "مستخدم"
+        f.FullName.Text = "موظف " & name
+        f.UserPositionName.Text = "موظف"
+        f.CarsEplor.Checked = True
+        f.Button4.PerformClick()
+        HR.My.MyProject.Forms.Defults_in.ListView1.Items(0).Selected = True
+        HR.My.MyProject.Forms.Defults_in.in_ac()
+        HR.My.MyProject.Forms.Defults_in.Close()
+        Answering(Sub() f.Button2.PerformClick())
+        Assert.Equal(False, Scalar("SELECT CarsAdd FROM Users WHERE UserName='" & name & "'"))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM UsersSecurityGroups s JOIN Users u ON u.UserID = s.UserID WHERE u.UserName='" & name & "'"))
+
+        Dim list As New All_CarsAndLicen
+        Try
+            userinfo.User_ID = 1
+            userinfo.UsrName = name
+            load_user(name, "pw")
+            Assert.Equal("مستخدم", U_ULevel)
+            Assert.True(U_CarsEplor)
+            Assert.False(U_CarsAdd)
+            list.Show()
+            Dim before = Application.OpenForms.OfType(Of CarsAndLicen)().Count()
+            Shown.Clear()
+            Driving(Sub() list.Button3.PerformClick(), Function(m) False)
+            Assert.Contains(Shown, Function(s) s.Contains("ليس لديك صلاحية"))
+            Assert.Equal(before, Application.OpenForms.OfType(Of CarsAndLicen)().Count())
+        Finally
+            list.Close()
+            userinfo.User_ID = 0
+            userinfo.UsrName = "Administrator"
+            load_user("admin", "admin")
+        End Try
+    End Sub
+End Class
+
+''' <summary>Request: a request type with its approval path (PropRequestAdd), then a request saved with its steps and mailed.</summary>
+Public Class RequestTests
+    Inherits SystemSteps
+    <Fact> Public Sub SavedRequestGetsApprovalStepsAndIsMailed()
+        SignIn()
+        Dim typeName = Unique("طلب سلفة ")
+        Dim path As New PropRequestAdd
+        path.maxid_PropRequestID()
+        path.Show()
+        path.RequestType.Text = "داخلي"
+        path.RequestName.Text = typeName
+        Driving(Sub() path.Button16.PerformClick(),
+                Function(m)
+                    If Not TypeOf m Is Position_in Then Return False
+                    CType(m, Position_in).ListView1.Items(0).Selected = True
+                    m.DialogResult = DialogResult.OK
+                    Return True
+                End Function)
+        path.EmailToNextS.Checked = True
+        path.Button3.PerformClick()
+        Answering(Sub() path.Button4.PerformClick())
+        Dim typeId = Scalar("SELECT RequestID FROM PropRequest WHERE RequestName=N'" & typeName & "'")
+        Assert.Equal(1000, Scalar("SELECT PositionID FROM PropRequestSub WHERE RequestID=" & typeId))
+        path.Close()
+
+        Dim outbox = IO.Path.Combine(IO.Path.GetTempPath(), Unique("outbox"))
+        Dim before = Environment.GetEnvironmentVariable("HR_OUTBOX")
+        Environment.SetEnvironmentVariable("HR_OUTBOX", outbox)
+        Dim f As New Request
+        f.hala.Text = "new"
+        f.hala2.Text = "جديد"
+        f.maxid_RequestID()
+        f.Show()
+        f.lok_docs()
+        f.RequestType.Text = typeName
+        Assert.Equal(CStr(typeId), f.RequestTypeID.Text)
+        f.RequestDate.Text = Date.Today.ToString("dd/MM/yyyy")
+        f.RequestText.Text = "نص الطلب"
+        Try
+            Answering(Sub() f.Button2.PerformClick())
+        Finally
+            Environment.SetEnvironmentVariable("HR_OUTBOX", before)
+        End Try
+        Dim id = f.RequestID.Text
+        Assert.Equal(typeName, Scalar("SELECT RequestType FROM RequestMain WHERE RequestID=" & id))
+        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM RequestAproves WHERE RequestID=" & id))
+        Assert.Equal("إنشاء", Scalar("SELECT AproveCase FROM RequestAproves WHERE AproveOrder=0 AND RequestID=" & id))
+        Assert.Equal(1000, Scalar("SELECT AprovePositionID FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
+        Dim sent = IO.Directory.GetFiles(outbox, "message.txt", IO.SearchOption.AllDirectories)
+        Assert.Single(sent)
+        Assert.Contains("Request" & id & ".pdf", IO.File.ReadAllText(sent(0)))
+        f.Close()
+    End Sub
+End Class
+
+''' <summary>PupUpAttention: an employee document falling due is listed by the start-up pop-up and counted on contorolform.</summary>
+Public Class AttentionPopupTests
+    Inherits SystemSteps
+    <Fact> Public Sub DocumentDueShowsInPopupAndCounters()
+        SignIn()
+        Dim gid = CStr(8000000 + CInt(Date.Now.Ticks \ 10000 Mod 1000000))
+        Dim m = MainForm()
+        Answering(Sub() m.All_EmploMenu.PerformClick())
+        Dim all = HR.My.MyProject.Forms.All_Emplo
+        Answering(Sub() all.Button3.PerformClick())
+        Dim emp = Newest(Of EmploFile)()
+        emp.GID.Text = gid
+        emp.ArName.Text = "موظف " & gid
+        Answering(Sub() emp.Button4.PerformClick())
+        emp.NavigationPane1.SelectedPage = emp.NavP3
+        emp.Button66.PerformClick()
+        Dim doc = Newest(Of EmploAttention)()
+        doc.AttentionType.Text = "الهوية"
+        doc.AttentionNum.Text = "ID" & gid
+        doc.AttentionToDate.Text = Date.Today.AddDays(10).ToString("dd/MM/yyyy")
+        Answering(Sub() doc.Button2.PerformClick())
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM EmploAttention WHERE EmploGID=" & gid))
+        doc.Close()
+        emp.Close()
+        all.Close()
+
+        Answering(Sub() m.PupUpAttentionMenu.PerformClick())
+        Dim popup = HR.My.MyProject.Forms.PupUpAttention
+        Dim row = popup.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = gid)
+        Assert.Equal("ID" & gid, row.SubItems(12).Text)
+        Dim counters = HR.My.MyProject.Forms.contorolform
+        Assert.Equal(CStr(popup.ListView1.Items.Count), counters.ListEmploCount.Text)
+        Assert.Equal(CStr(popup.ListView1.Items.Count + CInt(counters.listCarCout.Text)), counters.Att_Count.Text)
+        popup.Close()
+    End Sub
+End Class
