@@ -2,13 +2,13 @@
 ''' Rows the payroll tests start from, written outside the program: a site, a spending body and
 ''' employees with their salary parts (GIDs 92001 on are these tests' own), and the pickers answered.
 ''' </summary>
-Friend Module PayrollSeed
-    Public Const SiteID As Integer = 92001
-    Public Const SiteName As String = "موقع اختبار الرواتب 92001"
-    Public Const BodyID As Integer = 92001
-    Public Const BodyName As String = "جهة اختبار الرسوم 92001"
+Public MustInherit Class PayrollSeed
+    Protected Const SiteID As Integer = 92001
+    Protected Const SiteName As String = "موقع اختبار الرواتب 92001"
+    Protected Const BodyID As Integer = 92001
+    Protected Const BodyName As String = "جهة اختبار الرسوم 92001"
 
-    Sub Exec(sql As String, ParamArray values() As Object)
+    Protected Shared Sub Exec(sql As String, ParamArray values() As Object)
         Using c As New SqlConnection(TestConnection)
             c.Open()
             Dim cmd As New SqlCommand(sql, c)
@@ -20,7 +20,7 @@ Friend Module PayrollSeed
     End Sub
 
     ''' <summary>The site and body rows, and a fresh employee: basic 3000, housing 750, transport 300, insured on 3750, hired 1/1/2019.</summary>
-    Function Employee(gid As Integer, citizen As String, Optional loanInstallment As Decimal = 0) As String
+    Protected Shared Function Employee(gid As Integer, citizen As String, Optional loanInstallment As Decimal = 0) As String
         Dim name As String = "موظف رواتب " & gid
         Exec("DELETE FROM OrganStructure WHERE OrgID=@p0", SiteID)
         Exec("INSERT INTO OrganStructure (OrgID, OrgPrID, OrgArName, OrgFullPath, nom) VALUES (@p0, 1, @p1, @p1, @p2)", SiteID, SiteName, CStr(SiteID))
@@ -46,7 +46,7 @@ Friend Module PayrollSeed
     End Function
 
     ''' <summary>Runs action; a modal window of type T is handed to choose (which picks and sets DialogResult), any other is answered Yes.</summary>
-    Sub Choosing(Of T As Form)(action As Action, choose As Action(Of T))
+    Protected Shared Sub Choosing(Of T As Form)(action As Action, choose As Action(Of T))
         Dim tm As New Timer With {.Interval = 100}
         AddHandler tm.Tick, Sub()
                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -65,14 +65,14 @@ Friend Module PayrollSeed
     End Sub
 
     ''' <summary>Picks the site in acount_in.</summary>
-    Sub PickSite(p As acount_in)
+    Protected Shared Sub PickSite(p As acount_in)
         p.s1.Text = SiteName
         p.ListView1.Items(0).Selected = True
         p.DialogResult = DialogResult.OK
     End Sub
 
     ''' <summary>Picks the employee in EmploIN_in.</summary>
-    Function PickEmployee(name As String) As Action(Of EmploIN_in)
+    Protected Shared Function PickEmployee(name As String) As Action(Of EmploIN_in)
         Return Sub(p)
                    p.s1.Text = name
                    p.fill_all_Emplos()
@@ -82,7 +82,7 @@ Friend Module PayrollSeed
     End Function
 
     ''' <summary>Runs action with the social-insurance rates of Prop set to these percentages, then puts the loaded ones back.</summary>
-    Sub WithRates(citizenCompany As Decimal, citizenEmployee As Decimal, residentCompany As Decimal, residentEmployee As Decimal, action As Action)
+    Protected Shared Sub WithRates(citizenCompany As Decimal, citizenEmployee As Decimal, residentCompany As Decimal, residentEmployee As Decimal, action As Action)
         Dim old = {G_PropCitizenCompanySoInsurance, G_PropCitizenEmploSoInsurance, G_PropNonCitizenCompanySoInsurance, G_PropNonCitizenEmploSoInsurance}
         G_PropCitizenCompanySoInsurance = citizenCompany
         G_PropCitizenEmploSoInsurance = citizenEmployee
@@ -99,30 +99,36 @@ Friend Module PayrollSeed
     End Sub
 
     ''' <summary>The main window shown once, signed in through its own Admin, so the MDI children the list screens open are shown.</summary>
-    Function MainWindow() As g_mainform
+    Protected Shared Function MainWindow() As g_mainform
         Dim m = Global.HR.My.MyProject.Forms.g_mainform
         If Not m.Visible Then
-            Choosing(Of Admin)(Sub() m.Show(), Sub(a)
-                                                   a.txt_userName.Text = "admin"
-                                                   a.txt_Password.Text = "admin"
-                                                   a.btn_ok.PerformClick()
-                                               End Sub)
+            ' Its Shown pop-ups run inside DoEvents, while their messages are still answered.
+            Choosing(Of Admin)(Sub()
+                                   m.Show()
+                                   Application.DoEvents()
+                               End Sub,
+                               Sub(a)
+                                   a.txt_userName.Text = "admin"
+                                   a.txt_Password.Text = "admin"
+                                   a.btn_ok.PerformClick()
+                               End Sub)
         End If
         Return m
     End Function
 
     ''' <summary>ADDPayroll with March 2025 chosen from its lists.</summary>
-    Function PayrollForMarch() As ADDPayroll
+    Protected Shared Function PayrollForMarch() As ADDPayroll
         Dim f As New ADDPayroll
         f.Show()
         f.S_Year.SelectedItem = "2025"
         f.S_MonthName.SelectedItem = "مارس"
         Return f
     End Function
-End Module
+End Class
 
 ''' <summary>Monthly payroll (ADDPayroll): the month offered, a site's employees, one salary computed, registered and approved.</summary>
 Public Class PayrollTests
+    Inherits PayrollSeed
     <Fact> Public Sub SiteEmployeeSalaryIsComputedAndRegistered()
         SignIn()
         Dim name = Employee(92001, "مواطن")
@@ -191,6 +197,7 @@ End Class
 
 ''' <summary>Fee vouchers (GovSpending from AllGovSpending), their search and print, and loading them onto a payroll month (BindGovSpend).</summary>
 Public Class GovSpendingTests
+    Inherits PayrollSeed
     <Fact> Public Sub VoucherIsSavedListedAndPrinted()
         SignIn()
         Dim name = Employee(92002, "مقيم")
@@ -198,7 +205,6 @@ Public Class GovSpendingTests
         l.Show()
         l.Button3.PerformClick()
         Dim g = MainWindow().MdiChildren.OfType(Of GovSpending)().Last()
-        Console.WriteLine("PROBE visible=" & g.Visible & " canselect=" & g.Button1.CanSelect & " created=" & g.IsHandleCreated & " parentvis=" & g.MdiParent.Visible)
         g.GovSpendingDate.Text = "15/03/2025"
         g.GovNameS.EditValue = BodyName
         g.ArNameS.Text = name
@@ -218,10 +224,8 @@ Public Class GovSpendingTests
         l.S_GID.Text = "92002"
         l.Button9.PerformClick()
         Assert.Equal(name, l.ListView1.Items.Cast(Of ListViewItem).Single().SubItems(4).Text)
-        Dim probe As New DataTable : AllGovSpending.FromListView(probe, l.ListView1) : Console.WriteLine("PROBE3 " & String.Join(",", probe.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)) & " tags=" & String.Join(",", l.ListView1.Columns.Cast(Of ColumnHeader).Select(Function(c) CStr(c.Tag))) & " cols=" & probe.Columns.Count & " rows=" & probe.Rows.Count & " lvcols=" & l.ListView1.Columns.Count)
         l.Button6.PerformClick()
         Dim preview = Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Last()
-        Console.WriteLine("PROBE2 " & String.Join(" // ", preview.Report.RenderedPages.SelectMany(Function(p) p)))
         Assert.Contains(preview.Report.RenderedPages.SelectMany(Function(p) p), Function(line) line.Contains(name))
         preview.Close()
         l.Close()
@@ -252,6 +256,7 @@ End Class
 
 ''' <summary>End-of-service settlement (EmploEndFinal opened new from AllEndFinal): computed, saved with its lines, found again.</summary>
 Public Class EndFinalTests
+    Inherits PayrollSeed
     <Fact> Public Sub SettlementIsComputedSavedAndListed()
         SignIn()
         Dim name = Employee(92004, "مقيم")

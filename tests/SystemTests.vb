@@ -100,7 +100,7 @@ End Class
 ''' <summary>Cars and licences: CarsAndLicen's save, All_CarsAndLicen's search and detailed print.</summary>
 Public Class CarsTests
     Inherits SystemSteps
-    ''' <summary>Adds a car the way All_CarsAndLicen.Button3 opens the entry form; returns the list form and the number.</summary>
+    ''' <summary>Adds a car through the entry form All_CarsAndLicen.Button3 opens; returns that form after its save.</summary>
     Shared Function AddCar(list As All_CarsAndLicen, number As String) As CarsAndLicen
         list.Button3.PerformClick()
         Dim car = Newest(Of CarsAndLicen)()
@@ -292,24 +292,51 @@ Public Class AttentionPopupTests
         emp.ArName.Text = "موظف " & gid
         Answering(Sub() emp.Button4.PerformClick())
         emp.NavigationPane1.SelectedPage = emp.NavP3
-        emp.Button66.PerformClick()
-        Dim doc = Newest(Of EmploAttention)()
-        doc.AttentionType.Text = "الهوية"
-        doc.AttentionNum.Text = "ID" & gid
-        doc.AttentionToDate.Text = Date.Today.AddDays(10).ToString("dd/MM/yyyy")
-        Answering(Sub() doc.Button2.PerformClick())
-        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM EmploAttention WHERE EmploGID=" & gid))
-        doc.Close()
+        ' The kind's alert days are 30: a document due in 10 days is listed, one due in 40 days not yet.
+        For Each days In {10, 40}
+            emp.Button66.PerformClick()
+            Dim doc = Newest(Of EmploAttention)()
+            doc.AttentionType.Text = "الهوية"
+            doc.AttentionNum.Text = "ID" & gid & "-" & days
+            doc.AttentionToDate.Text = Date.Today.AddDays(days).ToString("dd/MM/yyyy")
+            Answering(Sub() doc.Button2.PerformClick())
+            doc.Close()
+        Next
+        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM EmploAttention WHERE EmploGID=" & gid))
         emp.Close()
         all.Close()
 
         Answering(Sub() m.PupUpAttentionMenu.PerformClick())
         Dim popup = HR.My.MyProject.Forms.PupUpAttention
         Dim row = popup.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = gid)
-        Assert.Equal("ID" & gid, row.SubItems(12).Text)
+        Assert.Equal("ID" & gid & "-10", row.SubItems(12).Text)
         Dim counters = HR.My.MyProject.Forms.contorolform
         Assert.Equal(CStr(popup.ListView1.Items.Count), counters.ListEmploCount.Text)
         Assert.Equal(CStr(popup.ListView1.Items.Count + CInt(counters.listCarCout.Text)), counters.Att_Count.Text)
         popup.Close()
+    End Sub
+End Class
+
+''' <summary>props: a payroll rate saved with Button20 is shown again when props reopens.</summary>
+Public Class PropsSettingsTests
+    Inherits SystemSteps
+    <Fact> Public Sub SavedRateIsShownOnReopen()
+        SignIn()
+        Dim m = MainForm()
+        m.propsMenu.PerformClick()
+        Dim f = HR.My.MyProject.Forms.props
+        Dim old = f.PropCitizenCompanySoInsurance.Value
+        Dim rate = If(old = 11.75D, 12.25D, 11.75D)
+        f.PropCitizenCompanySoInsurance.Value = rate
+        Answering(Sub() f.Button20.PerformClick())
+        Assert.True(f.IsDisposed)
+        Assert.Equal(rate, Scalar("SELECT PropCitizenCompanySoInsurance FROM Prop"))
+        Assert.Equal(rate, G_PropCitizenCompanySoInsurance)
+
+        m.propsMenu.PerformClick()
+        f = HR.My.MyProject.Forms.props
+        Assert.Equal(rate, f.PropCitizenCompanySoInsurance.Value)
+        f.PropCitizenCompanySoInsurance.Value = old
+        Answering(Sub() f.Button20.PerformClick())
     End Sub
 End Class

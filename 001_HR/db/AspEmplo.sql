@@ -1027,18 +1027,6 @@ CREATE TABLE [dbo].[Tb_Setting] (
 )
 GO
 
-CREATE TABLE [dbo].[Tb_Users] (
-    [Id] int IDENTITY(1,1) NOT NULL,
-    [UsrName] nvarchar(255) NULL,
-    [User_Id] nvarchar(255) NULL,
-    [User_Pwd] nvarchar(255) NULL,
-    [AllowAdd] bit NULL,
-    [AlowUpdate] bit NULL,
-    [EditImages] bit NULL,
-    [allowdelete] bit NULL,
-    CONSTRAINT [PK_Tb_Users] PRIMARY KEY ([Id])
-)
-GO
 
 CREATE TABLE [dbo].[Userinfo] (
     [Userid] int NULL,
@@ -1173,6 +1161,13 @@ CREATE TABLE [dbo].[Users] (
     [UserPositionName] nvarchar(255) NULL,
     CONSTRAINT [PK_Users] PRIMARY KEY ([UserID])
 )
+GO
+
+-- The sign-in window reads Tb_Users; the users it signs in are the ones userscontrol saves in Users.
+CREATE VIEW [dbo].[Tb_Users] AS
+SELECT [UserID] AS [Id], [FullName] AS [UsrName], [UserName] AS [User_Id], [Password] AS [User_Pwd],
+    CAST(1 AS bit) AS [AllowAdd], CAST(1 AS bit) AS [AlowUpdate], CAST(1 AS bit) AS [EditImages], CAST(1 AS bit) AS [allowdelete]
+FROM [dbo].[Users]
 GO
 
 CREATE TABLE [dbo].[UsersSecurityGroups] (

@@ -28,13 +28,6 @@ Public Class All_CarsAndLicen
         Try
             ListView1.Items.Clear()
             Dim k As Integer
-            Dim dfrom As String = DateFrom.Text
-            Dim dtoo As String = DateTo.Text
-
-            ' Both masked dates must parse with CDate under the current culture, and a failure
-            ' jumps to the Catch before the connection is opened.
-            Dim sDateFrom As String = Format((CDate(dfrom)), "MM/dd/yyyy")
-            Dim sDateTo As String = Format((CDate(dtoo)), "MM/dd/yyyy")
             Conn.Open()
             Dim SQLstr As String = String.Empty
             SQLstr = "Select * from V_CarsAttention  where "

@@ -43,8 +43,8 @@ Public Class RequestControl
     End Sub
 
     ''' <summary>
-    ''' Opens the request for the approver's decision on this step (Aprove_otoS is the step that
-    ''' Request's Button3 stamps).
+    ''' Opens the request for the approver's decision on this step: Aprove_otoS is the step that
+    ''' Request's Button3 stamps, and its decision box AproveCaseIN (hidden by default) is shown.
     ''' </summary>
     Private Sub dg_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dg.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
@@ -56,6 +56,7 @@ Public Class RequestControl
         SQLstr_Request = "SELECT * FROM RequestMain WHERE RequestID = " & CInt(dg.Rows(e.RowIndex).Cells("RequestID").Value)
         f.t_Open_RequestMain()
         f.Aprove_otoS.Text = dg.Rows(e.RowIndex).Cells("Aprove_oto").Value.ToString
+        f.AproveCaseIN.Visible = True
         f.lok_docs()
     End Sub
 End Class

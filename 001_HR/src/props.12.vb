@@ -381,7 +381,7 @@ Partial Public Class props
 
     ''' <summary>userscontrol refreshes the list itself only after an edit, so a new user is listed when its form closes.</summary>
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
-        Dim OBJ17 As New userscontrol
+        Dim OBJ17 As userscontrol = userscontrol
         OBJ17.hala.Text = ("new")
         OBJ17.hala2.Text = ("جديد")
         OBJ17.maxid_UserID()
@@ -397,7 +397,7 @@ Partial Public Class props
         If String.IsNullOrEmpty(a33.Text) Then
             msgbox_f0("يرجى اختيار مستخدم للتعديل عليه ")
         Else
-            Dim OBJ17 As New userscontrol
+            Dim OBJ17 As userscontrol = userscontrol
             OBJ17.hala.Text = ("edit")
             OBJ17.hala2.Text = ("تعديل")
             OBJ17.Show()

@@ -6,6 +6,7 @@ Namespace My
     Partial Friend Class MyApplication
 
         Private Sub MyApplication_UnhandledException(sender As Object, e As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+            Console.Error.WriteLine(e.Exception.ToString())
             MessageBox.Show(e.Exception.Message, e.Exception.GetType().Name, MessageBoxButtons.OK, MessageBoxIcon.Error)
             e.ExitApplication = False
         End Sub
