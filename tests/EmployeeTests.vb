@@ -1,34 +1,5 @@
 ''' <summary>Steps the employee tests share: the signed-in main window, its employee list, an employee saved through EmploFile.</summary>
 Public MustInherit Class EmployeeSteps
-    ''' <summary>g_mainform shown as the program starts it: its Admin window is filled and OK'd.</summary>
-    Protected Shared Function MainWindow() As g_mainform
-        Dim m As g_mainform = Global.HR.My.MyProject.Forms.g_mainform
-        If m.Visible Then Return m
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each a As Admin In Application.OpenForms.OfType(Of Admin)().ToList()
-                                   If a.Visible Then
-                                       a.txt_userName.Text = "admin"
-                                       a.txt_Password.Text = "admin"
-                                       a.btn_ok.PerformClick()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            m.Show()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-        Return m
-    End Function
-
-    ''' <summary>The form that a click opened last.</summary>
-    Protected Shared Function Opened(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().Last()
-    End Function
-
     Protected Shared Function OpenAllEmplo() As All_Emplo
         Dim m As g_mainform = MainWindow()
         Answering(Sub() m.All_EmploMenu.PerformClick())
@@ -39,7 +10,7 @@ Public MustInherit Class EmployeeSteps
     Protected Shared Function SaveNewEmployee(gid As Integer, name As String) As EmploFile
         Dim list As All_Emplo = OpenAllEmplo()
         Answering(Sub() list.Button3.PerformClick())
-        Dim f As EmploFile = Opened(Of EmploFile)()
+        Dim f As EmploFile = Newest(Of EmploFile)()
         list.Close()
         f.GID.Text = gid
         f.ArName.Text = name
@@ -77,7 +48,7 @@ Public Class AllEmploTests
         Dim list As All_Emplo = OpenAllEmplo()
         SearchAndSelect(list, "طباعة 91002")
         Answering(Sub() list.Button6.PerformClick())
-        Dim preview = Opened(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+        Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
         Dim lines As List(Of String) = preview.Report.RenderedPages.SelectMany(Function(p) p).ToList()
         Assert.Contains(lines, Function(l) l.Contains("91002") AndAlso l.Contains("موظف طباعة 91002"))
         preview.Close()
@@ -110,7 +81,7 @@ Public Class EmploVacationsTests
         Dim file As EmploFile = SaveNewEmployee(91003, "موظف إجازة 91003")
         file.NavigationPane1.SelectedPage = file.NavP6
         Answering(Sub() file.Button6.PerformClick())
-        Dim v As EmploVacations = Opened(Of EmploVacations)()
+        Dim v As EmploVacations = Newest(Of EmploVacations)()
         Assert.Equal("91003", v.EmploGID.Text)
         Assert.Equal("1", v.VacationEmploSeq.Text)
         v.VacationTtype.SelectedItem = "اعتيادية"
@@ -134,7 +105,7 @@ Public Class EmploAbsenceTests
         Dim file As EmploFile = SaveNewEmployee(91004, "موظف غياب 91004")
         file.NavigationPane1.SelectedPage = file.NavP7
         Answering(Sub() file.Button28.PerformClick())
-        Dim a As EmploAbsence = Opened(Of EmploAbsence)()
+        Dim a As EmploAbsence = Newest(Of EmploAbsence)()
         a.AbsenceTtype.SelectedItem = "بعذر"
         a.AbsenceCalculation.SelectedItem = "تخصم من الراتب"
         a.AbsenceFromDate.Text = "01/04/2026"
@@ -148,7 +119,7 @@ Public Class EmploAbsenceTests
 
         file.ListAbsence.Items(0).Selected = True
         Answering(Sub() file.Button27.PerformClick())
-        Dim edit As EmploAbsence = Opened(Of EmploAbsence)()
+        Dim edit As EmploAbsence = Newest(Of EmploAbsence)()
         Assert.Equal("بعذر", edit.AbsenceTtype.Text)
         edit.AbsenceMemo.Text = "معدل"
         Answering(Sub() edit.Button2.PerformClick())
@@ -176,7 +147,7 @@ Public Class EmploAttEitTests
         Assert.Equal(1, alerts.ListView1.Items.Count)
         alerts.ListView1.Items(0).Selected = True
         Answering(Sub() alerts.Button2.PerformClick())
-        Dim renew As EmploAttEit = Opened(Of EmploAttEit)()
+        Dim renew As EmploAttEit = Newest(Of EmploAttEit)()
         Assert.Equal("EmploContracts", renew.TblName.Text)
         renew.NewEndDate.Text = "30/06/2027"
         Answering(Sub() renew.Button2.PerformClick())

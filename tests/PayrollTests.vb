@@ -45,25 +45,6 @@ Public MustInherit Class PayrollSeed
         Return name
     End Function
 
-    ''' <summary>Runs action; a modal window of type T is handed to choose (which picks and sets DialogResult), any other is answered Yes.</summary>
-    Protected Shared Sub Choosing(Of T As Form)(action As Action, choose As Action(Of T))
-        Dim tm As New Timer With {.Interval = 100}
-        AddHandler tm.Tick, Sub()
-                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                    If f.Modal AndAlso f.Visible Then
-                                        If TypeOf f Is T Then choose(DirectCast(f, T)) Else f.DialogResult = DialogResult.Yes
-                                    End If
-                                Next
-                            End Sub
-        tm.Start()
-        Try
-            action()
-        Finally
-            tm.Stop()
-            tm.Dispose()
-        End Try
-    End Sub
-
     ''' <summary>Picks the site in acount_in.</summary>
     Protected Shared Sub PickSite(p As acount_in)
         p.s1.Text = SiteName
@@ -98,23 +79,6 @@ Public MustInherit Class PayrollSeed
         End Try
     End Sub
 
-    ''' <summary>The main window shown once, signed in through its own Admin, so the MDI children the list screens open are shown.</summary>
-    Protected Shared Function MainWindow() As g_mainform
-        Dim m = Global.HR.My.MyProject.Forms.g_mainform
-        If Not m.Visible Then
-            ' Its Shown pop-ups run inside DoEvents, while their messages are still answered.
-            Choosing(Of Admin)(Sub()
-                                   m.Show()
-                                   Application.DoEvents()
-                               End Sub,
-                               Sub(a)
-                                   a.txt_userName.Text = "admin"
-                                   a.txt_Password.Text = "admin"
-                                   a.btn_ok.PerformClick()
-                               End Sub)
-        End If
-        Return m
-    End Function
 
     ''' <summary>ADDPayroll with March 2025 chosen from its lists.</summary>
     Protected Shared Function PayrollForMarch() As ADDPayroll

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' What the tests share: HR connected to a fresh copy of the schema (database AspEmplo_test, made by
 ''' run.sh through the SQL Server stand-in), the conn.txt written the way ConnectionStringDialogTest
-''' writes it, and answers for the modal windows the forms open while a test drives them.
+''' writes it, the main window signed in through its own Admin window, and answers for the modal
+''' windows the forms open while a test drives them.
 ''' </summary>
 Public Module Support
     Public ReadOnly TestConnection As String = "Data Source=127.0.0.1,1433;Initial Catalog=" & If(Environment.GetEnvironmentVariable("HR_TEST_DB"), "AspEmplo_test") & ";User ID=sa;Password=HrSql2024"
@@ -26,13 +27,33 @@ Public Module Support
         connected = True
     End Sub
 
-    ''' <summary>Runs action; every modal window it opens is answered with answer (message boxes, msgbox_3, msgbox_In).</summary>
-    Public Sub Answering(action As Action, Optional answer As DialogResult = DialogResult.Yes)
+    ''' <summary>g_mainform shown as the program starts it, its Admin window answered with the administrator, so the MDI children the screens open are shown.</summary>
+    Public Function MainWindow() As g_mainform
+        Dim m = HR.My.MyProject.Forms.g_mainform
+        If m.Visible Then Return m
+        ' Its Shown pop-ups run inside DoEvents, while their messages are still answered.
+        Choosing(Of Admin)(Sub()
+                               m.Show()
+                               Application.DoEvents()
+                           End Sub,
+                           Sub(a)
+                               a.txt_userName.Text = "admin"
+                               a.txt_Password.Text = "admin"
+                               a.btn_ok.PerformClick()
+                           End Sub)
+        Return m
+    End Function
+
+    ''' <summary>
+    ''' Runs action; each modal window it opens goes to handle first (which returns True when it dealt with it);
+    ''' any other is answered with answer and its texts kept in Shown.
+    ''' </summary>
+    Public Sub Driving(action As Action, handle As Func(Of Form, Boolean), Optional answer As DialogResult = DialogResult.Yes)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.Modal AndAlso f.Visible Then
-                                       Shown.Add(String.Join(" ", AllTexts(f)))
+                                   If f.Modal AndAlso f.Visible AndAlso Not handle(f) Then
+                                       Shown.Add(Texts(f))
                                        f.DialogResult = answer
                                    End If
                                Next
@@ -46,12 +67,37 @@ Public Module Support
         End Try
     End Sub
 
-    Private Function AllTexts(c As Control) As IEnumerable(Of String)
-        Dim l As New List(Of String) From {c.Text}
+    ''' <summary>Runs action; every modal window it opens (message boxes, msgbox_3, msgbox_In) is answered with answer.</summary>
+    Public Sub Answering(action As Action, Optional answer As DialogResult = DialogResult.Yes)
+        Driving(action, Function(f) False, answer)
+    End Sub
+
+    ''' <summary>Runs action; a modal window of type T is handed to choose (which picks and sets DialogResult), any other is answered Yes.</summary>
+    Public Sub Choosing(Of T As Form)(action As Action, choose As Action(Of T))
+        Driving(action, Function(f)
+                            If Not TypeOf f Is T Then Return False
+                            choose(DirectCast(f, T))
+                            Return True
+                        End Function)
+    End Sub
+
+    ''' <summary>A window's texts; under Mono a message box draws its message, kept in a private field of its form.</summary>
+    Private Function Texts(c As Control) As String
+        Dim s As String = c.Text
+        If c.GetType().FullName.Contains("MessageBox") Then
+            For Each fi In c.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                If fi.FieldType Is GetType(String) Then s &= " " & CStr(fi.GetValue(c))
+            Next
+        End If
         For Each child As Control In c.Controls
-            l.AddRange(AllTexts(child))
+            s &= " " & Texts(child)
         Next
-        Return l
+        Return s
+    End Function
+
+    ''' <summary>The newest open form of a kind (the one a click just opened).</summary>
+    Public Function Newest(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
     ''' <summary>First value of a query on the test database, read outside the program.</summary>

@@ -8,47 +8,6 @@ Public MustInherit Class SystemSteps
         Return prefix & (Date.Now.Ticks \ 10000 Mod 100000000).ToString & n
     End Function
 
-    ''' <summary>
-    ''' Runs action; each modal window it opens goes to handle first (which returns True when it dealt with it);
-    ''' any other is answered with Yes and its texts kept in Support.Shown.
-    ''' </summary>
-    Protected Shared Sub Driving(action As Action, handle As Func(Of Form, Boolean))
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.Modal AndAlso f.Visible AndAlso Not handle(f) Then
-                                       Shown.Add(Texts(f))
-                                       f.DialogResult = DialogResult.Yes
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-    End Sub
-
-    ''' <summary>A window's texts; under Mono a message box draws its message, kept in a private field of its form.</summary>
-    Private Shared Function Texts(c As Control) As String
-        Dim s As String = c.Text
-        If c.GetType().FullName.Contains("MessageBox") Then
-            For Each fi In c.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                If fi.FieldType Is GetType(String) Then s &= " " & CStr(fi.GetValue(c))
-            Next
-        End If
-        For Each child As Control In c.Controls
-            s &= " " & Texts(child)
-        Next
-        Return s
-    End Function
-
-    ''' <summary>The newest open form of a kind (the one a click just opened).</summary>
-    Protected Shared Function Newest(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().Last()
-    End Function
 
     Protected Shared Sub CloseAll(Of T As Form)()
         For Each f In Application.OpenForms.OfType(Of T)().ToList()
@@ -57,20 +16,6 @@ Public MustInherit Class SystemSteps
         Next
     End Sub
 
-    ''' <summary>g_mainform shown as the program starts it, its Admin window answered with the administrator.</summary>
-    Protected Shared Function MainForm() As g_mainform
-        Dim m = HR.My.MyProject.Forms.g_mainform
-        If m.Visible Then Return m
-        Driving(Sub() m.Show(),
-                Function(f)
-                    If Not TypeOf f Is Admin Then Return False
-                    CType(f, Admin).txt_userName.Text = "admin"
-                    CType(f, Admin).txt_Password.Text = "admin"
-                    CType(f, Admin).btn_ok.PerformClick()
-                    Return True
-                End Function)
-        Return m
-    End Function
 End Class
 
 ''' <summary>ConnectionStringDialogTest: the connection dialog its Build button opens.</summary>
@@ -283,7 +228,7 @@ Public Class AttentionPopupTests
     <Fact> Public Sub DocumentDueShowsInPopupAndCounters()
         SignIn()
         Dim gid = CStr(8000000 + CInt(Date.Now.Ticks \ 10000 Mod 1000000))
-        Dim m = MainForm()
+        Dim m = MainWindow()
         Answering(Sub() m.All_EmploMenu.PerformClick())
         Dim all = HR.My.MyProject.Forms.All_Emplo
         Answering(Sub() all.Button3.PerformClick())
@@ -322,7 +267,7 @@ Public Class PropsSettingsTests
     Inherits SystemSteps
     <Fact> Public Sub SavedRateIsShownOnReopen()
         SignIn()
-        Dim m = MainForm()
+        Dim m = MainWindow()
         m.propsMenu.PerformClick()
         Dim f = HR.My.MyProject.Forms.props
         Dim old = f.PropCitizenCompanySoInsurance.Value
