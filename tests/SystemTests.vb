@@ -1,5 +1,5 @@
 
-''' <summary>Steps the tests of this file share: a value no other test uses, the main window, and a driver for the dialogs a click opens.</summary>
+''' <summary>Steps the tests of this file share: a value no other test uses, and closing the forms a test opened.</summary>
 Public MustInherit Class SystemSteps
     Private Shared n As Integer
     ''' <summary>A value only this run's test uses.</summary>
