@@ -266,11 +266,13 @@ Partial Class All_Attention
         'oto_sub
         '
         Me.oto_sub.Text = "oto_sub"
+        Me.oto_sub.Tag = "oto_sub"
         Me.oto_sub.Width = 0
         '
         'KindNumber
         '
         Me.KindNumber.Text = "رقم الوثيقة - المستند"
+        Me.KindNumber.Tag = "KindNumber"
         Me.KindNumber.Width = 0
         '
         'm_Emplo_oto

@@ -40,7 +40,7 @@ Partial Class CardDisgn
     ''' One As clause covers every name in a VB.NET Dim list, so all four fields are DataSet.
     ''' Class-level Dim makes them Private, and each holds Nothing until it is assigned.
     ''' </summary>
-    Dim DataSet1, DSetL, DS_bar, DS_prop2 As DataSet
+    Dim DataSet1, DSetL, DS_prop2 As DataSet, DS_bar As New DataSet
     ''' <summary>
     ''' FontStyle is a flags enum, so each of these fields starts as FontStyle.Regular (value 0)
     ''' until it is assigned. Bold can be combined with other styles by Or, for example

@@ -232,7 +232,7 @@ Public Class DocsImage
             Pic1.Visible = True
             ' Image.FromFile keeps the file open while the image is held. DeleteFiles then cannot
             ' remove that file, and its catch skips it.
-            Pic1.Image = Image.FromFile(txt_FileNameUniques.Text)
+            Pic1.Image = Image.FromFile(txt_FileNameUniques.Text.Replace("\", "/"))
             PdfViewer1.Visible = False
             open_out.Enabled = True
         ElseIf extension = ".pdf" Then
@@ -246,7 +246,7 @@ Public Class DocsImage
             PdfViewer1.Visible = False
             ' Any other type shows morf.jpg from the program folder, and can still be opened
             ' externally.
-            Pic1.Image = Image.FromFile(Application.StartupPath & "\morf.jpg")
+            Pic1.Image = Image.FromFile(Application.StartupPath & "/morf.jpg")
             open_out.Enabled = True
         End If
 
@@ -375,9 +375,9 @@ Public Class DocsImage
             If Conn.State = ConnectionState.Open Then Conn.Close()
             command.Parameters.Clear()
             command.CommandText = insrt
-            ' folder1 and doc_Id are Int parameters. Text that is not a number fails at
+            ' doc_Id is an Int parameter. Text that is not a number fails at
             ' ExecuteNonQuery and goes to the Catch below.
-            command.Parameters.Add("@folder1", SqlDbType.Int).Value = folder1.Text
+            command.Parameters.Add("@folder1", SqlDbType.NVarChar).Value = folder1.Text
             command.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky.Text
             command.Parameters.Add("@folder2", SqlDbType.NVarChar).Value = folder2.Text
             command.Parameters.Add("@doc_Id", SqlDbType.Int).Value = doc_Id.Text

@@ -133,8 +133,8 @@ Partial Public Class EmploFile
                 ' From here to the end of the procedure every runtime error is skipped. This
                 ' includes errors in later loop iterations and in the next File.Copy calls.
                 On Error Resume Next
-                Pic1.Image = Image.FromFile(u_arch_path_g & "\" & Path.GetFileName(txt_FileNameUniques.Text))
-                Pic1.Image = Image.FromFile(Falefpath2u)
+                Pic1.Image = Image.FromFile((u_arch_path_g & "\" & Path.GetFileName(txt_FileNameUniques.Text)).Replace("\", "/"))
+                Pic1.Image = Image.FromFile(Falefpath2u.Replace("\", "/"))
 
                 ' save reads txt_FileNameUniques, which now points at the WorkTemp copy.
                 save()
@@ -275,7 +275,7 @@ Partial Public Class EmploFile
                 Pic1.Refresh()
                 Pic1.Visible = True
                 ' FromFile keeps this file locked until the image is replaced or released.
-                Pic1.Image = Image.FromFile(txt_FileNameUniques.Text)
+                Pic1.Image = Image.FromFile(txt_FileNameUniques.Text.Replace("\", "/"))
                 PdfViewer1.Visible = False
                 open_out.Enabled = True
                 tad.Enabled = True
@@ -293,7 +293,7 @@ Partial Public Class EmploFile
             Case Else
                 Pic1.Visible = True
                 PdfViewer1.Visible = False
-                Pic1.Image = Image.FromFile(Application.StartupPath() & "\morf.jpg")
+                Pic1.Image = Image.FromFile(Application.StartupPath() & "/morf.jpg")
                 open_out.Enabled = True
                 tad.Enabled = False
                 zoom.Enabled = False

@@ -379,7 +379,7 @@ Partial Public Class EmploFile
         Dim gidLiteral As String = SqlLiteralText(GID.Text)
         ' Leave taken is the sum of two EmploVacations columns under the filters shown. The GID is
         ' quoted through SqlLiteralText because it is spliced into the criteria text.
-        NormalVacationTaken.Text = NZ(Dsum("VacationDays", "EmploVacations", "VacationCalculationID='2' and EmploGID='" & gidLiteral & "'")) + NZ(Dsum("VacationOverDayes", "EmploVacations", "VacationOverCut='Fsle' and EmploGID='" & gidLiteral & "'"))
+        NormalVacationTaken.Text = NZ(Dsum("VacationDays", "EmploVacations", "VacationCalculationID='2' and EmploGID='" & gidLiteral & "'")) + NZ(Dsum("VacationOverDayes", "EmploVacations", "VacationOverCut='False' and EmploGID='" & gidLiteral & "'"))
         Dim bd As Decimal
         ' Balances cut by end-of-vacation settlements also count as taken.
         bd = CDec(NZ(Dsum("NormalVacationBalanceCut", "EmploVacations", "MakeEndVacation='True' and EmploGID='" & gidLiteral & "'")))

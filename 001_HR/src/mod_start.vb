@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Who is signed in and the settings the forms read, loaded once the sign-in window Admin has
 ''' closed (g_mainform.sign_in). A GlobalVariables2 field takes the column of the same name
-''' after its prefix: U_X from Users.X, G_X from Prop.X; doc_path and the u_* paths from the
+''' after its prefix: U_X from Users.X, G_X and u_X from Prop.X; doc_path and the u_* paths from the
 ''' Tb_Setting or Prop column named like the field.
 ''' </summary>
 Module mod_start
@@ -55,6 +55,7 @@ Module mod_start
         da.Fill(dt)
         If dt.Rows.Count > 0 Then
             set_globals("G_", dt.Rows(0))
+            set_globals("u_", dt.Rows(0))
             set_globals("", dt.Rows(0))
         End If
         If recSetting.Length > 0 Then set_globals("", recSetting(0))

@@ -1,0 +1,518 @@
+''' <summary>
+''' Rows the alert, car, request and device tests start from (ids 95001 on are this file's own), and the
+''' steps they share: a car added through All_CarsAndLicen, a sanction request saved through Request.
+''' </summary>
+Public MustInherit Class AlertsSeed
+    Inherits PayrollSeed
+
+    ''' <summary>An employee with every field the alert and device searches match on, basic 3000 and housing 750.</summary>
+    Protected Shared Function Person(gid As Integer) As String
+        Dim name As String = "موظف تنبيهات " & gid
+        Exec("DELETE FROM EmploMain WHERE GID=@p0", gid)
+        Exec("INSERT INTO EmploMain (GID, ArName, EnName, SpecialID, Nationality, EOrgID, EOrgArName, EmploStatus, GropID, CitizenNo," &
+             " EType, Job, HiringDate, SalaryBasic, SalaryHousing, SalaryTransportation, SalaryFood, SalaryContact, SalaryOther)" &
+             " VALUES (@p0, @p1, N'', N'', N'', 1, N'', N'على رأس العمل', 1, N'', N'ذكر', N'محاسب', '2020-01-01', 3000, 750, 300, 0, 0, 0)", gid, name)
+        Return name
+    End Function
+
+    ''' <summary>The car list from the main window's menu, with a car due in 10 days added through it.</summary>
+    Protected Shared Function CarList(number As String) As All_CarsAndLicen
+        Dim main = MainWindow()
+        Answering(Sub() main.All_CarsAndLicenMenu.PerformClick())
+        Dim list = HR.My.MyProject.Forms.All_CarsAndLicen
+        CarsTests.AddCar(list, number).Close()
+        Return list
+    End Function
+
+    ''' <summary>All_CarsAndLicen searched for one car number, its row selected.</summary>
+    Protected Shared Sub FindCar(list As All_CarsAndLicen, number As String)
+        list.SearchIn.SelectedIndex = 1
+        list.DateFrom.Text = "01/01/2020"
+        list.DateTo.Text = "31/12/2030"
+        list.S_CALNumber.Text = number
+        Answering(Sub() list.Button9.PerformClick())
+        list.ListView1.Items(0).Selected = True
+    End Sub
+
+    Private Shared n As Integer
+    ''' <summary>A value only this run's test uses.</summary>
+    Protected Shared Function Unique(prefix As String) As String
+        n += 1
+        Return prefix & "95" & (Date.Now.Ticks \ 10000 Mod 10000000).ToString & n
+    End Function
+
+    Protected Const SanctionType As String = "توقيع جزاء 95301"
+
+    ''' <summary>A new request from the menu for this employee, of the sanction type whose one step is position 95301, a violation picked (ID 2, filter "تنظيم العمل").</summary>
+    Protected Shared Function SanctionRequest(gid As Integer) As Request
+        Dim name = Person(gid)
+        Exec("DELETE FROM PropRequest WHERE RequestID=95301")
+        Exec("DELETE FROM PropRequestSub WHERE RequestID=95301")
+        Exec("INSERT INTO PropRequest (RequestID, RequestType, RequestLinkTable, RequestName) VALUES (95301, N'داخلي', N'EmploPunishment', @p0)", SanctionType)
+        Exec("INSERT INTO PropRequestSub (RequestID, RequestStep, PositionID, PositionName, SMSToMe, SMSToNext, EmailToNext) VALUES (95301, 1, 95301, N'مدير 95301', 0, 0, 0)")
+        Dim main = MainWindow()
+        Answering(Sub() main.NewRequestMenu.PerformClick())
+        Dim f = Newest(Of Request)()
+        f.RequestType.Text = SanctionType
+        f.RequestDate.Text = "20/03/2026"
+        Choosing(Of EmploIN_in)(Sub() f.Button4.PerformClick(), PickEmployee(name))
+        f.SanctionsDate.Text = "15/03/2026"
+        Choosing(Of Sanctions_in)(Sub() f.Button5.PerformClick(),
+                                  Sub(p)
+                                      p.Rad2.PerformClick()
+                                      Assert.All(p.ListView1.Items.Cast(Of ListViewItem), Sub(i) Assert.Equal("تنظيم العمل", i.SubItems(2).Text))
+                                      p.ListView1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = "2").Selected = True
+                                      p.DialogResult = DialogResult.OK
+                                  End Sub)
+        Return f
+    End Function
+
+    ''' <summary>The request inbox from the menu, refreshed; the row of this request's step.</summary>
+    Protected Shared Function InboxRow(id As String) As DataGridViewRow
+        MainWindow().RequestControlMenu.PerformClick()
+        Dim inbox = HR.My.MyProject.Forms.RequestControl
+        inbox.Button9.PerformClick()
+        Return inbox.dg.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells("RequestID").Value) = id)
+    End Function
+
+    ''' <summary>Double-clicks the request's row in the inbox; the Request it opens for the decision.</summary>
+    Protected Shared Function OpenFromInbox(id As String) As Request
+        Dim row = InboxRow(id)
+        Dim dg = HR.My.MyProject.Forms.RequestControl.dg
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(dg, {New DataGridViewCellEventArgs(0, row.Index)})
+        Return Newest(Of Request)()
+    End Function
+
+    Protected Shared Function LinesOf(preview As DevExpress.XtraReports.UI.ReportPreviewForm) As List(Of String)
+        Return preview.Report.RenderedPages.SelectMany(Function(p) p).ToList()
+    End Function
+End Class
+
+''' <summary>All_Attention: a due document searched, its employee's file opened, the list printed.</summary>
+Public Class AllAttentionTests
+    Inherits AlertsSeed
+    Private Shared Function SearchDue(gid As Integer) As All_Attention
+        SignIn()
+        Dim name = Person(gid)
+        Exec("DELETE FROM EmploAttention WHERE EmploGID=@p0", gid)
+        Exec("INSERT INTO EmploAttention (EmploGID, ArName, AttentionID, AttentionType, AttentionNum, AttentionToDate) VALUES (@p0, @p1, @p0, N'الهوية', @p2, @p3)",
+             gid, name, "ID" & gid, Date.Today.AddDays(10))
+        Dim main = MainWindow()
+        Answering(Sub() main.All_AttentionMenu.PerformClick())
+        Dim f = HR.My.MyProject.Forms.All_Attention
+        f.S_GID.Text = CStr(gid)
+        f.DateFrom.Text = "01/01/2026"
+        f.DateTo.Text = "31/12/2027"
+        Answering(Sub() f.Button9.PerformClick())
+        Return f
+    End Function
+
+    <Fact> Public Sub SearchListsDueDocument()
+        Dim f = SearchDue(95001)
+        Assert.Equal(1, f.ListView1.Items.Count)
+        Dim row = f.ListView1.Items(0)
+        Assert.Equal("الهوية", row.SubItems(2).Text)
+        Assert.Equal("ID95001", row.SubItems(12).Text)
+        Assert.Equal("متبقى", row.SubItems(9).Text)
+        Assert.Equal("10", row.SubItems(10).Text)
+        Assert.Equal("1", f.coo.Text)
+        f.Close()
+    End Sub
+
+    <Fact> Public Sub OpensEmployeeFileOfSelectedAlert()
+        Dim f = SearchDue(95002)
+        f.ListView1.Items(0).Selected = True
+        Answering(Sub() f.Button5.PerformClick())
+        Dim file = Newest(Of EmploFile)()
+        Assert.Equal("95002", file.GID.Text)
+        Assert.Equal("موظف تنبيهات 95002", file.ArName.Text)
+        file.Close()
+        f.Close()
+    End Sub
+
+    <Fact> Public Sub PrintShowsListedAlerts()
+        Dim f = SearchDue(95003)
+        Answering(Sub() f.Button6.PerformClick())
+        Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+        Assert.IsType(Of EmploAll_03)(preview.Report)
+        Assert.Contains(LinesOf(preview), Function(l) l.Contains("95003") AndAlso l.Contains("موظف تنبيهات 95003") AndAlso l.Contains("متبقى"))
+        preview.Close()
+        f.Close()
+    End Sub
+End Class
+
+''' <summary>PupUpCarsAttention: a car falling due listed and counted, opened for edit, printed.</summary>
+Public Class CarsPopupTests
+    Inherits AlertsSeed
+    Private Shared Function PopupWithCar(number As String) As PupUpCarsAttention
+        SignIn()
+        CarList(number).Close()
+        Dim main = MainWindow()
+        Answering(Sub() main.PupUpCarsAttentionMenu.PerformClick())
+        Return HR.My.MyProject.Forms.PupUpCarsAttention
+    End Function
+
+    <Fact> Public Sub DueCarIsListedAndCounted()
+        Dim number = Unique("P")
+        Dim popup = PopupWithCar(number)
+        Dim row = popup.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(4).Text = number)
+        Assert.Equal("10", row.SubItems(9).Text)
+        Assert.Equal("متبقى", row.SubItems(8).Text)
+        Dim counters = HR.My.MyProject.Forms.contorolform
+        Assert.Equal(CStr(popup.ListView1.Items.Count), counters.listCarCout.Text)
+        Assert.Equal(CStr(popup.ListView1.Items.Count + CInt(counters.ListEmploCount.Text)), counters.Att_Count.Text)
+        popup.Close()
+    End Sub
+
+    <Fact> Public Sub DetailsOpenCarForEdit()
+        Dim number = Unique("P")
+        Dim popup = PopupWithCar(number)
+        popup.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(4).Text = number).Selected = True
+        Answering(Sub() popup.Button2.PerformClick())
+        Dim car = Newest(Of CarsAndLicen)()
+        Assert.Equal("edit", car.hala.Text)
+        Assert.Equal(number, car.CALNumber.Text)
+        car.Close()
+        popup.Close()
+    End Sub
+
+    <Fact> Public Sub PrintShowsListedCars()
+        Dim number = Unique("P")
+        Dim popup = PopupWithCar(number)
+        Answering(Sub() popup.Button6.PerformClick())
+        Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+        Assert.IsType(Of EmploAll_03)(preview.Report)
+        Assert.Equal(popup.ListView1.Items.Count, LinesOf(preview).Where(Function(l) l.Contains("متبقى") OrElse l.Contains("مضى") OrElse l.Contains("اليوم")).Count())
+        Assert.Contains(LinesOf(preview), Function(l) l.StartsWith("10 | متبقى"))
+        preview.Close()
+        popup.Close()
+    End Sub
+End Class
+
+''' <summary>All_CarsAndLicen: deleting a car with its documents, printing the list.</summary>
+Public Class AllCarsTests
+    Inherits AlertsSeed
+    <Fact> Public Sub DeleteAsksThenRemovesCarAndItsDocuments()
+        SignIn()
+        Dim number = Unique("D")
+        Dim list = CarList(number)
+        FindCar(list, number)
+        Dim calid = list.ListView1.Items(0).SubItems(1).Text
+        Exec("INSERT INTO Tb_Files (id_ky, tbl_kind, FileName) VALUES (@p0, N'CarsAndLicenses', N'رخصة.pdf')", calid)
+        Shown.Clear()
+        Answering(Sub() list.Button4.PerformClick(), DialogResult.No)
+        Assert.Contains(Shown, Function(s) s.Contains("هل أنت متأكد من هذا الإجراء"))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM CarsAndLicenses WHERE CALNumber='" & number & "'"))
+        Answering(Sub() list.Button4.PerformClick(), DialogResult.Yes)
+        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM CarsAndLicenses WHERE CALNumber='" & number & "'"))
+        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM Tb_Files WHERE tbl_kind='CarsAndLicenses' AND id_ky='" & calid & "'"))
+        Assert.Equal(0, list.ListView1.Items.Count)
+        list.Close()
+    End Sub
+
+    <Fact> Public Sub PrintListShowsSearchedCar()
+        SignIn()
+        Dim number = Unique("L")
+        Dim list = CarList(number)
+        FindCar(list, number)
+        Answering(Sub() list.Button6.PerformClick())
+        Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+        Assert.IsType(Of CarsAll_01)(preview.Report)
+        Assert.Contains(LinesOf(preview), Function(l) l.Contains(number) AndAlso l.Contains("تويوتا " & number))
+        preview.Close()
+        list.Close()
+    End Sub
+End Class
+
+''' <summary>DocsImage opened from a car's Button17: a file attached through the file dialog is listed, a listed row deleted.</summary>
+Public Class DocsImageTests
+    Inherits AlertsSeed
+    ''' <summary>The selected car opened for edit from the list (Button2), then its documents (Button17).</summary>
+    Private Shared Function CarDocs(list As All_CarsAndLicen, ByRef car As CarsAndLicen) As DocsImage
+        Answering(Sub() list.Button2.PerformClick())
+        car = Newest(Of CarsAndLicen)()
+        list.Close()
+        Dim c = car
+        Answering(Sub() c.Button17.PerformClick())
+        Return Newest(Of DocsImage)()
+    End Function
+
+    <Fact> Public Sub AttachedFileIsListed()
+        SignIn()
+        Dim number = Unique("F")
+        Dim list = CarList(number)
+        FindCar(list, number)
+        Dim car As CarsAndLicen = Nothing
+        Dim docs = CarDocs(list, car)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Unique("licence") & ".txt")
+        IO.File.WriteAllText(file, "رخصة")
+        Shown.Clear()
+        Driving(Sub() docs.Button1.PerformClick(),
+                Function(d)
+                    If Not d.GetType().FullName.Contains("CommonDialog") Then Return False
+                    d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = file
+                    d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
+                    Return True
+                End Function)
+        Assert.Equal(1, docs.DataGridView1.RowCount)
+        Assert.Equal(IO.Path.GetFileName(file), CStr(docs.DataGridView1.Rows(0).Cells("FileName").Value))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM Tb_Files WHERE folder1='CarsAndLicenses' AND id_ky='" & car.CALID.Text & "'"))
+        docs.Close()
+        car.Close()
+    End Sub
+
+    <Fact> Public Sub DeleteRowAsksThenRemovesIt()
+        SignIn()
+        Dim number = Unique("E")
+        Dim list = CarList(number)
+        FindCar(list, number)
+        Dim calid = list.ListView1.Items(0).SubItems(1).Text
+        For Each name In {"أ", "ب"}
+            Exec("INSERT INTO Tb_Files (folder1, folder2, id_ky, doc_Id, FileName, FileNameUnique, exctenseions, Files2) VALUES (N'CarsAndLicenses', N'CarsAndLicenses', @p0, @p0, @p1, @p1, N'.txt', 0x41)", calid, name)
+        Next
+        Dim car As CarsAndLicen = Nothing
+        Dim docs = CarDocs(list, car)
+        Assert.Equal(2, docs.DataGridView1.RowCount)
+        Dim dell = docs.DataGridView1.Columns("dell").Index
+        Shown.Clear()
+        Answering(Sub() GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                      Invoke(docs.DataGridView1, {New DataGridViewCellEventArgs(dell, 0)}))
+        Assert.Contains(Shown, Function(s) s.Contains("هل أنت متأكد من هذا الإجراء"))
+        Assert.Equal(1, docs.DataGridView1.RowCount)
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM Tb_Files WHERE folder1='CarsAndLicenses' AND id_ky='" & calid & "'"))
+        docs.Close()
+        car.Close()
+    End Sub
+End Class
+
+''' <summary>Request: a violation picked sets the penalty; a step approved or refused from the inbox; the request printed.</summary>
+Public Class RequestApprovalTests
+    Inherits AlertsSeed
+    <Fact> Public Sub ViolationSetsPenaltyOfItsRepeat()
+        SignIn()
+        Exec("DELETE FROM RequestMain WHERE RequestEmploGID=95202")
+        Exec("INSERT INTO RequestMain (RequestID, RequestEmploGID, SanctionsID, SanctionsDate) VALUES (95202, 95202, 2, '2026-01-10')")
+        Dim old = {G_PropSanctionsSalaryHousing, G_PropSanctionsSalaryTransportation, G_PropSanctionsSalaryFood, G_PropSanctionsSalaryContact, G_PropSanctionsSalaryOther}
+        Dim oldDays = G_PropDayesEffect
+        G_PropSanctionsSalaryHousing = True
+        G_PropSanctionsSalaryTransportation = False
+        G_PropSanctionsSalaryFood = False
+        G_PropSanctionsSalaryContact = False
+        G_PropSanctionsSalaryOther = False
+        G_PropDayesEffect = "جميع الشهور 30 يوم"
+        Dim f As Request = Nothing
+        Try
+            f = SanctionRequest(95202)
+        Finally
+            G_PropSanctionsSalaryHousing = old(0)
+            G_PropSanctionsSalaryTransportation = old(1)
+            G_PropSanctionsSalaryFood = old(2)
+            G_PropSanctionsSalaryContact = old(3)
+            G_PropSanctionsSalaryOther = old(4)
+            G_PropDayesEffect = oldDays
+        End Try
+        Assert.Equal("2", f.SanctionsID.Text)
+        Assert.Equal("2", f.SanctionsRepet.Text)
+        Assert.StartsWith("حسم ربع يوم", f.SanctionsAction.Text)
+        ' A quarter day of (3000 + 750) / 30.
+        Assert.Equal(31.25D, CDec(f.SanctionsAmount.Text))
+        f.Close()
+    End Sub
+
+    Private Shared Function SavedRequest(gid As Integer) As String
+        Dim f = SanctionRequest(gid)
+        Answering(Sub() f.Button2.PerformClick())
+        Dim id = f.RequestID.Text
+        Assert.Equal(SanctionType, Scalar("SELECT RequestType FROM RequestMain WHERE RequestID=" & id))
+        f.Close()
+        Return id
+    End Function
+
+    <Fact> Public Sub InboxListsStepAndApprovalCopiesPenalty()
+        SignIn()
+        Exec("DELETE FROM EmploPunishment WHERE EmploGID=95201")
+        Dim id = SavedRequest(95201)
+        Dim row = InboxRow(id)
+        Assert.Equal("مدير 95301", CStr(row.Cells("AprovePositionName").Value))
+        Dim a = OpenFromInbox(id)
+        Assert.Equal(id, a.RequestID.Text)
+        Assert.True(a.AproveCaseIN.Visible)
+        Dim amount = CDec(a.SanctionsAmount.Text)
+        a.MoveAfterLastAprove.Checked = True
+        a.Rad3.Checked = True
+        Answering(Sub() a.Button3.PerformClick())
+        Assert.Equal(2, Scalar("SELECT AproveCaseID FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
+        Assert.Equal("قبول", Scalar("SELECT AproveCase FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
+        Assert.Equal(95201, Scalar("SELECT EmploGID FROM EmploPunishment WHERE PunishmentRequestID=" & id))
+        Assert.Equal(amount, CDec(Scalar("SELECT PunishmentAmount FROM EmploPunishment WHERE PunishmentRequestID=" & id)))
+        Assert.Null(InboxRow(id))
+        HR.My.MyProject.Forms.RequestControl.Close()
+    End Sub
+
+    <Fact> Public Sub RefusalIsRecordedWithoutPenalty()
+        SignIn()
+        Dim id = SavedRequest(95203)
+        Dim a = OpenFromInbox(id)
+        a.Rad1.Checked = True
+        a.AproveMemoIN.Text = "مرفوض"
+        Answering(Sub() a.Button3.PerformClick())
+        Assert.Equal(3, Scalar("SELECT AproveCaseID FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
+        Assert.Equal("مرفوض", Scalar("SELECT AproveMemo FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
+        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM EmploPunishment WHERE PunishmentRequestID=" & id))
+        HR.My.MyProject.Forms.RequestControl.Close()
+    End Sub
+
+    <Fact> Public Sub PrintShowsSanctionRequest()
+        SignIn()
+        Dim f = SanctionRequest(95204)
+        Answering(Sub() f.Button2.PerformClick())
+        Answering(Sub() f.RadioButton3.Checked = True)
+        Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+        Assert.IsType(Of PrintReqestJaz)(preview.Report)
+        Dim lines = LinesOf(preview)
+        Assert.Contains(lines, Function(l) l.Contains("موظف تنبيهات 95204"))
+        Assert.Contains(lines, Function(l) l.Contains(f.SanctionsName.Text))
+        Assert.Contains(lines, Function(l) l.Contains("مدير 95301"))
+        preview.Close()
+        f.Close()
+    End Sub
+End Class
+
+''' <summary>SendEMail1 (menu): sending goes out through Outlook, adding attachments empties the work folder (its preview button is hidden).</summary>
+Public Class SendMailTests
+    Inherits AlertsSeed
+    Private Shared Function MailForm() As SendEMail1
+        SignIn()
+        MainWindow().SendEMail1Menu.PerformClick()
+        Dim f = HR.My.MyProject.Forms.SendEMail1
+        f.ReseverEmail.Text = "hr95501@example.com"
+        f.MailSubject.Text = "موضوع 95501"
+        f.MessageBody.Text = "السطر الأول" & vbCrLf & "السطر الأخير"
+        Return f
+    End Function
+
+    <Fact> Public Sub SendWritesMessageToOutbox()
+        Dim f = MailForm()
+        Dim outbox = IO.Path.Combine(IO.Path.GetTempPath(), Unique("outbox"))
+        Dim before = Environment.GetEnvironmentVariable("HR_OUTBOX")
+        Environment.SetEnvironmentVariable("HR_OUTBOX", outbox)
+        Try
+            Answering(Sub() f.SendMassege.PerformClick())
+        Finally
+            Environment.SetEnvironmentVariable("HR_OUTBOX", before)
+        End Try
+        Dim sent = IO.Directory.GetFiles(outbox, "message.txt", IO.SearchOption.AllDirectories).Single()
+        Dim text = IO.File.ReadAllText(sent)
+        Assert.Contains("To: hr95501@example.com", text)
+        Assert.Contains("Subject: موضوع 95501", text)
+        Assert.Contains("السطر الأخير", IO.File.ReadAllText(IO.Path.Combine(IO.Path.GetDirectoryName(sent), "body.html")))
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact> Public Sub AddAttachmentEmptiesWorkFolder()
+        Dim f = MailForm()
+        Dim folder = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\etsalat"
+        IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(IO.Path.Combine(folder, "old95501.txt"), "x")
+        f.AddNewAttachment.PerformClick()
+        Assert.Empty(IO.Directory.GetFiles(folder))
+        f.Close()
+    End Sub
+End Class
+
+''' <summary>fix_date (menu): Button1 closes it.</summary>
+Public Class FixDateTests
+    <Fact> Public Sub OpensFromMenuAndButtonCloses()
+        SignIn()
+        MainWindow().fix_dateMenu.PerformClick()
+        Dim f = HR.My.MyProject.Forms.fix_date
+        Assert.True(f.Visible)
+        f.Button1.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+End Class
+
+''' <summary>FinCommutation (menu): employees not yet on the device listed, departments and employees exported to its tables.</summary>
+Public Class FinCommutationTests
+    Inherits AlertsSeed
+    Private Shared Function Screen() As FinCommutation
+        SignIn()
+        Dim main = MainWindow()
+        Answering(Sub() main.FinCommutationMenu.PerformClick())
+        Return HR.My.MyProject.Forms.FinCommutation
+    End Function
+
+    Private Shared Sub List(f As FinCommutation, gid As Integer)
+        f.NotOnFin.Checked = True
+        f.S_GID.Text = CStr(gid)
+        Answering(Sub() f.Button9.PerformClick())
+    End Sub
+
+    <Fact> Public Sub ListsEmployeesNotYetOnDevice()
+        Dim name = Person(95401)
+        Exec("DELETE FROM Userinfo WHERE Userid=95401")
+        Dim f = Screen()
+        List(f, 95401)
+        Assert.Equal(name, f.ListEmplo.Items.Cast(Of ListViewItem).Single().SubItems(2).Text)
+        Exec("INSERT INTO Userinfo (Userid, Name) VALUES (95401, 'x')")
+        List(f, 95401)
+        Assert.Equal(0, f.ListEmplo.Items.Count)
+        f.Close()
+    End Sub
+
+    <Fact> Public Sub DepartmentsExportedSelectedAndAll()
+        Exec("DELETE FROM OrganStructure WHERE OrgID IN (95401, 95402)")
+        Exec("DELETE FROM Dept WHERE Deptid IN (95401, 95402)")
+        Exec("INSERT INTO OrganStructure (OrgID, OrgPrID, OrgArName, OrgFullPath, nom) VALUES (95401, 1, N'قسم 95401', N'قسم 95401', N'95401'), (95402, 95401, N'قسم 95402', N'قسم 95402', N'95402')")
+        Dim f = Screen()
+        f.Button1.PerformClick()
+        f.ListOrg.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "95401").Selected = True
+        Answering(Sub() f.Button7.PerformClick())
+        Assert.Equal("قسم 95401", Scalar("SELECT DeptName FROM Dept WHERE Deptid=95401"))
+        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM Dept WHERE Deptid=95402"))
+        Answering(Sub() f.Button8.PerformClick())
+        Assert.Equal(95401, Scalar("SELECT SupDeptid FROM Dept WHERE Deptid=95402"))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM Dept WHERE Deptid=95401"))
+        Assert.Contains(f.ListFinOrg.Items.Cast(Of ListViewItem), Function(i) i.Text = "95402")
+        f.Close()
+    End Sub
+
+    <Fact> Public Sub EmployeesExportedAllListedAndSelected()
+        Person(95402)
+        Person(95403)
+        Exec("DELETE FROM Userinfo WHERE Userid IN (95402, 95403)")
+        Dim f = Screen()
+        List(f, 95402)
+        Answering(Sub() f.Button18.PerformClick())
+        Assert.Equal(1, Scalar("SELECT Deptid FROM Userinfo WHERE Userid=95402"))
+        List(f, 95403)
+        f.ListEmplo.Items(0).Selected = True
+        Answering(Sub() f.Button19.PerformClick())
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM Userinfo WHERE Userid=95403"))
+        Assert.Equal(New Date(2020, 1, 1), CDate(Scalar("SELECT EmployDate FROM Userinfo WHERE Userid=95403")))
+        f.Close()
+    End Sub
+End Class
+
+''' <summary>CardDisgn (menu): a size changed and saved with Button7 is written to EmploCardDi.</summary>
+Public Class CardDesignTests
+    Inherits AlertsSeed
+    <Fact(Skip:="CardDisgn_Load stops at CardDisgn.3.vb:18 (CardPrinter.SelectedIndex = 0) when no printer is installed, before open_bar binds the layout")>
+    Public Sub SavedSizeIsWritten()
+        SignIn()
+        Dim main = MainWindow()
+        Answering(Sub() main.CardDisgnMenu.PerformClick())
+        Dim f = HR.My.MyProject.Forms.CardDisgn
+        Dim old = f.CardWidth.Value
+        Dim width = If(old = 95D, 96D, 95D)
+        f.CardWidth.EditValue = width
+        Answering(Sub() f.Button7.PerformClick())
+        Assert.True(f.IsDisposed)
+        Try
+            Assert.Equal(CInt(width), Scalar("SELECT CardWidth FROM EmploCardDi"))
+        Finally
+            Exec("UPDATE EmploCardDi SET CardWidth=@p0", CInt(old))
+        End Try
+    End Sub
+End Class

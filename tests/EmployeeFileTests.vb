@@ -1,0 +1,434 @@
+''' <summary>Steps the employee-file tab tests share (GIDs 94001 on are theirs): rows written outside the program, a list's rows, the report preview.</summary>
+Public MustInherit Class EmployeeFileSteps
+    Inherits EmployeeSteps
+
+    Protected Shared Sub Exec(sql As String, ParamArray values() As Object)
+        Using c As New SqlConnection(TestConnection)
+            c.Open()
+            Dim cmd As New SqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Protected Shared Function Shows(list As ListView, text As String) As Boolean
+        Return list.Items.Cast(Of ListViewItem).Any(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(s) s.Text = text))
+    End Function
+
+    Protected Shared Sub SelectRow(list As ListView, text As String)
+        list.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(s) s.Text = text)).Selected = True
+    End Sub
+
+    Protected Shared Function PreviewLines() As List(Of String)
+        Return Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Report.RenderedPages.SelectMany(Function(p) p).ToList()
+    End Function
+End Class
+
+''' <summary>EmploFile NavP1: position and site pickers, photo clear, ID card print.</summary>
+Public Class EmploFileBasicTabTests
+    Inherits EmployeeFileSteps
+    <Fact> Public Sub PickedPositionIsSaved()
+        SignIn()
+        Exec("INSERT INTO PropStructure (PositionID, PositionPerID, PositionName) VALUES (94001, 0, N'وظيفة اختبار 94001')")
+        Dim file As EmploFile = SaveNewEmployee(94001, "موظف ملف 94001")
+        file.NavigationPane1.SelectedPage = file.NavP1
+        Choosing(Of Position_in)(Sub() file.Button79.PerformClick(),
+                                 Sub(p)
+                                     p.s1.Text = "وظيفة اختبار 94001"
+                                     SelectRow(p.ListView1, "94001")
+                                     p.DialogResult = DialogResult.OK
+                                 End Sub)
+        Assert.Equal("وظيفة اختبار 94001", file.PositionName.Text)
+        Answering(Sub() file.Button4.PerformClick())
+        Assert.Equal(94001, CInt(Scalar("SELECT PositionID FROM EmploMain WHERE GID=94001")))
+        file.Close()
+    End Sub
+
+    <Fact> Public Sub PickedSiteIsSaved()
+        SignIn()
+        Exec("INSERT INTO OrganStructure (OrgID, OrgPrID, OrgArName, OrgFullPath, nom) VALUES (94002, 1, N'موقع ملف 94002', N'موقع ملف 94002', N'94002')")
+        Dim file As EmploFile = SaveNewEmployee(94002, "موظف ملف 94002")
+        file.NavigationPane1.SelectedPage = file.NavP1
+        Choosing(Of acount_in)(Sub() file.Button14.PerformClick(),
+                               Sub(p)
+                                   p.s1.Text = "موقع ملف 94002"
+                                   SelectRow(p.ListView1, "94002")
+                                   p.DialogResult = DialogResult.OK
+                               End Sub)
+        Assert.Equal("94002", file.EOrgID.Text)
+        Answering(Sub() file.Button4.PerformClick())
+        Assert.Equal(94002, CInt(Scalar("SELECT EOrgID FROM EmploMain WHERE GID=94002")))
+        file.Close()
+    End Sub
+
+    ''' <summary>Loading a photo goes through a file dialog (not driven); a photo shown, saved, then cleared is saved empty.</summary>
+    <Fact> Public Sub ClearedPhotoIsSavedEmpty()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94003, "موظف ملف 94003")
+        file.NavigationPane1.SelectedPage = file.NavP1
+        file.Photo.Image = New Bitmap(8, 8)
+        Answering(Sub() file.Button4.PerformClick())
+        Assert.IsType(Of Byte())(Scalar("SELECT Photo FROM EmploMain WHERE GID=94003"))
+        file.Button37.PerformClick()
+        Answering(Sub() file.Button4.PerformClick())
+        Assert.IsType(Of DBNull)(Scalar("SELECT Photo FROM EmploMain WHERE GID=94003"))
+        file.Close()
+    End Sub
+
+    <Fact> Public Sub IdCardShowsNameNumberAndIdentity()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94004, "موظف ملف 94004")
+        Exec("INSERT INTO EmploAttention (EmploGID, ArName, AttentionID, AttentionType, AttentionNum) VALUES (94004, N'موظف ملف 94004', 94004, N'الهوية', N'1094004')")
+        file.NavigationPane1.SelectedPage = file.NavP1
+        Answering(Sub() file.Button5.PerformClick())
+        Dim card As print_Card = Newest(Of print_Card)()
+        Answering(Sub() card.Button17.PerformClick())
+        Dim lines = PreviewLines()
+        Assert.Contains(lines, Function(l) l.Contains("موظف ملف 94004") AndAlso l.Contains("1094004") AndAlso l.Split("|"c).Any(Function(c) c.Trim() = "94004"))
+        Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Close()
+        card.Close()
+        file.Close()
+    End Sub
+End Class
+
+''' <summary>EmploFile NavP3: official documents (EmploAttention) added, edited, listed and deleted.</summary>
+Public Class EmploFileDocumentsTabTests
+    Inherits EmployeeFileSteps
+    <Fact> Public Sub DocumentAddedShowsAndEditIsKept()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94005, "موظف ملف 94005")
+        file.NavigationPane1.SelectedPage = file.NavP3
+        Answering(Sub() file.Button66.PerformClick())
+        Dim a As EmploAttention = Newest(Of EmploAttention)()
+        a.AttentionType.Text = "جواز السفر"
+        a.AttentionNum.Text = "P94005"
+        a.AttentionToDate.Text = "31/12/2027"
+        a.AttentionMemo.Text = "أول 94005"
+        Answering(Sub() a.Button2.PerformClick())
+        a.Close()
+        Assert.True(Shows(file.ListAttention, "P94005"))
+
+        SelectRow(file.ListAttention, "P94005")
+        Answering(Sub() file.Button65.PerformClick())
+        Dim edit As EmploAttention = Newest(Of EmploAttention)()
+        Assert.Equal("P94005", edit.AttentionNum.Text)
+        edit.AttentionMemo.Text = "معدل 94005"
+        Answering(Sub() edit.Button2.PerformClick())
+        Assert.Equal("معدل 94005", Scalar("SELECT AttentionMemo FROM EmploAttention WHERE EmploGID=94005"))
+        Assert.True(Shows(file.ListAttention, "معدل 94005"))
+        file.Close()
+    End Sub
+
+    <Fact> Public Sub RefreshListsDocumentAndDeleteRemovesIt()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94006, "موظف ملف 94006")
+        Exec("INSERT INTO EmploAttention (EmploGID, ArName, AttentionID, AttentionType, AttentionNum) VALUES (94006, N'موظف ملف 94006', 94006, N'رخصة العمل', N'W94006')")
+        file.NavigationPane1.SelectedPage = file.NavP3
+        Answering(Sub() file.Button64.PerformClick())
+        SelectRow(file.ListAttention, "W94006")
+        Answering(Sub() file.Button67.PerformClick(), DialogResult.Yes)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM EmploAttention WHERE EmploGID=94006")))
+        Assert.Equal(0, file.ListAttention.Items.Count)
+        file.Close()
+    End Sub
+End Class
+
+''' <summary>EmploFile NavP5: contracts added through EmploContracts and deleted after the question.</summary>
+Public Class EmploFileContractsTabTests
+    Inherits EmployeeFileSteps
+    <Fact> Public Sub ContractAddedShowsInFile()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94007, "موظف ملف 94007")
+        file.NavigationPane1.SelectedPage = file.NavP5
+        Answering(Sub() file.Button19.PerformClick())
+        Dim c As EmploContracts = Newest(Of EmploContracts)()
+        c.ContractType.SelectedItem = "محدد المدة"
+        c.ContractFromDate.Text = "01/01/2026"
+        c.ContractToDate.Text = "31/12/2027"
+        c.ContractMemom.Text = "عقد 94007"
+        Answering(Sub() c.Button2.PerformClick())
+        c.Close()
+        Assert.Equal(New Date(2027, 12, 31), CDate(Scalar("SELECT ContractToDate FROM EmploContracts WHERE EmploGID=94007")))
+        Assert.True(Shows(file.ListContract, "عقد 94007"))
+        file.Close()
+    End Sub
+
+    <Fact> Public Sub ContractDeleteAsksFirst()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94008, "موظف ملف 94008")
+        Exec("INSERT INTO EmploContracts (EmploGID, ArName, ContractID, ContractType, ContractMemom) VALUES (94008, N'موظف ملف 94008', 94008, N'محدد المدة', N'عقد 94008')")
+        file.NavigationPane1.SelectedPage = file.NavP5
+        Answering(Sub() file.Button15.PerformClick())
+        SelectRow(file.ListContract, "عقد 94008")
+        Shown.Clear()
+        Answering(Sub() file.Button20.PerformClick(), DialogResult.No)
+        Assert.Contains(Shown, Function(s) s.Contains("هل أنت متأكد من هذا الإجراء"))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploContracts WHERE EmploGID=94008")))
+        Answering(Sub() file.Button20.PerformClick(), DialogResult.Yes)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM EmploContracts WHERE EmploGID=94008")))
+        Assert.Equal(0, file.ListContract.Items.Count)
+        file.Close()
+    End Sub
+End Class
+
+''' <summary>EmploFile NavP6 and EmploVacations: a vacation deleted, the vacation balance recomputed in the file and in the vacation form.</summary>
+Public Class EmploFileVacationsTabTests
+    Inherits EmployeeFileSteps
+    <Fact> Public Sub VacationDeleteRemovesIt()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94009, "موظف ملف 94009")
+        Exec("INSERT INTO EmploVacations (EmploGID, ArName, VacationID, VacationEmploSeq, VacationDays) VALUES (94009, N'موظف ملف 94009', 94009, 1, 4)")
+        file.NavigationPane1.SelectedPage = file.NavP6
+        ' Recomputing the balance lists the vacations.
+        file.HiringDate.Text = "01/01/2024"
+        Answering(Sub() file.Button9.PerformClick())
+        SelectRow(file.ListVacations, "94009")
+        Answering(Sub() file.Button21.PerformClick())
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM EmploVacations WHERE EmploGID=94009")))
+        Assert.Equal(0, file.ListVacations.Items.Count)
+        file.Close()
+    End Sub
+
+    ''' <summary>Two years at 21 days a year, less 10 days taken.</summary>
+    <Fact> Public Sub RecomputedBalanceCountsTakenDays()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94010, "موظف ملف 94010")
+        Exec("INSERT INTO EmploVacations (EmploGID, ArName, VacationID, VacationCalculationID, VacationDays) VALUES (94010, N'موظف ملف 94010', 94010, 2, 10)")
+        Dim hired = Date.Today.AddYears(-2)
+        file.HiringDate.Text = hired.ToString("dd/MM/yyyy")
+        file.VacationFor5year.Text = "21"
+        file.VacationForAfter5year.Text = "30"
+        file.NavigationPane1.SelectedPage = file.NavP6
+        Answering(Sub() file.Button9.PerformClick())
+        Dim deserved = Math.Round((Date.Today - hired).Days * 21D / 365D, 2)
+        Assert.Equal(deserved, CDec(file.NormalVacationDeserv.Text))
+        Assert.Equal(10D, CDec(file.NormalVacationTaken.Text))
+        Assert.Equal(deserved - 10D, CDec(file.NormalVacationBalance.Text))
+        Assert.Equal(1, file.ListVacations.Items.Count)
+        file.Close()
+    End Sub
+
+    ''' <summary>Four years (1461 days) at 21 days a year = 84.06, less 10 taken; each day paid at (3000 + 600 housing) / 30.</summary>
+    <Fact> Public Sub VacationFormComputesBalanceAndAmount()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94011, "موظف ملف 94011")
+        file.HiringDate.Text = "01/01/2020"
+        file.VacationFor5year.Text = "21"
+        file.VacationForAfter5year.Text = "30"
+        file.SalaryBasic.Text = "3000"
+        file.SalaryHousing.Text = "600"
+        file.VacationSalaryHousing.Checked = True
+        Answering(Sub() file.Button4.PerformClick())
+        Exec("INSERT INTO EmploVacations (EmploGID, ArName, VacationID, VacationCalculationID, VacationDays) VALUES (94011, N'موظف ملف 94011', 94011, 2, 10)")
+        file.NavigationPane1.SelectedPage = file.NavP6
+        Answering(Sub() file.Button6.PerformClick())
+        Dim v As EmploVacations = Newest(Of EmploVacations)()
+        v.VacationFromDate.Text = "01/01/2024"
+        Answering(Sub() v.Button5.PerformClick())
+        Assert.Equal(84.06D, CDec(v.NormalVacationDeserv.Text))
+        Assert.Equal(74.06D, CDec(v.NormalVacationBalance.Text))
+        Assert.Equal(8887.2D, CDec(v.EndVacationAmount.Text))
+        v.Close()
+        file.Close()
+    End Sub
+End Class
+
+''' <summary>EmploFile NavP7–NavP10: a record added through each tab's add button shows in the tab's list.</summary>
+Public Class EmploFileRecordTabsTests
+    Inherits EmployeeFileSteps
+    ''' <summary>Opens the entry form with the tab's add button, fills it, saves it, and returns the file's list afterwards.</summary>
+    Private Shared Function Added(Of T As Form)(gid As Integer, page As Func(Of EmploFile, DevExpress.XtraBars.Navigation.NavigationPage), add As Func(Of EmploFile, Button), fill As Action(Of T), list As Func(Of EmploFile, ListView)) As ListView
+        Dim file As EmploFile = SaveNewEmployee(gid, "موظف ملف " & gid)
+        file.NavigationPane1.SelectedPage = page(file)
+        Answering(Sub() add(file).PerformClick())
+        Dim f As T = Newest(Of T)()
+        fill(f)
+        Answering(Sub() CType(f.Controls.Find("Button2", True)(0), Button).PerformClick())
+        f.Close()
+        Dim result = list(file)
+        file.Close()
+        Return result
+    End Function
+
+    <Fact> Public Sub OvertimeAddedShows()
+        SignIn()
+        Dim list = Added(Of EmploOvertime)(94012, Function(f) f.NavP7, Function(f) f.Button24,
+            Sub(o)
+                o.OvertimeTtype.SelectedItem = "أيام العمل"
+                o.OvertimeDate.Text = "05/03/2026"
+                o.OvertimeHours.Text = "3"
+                o.OvertimeMemo.Text = "إضافي 94012"
+            End Sub, Function(f) f.ListOvertime)
+        Assert.True(Shows(list, "إضافي 94012"))
+        Assert.Equal(3D, CDec(Scalar("SELECT OvertimeHours FROM EmploOvertime WHERE EmploGID=94012")))
+    End Sub
+
+    <Fact> Public Sub CustodyAddedShows()
+        SignIn()
+        Dim list = Added(Of EmploCustody)(94013, Function(f) f.NavP8, Function(f) f.Button36,
+            Sub(c)
+                c.CustodyDate.Text = "05/03/2026"
+                c.CustodyKind.Text = "حاسب 94013"
+                c.CustodyMemo.Text = "عهدة 94013"
+            End Sub, Function(f) f.ListCustody)
+        Assert.True(Shows(list, "عهدة 94013"))
+    End Sub
+
+    <Fact> Public Sub DecisionAddedShows()
+        SignIn()
+        Dim list = Added(Of EmploDecisions)(94014, Function(f) f.NavP8, Function(f) f.Button32,
+            Sub(d)
+                d.DecisionDate.Text = "05/03/2026"
+                d.DecisionContent.Text = "قرار 94014"
+                d.DecisionMemo.Text = "ملاحظة 94014"
+            End Sub, Function(f) f.ListDecision)
+        Assert.True(Shows(list, "قرار 94014"))
+    End Sub
+
+    <Fact> Public Sub RewardAddedShows()
+        SignIn()
+        Dim list = Added(Of EmploRewards)(94015, Function(f) f.NavP9, Function(f) f.Button42,
+            Sub(r)
+                r.RewardDate.Text = "05/03/2026"
+                r.RewardApprovalDate.Text = "06/03/2026"
+                r.RewardAmount.Text = "500"
+                r.RewardMemo.Text = "مكافأة 94015"
+            End Sub, Function(f) f.ListReward)
+        Assert.True(Shows(list, "مكافأة 94015"))
+    End Sub
+
+    <Fact> Public Sub PunishmentAddedShows()
+        SignIn()
+        Dim list = Added(Of EmploPunishments)(94016, Function(f) f.NavP9, Function(f) f.Button46,
+            Sub(p)
+                p.PunishmentDate.Text = "05/03/2026"
+                p.PunishmentApprovalDate.Text = "06/03/2026"
+                p.PunishmentAmount.Text = "100"
+                p.PunishmentMemo.Text = "جزاء 94016"
+            End Sub, Function(f) f.ListPunishment)
+        Assert.True(Shows(list, "جزاء 94016"))
+    End Sub
+
+    <Fact> Public Sub LoanAddedShows()
+        SignIn()
+        Dim list = Added(Of EmploLoans)(94017, Function(f) f.NavP10, Function(f) f.Button54,
+            Sub(l)
+                l.LoanDate.Text = "05/03/2026"
+                l.LoanType.SelectedItem = "سلفة"
+                l.LoanDebitM.Text = "1000"
+                l.LoanMemo.Text = "سلفة 94017"
+            End Sub, Function(f) f.ListLoan)
+        Assert.True(Shows(list, "سلفة 94017"))
+    End Sub
+
+    <Fact> Public Sub HousingPaymentAddedShows()
+        SignIn()
+        Dim list = Added(Of EmploPaymentHousing)(94018, Function(f) f.NavP10, Function(f) f.Button50,
+            Sub(h)
+                h.PaymentHousingType.SelectedItem = "سنوي"
+                h.PaymentHousingDate.Text = "05/03/2026"
+                h.PaymentHousingToDate.Text = "04/03/2027"
+                h.PaymentHousingAmount.Text = "12000"
+                h.PaymentHousingMemo.Text = "سكن 94018"
+            End Sub, Function(f) f.ListPaymentHousing)
+        Assert.True(Shows(list, "سكن 94018"))
+    End Sub
+End Class
+
+''' <summary>EmploFile NavP11–Navp14: attendance punches, payroll rows, scanned documents, loaded expenses.</summary>
+Public Class EmploFileLedgerTabsTests
+    Inherits EmployeeFileSteps
+    <Fact> Public Sub AttendanceListsPunchesInRange()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94019, "موظف ملف 94019")
+        Exec("INSERT INTO Checkinout (Userid, CheckTime, CheckType) VALUES (94019, '2026-03-05T08:00:00', 'I'), (94019, '2026-03-05T17:00:00', 'O'), (94019, '2026-04-10T08:00:00', 'I')")
+        file.NavigationPane1.SelectedPage = file.NavP11
+        file.SFromDate.Text = "01/03/2026"
+        file.SToDate.Text = "31/03/2026"
+        Answering(Sub() file.Button2.PerformClick())
+        Assert.Equal({"دخول", "خروج"}, file.ListPCheckinout.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text).OrderBy(Function(s) s = "خروج").ToArray())
+        file.Close()
+    End Sub
+
+    Private Shared Sub SeedPayroll(gid As Integer)
+        Exec("UPDATE EmploMain SET BankAccountNumber=@p1 WHERE GID=@p0", gid, "SA" & gid)
+        Exec("INSERT INTO EmploPayroll (EmploGID, EmploName, PayrollID, PayrollEmploSeq, PayrollYear, PayrollMonthNum, PayrollMonthName, PayrollCostCenterID, PayrollCostCenterName," &
+             " PayrollSalaryBasic, PayrollSalaryHousing, PayrollTotalCut, PayrollNet, Aproved) VALUES (@p0, @p1, @p0, 1, 2025, 3, N'مارس', @p0, N'موقع 94', 3000, 600, 100, 4321.5, 1)", gid, "موظف ملف " & gid)
+    End Sub
+
+    <Fact> Public Sub PayrollViewedAndBankSheetPrinted()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94020, "موظف ملف 94020")
+        SeedPayroll(94020)
+        file.NavigationPane1.SelectedPage = file.NavP12
+        Answering(Sub() file.Button56.PerformClick())
+        SelectRow(file.ListPayroll, "94020")
+        Answering(Sub() file.Button57.PerformClick())
+        Dim p As Emplopayrolls = Newest(Of Emplopayrolls)()
+        Assert.Equal(4321.5D, CDec(p.PayrollNet.Text))
+        Answering(Sub() p.Button3.PerformClick())
+        Assert.Contains(PreviewLines(), Function(l) l.Contains("موظف ملف 94020") AndAlso l.Contains("SA94020") AndAlso l.Contains("4321.5"))
+        Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Close()
+        p.Close()
+        file.Close()
+    End Sub
+
+    <Fact> Public Sub PayrollDeleteRemovesIt()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94021, "موظف ملف 94021")
+        SeedPayroll(94021)
+        file.NavigationPane1.SelectedPage = file.NavP12
+        Answering(Sub() file.Button56.PerformClick())
+        SelectRow(file.ListPayroll, "94021")
+        Answering(Sub() file.Button59.PerformClick())
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM EmploPayroll WHERE EmploGID=94021")))
+        Assert.Equal(0, file.ListPayroll.Items.Count)
+        file.Close()
+    End Sub
+
+    ''' <summary>Button3 starts Scanner.exe from the program folder, which stores one page; the refresh then lists it.</summary>
+    <Fact(Skip:="Scanner.exe is not in the test host's program folder (Application.StartupPath); see the report")> Public Sub ScannedPageShowsAfterRefresh()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94022, "موظف ملف 94022")
+        file.NavigationPane1.SelectedPage = file.NavP13
+        Answering(Sub() file.Button3.PerformClick())
+        Dim until = Date.Now.AddSeconds(20)
+        Do While CInt(Scalar("SELECT COUNT(*) FROM Tb_Files WHERE folder1='Emplo' AND id_ky='94022'")) = 0 AndAlso Date.Now < until
+            Threading.Thread.Sleep(200)
+        Loop
+        Answering(Sub() file.SimpleButton3.PerformClick())
+        Assert.Equal(1, file.DataGridView1.RowCount)
+        file.Close()
+    End Sub
+
+    <Fact> Public Sub DocumentRowDeletedFromGrid()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94023, "موظف ملف 94023")
+        Exec("INSERT INTO Tb_Files (doc_Id, id_ky, folder1, folder2, FileName, FileNameUnique, exctenseions, inout) VALUES (94023, '94023', 'Emplo', 'Archive', N'مستند 94023', 'u94023', '.jpg', 'in')")
+        file.NavigationPane1.SelectedPage = file.NavP13
+        Answering(Sub() file.SimpleButton3.PerformClick())
+        Assert.Equal(1, file.DataGridView1.RowCount)
+        ' A click on the row's delete cell.
+        Dim click = GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Answering(Sub() click.Invoke(file.DataGridView1, {New DataGridViewCellEventArgs(file.DataGridView1.Columns("dell").Index, 0)}))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Tb_Files WHERE id_ky='94023'")))
+        Assert.Equal(0, file.DataGridView1.RowCount)
+        file.Close()
+    End Sub
+
+    <Fact> Public Sub LoadedExpensesListedWithBalance()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94024, "موظف ملف 94024")
+        Exec("INSERT INTO EmploGrovSpendingSub (GovSpendingIDMain, GovSpendingIDSub, EmploGID, GovName, GovSpendingAmount, MainDate) VALUES (94024, 94024, 94024, N'جهة 94024', 900, '2025-03-10')")
+        Exec("INSERT INTO EmploBindSpend (GovSpendingIDMain, GovSpendingIDSub, EmploGID, GovName, AmountCutD, BindDate) VALUES (94024, 94024, 94024, N'جهة 94024', 300, '2025-03-31')")
+        file.NavigationPane1.SelectedPage = file.Navp14
+        Answering(Sub() file.Button76.PerformClick())
+        Assert.Equal(2, file.ListGovSpending.Items.Count)
+        Assert.Equal(900D, CDec(file.TotalSpend.Text))
+        Assert.Equal(300D, CDec(file.TotalBind.Text))
+        Assert.Equal(600D, CDec(file.SpendBalance.Text))
+        file.Close()
+    End Sub
+End Class
