@@ -10,7 +10,6 @@ build() { dotnet build "$1" -nologo -v q -clp:NoSummary; }
 case "${1:-test}" in
   test)
     build tests/HR.Tests.vbproj
-    build stubs/Scanner/Scanner.vbproj
     stubs/SqlServer/start-db.sh --fresh AspEmplo_test
     xvfb-run -a dotnet test tests/HR.Tests.vbproj --no-build -nologo -v q ;;
   hr)

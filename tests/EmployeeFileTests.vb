@@ -389,18 +389,31 @@ Public Class EmploFileLedgerTabsTests
     End Sub
 
     ''' <summary>Button3 starts Scanner.exe from the program folder, which stores one page; the refresh then lists it.</summary>
-    <Fact(Skip:="Scanner.exe is not in the test host's program folder (Application.StartupPath); see the report")> Public Sub ScannedPageShowsAfterRefresh()
+    <Fact> Public Sub ScannedPageShowsAfterRefresh()
         SignIn()
         Dim file As EmploFile = SaveNewEmployee(94022, "موظف ملف 94022")
-        file.NavigationPane1.SelectedPage = file.NavP13
-        Answering(Sub() file.Button3.PerformClick())
-        Dim until = Date.Now.AddSeconds(20)
-        Do While CInt(Scalar("SELECT COUNT(*) FROM Tb_Files WHERE folder1='Emplo' AND id_ky='94022'")) = 0 AndAlso Date.Now < until
-            Threading.Thread.Sleep(200)
-        Loop
-        Answering(Sub() file.SimpleButton3.PerformClick())
-        Assert.Equal(1, file.DataGridView1.RowCount)
-        file.Close()
+        ' Under the test host the program folder is the host's: the scanner and what it loads go there for this test.
+        Dim copied As New List(Of String)
+        For Each name In {"Scanner.exe", "ConnectionStringDialogTest.exe", "ConnectionStringDialog.dll", "DevExpress.dll"}
+            Dim target = IO.Path.Combine(Application.StartupPath, name)
+            If Not IO.File.Exists(target) Then
+                IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), target)
+                copied.Add(target)
+            End If
+        Next
+        Try
+            file.NavigationPane1.SelectedPage = file.NavP13
+            Answering(Sub() file.Button3.PerformClick())
+            Dim until = Date.Now.AddSeconds(30)
+            Do While CInt(Scalar("SELECT COUNT(*) FROM Tb_Files WHERE folder1='Emplo' AND id_ky='94022'")) = 0 AndAlso Date.Now < until
+                Threading.Thread.Sleep(200)
+            Loop
+            Answering(Sub() file.SimpleButton3.PerformClick())
+            Assert.Equal(1, file.DataGridView1.RowCount)
+        Finally
+            copied.ForEach(AddressOf IO.File.Delete)
+            file.Close()
+        End Try
     End Sub
 
     <Fact> Public Sub DocumentRowDeletedFromGrid()

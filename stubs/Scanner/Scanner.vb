@@ -8,7 +8,23 @@ Module Scanner
         Return File.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & name & ".txt").Trim()
     End Function
 
+    ' HR starts "<folder>\Scanner.exe"; Mono then takes the folder above as this program's folder, so the assemblies
+    ' it uses are looked up where this exe really is.
+    Function FromOwnFolder(sender As Object, e As ResolveEventArgs) As Reflection.Assembly
+        Dim folder As String = Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location.Replace("\", "/"))
+        Dim file As String = Path.Combine(folder, New Reflection.AssemblyName(e.Name).Name)
+        For Each ext As String In {".dll", ".exe"}
+            If IO.File.Exists(file & ext) Then Return Reflection.Assembly.LoadFrom(file & ext)
+        Next
+        Return Nothing
+    End Function
+
     Sub Main()
+        AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf FromOwnFolder
+        Store()
+    End Sub
+
+    Sub Store()
         Try
             ' The scanned page: a blank white A4 sheet at 150 dpi.
             Dim page As Byte()
