@@ -78,10 +78,16 @@ Public Class PropsListsTests
         Answering(Sub() f.Button16.PerformClick())
         Assert.Contains(Shown, Function(s) s.Contains("كيانات فرعية"))
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM OrganStructure WHERE OrgID=" & id))
+        ' Once its sub-unit is gone, it is deleted.
+        For Each unit In {CInt(Scalar("SELECT OrgID FROM OrganStructure WHERE OrgPrID=" & id)), id}
+            f.TreeList1.FocusedNode = NodeOf(f.TreeList1, unit)
+            Answering(Sub() f.Button16.PerformClick())
+        Next
+        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM OrganStructure WHERE OrgID=" & id))
         f.Close()
     End Sub
 
-    <Fact> Public Sub MainPositionIsAddedAndDeleted()
+    <Fact> Public Sub MainPositionIsAddedAndKeptWhileItHasSubPositions()
         SignIn()
         Dim name = "موقع 96002 " & Date.Now.Ticks
         Dim f = OpenProps(Function(p) p.Nav9)
@@ -92,8 +98,20 @@ Public Class PropsListsTests
         Assert.NotNull(id)
         f.TreeList2.FocusedNode = NodeOf(f.TreeList2, id)
         Assert.Equal(name, f.PositionName.Text)
+        f.Tool3.PerformClick()
+        f.PositionName.Text = "فرعي " & name
+        Answering(Sub() f.Button13.PerformClick())
+        Dim child = Scalar("SELECT PositionID FROM PropStructure WHERE PositionPerID=" & CStr(id))
+        f.TreeList2.FocusedNode = NodeOf(f.TreeList2, id)
+        Shown.Clear()
         Answering(Sub() f.Button14.PerformClick())
-        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM PropStructure WHERE PositionID=" & CStr(id)))
+        Assert.Contains(Shown, Function(s) s.Contains("مواقع فرعية"))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM PropStructure WHERE PositionID=" & CStr(id)))
+        For Each position In {child, id}
+            f.TreeList2.FocusedNode = NodeOf(f.TreeList2, position)
+            Answering(Sub() f.Button14.PerformClick())
+        Next
+        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM PropStructure WHERE PositionID IN (" & CStr(id) & "," & CStr(child) & ")"))
         f.Close()
     End Sub
 
@@ -248,6 +266,37 @@ Public Class PropsListsTests
         Assert.Equal(0, Scalar("SELECT COUNT(*) FROM PropRequestSub WHERE RequestID=" & CStr(id)))
         f.Close()
     End Sub
+
+    ''' <summary>Button31: a request type linked to a table, such as the vacation request, is not deleted.</summary>
+    <Fact> Public Sub LinkedRequestTypeIsNotDeleted()
+        SignIn()
+        Exec("DELETE FROM PropRequest WHERE RequestID=96009")
+        Exec("INSERT INTO PropRequest (RequestID, RequestType, RequestLinkTable, RequestName) VALUES (96009, N'داخلي', N'EmploVacations', N'طلب إجازة 96009')")
+        Dim f = OpenProps(Function(p) p.Nav12)
+        f.Button28.PerformClick()
+        f.ListPropRequest.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "96009").Selected = True
+        Shown.Clear()
+        Answering(Sub() f.Button31.PerformClick())
+        Assert.Contains(Shown, Function(s) s.Contains("لا يمكن حذف هذا النوع"))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM PropRequest WHERE RequestID=96009"))
+        f.Close()
+    End Sub
+
+    ''' <summary>userscontrol refuses a second user with a name already taken.</summary>
+    <Fact> Public Sub TakenUserNameIsRefused()
+        SignIn()
+        Dim name = "u96010" & Date.Now.Ticks Mod 100000
+        Dim f = OpenProps(Function(p) p.Nav7)
+        Dim first = NewUser(f, name, 1)
+        Answering(Sub() first.Button2.PerformClick())
+        Dim again = NewUser(f, name, 1)
+        Shown.Clear()
+        Answering(Sub() again.Button2.PerformClick())
+        Assert.Contains(Shown, Function(s) s.Contains("موجود مسبقا"))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM Users WHERE UserName='" & name & "'"))
+        again.Close()
+        f.Close()
+    End Sub
 End Class
 
 ''' <summary>userscontrol: a saved user signs in through Admin with his rights, his log is shown, his view groups are added and removed.</summary>
@@ -264,23 +313,34 @@ Public Class UsersControlTests
         Answering(Sub() u.Button2.PerformClick())
         f.Close()
         Try
-            Dim a As New Admin
-            a.Show()
-            a.txt_userName.Text = name
-            a.txt_Password.Text = "pw" & name
-            a.btn_ok.PerformClick()
-            Assert.True(a.IsDisposed)
+            SignInFromLock(name, "pw" & name)
             Assert.Equal(id, userinfo.User_ID)
             Assert.Equal("موظف " & name, userinfo.UsrName)
-            load_user(name, "pw" & name)
+            Assert.Equal(name, U_UserName)
             Assert.Equal("مستخدم", U_ULevel)
             Assert.True(U_EmploVacationsExplor)
             Assert.False(U_EmploVacationsAdd)
         Finally
-            userinfo.User_ID = 0
-            userinfo.UsrName = "Administrator"
-            load_user("admin", "admin")
+            SignInFromLock("admin", "admin")
         End Try
+        Assert.Equal("مسئول نظام", U_ULevel)
+    End Sub
+
+    ''' <summary>The main window's Lock menu (g_mainform.sign_in), its Admin window answered once with these; a refused sign-in is cancelled.</summary>
+    Shared Sub SignInFromLock(user As String, password As String)
+        Dim m = MainWindow()
+        Dim tries = 0
+        Choosing(Of Admin)(Sub() m.LockMenu.PerformClick(),
+                           Sub(w)
+                               tries += 1
+                               If tries > 1 Then
+                                   w.btn_cancel.PerformClick()
+                                   Return
+                               End If
+                               w.txt_userName.Text = user
+                               w.txt_Password.Text = password
+                               w.btn_ok.PerformClick()
+                           End Sub)
     End Sub
 
     <Fact> Public Sub UserLogIsShown()

@@ -46,13 +46,13 @@ Public Module Support
 
     ''' <summary>
     ''' Runs action; each modal window it opens goes to handle first (which returns True when it dealt with it);
-    ''' any other is answered with answer and its texts kept in Shown.
+    ''' any other but a sign-in window (MainWindow signs that in) is answered with answer and its texts kept in Shown.
     ''' </summary>
     Public Sub Driving(action As Action, handle As Func(Of Form, Boolean), Optional answer As DialogResult = DialogResult.Yes)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.Modal AndAlso f.Visible AndAlso Not handle(f) Then
+                                   If f.Modal AndAlso f.Visible AndAlso Not handle(f) AndAlso Not TypeOf f Is Admin Then
                                        Shown.Add(Texts(f))
                                        f.DialogResult = answer
                                    End If

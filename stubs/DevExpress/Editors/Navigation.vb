@@ -115,7 +115,7 @@ Namespace DevExpress.XtraBars.Navigation
         Friend Sub RefreshButtons()
             Strip.SuspendLayout()
             Strip.Controls.Clear()
-            Strip.FlowDirection = If(Vertical, FlowDirection.TopDown, FlowDirection.LeftToRight)
+            Strip.FlowDirection = If(Vertical, FlowDirection.TopDown, If(RightToLeft = RightToLeft.Yes, FlowDirection.RightToLeft, FlowDirection.LeftToRight))
             For Each p In Pages
                 If Not p.PageVisible Then Continue For
                 Dim b As New Button With {.Text = p.Caption, .Tag = p, .FlatStyle = FlatStyle.Flat,
@@ -162,6 +162,12 @@ Namespace DevExpress.XtraBars.Navigation
                 If Vertical Then b.Width = Strip.Width - 6 Else b.Height = Strip.Height - 4
             Next
             If _selected IsNot Nothing AndAlso _selected.Parent Is Me Then _selected.Bounds = area
+        End Sub
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            RefreshButtons()
+            ShowSelected()
         End Sub
 
         Protected Overrides Sub OnRightToLeftChanged(e As EventArgs)
