@@ -11,11 +11,13 @@ case "${1:-test}" in
   test)
     build tests/HR.Tests.vbproj
     stubs/SqlServer/start-db.sh --fresh AspEmplo_test
+    stubs/Printer/start-printer.sh
     xvfb-run -a dotnet test tests/HR.Tests.vbproj --no-build -nologo -v q ;;
   hr)
     build 001_HR/src/HR.vbproj
     build stubs/Scanner/Scanner.vbproj
     stubs/SqlServer/start-db.sh
+    stubs/Printer/start-printer.sh
     mono bin/HR.exe ;;
   conn)
     build 002_ConnectionStringDialogTest/src/ConnectionStringDialogTest.vbproj

@@ -498,15 +498,17 @@ End Class
 ''' <summary>CardDisgn (menu): a size changed and saved with Button7 is written to EmploCardDi.</summary>
 Public Class CardDesignTests
     Inherits AlertsSeed
-    <Fact(Skip:="CardDisgn_Load stops at CardDisgn.3.vb:18 (CardPrinter.SelectedIndex = 0) when no printer is installed, before open_bar binds the layout")>
+    <Fact>
     Public Sub SavedSizeIsWritten()
         SignIn()
         Dim main = MainWindow()
         Answering(Sub() main.CardDisgnMenu.PerformClick())
         Dim f = HR.My.MyProject.Forms.CardDisgn
         Dim old = f.CardWidth.Value
-        Dim width = If(old = 95D, 96D, 95D)
+        Dim width = If(old = 340D, 341D, 340D)
+        f.CardWidth.Focus()
         f.CardWidth.EditValue = width
+        f.Button7.Focus() ' a user's click on the button takes the focus from the box first
         Answering(Sub() f.Button7.PerformClick())
         Assert.True(f.IsDisposed)
         Try

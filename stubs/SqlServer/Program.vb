@@ -70,6 +70,7 @@ Module Program
         Dim conn As New NpgsqlConnection(ConnString(pgName, False))
         Try
             conn.Open()
+            ForgetIfRemade(conn)
             Return conn
         Catch ex As PostgresException When ex.SqlState = "3D000"
         End Try
@@ -84,8 +85,21 @@ Module Program
         End SyncLock
         conn = New NpgsqlConnection(ConnString(pgName, False))
         conn.Open()
+        ForgetIfRemade(conn)
         Return conn
     End Function
+
+    ' A database made anew (--fresh, or from a rebuilt template) gets a new OID: its cached names are dropped, so
+    ' start-db.sh need not restart the stand-in (a restart cuts every client's open connections).
+    Private ReadOnly DbOids As New Concurrent.ConcurrentDictionary(Of String, UInteger)
+    Private Sub ForgetIfRemade(conn As NpgsqlConnection)
+        Dim oid As UInteger
+        Using c As New NpgsqlCommand("SELECT oid FROM pg_database WHERE datname = current_database()", conn) : oid = CType(c.ExecuteScalar(), UInteger) : End Using
+        Dim old As UInteger
+        If DbOids.TryGetValue(conn.Database, old) AndAlso old = oid Then Return
+        NameCache.TryRemove(conn.Database, Nothing) : TableCache.TryRemove(conn.Database, Nothing) : ColumnCache.TryRemove(conn.Database, Nothing)
+        DbOids(conn.Database) = oid
+    End Sub
 
     ' Schema spelling of table and column names, from the _tsql_names table written at init.
     Public Function NamesOf(conn As NpgsqlConnection) As Dictionary(Of String, String)

@@ -48,8 +48,6 @@ fi
 PG="Host=127.0.0.1;Port=$PGPORT;Username=postgres"
 INIT=$(dotnet "$BIN/SqlServerStandIn.dll" --pg "$PG" --init "$SCHEMA" --db "${FRESH:-AspEmplo}" ${FRESH:+--fresh}) || echo "warning: the schema had errors (see above)" >&2
 [ -n "$INIT" ] && echo "$INIT"
-# a rebuilt schema template: the running stand-in's cached names are stale
-case "$INIT" in *building*) RESTART=1 ;; esac
 
 running() { [ -f "$PGDATA/standin.pid" ] && kill -0 "$(cat "$PGDATA/standin.pid")" 2>/dev/null; }
 if running && [ -n "$RESTART" ]; then

@@ -136,6 +136,17 @@ Namespace DevExpress.XtraEditors
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
+        ' right to left: the spin buttons go to the left, so they do not cover the number
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            UpDownAlign = If(RightToLeft = RightToLeft.Yes, LeftRightAlignment.Left, LeftRightAlignment.Right)
+        End Sub
+
+        Protected Overrides Sub OnRightToLeftChanged(e As EventArgs)
+            MyBase.OnRightToLeftChanged(e)
+            UpDownAlign = If(RightToLeft = RightToLeft.Yes, LeftRightAlignment.Left, LeftRightAlignment.Right)
+        End Sub
+
         Private Sub ApplyProperties()
             If Properties.MinValue <> 0D OrElse Properties.MaxValue <> 0D Then
                 Minimum = Properties.MinValue
@@ -321,6 +332,14 @@ Namespace DevExpress.XtraEditors
                 ElseIf v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso v.ToString() <> "" Then
                     If IsNumeric(v) Then
                         c = Color.FromArgb(CInt(v))
+                    ElseIf v.ToString().StartsWith("Color [") Then
+                        ' What Color.ToString gives, as a bound text column keeps it: "Color [Black]", "Color [A=255, R=1, G=2, B=3]".
+                        Dim p As String() = v.ToString().Substring(7).TrimEnd("]"c).Split(","c)
+                        If p.Length = 4 Then
+                            c = Color.FromArgb(CInt(p(0).Split("="c)(1)), CInt(p(1).Split("="c)(1)), CInt(p(2).Split("="c)(1)), CInt(p(3).Split("="c)(1)))
+                        Else
+                            c = Color.FromName(p(0))
+                        End If
                     Else
                         c = CType(New ColorConverter().ConvertFromString(v.ToString()), Color)
                     End If
@@ -515,6 +534,8 @@ Namespace DevExpress.XtraEditors
                 ImageIndex = ImageOptions.ImageIndex
             End If
             If ImageOptions.Image IsNot Nothing AndAlso Image Is Nothing Then Image = ImageOptions.Image
+            ' the picture goes beside the caption, not under it
+            TextImageRelation = If(ImageLocation = ImageLocation.TopCenter, TextImageRelation.ImageAboveText, TextImageRelation.ImageBeforeText)
         End Sub
     End Class
 

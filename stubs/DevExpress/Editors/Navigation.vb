@@ -72,6 +72,7 @@ Namespace DevExpress.XtraBars.Navigation
         Inherits Control
         Implements System.ComponentModel.ISupportInitialize
         Private _selected As NavigationPageBase
+        Private _stripSize As Integer
         Protected ReadOnly Strip As New FlowLayoutPanel With {.WrapContents = False}
 
         Public ReadOnly Property Pages As New DevExpress.Utils.OwnedCollection(Of NavigationPageBase)(AddressOf PagesChanged)
@@ -147,21 +148,27 @@ Namespace DevExpress.XtraBars.Navigation
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
             Dim area = ClientRectangle
+            Dim band = If(_stripSize > 0, _stripSize, If(Vertical, 180, 32))
             If Vertical Then
-                Dim w = Math.Min(180, area.Width \ 4)
+                Dim w = band
                 Dim x = If(RightToLeft = RightToLeft.Yes, area.Right - w, area.Left)
                 Strip.SetBounds(x, area.Top, w, area.Height)
                 area.Width -= w
                 If RightToLeft <> RightToLeft.Yes Then area.X += w
             Else
-                Strip.SetBounds(area.Left, area.Top, area.Width, 32)
-                area.Y += 32
-                area.Height -= 32
+                Strip.SetBounds(area.Left, area.Top, area.Width, band)
+                area.Y += band
+                area.Height -= band
             End If
             For Each b As Control In Strip.Controls
                 If Vertical Then b.Width = Strip.Width - 6 Else b.Height = Strip.Height - 4
             Next
             If _selected IsNot Nothing AndAlso _selected.Parent Is Me Then _selected.Bounds = area
+        End Sub
+
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            _stripSize = CInt(_stripSize * If(Vertical, factor.Width, factor.Height))
         End Sub
 
         Protected Overrides Sub OnCreateControl()
@@ -180,6 +187,11 @@ Namespace DevExpress.XtraBars.Navigation
         End Sub
 
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+            If _selected IsNot Nothing Then
+                ' the strip takes the room the designer left beside (or above) the pages
+                Dim room = If(Vertical, Width - _selected.Width, Height - _selected.Height)
+                If room >= 24 AndAlso room <= If(Vertical, Width, Height) \ 3 Then _stripSize = room
+            End If
             RefreshButtons()
             ShowSelected()
         End Sub
