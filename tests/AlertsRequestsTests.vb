@@ -262,6 +262,37 @@ Public Class DocsImageTests
         car.Close()
     End Sub
 
+    <Fact> Public Sub ShownPictureIsPrintedOnAPage()
+        SignIn()
+        Dim number = Unique("K")
+        Dim list = CarList(number)
+        FindCar(list, number)
+        Dim car As CarsAndLicen = Nothing
+        Dim docs = CarDocs(list, car)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Unique("photo") & ".png")
+        Using b As New Bitmap(64, 48)
+            b.Save(file, Imaging.ImageFormat.Png)
+        End Using
+        Driving(Sub() docs.Button1.PerformClick(),
+                Function(d)
+                    If Not d.GetType().FullName.Contains("CommonDialog") Then Return False
+                    d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = file
+                    d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
+                    Return True
+                End Function)
+        ' The row's view cell shows the picture; a double-click on it prints it on one page (print_k).
+        Dim click = GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Answering(Sub() click.Invoke(docs.DataGridView1, {New DataGridViewCellEventArgs(docs.DataGridView1.Columns("col4").Index, 0)}))
+        Assert.Equal(64, docs.Pic1.Image.Width)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(docs.Pic1, {EventArgs.Empty})
+        Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+        Assert.IsType(Of print_k)(preview.Report)
+        Assert.Contains(preview.Report.RenderedPages.SelectMany(Function(p) p), Function(l) l.Contains(U_UserName))
+        preview.Close()
+        docs.Close()
+        car.Close()
+    End Sub
+
     <Fact> Public Sub DeleteRowAsksThenRemovesIt()
         SignIn()
         Dim number = Unique("E")

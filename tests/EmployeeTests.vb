@@ -210,3 +210,40 @@ Public Class EmployeeRulesTests
         Assert.Equal("05/03/2026", box.Text)
     End Sub
 End Class
+
+''' <summary>EmploFile's save (Button4): a new file reopens from All_Emplo (Button2) as it was typed, and an edit is kept.</summary>
+Public Class EmploFileSaveTests
+    Inherits EmployeeSteps
+    <Fact> Public Sub SavedFileReopensAsTypedAndEditIsKept()
+        SignIn()
+        Dim f As EmploFile = SaveNewEmployee(91101, "موظف حفظ 91101")
+        f.EnName.Text = "Save Test"
+        f.BirthDate.Text = "05/03/1990"
+        f.SalaryBasic.Text = "4200"
+        f.TurnOffAlerts.Checked = True
+        f.BankName.Text = "بنك 91101"
+        Answering(Sub() f.Button4.PerformClick())
+        f.Close()
+        Dim again As EmploFile = Reopen("موظف حفظ 91101")
+        Assert.Equal("Save Test", again.EnName.Text)
+        Assert.Equal("05/03/1990", again.BirthDate.Text)
+        Assert.Equal(4200D, CDec(again.SalaryBasic.Text))
+        Assert.True(again.TurnOffAlerts.Checked)
+        Assert.Equal("بنك 91101", again.BankName.Text)
+        again.SalaryBasic.Text = "4300"
+        Answering(Sub() again.Button4.PerformClick())
+        again.Close()
+        Dim third As EmploFile = Reopen("موظف حفظ 91101")
+        Assert.Equal(4300D, CDec(third.SalaryBasic.Text))
+        Assert.Equal("Save Test", third.EnName.Text)
+        third.Close()
+    End Sub
+
+    Private Shared Function Reopen(name As String) As EmploFile
+        Dim list As All_Emplo = OpenAllEmplo()
+        SearchAndSelect(list, name)
+        Answering(Sub() list.Button2.PerformClick())
+        list.Close()
+        Return Newest(Of EmploFile)()
+    End Function
+End Class
