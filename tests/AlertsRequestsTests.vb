@@ -248,13 +248,7 @@ Public Class DocsImageTests
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Unique("licence") & ".txt")
         IO.File.WriteAllText(file, "رخصة")
         Shown.Clear()
-        Driving(Sub() docs.Button1.PerformClick(),
-                Function(d)
-                    If Not d.GetType().FullName.Contains("CommonDialog") Then Return False
-                    d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = file
-                    d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
-                    Return True
-                End Function)
+        Driving(Sub() docs.Button1.PerformClick(), OpeningFile(file))
         Assert.Equal(1, docs.DataGridView1.RowCount)
         Assert.Equal(IO.Path.GetFileName(file), CStr(docs.DataGridView1.Rows(0).Cells("FileName").Value))
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM Tb_Files WHERE folder1='CarsAndLicenses' AND id_ky='" & car.CALID.Text & "'"))
@@ -273,13 +267,7 @@ Public Class DocsImageTests
         Using b As New Bitmap(64, 48)
             b.Save(file, Imaging.ImageFormat.Png)
         End Using
-        Driving(Sub() docs.Button1.PerformClick(),
-                Function(d)
-                    If Not d.GetType().FullName.Contains("CommonDialog") Then Return False
-                    d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = file
-                    d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
-                    Return True
-                End Function)
+        Driving(Sub() docs.Button1.PerformClick(), OpeningFile(file))
         ' The row's view cell shows the picture; a double-click on it prints it on one page (print_k).
         Dim click = GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Answering(Sub() click.Invoke(docs.DataGridView1, {New DataGridViewCellEventArgs(docs.DataGridView1.Columns("col4").Index, 0)}))

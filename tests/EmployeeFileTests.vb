@@ -149,6 +149,14 @@ Public Class EmploFileContractsTabTests
         c.ContractToDate.Text = "31/12/2027"
         c.ContractMemom.Text = "عقد 94007"
         Answering(Sub() c.Button2.PerformClick())
+        ' A document attached to the saved contract (Button16) is listed in its documents window (Button17).
+        Dim doc = IO.Path.Combine(IO.Path.GetTempPath(), "contract94007.txt")
+        IO.File.WriteAllText(doc, "عقد")
+        Driving(Sub() c.Button16.PerformClick(), OpeningFile(doc))
+        c.Button17.PerformClick()
+        Dim docs = Newest(Of DocsImage)()
+        Assert.Equal("contract94007.txt", CStr(docs.DataGridView1.Rows.Cast(Of DataGridViewRow).Single().Cells("FileName").Value))
+        docs.Close()
         c.Close()
         Assert.Equal(New Date(2027, 12, 31), CDate(Scalar("SELECT ContractToDate FROM EmploContracts WHERE EmploGID=94007")))
         Assert.True(Shows(file.ListContract, "عقد 94007"))

@@ -81,6 +81,16 @@ Public Module Support
                         End Function)
     End Sub
 
+    ''' <summary>Answers an open-file dialog with file, as a user types its name and presses Open.</summary>
+    Public Function OpeningFile(file As String) As Func(Of Form, Boolean)
+        Return Function(d)
+                   If Not d.GetType().FullName.Contains("CommonDialog") Then Return False
+                   d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = file
+                   d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
+                   Return True
+               End Function
+    End Function
+
     ''' <summary>A window's texts; under Mono a message box draws its message, kept in a private field of its form.</summary>
     Private Function Texts(c As Control) As String
         Dim s As String = c.Text

@@ -1,10 +1,5 @@
 Public Class EmploDecisions
 
-    Dim txt_Descriptions As String
-    Dim txt_FileNameUniques As String
-    Dim txt_FileName As String
-    Dim fill_full_Path As String
-
     Public Sub maxid_DecisionID()
         Try
             Dim selctstr As String = "SELECT max(CONVERT(INT, DecisionID)) as DecisionID FROM EmploDecisions"
@@ -214,72 +209,11 @@ Public Class EmploDecisions
             msgbox_f0("لا يمكن الارفاق في وضعية الاستعراض")
             Exit Sub
         End If
-        Dim fileDialog As New OpenFileDialog()
-        fileDialog.Filter = "All files (*.*)|*.*|All Pdffiles (*.pdf)|*.pdf|Image Files(*.BMP;*.JPG;*.JPeG;*.tif;*.tiff;*.GIF)|*.BMP;*.JPG;*.JPeG;*.tif;*.tiff;*.GIF"
-        fileDialog.Multiselect = True
-        If fileDialog.ShowDialog() = DialogResult.OK Then
-            For Each fila As String In fileDialog.FileNames
-                ' Each file is stored under a fresh GUID name with its own extension.
-                txt_FileNameUniques = System.Guid.NewGuid().ToString() & IO.Path.GetExtension(fila)
-                txt_Descriptions = IO.Path.GetFileName(fila)
-                txt_FileName = IO.Path.GetFileName(fila)
-                fill_full_Path = fila
-                save()
-            Next
-        End If
-    End Sub
-
-    Sub save()
-        If Trim(txt_FileNameUniques) = "" Then Exit Sub
-        Dim imageData As Byte() = IO.File.ReadAllBytes(fill_full_Path)
-        Dim ext As String = IO.Path.GetExtension(txt_FileNameUniques)
-        Dim txt_FileNameUnique As String = IO.Path.GetFileNameWithoutExtension(txt_FileNameUniques)
-        Try
-            Dim str3 As String = "INSERT INTO [Tb_Files] ([table_name],exctenseions,[folder1],[folder2],[doc_Id],[FileName],[id_ky]" &
-                ",[FileNameUnique],[Descriptions],[tbl_kind],[Files2],[inout]) VALUES (@table_name,@exctenseions,@folder1,@folder2" &
-                ",@doc_Id,@FileName,@id_ky,@FileNameUnique,@Descriptions,@tbl_kind,@Files2,@inout)"
-            Dim cmdA As New SqlClient.SqlCommand(str3, Conn)
-            If Conn.State = ConnectionState.Open Then Conn.Close()
-            ' The keys match the filter built in Button17_Click.
-            cmdA.Parameters.Add("@folder1", SqlDbType.NVarChar).Value = "Emplo"
-            cmdA.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = EmploGID.Text
-            cmdA.Parameters.Add("@folder2", SqlDbType.NVarChar).Value = "Decision"
-            cmdA.Parameters.Add("@doc_Id", SqlDbType.Int).Value = DecisionID.Text
-            cmdA.Parameters.Add("@table_name", SqlDbType.NVarChar).Value = ""
-            cmdA.Parameters.Add("@exctenseions", SqlDbType.NVarChar).Value = ext
-            cmdA.Parameters.Add("@FileName", SqlDbType.NVarChar).Value = txt_FileName
-            cmdA.Parameters.Add("@FileNameUnique", SqlDbType.NVarChar).Value = txt_FileNameUnique
-            cmdA.Parameters.Add("@Descriptions", SqlDbType.NVarChar).Value = txt_Descriptions
-            cmdA.Parameters.Add("@tbl_kind", SqlDbType.NVarChar).Value = ""
-            cmdA.Parameters.Add("@Files2", SqlDbType.Image).Value = imageData
-            cmdA.Parameters.Add("@inout", SqlDbType.NVarChar).Value = "in"
-            Conn.Open()
-            If cmdA.ExecuteNonQuery() <> 0 Then
-                Conn.Close()
-                msgbox_save2n("تم حفظ المستند بنجاح")
-                txt_Descriptions = ""
-                txt_FileNameUniques = ""
-                txt_FileName = ""
-                fill_full_Path = ""
-            End If
-            Conn.Close()
-        Catch ex As Exception
-            Conn.Close()
-            MsgBox(ex.ToString)
-        End Try
+        attach_docs(EmploGID.Text, "Decision", DecisionID.Text)
     End Sub
 
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
-        Dim MM_viw As New DocsImage
-        MM_viw.folder1.Text = "Emplo"
-        MM_viw.id_ky.Text = EmploGID.Text
-        MM_viw.folder2.Text = "Decision"
-        MM_viw.doc_Id.Text = DecisionID.Text
-        MM_viw.hala.Text = hala.Text
-        SQLstr_docs_for_all = "SELECT * FROM Tb_Files WHERE folder1 = 'Emplo' and id_ky='" & EmploGID.Text.Replace("'", "''") & "' and folder2='Decision' and doc_Id='" & DecisionID.Text.Replace("'", "''") & "'"
-        MM_viw.Show()
-        If hala.Text = "view" Then MM_viw.Button1.Enabled = False
-        MM_viw.t_open_docs()
+        show_docs(EmploGID.Text, "Decision", DecisionID.Text, hala.Text)
     End Sub
 
     Private Sub DTP_DecisionDate_ValueChanged(sender As Object, e As EventArgs) Handles DTP_DecisionDate.ValueChanged

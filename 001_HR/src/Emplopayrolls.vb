@@ -69,16 +69,7 @@ Public Class Emplopayrolls
     End Sub
 
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
-        Dim MM_viw As New DocsImage
-        MM_viw.folder1.Text = "Emplo"
-        MM_viw.id_ky.Text = EmploGID.Text
-        MM_viw.folder2.Text = "Payroll"
-        MM_viw.doc_Id.Text = PayrollID.Text
-        MM_viw.hala.Text = hala.Text
-        SQLstr_docs_for_all = "SELECT * FROM Tb_Files WHERE folder1 = 'Emplo' and id_ky='" & EmploGID.Text.Replace("'", "''") & "' and folder2='Payroll' and doc_Id='" & PayrollID.Text.Replace("'", "''") & "'"
-        MM_viw.Show()
-        If hala.Text = "view" Then MM_viw.Button1.Enabled = False
-        MM_viw.t_open_docs()
+        show_docs(EmploGID.Text, "Payroll", PayrollID.Text, hala.Text)
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
