@@ -12,7 +12,7 @@ case "${1:-test}" in
     build tests/HR.Tests.vbproj
     stubs/SqlServer/start-db.sh --fresh AspEmplo_test
     stubs/Printer/start-printer.sh
-    xvfb-run -a dotnet test tests/HR.Tests.vbproj --no-build -nologo ;;
+    xvfb-run -a dotnet test tests/HR.Tests.vbproj --no-build -nologo --blame-hang-timeout 5min --blame-hang-dump-type none ;;
   hr)
     build 001_HR/src/HR.vbproj
     build stubs/Scanner/Scanner.vbproj

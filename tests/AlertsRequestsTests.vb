@@ -245,7 +245,7 @@ Public Class DocsImageTests
         FindCar(list, number)
         Dim car As CarsAndLicen = Nothing
         Dim docs = CarDocs(list, car)
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Unique("licence") & ".txt")
+        Dim file = TestFile(Unique("licence") & ".txt")
         IO.File.WriteAllText(file, "رخصة")
         Shown.Clear()
         Driving(Sub() docs.Button1.PerformClick(), OpeningFile(file))
@@ -263,7 +263,7 @@ Public Class DocsImageTests
         FindCar(list, number)
         Dim car As CarsAndLicen = Nothing
         Dim docs = CarDocs(list, car)
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Unique("photo") & ".png")
+        Dim file = TestFile(Unique("photo") & ".png")
         Using b As New Bitmap(64, 48)
             b.Save(file, Imaging.ImageFormat.Png)
         End Using

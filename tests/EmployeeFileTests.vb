@@ -150,7 +150,7 @@ Public Class EmploFileContractsTabTests
         c.ContractMemom.Text = "عقد 94007"
         Answering(Sub() c.Button2.PerformClick())
         ' A document attached to the saved contract (Button16) is listed in its documents window (Button17).
-        Dim doc = IO.Path.Combine(IO.Path.GetTempPath(), "contract94007.txt")
+        Dim doc = TestFile("contract94007.txt")
         IO.File.WriteAllText(doc, "عقد")
         Driving(Sub() c.Button16.PerformClick(), OpeningFile(doc))
         c.Button17.PerformClick()

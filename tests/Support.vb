@@ -81,14 +81,28 @@ Public Module Support
                         End Function)
     End Sub
 
-    ''' <summary>Answers an open-file dialog with file, as a user types its name and presses Open.</summary>
+    ''' <summary>Answers an open-file dialog with file, as a user types its name and presses Open once the dialog has listed its folder.</summary>
     Public Function OpeningFile(file As String) As Func(Of Form, Boolean)
+        Dim seen As Form = Nothing
         Return Function(d)
                    If Not d.GetType().FullName.Contains("CommonDialog") Then Return False
-                   d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = file
-                   d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
+                   If seen IsNot d Then
+                       seen = d
+                       Return True
+                   End If
+                   Dim box = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*"))
+                   Dim open = d.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Open")
+                   If box Is Nothing OrElse open Is Nothing Then Return True
+                   box.Text = file
+                   open.PerformClick()
                    Return True
                End Function
+    End Function
+
+    ''' <summary>A path in a folder of the tests' own, so a file dialog has little to list.</summary>
+    Public Function TestFile(name As String) As String
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "hr-tests")).FullName
+        Return IO.Path.Combine(folder, name)
     End Function
 
     ''' <summary>A window's texts; under Mono a message box draws its message, kept in a private field of its form.</summary>
