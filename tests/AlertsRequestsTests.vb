@@ -84,6 +84,14 @@ Public MustInherit Class AlertsSeed
         Return Newest(Of Request)()
     End Function
 
+    ''' <summary>FinCommutation opened from the menu.</summary>
+    Protected Shared Function Screen() As FinCommutation
+        SignIn()
+        Dim main = MainWindow()
+        Answering(Sub() main.FinCommutationMenu.PerformClick())
+        Return HR.My.MyProject.Forms.FinCommutation
+    End Function
+
     Protected Shared Function LinesOf(preview As DevExpress.XtraReports.UI.ReportPreviewForm) As List(Of String)
         Return preview.Report.RenderedPages.SelectMany(Function(p) p).ToList()
     End Function
@@ -455,13 +463,6 @@ End Class
 ''' <summary>FinCommutation (menu): employees not yet on the device listed, departments and employees exported to its tables.</summary>
 Public Class FinCommutationTests
     Inherits AlertsSeed
-    Private Shared Function Screen() As FinCommutation
-        SignIn()
-        Dim main = MainWindow()
-        Answering(Sub() main.FinCommutationMenu.PerformClick())
-        Return HR.My.MyProject.Forms.FinCommutation
-    End Function
-
     Private Shared Sub List(f As FinCommutation, gid As Integer)
         f.NotOnFin.Checked = True
         f.S_GID.Text = CStr(gid)
@@ -535,5 +536,53 @@ Public Class CardDesignTests
         Finally
             Exec("UPDATE EmploCardDi SET CardWidth=@p0", CInt(old))
         End Try
+    End Sub
+End Class
+
+''' <summary>Request: a document attached to a saved request (Button16) and viewed (Button17), the chosen employee cleared (Button11).</summary>
+Public Class RequestDocsTests
+    Inherits AlertsSeed
+    <Fact> Public Sub AttachedDocumentIsViewedAndEmployeeCleared()
+        SignIn()
+        Dim f = SanctionRequest(98101)
+        Answering(Sub() f.Button2.PerformClick())
+        Dim file = TestFile(Unique("request") & ".txt")
+        IO.File.WriteAllText(file, "مرفق")
+        Driving(Sub() f.Button16.PerformClick(), OpeningFile(file))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM Tb_Files WHERE folder1='Emplo' AND folder2='Request' AND id_ky='98101' AND doc_Id=" & f.RequestID.Text))
+        Answering(Sub() f.Button17.PerformClick())
+        Dim docs = Newest(Of DocsImage)()
+        Assert.Equal(1, docs.DataGridView1.RowCount)
+        Assert.Equal(IO.Path.GetFileName(file), CStr(docs.DataGridView1.Rows(0).Cells("FileName").Value))
+        docs.Close()
+        f.Button11.PerformClick()
+        Assert.Equal("0", f.RequestEmploGID.Text)
+        Assert.Equal("", f.RequestEmploArName.Text)
+        f.Close()
+    End Sub
+End Class
+
+''' <summary>FinCommutation: the device's users (Button5), the organisation structure (Button1) and the device's departments (Button2) listed.</summary>
+Public Class FinListsTests
+    Inherits AlertsSeed
+    <Fact> Public Sub DeviceUsersStructureAndDepartmentsAreListed()
+        Exec("DELETE FROM Userinfo WHERE Userid=98401")
+        Exec("DELETE FROM Dept WHERE Deptid=98402")
+        Exec("DELETE FROM OrganStructure WHERE OrgID=98403")
+        Exec("INSERT INTO Dept (Deptid, DeptName, SupDeptid) VALUES (98402, N'قسم جهاز 98402', 98403)")
+        Exec("INSERT INTO Userinfo (Userid, Name, Deptid) VALUES (98401, 'User 98401', 98402)")
+        Exec("INSERT INTO OrganStructure (OrgID, OrgPrID, OrgArName, OrgFullPath, nom) VALUES (98403, 1, N'إدارة 98403', N'إدارة 98403', N'98403')")
+        Dim f = Screen()
+        Answering(Sub() f.Button5.PerformClick())
+        Dim user = f.ListEmploFin.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "98401")
+        Assert.Equal("User 98401", user.SubItems(2).Text)
+        Assert.Equal("قسم جهاز 98402", user.SubItems(3).Text)
+        f.Button1.PerformClick()
+        Dim org = f.ListOrg.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "98403")
+        Assert.Equal({"إدارة 98403", "1"}, {org.SubItems(1).Text, org.SubItems(2).Text})
+        f.Button2.PerformClick()
+        Dim dept = f.ListFinOrg.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "98402")
+        Assert.Equal({"قسم جهاز 98402", "98403"}, {dept.SubItems(1).Text, dept.SubItems(2).Text})
+        f.Close()
     End Sub
 End Class

@@ -453,3 +453,129 @@ Public Class EmploFileLedgerTabsTests
         file.Close()
     End Sub
 End Class
+
+''' <summary>All_Emplo's financial list (Button17): the searched employee printed with the salary figures.</summary>
+Public Class AllEmploFinancialPrintTests
+    Inherits EmployeeFileSteps
+    <Fact> Public Sub FinancialListShowsSearchedEmployeeSalary()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(97001, "موظف مالي 97001")
+        file.SalaryBasic.Text = "4150"
+        Answering(Sub() file.Button4.PerformClick())
+        file.Close()
+        Dim list As All_Emplo = OpenAllEmplo()
+        SearchAndSelect(list, "مالي 97001")
+        Answering(Sub() list.Button17.PerformClick())
+        Assert.Contains(PreviewLines(), Function(l) l.Contains("موظف مالي 97001") AndAlso l.Contains("4150"))
+        Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Close()
+        list.Close()
+    End Sub
+End Class
+
+''' <summary>EmploVacations from the file's vacations tab: a document attached (Button16) and listed (Button17).</summary>
+Public Class EmploVacationsDocumentTests
+    Inherits EmployeeFileSteps
+    <Fact> Public Sub AttachedDocumentIsListed()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(97002, "موظف مستند 97002")
+        file.NavigationPane1.SelectedPage = file.NavP6
+        Answering(Sub() file.Button6.PerformClick())
+        Dim v As EmploVacations = Newest(Of EmploVacations)()
+        v.VacationTtype.SelectedItem = "اعتيادية"
+        v.VacationCalculation.SelectedItem = "تخصم من الراتب"
+        v.VacationFromDate.Text = "01/03/2026"
+        v.VacationToDate.Text = "05/03/2026"
+        Answering(Sub() v.Button2.PerformClick())
+        Dim doc = TestFile("vacation97002.txt")
+        IO.File.WriteAllText(doc, "إجازة")
+        Driving(Sub() v.Button16.PerformClick(), OpeningFile(doc))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Tb_Files WHERE folder1='Emplo' AND folder2='Vacation' AND id_ky='97002'")))
+        v.Button17.PerformClick()
+        Dim docs = Newest(Of DocsImage)()
+        Assert.Equal("vacation97002.txt", CStr(docs.DataGridView1.Rows.Cast(Of DataGridViewRow).Single().Cells("FileName").Value))
+        docs.Close()
+        v.Close()
+        file.Close()
+    End Sub
+End Class
+
+''' <summary>EmploFile NavP6's settlement list (Button68): only the employee's vacations made into a cash settlement.</summary>
+Public Class EmploFileVacationSettlementTests
+    Inherits EmployeeFileSteps
+    <Fact> Public Sub SettlementListShowsOnlySettledVacations()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(97003, "موظف تسوية 97003")
+        Exec("INSERT INTO EmploVacations (EmploGID, ArName, VacationID, MakeEndVacation, NormalVacationBalanceCut, EndVacationAmount, VacationEditDate)" &
+             " VALUES (97003, N'موظف تسوية 97003', 97003, 1, 12.5, 1234.5, '2026-03-05'), (97003, N'موظف تسوية 97003', 97004, 0, 3, 300, '2026-03-06')")
+        file.NavigationPane1.SelectedPage = file.NavP6
+        Answering(Sub() file.Button68.PerformClick())
+        Dim row = file.ListVacationsEnd.Items.Cast(Of ListViewItem).Single()
+        Assert.Equal("97003", row.SubItems(2).Text)
+        Assert.Equal(1234.5D, CDec(row.SubItems(5).Text))
+        file.Close()
+    End Sub
+End Class
+
+''' <summary>BulkInput: a row removed from the grid (its delete cell) before posting is not posted.</summary>
+Public Class BulkInputRemoveRowTests
+    Inherits EmployeeFileSteps
+    <Fact> Public Sub RemovedRowIsNotPosted()
+        SignIn()
+        SaveNewEmployee(97005, "موظف مجمع 97005").Close()
+        Dim m As g_mainform = MainWindow()
+        Answering(Sub() m.BulkInputMenu.PerformClick())
+        Dim b As BulkInput = Global.HR.My.MyProject.Forms.BulkInput
+        b.S_Year.SelectedItem = "2026"
+        b.S_MonthName.SelectedIndex = 2
+        For Each day In {"5", "6"}
+            b.ArNameS.Text = "مجمع 97005"
+            Answering(Sub() b.But7.PerformClick(), DialogResult.OK)
+            b.S_Day.Text = day
+            b.AbsenceDaysS.Text = day
+            Answering(Sub() b.SimpleButton2.PerformClick())
+        Next
+        Assert.Equal(2, b.dg.RowCount)
+        ' The user clicks the first row's delete cell and answers Yes.
+        b.dg.CurrentCell = b.dg("Dell", 0)
+        Dim click = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Answering(Sub() click.Invoke(b.dg, {New DataGridViewCellEventArgs(b.dg.Columns("Dell").Index, 0)}))
+        Assert.Equal(1, b.dg.RowCount)
+        Answering(Sub() b.Button4.PerformClick())
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploAbsence WHERE EmploGID=97005")))
+        Assert.Equal(6D, CDec(Scalar("SELECT AbsenceDays FROM EmploAbsence WHERE EmploGID=97005")))
+    End Sub
+End Class
+
+''' <summary>GovSpending: a line removed from the grid (its delete cell) before saving is not saved.</summary>
+Public Class GovSpendingRemoveLineTests
+    Inherits PayrollSeed
+    <Fact> Public Sub RemovedLineIsNotSaved()
+        SignIn()
+        Dim name = Employee(97006, "مقيم")
+        Dim l As New AllGovSpending With {.MdiParent = MainWindow()}
+        l.Show()
+        l.Button3.PerformClick()
+        Dim g = MainWindow().MdiChildren.OfType(Of GovSpending)().Last()
+        g.GovSpendingDate.Text = "15/03/2025"
+        g.GovNameS.EditValue = BodyName
+        For Each amount In {"1200", "500"}
+            g.ArNameS.Text = name
+            Answering(Sub() g.But7.PerformClick(), DialogResult.OK)
+            g.GovSpendingAmountS.Text = amount
+            g.GovSpendingCutS.Text = "100"
+            g.Button1.PerformClick()
+        Next
+        Assert.Equal(2, g.dg.RowCount)
+        g.dg.CurrentCell = g.dg("Dell", 0)
+        Dim click = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Answering(Sub() click.Invoke(g.dg, {New DataGridViewCellEventArgs(g.dg.Columns("Dell").Index, 0)}))
+        Assert.Equal(1, g.dg.RowCount)
+        Answering(Sub() g.Button4.PerformClick())
+        Dim id = g.GovSpendingID.Text
+        Assert.Equal(500D, CDec(Scalar("SELECT GovSpendingTotal FROM EmploGovSpendingMain WHERE GovSpendingID=" & id)))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploGrovSpendingSub WHERE GovSpendingIDMain=" & id)))
+        Assert.Equal(500D, CDec(Scalar("SELECT GovSpendingAmount FROM EmploGrovSpendingSub WHERE GovSpendingIDMain=" & id)))
+        g.Close()
+        l.Close()
+    End Sub
+End Class

@@ -253,3 +253,25 @@ Public Class EndFinalTests
         l.Close()
     End Sub
 End Class
+
+''' <summary>ADDPayroll: the whole-site choice computes and registers every employee the site's list shows.</summary>
+Public Class PayrollWholeSiteTests
+    Inherits PayrollSeed
+    <Fact> Public Sub WholeSiteRegistersEachListedEmployee()
+        SignIn()
+        Employee(98001, "مواطن")
+        Employee(98002, "مقيم")
+        Dim f = PayrollForMarch()
+        Choosing(Of acount_in)(Sub() f.Button16.PerformClick(), AddressOf PickSite)
+        ' Only this test's two employees of the site are listed.
+        f.S_ArName.Text = "موظف رواتب 9800"
+        f.Button2.PerformClick()
+        Assert.Equal(2, f.List1.Items.Count)
+        f.RadioButton5.Checked = True
+        Answering(Sub() WithRates(12, 10, 2, 0, Sub() f.SimpleButton1.PerformClick()))
+        Assert.Equal(3675D, CDec(Scalar("SELECT PayrollNet FROM EmploPayroll WHERE EmploGID=98001 AND PayrollYear=2025 AND PayrollMonthNum=3")))
+        Assert.Equal(4050D, CDec(Scalar("SELECT PayrollNet FROM EmploPayroll WHERE EmploGID=98002 AND PayrollYear=2025 AND PayrollMonthNum=3")))
+        Assert.Equal(2, f.ListPayroll.Items.Cast(Of ListViewItem).Count(Function(i) i.SubItems(2).Text = "98001" OrElse i.SubItems(2).Text = "98002"))
+        f.Close()
+    End Sub
+End Class

@@ -285,3 +285,31 @@ Public Class PropsSettingsTests
         Answering(Sub() f.Button20.PerformClick())
     End Sub
 End Class
+
+''' <summary>ConnectionStringDialogTest: a SQL Server string built from the dialog's fields, tested there and handed back to MainForm.</summary>
+Public Class ConnectionDialogBuildTests
+    Inherits SystemSteps
+    <Fact> Public Sub BuiltStringIsTestedAndHandedBack()
+        SignIn()
+        Dim database = New SqlConnectionStringBuilder(TestConnection).InitialCatalog
+        Dim main As New ConnectionStringDialogTest.MainForm
+        main.Show()
+        main.ClearButton.PerformClick()
+        Dim result As String = Nothing
+        Driving(Sub() main.BuildButton.PerformClick(),
+                Function(f)
+                    If f.Name <> "DBConnectionStringDialogForm" Then Return False
+                    f.Controls.Find("ServerTextBox", True)(0).Text = "127.0.0.1,1433"
+                    f.Controls.Find("DatabaseTextBox", True)(0).Text = database
+                    f.Controls.Find("UserTextBox", True)(0).Text = "sa"
+                    f.Controls.Find("PasswordTextBox", True)(0).Text = "HrSql2024"
+                    CType(f.Controls.Find("TestButton", True)(0), Button).PerformClick()
+                    result = f.Controls.Find("TestResultLabel", True)(0).Text
+                    CType(f.Controls.Find("OkButton", True)(0), Button).PerformClick()
+                    Return True
+                End Function)
+        Assert.Equal("Test connection succeeded.", result)
+        Assert.Equal("Data Source=127.0.0.1,1433;" & vbCrLf & "Initial Catalog=" & database & ";" & vbCrLf & "User ID=sa;" & vbCrLf & "Password=HrSql2024", main.CnnStrTextBox.Text)
+        main.Close()
+    End Sub
+End Class
