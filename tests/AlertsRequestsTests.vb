@@ -406,7 +406,7 @@ Public Class RequestApprovalTests
     End Sub
 End Class
 
-''' <summary>SendEMail1 (menu): sending goes out through Outlook, adding attachments empties the work folder (its preview button is hidden).</summary>
+''' <summary>SendEMail1 (menu): sending goes out through Outlook with the chosen attachments, copied into the emptied work folder (its preview button is hidden).</summary>
 Public Class SendMailTests
     Inherits AlertsSeed
     Private Shared Function MailForm() As SendEMail1
@@ -437,14 +437,29 @@ Public Class SendMailTests
         Assert.True(f.IsDisposed)
     End Sub
 
-    <Fact> Public Sub AddAttachmentEmptiesWorkFolder()
+    <Fact> Public Sub ChosenFilesAreSentLessTheRemovedOne()
         Dim f = MailForm()
         Dim folder = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\etsalat"
-        IO.Directory.CreateDirectory(folder)
         IO.File.WriteAllText(IO.Path.Combine(folder, "old95501.txt"), "x")
-        f.AddNewAttachment.PerformClick()
-        Assert.Empty(IO.Directory.GetFiles(folder))
-        f.Close()
+        Dim kept = TestFile(Unique("kept") & ".txt"), removed = TestFile(Unique("removed") & ".txt")
+        IO.File.WriteAllText(kept, "1")
+        IO.File.WriteAllText(removed, "2")
+        Driving(Sub() f.AddNewAttachment.PerformClick(), OpeningFile("""" & kept & """ """ & removed & """"))
+        Assert.Equal(2, f.Attachment_ListBox.Items.Count)
+        Assert.Equal(2, IO.Directory.GetFiles(folder).Length)
+        f.Attachment_ListBox.SelectedIndex = 1
+        f.DeleteSelectedAttachment.PerformClick()
+        Dim outbox = IO.Path.Combine(IO.Path.GetTempPath(), Unique("outbox"))
+        Environment.SetEnvironmentVariable("HR_OUTBOX", outbox)
+        Try
+            Answering(Sub() f.SendMassege.PerformClick())
+        Finally
+            Environment.SetEnvironmentVariable("HR_OUTBOX", Nothing)
+        End Try
+        Dim sent = IO.Directory.GetDirectories(outbox).Single()
+        Dim names = IO.Directory.GetFiles(sent).Select(Function(x) IO.Path.GetFileName(x)).ToList()
+        Assert.Contains(IO.Path.GetFileName(kept), names)
+        Assert.DoesNotContain(IO.Path.GetFileName(removed), names)
     End Sub
 End Class
 

@@ -90,7 +90,7 @@ Public Module Support
                        seen = d
                        Return True
                    End If
-                   Dim box = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*"))
+                   Dim box = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList)
                    Dim open = d.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Open")
                    If box Is Nothing OrElse open Is Nothing Then Return True
                    box.Text = file

@@ -149,8 +149,8 @@ Public Class DocsImage
     End Sub
 
     Public Sub GetRow()
-        ' WorkTemp is emptied first so it only holds the document being shown. This call runs
-        ' before On Error Resume Next, so a missing WorkTemp folder raises out of GetRow.
+        ' WorkTemp (made at the start, g_mainform) is emptied first so it only holds the
+        ' document being shown.
         DeleteFiles()
 
 

@@ -483,7 +483,7 @@ Partial Public Class EmploFile
 
     End Sub
     ''' <summary>
-    ''' Precondition: WorkTemp must exist, because GetFiles throws otherwise. Read-only is cleared
+    ''' WorkTemp is made at the start (g_mainform). Read-only is cleared
     ''' so Delete can remove the file. Files in use are skipped by the empty catch.
     ''' </summary>
     Sub DeleteFiles()

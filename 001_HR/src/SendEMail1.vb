@@ -35,11 +35,24 @@ Public Class SendEMail1
     End Sub
     Private Sub AddNewAttachment_Click(sender As Object, e As EventArgs) Handles AddNewAttachment.Click
         DeleteFiles()
+        ' The list holds the copies in etsalat, so it is emptied with the folder.
+        Attachment_ListBox.Items.Clear()
+        AttachmentCollection.Clear()
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Multiselect = True
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        For Each f As String In OpenFileDialog1.FileNames
+            Dim copy As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\etsalat\" & Path.GetFileName(f)
+            File.Copy(f, copy, True)
+            Attachment_ListBox.Items.Add(copy)
+            AttachmentCollection.Add(copy)
+        Next
+        DeleteSelectedAttachment.Enabled = True
     End Sub
     ''' <summary>
     ''' Removes every file in Documents\etsalat. The read-only flag is cleared first because
-    ''' File.Delete refuses read-only files; a file that still fails is skipped. A missing folder
-    ''' makes GetFiles throw, and that is not caught.
+    ''' File.Delete refuses read-only files; a file that still fails is skipped. The folder is made
+    ''' at the start (g_mainform).
     ''' </summary>
     Sub DeleteFiles()
         Dim FilesFolderPath As String = ""

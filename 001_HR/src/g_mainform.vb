@@ -20,6 +20,11 @@ Public Class g_mainform
             Exit Sub
         End If
         load_settings()
+        ' The work folders the screens empty and fill: WorkTemp (documents shown or attached) and
+        ' etsalat (mail attachments).
+        For Each folder As String In {"WorkTemp", "etsalat"}
+            My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & folder)
+        Next
 
         contorolform.TopLevel = False
         contorolform.Dock = DockStyle.Fill
