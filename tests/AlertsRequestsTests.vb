@@ -419,8 +419,8 @@ Public Class SendMailTests
         Return f
     End Function
 
-    <Fact> Public Sub SendWritesMessageToOutbox()
-        Dim f = MailForm()
+    ''' <summary>Sends through the form's button into an outbox of the test's own; the sent message's folder.</summary>
+    Private Shared Function Send(f As SendEMail1) As String
         Dim outbox = IO.Path.Combine(IO.Path.GetTempPath(), Unique("outbox"))
         Dim before = Environment.GetEnvironmentVariable("HR_OUTBOX")
         Environment.SetEnvironmentVariable("HR_OUTBOX", outbox)
@@ -429,7 +429,12 @@ Public Class SendMailTests
         Finally
             Environment.SetEnvironmentVariable("HR_OUTBOX", before)
         End Try
-        Dim sent = IO.Directory.GetFiles(outbox, "message.txt", IO.SearchOption.AllDirectories).Single()
+        Return IO.Directory.GetDirectories(outbox).Single()
+    End Function
+
+    <Fact> Public Sub SendWritesMessageToOutbox()
+        Dim f = MailForm()
+        Dim sent = IO.Path.Combine(Send(f), "message.txt")
         Dim text = IO.File.ReadAllText(sent)
         Assert.Contains("To: hr95501@example.com", text)
         Assert.Contains("Subject: موضوع 95501", text)
@@ -449,15 +454,7 @@ Public Class SendMailTests
         Assert.Equal(2, IO.Directory.GetFiles(folder).Length)
         f.Attachment_ListBox.SelectedIndex = 1
         f.DeleteSelectedAttachment.PerformClick()
-        Dim outbox = IO.Path.Combine(IO.Path.GetTempPath(), Unique("outbox"))
-        Environment.SetEnvironmentVariable("HR_OUTBOX", outbox)
-        Try
-            Answering(Sub() f.SendMassege.PerformClick())
-        Finally
-            Environment.SetEnvironmentVariable("HR_OUTBOX", Nothing)
-        End Try
-        Dim sent = IO.Directory.GetDirectories(outbox).Single()
-        Dim names = IO.Directory.GetFiles(sent).Select(Function(x) IO.Path.GetFileName(x)).ToList()
+        Dim names = IO.Directory.GetFiles(Send(f)).Select(Function(x) IO.Path.GetFileName(x)).ToList()
         Assert.Contains(IO.Path.GetFileName(kept), names)
         Assert.DoesNotContain(IO.Path.GetFileName(removed), names)
     End Sub
