@@ -5,7 +5,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
-export LANG=${HR_LANG:-en_GB.UTF-8}   # dates are typed and shown day first (dd/MM/yyyy)
+export LANG=${HR_LANG:-ar_EG.UTF-8}   # Arabic, Gregorian: month names as propMonthes holds them, dates day first (dd/MM/yyyy)
 build() { dotnet build "$1" -nologo -v q -clp:NoSummary; }
 case "${1:-test}" in
   test)

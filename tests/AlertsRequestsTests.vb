@@ -103,6 +103,7 @@ Public Class AllAttentionTests
     Private Shared Function SearchDue(gid As Integer) As All_Attention
         SignIn()
         Dim name = Person(gid)
+        Exec("UPDATE EmploMain SET EOrgArName=@p1 WHERE GID=@p0", gid, "موقع " & gid)
         Exec("DELETE FROM EmploAttention WHERE EmploGID=@p0", gid)
         Exec("INSERT INTO EmploAttention (EmploGID, ArName, AttentionID, AttentionType, AttentionNum, AttentionToDate) VALUES (@p0, @p1, @p0, N'الهوية', @p2, @p3)",
              gid, name, "ID" & gid, Date.Today.AddDays(10))
@@ -144,9 +145,54 @@ Public Class AllAttentionTests
         Answering(Sub() f.Button6.PerformClick())
         Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
         Assert.IsType(Of EmploAll_03)(preview.Report)
-        Assert.Contains(LinesOf(preview), Function(l) l.Contains("95003") AndAlso l.Contains("موظف تنبيهات 95003") AndAlso l.Contains("متبقى"))
+        Assert.Contains(LinesOf(preview), Function(l) l.Contains("95003") AndAlso l.Contains("موظف تنبيهات 95003") AndAlso l.Contains("متبقى") AndAlso l.Contains("موقع 95003"))
         preview.Close()
         f.Close()
+    End Sub
+End Class
+
+''' <summary>PupUpAttention (menu): a contract due within the alert days set in its form listed and counted; the listed rows printed with their work site.</summary>
+Public Class EmploPopupTests
+    Inherits EmployeeFileSteps
+    Private Shared Function Popup() As PupUpAttention
+        Dim main = MainWindow()
+        Answering(Sub() main.PupUpAttentionMenu.PerformClick())
+        Return HR.My.MyProject.Forms.PupUpAttention
+    End Function
+
+    <Fact> Public Sub ContractDueWithinAlertDaysIsListedAndCounted()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(95221, "موظف تنبيه عقد 95221")
+        file.NavigationPane1.SelectedPage = file.NavP5
+        Answering(Sub() file.Button19.PerformClick())
+        Dim c As EmploContracts = Newest(Of EmploContracts)()
+        c.ContractType.SelectedItem = "محدد المدة"
+        c.ContractFromDate.Text = Date.Today.AddYears(-1).ToString("dd/MM/yyyy")
+        c.ContractToDate.Text = Date.Today.AddDays(5).ToString("dd/MM/yyyy")
+        c.ContractAlertsDayes.Text = "10"
+        Answering(Sub() c.Button2.PerformClick())
+        c.Close()
+        file.Close()
+        Dim p = Popup()
+        Dim row = p.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "95221")
+        Assert.Equal({"عقد العمل", "5"}, {row.SubItems(2).Text, row.SubItems(10).Text})
+        Dim counters = HR.My.MyProject.Forms.contorolform
+        Assert.Equal(CStr(p.ListView1.Items.Count), counters.ListEmploCount.Text)
+        p.Close()
+    End Sub
+
+    <Fact> Public Sub PrintShowsListedRowsWithWorkSite()
+        SignIn()
+        SaveNewEmployee(95222, "موظف تنبيه طباعة 95222").Close()
+        Exec("UPDATE EmploMain SET EOrgArName=N'موقع 95222' WHERE GID=95222")
+        Exec("INSERT INTO EmploAttention (EmploGID, ArName, AttentionID, AttentionType, AttentionNum, AttentionToDate, AttentionDays) VALUES (95222, N'موظف تنبيه طباعة 95222', 95222, N'الهوية', N'ID95222', @p0, 10)", Date.Today.AddDays(3))
+        Dim p = Popup()
+        Answering(Sub() p.Button6.PerformClick())
+        Dim lines = PreviewLines()
+        Assert.Equal(p.ListView1.Items.Count, lines.Where(Function(l) l.Contains("متبقى") OrElse l.Contains("مضى") OrElse l.Contains("اليوم")).Count())
+        Assert.Contains(lines, Function(l) l.Contains("موظف تنبيه طباعة 95222") AndAlso l.Contains("موقع 95222"))
+        Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Close()
+        p.Close()
     End Sub
 End Class
 

@@ -181,7 +181,7 @@ Public Class EmploFileContractsTabTests
     End Sub
 End Class
 
-''' <summary>EmploFile NavP6 and EmploVacations: a vacation deleted, the vacation balance recomputed in the file and in the vacation form.</summary>
+''' <summary>EmploFile NavP6 and EmploVacations: a vacation deleted, the vacation balance recomputed in the file and in the vacation form, the list's return column.</summary>
 Public Class EmploFileVacationsTabTests
     Inherits EmployeeFileSteps
     <Fact> Public Sub VacationDeleteRemovesIt()
@@ -239,6 +239,19 @@ Public Class EmploFileVacationsTabTests
         Assert.Equal(74.06D, CDec(v.NormalVacationBalance.Text))
         Assert.Equal(8887.2D, CDec(v.EndVacationAmount.Text))
         v.Close()
+        file.Close()
+    End Sub
+
+    <Fact> Public Sub VacationListShowsWhetherEachReturned()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94221, "موظف ملف 94221")
+        Exec("INSERT INTO EmploVacations (EmploGID, ArName, VacationID, VacationToDate, VacationReturn) VALUES (94221, N'موظف ملف 94221', 942211, '2026-03-05', 1), (94221, N'موظف ملف 94221', 942212, '2026-04-05', 0)")
+        file.NavigationPane1.SelectedPage = file.NavP6
+        file.HiringDate.Text = "01/01/2024"
+        Answering(Sub() file.Button9.PerformClick())
+        Dim returned = Function(id As String) file.ListVacations.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = id).SubItems(8).Text
+        Assert.Equal("نعم", returned("942211"))
+        Assert.Equal("لا", returned("942212"))
         file.Close()
     End Sub
 End Class
@@ -340,8 +353,10 @@ Public Class EmploFileRecordTabsTests
                 h.PaymentHousingToDate.Text = "04/03/2027"
                 h.PaymentHousingAmount.Text = "12000"
                 h.PaymentHousingMemo.Text = "سكن 94018"
+                h.PaymentHousingAlertsDayes.Text = "10"
             End Sub, Function(f) f.ListPaymentHousing)
         Assert.True(Shows(list, "سكن 94018"))
+        Assert.Equal(10, CInt(Scalar("SELECT PaymentHousingAlertsDayes FROM EmploPaymentHousing WHERE EmploGID=94018")))
     End Sub
 End Class
 
@@ -380,6 +395,29 @@ Public Class EmploFileLedgerTabsTests
         Assert.Contains(PreviewLines(), Function(l) l.Contains("موظف ملف 94020") AndAlso l.Contains("SA94020") AndAlso l.Contains("4321.5"))
         Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Close()
         p.Close()
+        file.Close()
+    End Sub
+
+    ''' <summary>A payroll of this month added from the file (Button58), registered and approved, is listed under the file's year and month filter.</summary>
+    <Fact> Public Sub PayrollAddedFromFileIsFoundByMonthFilter()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94222, "موظف ملف 94222")
+        Exec("UPDATE EmploMain SET HiringDate='2024-01-01', CostCenterID=1, CostCenterName=N'مركز 94222' WHERE GID=94222")
+        file.NavigationPane1.SelectedPage = file.NavP12
+        Answering(Sub() file.Button58.PerformClick())
+        Dim p As ADDPayroll = Newest(Of ADDPayroll)()
+        p.List1.Items(0).Selected = True
+        p.SimpleButton1.PerformClick()
+        Answering(Sub() p.SimpleButton2.PerformClick())
+        For Each i In p.ListPayroll.Items.Cast(Of ListViewItem).Where(Function(x) x.SubItems(2).Text <> "94222").ToList()
+            p.ListPayroll.Items.Remove(i)
+        Next
+        Answering(Sub() p.RadioButton1.Checked = True)
+        p.Close()
+        file.SearchYear.SelectedItem = CStr(Date.Today.Year)
+        file.SearchMonth.SelectedIndex = Date.Today.Month - 1
+        Answering(Sub() file.Button56.PerformClick())
+        Assert.True(Shows(file.ListPayroll, "94222"))
         file.Close()
     End Sub
 
@@ -546,7 +584,7 @@ Public Class BulkInputRemoveRowTests
     End Sub
 End Class
 
-''' <summary>GovSpending: a line removed from the grid (its delete cell) before saving is not saved.</summary>
+''' <summary>GovSpending: a line removed from the grid (its delete cell) before saving is not saved, in a new voucher and in one opened for edit.</summary>
 Public Class GovSpendingRemoveLineTests
     Inherits PayrollSeed
     <Fact> Public Sub RemovedLineIsNotSaved()
@@ -575,6 +613,37 @@ Public Class GovSpendingRemoveLineTests
         Assert.Equal(500D, CDec(Scalar("SELECT GovSpendingTotal FROM EmploGovSpendingMain WHERE GovSpendingID=" & id)))
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploGrovSpendingSub WHERE GovSpendingIDMain=" & id)))
         Assert.Equal(500D, CDec(Scalar("SELECT GovSpendingAmount FROM EmploGrovSpendingSub WHERE GovSpendingIDMain=" & id)))
+        g.Close()
+        l.Close()
+    End Sub
+
+    <Fact> Public Sub LineRemovedInEditModeIsDeleted()
+        SignIn()
+        Employee(97221, "مقيم")
+        Exec("DELETE FROM EmploGovSpendingMain WHERE GovSpendingID=972211")
+        Exec("INSERT INTO EmploGovSpendingMain (GovSpendingID, GovSpendingDate, GovSpendingTotal, GovSpendingCount) VALUES (972211, '2025-03-10', 1700, 2)")
+        For Each amount In {1200, 500}
+            Exec("INSERT INTO EmploGrovSpendingSub (GovSpendingIDMain, GovSpendingIDSub, EmploGID, ArName, GovID, GovName, GovSpendingAmount, GovSpendingCut, CostCenterID, CostCenterName, MainDate, MainYear, MainMonth)" &
+                 " VALUES (972211, @p0, 97221, N'موظف رواتب 97221', @p1, @p2, @p3, 100, @p4, @p5, '2025-03-10', 2025, 3)", 972210 + amount \ 100, BodyID, BodyName, amount, SiteID, SiteName)
+        Next
+        Dim l As New AllGovSpending With {.MdiParent = MainWindow()}
+        l.Show()
+        l.DateFrom.Text = "01/03/2025"
+        l.DateTo.Text = "31/03/2025"
+        l.S_GID.Text = "97221"
+        l.Button9.PerformClick()
+        l.ListView1.Items(0).Selected = True
+        l.Button2.PerformClick()
+        Dim g = MainWindow().MdiChildren.OfType(Of GovSpending)().Last()
+        Assert.Equal(2, g.dg.RowCount)
+        Dim first = CDec(g.dg("GovSpendingAmount", 0).Value)
+        g.dg.CurrentCell = g.dg("Dell", 0)
+        Dim click = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Answering(Sub() click.Invoke(g.dg, {New DataGridViewCellEventArgs(g.dg.Columns("Dell").Index, 0)}))
+        Assert.Equal(1, g.dg.RowCount)
+        Answering(Sub() g.Button4.PerformClick())
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploGrovSpendingSub WHERE GovSpendingIDMain=972211")))
+        Assert.Equal(1700D - first, CDec(Scalar("SELECT GovSpendingAmount FROM EmploGrovSpendingSub WHERE GovSpendingIDMain=972211")))
         g.Close()
         l.Close()
     End Sub

@@ -179,9 +179,9 @@ Partial Public Class ADDPayroll
                     CMD2.Parameters.Add("@LoanEmploSeq", SqlDbType.Int).Value = LoanEmploSeq.Text
                     CMD2.Parameters.Add("@LoanRequestID", SqlDbType.Int).Value = 0
                     CMD2.Parameters.Add("@LoanSource", SqlDbType.NVarChar).Value = "رواتب"
-                    ' The day part is DaysInMOnth, the month comes from column 6 and the year from
+                    ' The last day of the row's month: the month comes from column 6 and the year from
                     ' column 5. CDate parses this text with the current culture's date order.
-                    CMD2.Parameters.Add("@LoanDate", SqlDbType.Date).Value = CDate(DaysInMOnth & "/" & lvi.SubItems(6).Text & "/" & lvi.SubItems(5).Text)
+                    CMD2.Parameters.Add("@LoanDate", SqlDbType.Date).Value = CDate(DateTime.DaysInMonth(lvi.SubItems(5).Text, lvi.SubItems(6).Text) & "/" & lvi.SubItems(6).Text & "/" & lvi.SubItems(5).Text)
 
                     CMD2.Parameters.Add("@LoanType", SqlDbType.NVarChar).Value = "سداد"
                     CMD2.Parameters.Add("@LoanDebitM", SqlDbType.Decimal).Value = 0

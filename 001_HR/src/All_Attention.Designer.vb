@@ -242,7 +242,7 @@ Partial Class All_Attention
         '
         'OrgArName
         '
-        Me.OrgArName.Tag = "OrgArName"
+        Me.OrgArName.Tag = "EOrgArName"
         Me.OrgArName.Text = "موقع العمل"
         Me.OrgArName.Width = 214
         '

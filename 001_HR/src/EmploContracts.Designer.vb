@@ -41,6 +41,8 @@ Partial Class EmploContracts
         Me.ContractToDate = New System.Windows.Forms.MaskedTextBox()
         Me.DTP_ContractToDate = New System.Windows.Forms.DateTimePicker()
         Me.ContractTurnOffAlerts = New System.Windows.Forms.CheckBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.ContractAlertsDayes = New System.Windows.Forms.TextBox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.ContractMemom = New System.Windows.Forms.TextBox()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -242,6 +244,24 @@ Partial Class EmploContracts
         Me.ContractTurnOffAlerts.Text = "إيقاف التنبيه"
         Me.ContractTurnOffAlerts.Name = "ContractTurnOffAlerts"
         '
+        'Label9
+        '
+        Me.Label9.Location = New System.Drawing.Point(240, 183)
+        Me.Label9.Size = New System.Drawing.Size(150, 18)
+        Me.Label9.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label9.Text = "التنبيه قبل (أيام)"
+        Me.Label9.Name = "Label9"
+        '
+        'ContractAlertsDayes
+        '
+        Me.ContractAlertsDayes.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.ContractAlertsDayes.Location = New System.Drawing.Point(30, 180)
+        Me.ContractAlertsDayes.Size = New System.Drawing.Size(200, 22)
+        Me.ContractAlertsDayes.Tag = "Num"
+        Me.ContractAlertsDayes.Text = "0"
+        Me.ContractAlertsDayes.Name = "ContractAlertsDayes"
+        '
         'Label8
         '
         Me.Label8.Location = New System.Drawing.Point(610, 215)
@@ -320,6 +340,8 @@ Partial Class EmploContracts
         Me.Controls.Add(Me.ContractToDate)
         Me.Controls.Add(Me.DTP_ContractToDate)
         Me.Controls.Add(Me.ContractTurnOffAlerts)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.ContractAlertsDayes)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.ContractMemom)
         Me.Controls.Add(Me.Button2)
@@ -359,6 +381,8 @@ Partial Class EmploContracts
     Friend WithEvents ContractToDate As System.Windows.Forms.MaskedTextBox
     Friend WithEvents DTP_ContractToDate As System.Windows.Forms.DateTimePicker
     Friend WithEvents ContractTurnOffAlerts As System.Windows.Forms.CheckBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents ContractAlertsDayes As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents ContractMemom As System.Windows.Forms.TextBox
     Friend WithEvents Button2 As System.Windows.Forms.Button

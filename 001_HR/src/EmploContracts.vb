@@ -28,6 +28,7 @@ Public Class EmploContracts
             ContractFromDate.DataBindings.Add("Text", Ds, "Tble1.ContractFromDate", True, DataSourceUpdateMode.Never, "", "dd/MM/yyyy")
             ContractToDate.DataBindings.Add("Text", Ds, "Tble1.ContractToDate", True, DataSourceUpdateMode.Never, "", "dd/MM/yyyy")
             ContractTurnOffAlerts.DataBindings.Add("Checked", Ds, "Tble1.ContractTurnOffAlerts", True)
+            ContractAlertsDayes.DataBindings.Add("Text", Ds, "Tble1.ContractAlertsDayes")
             ContractMemom.DataBindings.Add("Text", Ds, "Tble1.ContractMemom")
         Catch ex As SqlClient.SqlException
             MsgBox(ex.Message, MsgBoxStyle.Critical, "SQL Error")
@@ -110,10 +111,10 @@ Public Class EmploContracts
             Try
                 Dim InsertSQL As String = "INSERT INTO EmploContracts (" &
                     "EmploGID,ArName,ContractID,ContractType,ContractDuration,ContractFromDate" &
-                    ",ContractToDate,ContractTurnOffAlerts,ContractMemom,UserCreated,DateCreated" &
+                    ",ContractToDate,ContractTurnOffAlerts,ContractAlertsDayes,ContractMemom,UserCreated,DateCreated" &
                     ") values (" &
                     "@EmploGID,@ArName,@ContractID,@ContractType,@ContractDuration,@ContractFromDate" &
-                    ",@ContractToDate,@ContractTurnOffAlerts,@ContractMemom,@UserCreated,@DateCreated" &
+                    ",@ContractToDate,@ContractTurnOffAlerts,@ContractAlertsDayes,@ContractMemom,@UserCreated,@DateCreated" &
                     ")"
                 Dim cmd As New SqlClient.SqlCommand(InsertSQL, Conn)
                 cmd.Parameters.Add("@EmploGID", SqlDbType.Int).Value = EmploGID.Text
@@ -132,6 +133,7 @@ Public Class EmploContracts
                     cmd.Parameters.Add("@ContractToDate", SqlDbType.Date).Value = CDate(ContractToDate.Text)
                 End If
                 cmd.Parameters.Add("@ContractTurnOffAlerts", SqlDbType.Bit).Value = ContractTurnOffAlerts.Checked
+                cmd.Parameters.Add("@ContractAlertsDayes", SqlDbType.Int).Value = ContractAlertsDayes.Text
                 cmd.Parameters.Add("@ContractMemom", SqlDbType.NVarChar).Value = ContractMemom.Text
                 cmd.Parameters.Add("@UserCreated", SqlDbType.NVarChar).Value = My.Settings.user_in
                 cmd.Parameters.Add("@DateCreated", SqlDbType.DateTime).Value = Date.Now
@@ -162,7 +164,7 @@ Public Class EmploContracts
             Try
                 Dim UpdateSQL As String = "UPDATE EmploContracts SET " &
                     "ArName=@ArName,ContractType=@ContractType,ContractDuration=@ContractDuration,ContractFromDate=@ContractFromDate" &
-                    ",ContractToDate=@ContractToDate,ContractTurnOffAlerts=@ContractTurnOffAlerts,ContractMemom=@ContractMemom,UserModified=@UserModified" &
+                    ",ContractToDate=@ContractToDate,ContractTurnOffAlerts=@ContractTurnOffAlerts,ContractAlertsDayes=@ContractAlertsDayes,ContractMemom=@ContractMemom,UserModified=@UserModified" &
                     ",DateModified=@DateModified" &
                     " WHERE oto=@oto"
                 Dim cmd As New SqlClient.SqlCommand(UpdateSQL, Conn)
@@ -181,6 +183,7 @@ Public Class EmploContracts
                     cmd.Parameters.Add("@ContractToDate", SqlDbType.Date).Value = CDate(ContractToDate.Text)
                 End If
                 cmd.Parameters.Add("@ContractTurnOffAlerts", SqlDbType.Bit).Value = ContractTurnOffAlerts.Checked
+                cmd.Parameters.Add("@ContractAlertsDayes", SqlDbType.Int).Value = ContractAlertsDayes.Text
                 cmd.Parameters.Add("@ContractMemom", SqlDbType.NVarChar).Value = ContractMemom.Text
                 cmd.Parameters.Add("@UserModified", SqlDbType.NVarChar).Value = My.Settings.user_in
                 cmd.Parameters.Add("@DateModified", SqlDbType.DateTime).Value = Date.Now

@@ -186,7 +186,7 @@ Partial Public Class EmploFile
                 dataArray(5) = CStr(ds.Tables(0).Rows(I).Item("VacationDays").ToString)
                 If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationFromDate").ToString) Then dataArray(6) = CStr(ds.Tables(0).Rows(I).Item("VacationFromDate").ToString) Else dataArray(6) = CDate(ds.Tables(0).Rows(I).Item("VacationFromDate").ToString)
                 If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationToDate").ToString) Then dataArray(7) = CStr(ds.Tables(0).Rows(I).Item("VacationToDate").ToString) Else dataArray(7) = CDate(ds.Tables(0).Rows(I).Item("VacationToDate").ToString)
-                If (ds.Tables(0).Rows(I).Item("VacationToDate").ToString = "False") Then dataArray(8) = "لا" Else dataArray(8) = "نعم"
+                If (ds.Tables(0).Rows(I).Item("VacationReturn").ToString = "False") Then dataArray(8) = "لا" Else dataArray(8) = "نعم"
                 If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationReturnDate").ToString) Then dataArray(9) = CStr(ds.Tables(0).Rows(I).Item("VacationReturnDate").ToString) Else dataArray(9) = CDate(ds.Tables(0).Rows(I).Item("VacationReturnDate").ToString)
 
                 Dim myListItem As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem(dataArray)

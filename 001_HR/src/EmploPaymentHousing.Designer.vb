@@ -46,6 +46,8 @@ Partial Class EmploPaymentHousing
         Me.PaymentHousingToDate = New System.Windows.Forms.MaskedTextBox()
         Me.DTP_PaymentHousingToDate = New System.Windows.Forms.DateTimePicker()
         Me.PaymentHousingTurnOffAlerts = New System.Windows.Forms.CheckBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.PaymentHousingAlertsDayes = New System.Windows.Forms.TextBox()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.PaymentHousingMemo = New System.Windows.Forms.TextBox()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -298,6 +300,24 @@ Partial Class EmploPaymentHousing
         Me.PaymentHousingTurnOffAlerts.Text = "إيقاف التنبيه"
         Me.PaymentHousingTurnOffAlerts.Name = "PaymentHousingTurnOffAlerts"
         '
+        'Label11
+        '
+        Me.Label11.Location = New System.Drawing.Point(290, 183)
+        Me.Label11.Size = New System.Drawing.Size(100, 18)
+        Me.Label11.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label11.Text = "التنبيه قبل (أيام)"
+        Me.Label11.Name = "Label11"
+        '
+        'PaymentHousingAlertsDayes
+        '
+        Me.PaymentHousingAlertsDayes.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.PaymentHousingAlertsDayes.Location = New System.Drawing.Point(240, 180)
+        Me.PaymentHousingAlertsDayes.Size = New System.Drawing.Size(45, 22)
+        Me.PaymentHousingAlertsDayes.Tag = "Num"
+        Me.PaymentHousingAlertsDayes.Text = "0"
+        Me.PaymentHousingAlertsDayes.Name = "PaymentHousingAlertsDayes"
+        '
         'Label10
         '
         Me.Label10.Location = New System.Drawing.Point(610, 215)
@@ -381,6 +401,8 @@ Partial Class EmploPaymentHousing
         Me.Controls.Add(Me.PaymentHousingToDate)
         Me.Controls.Add(Me.DTP_PaymentHousingToDate)
         Me.Controls.Add(Me.PaymentHousingTurnOffAlerts)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.PaymentHousingAlertsDayes)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.PaymentHousingMemo)
         Me.Controls.Add(Me.Button2)
@@ -425,6 +447,8 @@ Partial Class EmploPaymentHousing
     Friend WithEvents PaymentHousingToDate As System.Windows.Forms.MaskedTextBox
     Friend WithEvents DTP_PaymentHousingToDate As System.Windows.Forms.DateTimePicker
     Friend WithEvents PaymentHousingTurnOffAlerts As System.Windows.Forms.CheckBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents PaymentHousingAlertsDayes As System.Windows.Forms.TextBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents PaymentHousingMemo As System.Windows.Forms.TextBox
     Friend WithEvents Button2 As System.Windows.Forms.Button

@@ -46,6 +46,7 @@ Public Class EmploPaymentHousing
             PaymentHousingFromDate.DataBindings.Add("Text", Ds, "Tble1.PaymentHousingFromDate", True, DataSourceUpdateMode.Never, "", "dd/MM/yyyy")
             PaymentHousingToDate.DataBindings.Add("Text", Ds, "Tble1.PaymentHousingToDate", True, DataSourceUpdateMode.Never, "", "dd/MM/yyyy")
             PaymentHousingTurnOffAlerts.DataBindings.Add("Checked", Ds, "Tble1.PaymentHousingTurnOffAlerts", True)
+            PaymentHousingAlertsDayes.DataBindings.Add("Text", Ds, "Tble1.PaymentHousingAlertsDayes")
             PaymentHousingMemo.DataBindings.Add("Text", Ds, "Tble1.PaymentHousingMemo")
         Catch ex As SqlClient.SqlException
             MsgBox(ex.Message, MsgBoxStyle.Critical, "SQL Error")
@@ -128,11 +129,11 @@ Public Class EmploPaymentHousing
             Try
                 Dim InsertSQL As String = "INSERT INTO EmploPaymentHousing (" &
                     "EmploGID,ArName,PaymentHousingID,PaymentHousingEmploSeq,PaymentHousingDate,PaymentHousingType" &
-                    ",PaymentHousingAmount,PaymentHousingFromDate,PaymentHousingToDate,PaymentHousingTurnOffAlerts,PaymentHousingMemo,UserCreated" &
+                    ",PaymentHousingAmount,PaymentHousingFromDate,PaymentHousingToDate,PaymentHousingTurnOffAlerts,PaymentHousingAlertsDayes,PaymentHousingMemo,UserCreated" &
                     ",DateCreated" &
                     ") values (" &
                     "@EmploGID,@ArName,@PaymentHousingID,@PaymentHousingEmploSeq,@PaymentHousingDate,@PaymentHousingType" &
-                    ",@PaymentHousingAmount,@PaymentHousingFromDate,@PaymentHousingToDate,@PaymentHousingTurnOffAlerts,@PaymentHousingMemo,@UserCreated" &
+                    ",@PaymentHousingAmount,@PaymentHousingFromDate,@PaymentHousingToDate,@PaymentHousingTurnOffAlerts,@PaymentHousingAlertsDayes,@PaymentHousingMemo,@UserCreated" &
                     ",@DateCreated" &
                     ")"
                 Dim cmd As New SqlClient.SqlCommand(InsertSQL, Conn)
@@ -158,6 +159,7 @@ Public Class EmploPaymentHousing
                     cmd.Parameters.Add("@PaymentHousingToDate", SqlDbType.Date).Value = CDate(PaymentHousingToDate.Text)
                 End If
                 cmd.Parameters.Add("@PaymentHousingTurnOffAlerts", SqlDbType.Bit).Value = PaymentHousingTurnOffAlerts.Checked
+                cmd.Parameters.Add("@PaymentHousingAlertsDayes", SqlDbType.Int).Value = PaymentHousingAlertsDayes.Text
                 cmd.Parameters.Add("@PaymentHousingMemo", SqlDbType.NVarChar).Value = PaymentHousingMemo.Text
                 cmd.Parameters.Add("@UserCreated", SqlDbType.NVarChar).Value = My.Settings.user_in
                 cmd.Parameters.Add("@DateCreated", SqlDbType.DateTime).Value = Date.Now
@@ -189,7 +191,7 @@ Public Class EmploPaymentHousing
                 Dim UpdateSQL As String = "UPDATE EmploPaymentHousing SET " &
                     "ArName=@ArName,PaymentHousingEmploSeq=@PaymentHousingEmploSeq,PaymentHousingDate=@PaymentHousingDate,PaymentHousingType=@PaymentHousingType" &
                     ",PaymentHousingAmount=@PaymentHousingAmount,PaymentHousingFromDate=@PaymentHousingFromDate,PaymentHousingToDate=@PaymentHousingToDate,PaymentHousingTurnOffAlerts=@PaymentHousingTurnOffAlerts" &
-                    ",PaymentHousingMemo=@PaymentHousingMemo,UserModified=@UserModified,DateModified=@DateModified" &
+                    ",PaymentHousingAlertsDayes=@PaymentHousingAlertsDayes,PaymentHousingMemo=@PaymentHousingMemo,UserModified=@UserModified,DateModified=@DateModified" &
                     " WHERE oto=@oto"
                 Dim cmd As New SqlClient.SqlCommand(UpdateSQL, Conn)
                 cmd.Parameters.Add("@oto", SqlDbType.Int).Value = oto.Text
@@ -213,6 +215,7 @@ Public Class EmploPaymentHousing
                     cmd.Parameters.Add("@PaymentHousingToDate", SqlDbType.Date).Value = CDate(PaymentHousingToDate.Text)
                 End If
                 cmd.Parameters.Add("@PaymentHousingTurnOffAlerts", SqlDbType.Bit).Value = PaymentHousingTurnOffAlerts.Checked
+                cmd.Parameters.Add("@PaymentHousingAlertsDayes", SqlDbType.Int).Value = PaymentHousingAlertsDayes.Text
                 cmd.Parameters.Add("@PaymentHousingMemo", SqlDbType.NVarChar).Value = PaymentHousingMemo.Text
                 cmd.Parameters.Add("@UserModified", SqlDbType.NVarChar).Value = My.Settings.user_in
                 cmd.Parameters.Add("@DateModified", SqlDbType.DateTime).Value = Date.Now

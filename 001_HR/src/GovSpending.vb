@@ -748,7 +748,7 @@ Public Class GovSpending
         ElseIf dg.Columns(e.ColumnIndex).Name = "Dell" Then
             msgbox_30("هل أنت متأكد   ")
             If msgbox_3.DialogResult = DialogResult.Yes Then
-                dg.Rows.RemoveAt(dg.CurrentRow.Index)
+                If hala.Text = "edit" Then CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete() Else dg.Rows.RemoveAt(dg.CurrentRow.Index)
                 sum_all_invoice()
                 dg.ClearSelection()
             End If

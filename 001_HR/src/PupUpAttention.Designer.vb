@@ -187,7 +187,7 @@ Partial Class PupUpAttention
         '
         'OrgArName
         '
-        Me.OrgArName.Tag = "OrgArName"
+        Me.OrgArName.Tag = "EOrgArName"
         Me.OrgArName.Text = "موقع العمل"
         Me.OrgArName.Width = 196
         '
@@ -211,16 +211,19 @@ Partial Class PupUpAttention
         '
         'oto_sub
         '
+        Me.oto_sub.Tag = "oto_sub"
         Me.oto_sub.Text = "oto_sub"
         Me.oto_sub.Width = 0
         '
         'KindNumber
         '
+        Me.KindNumber.Tag = "KindNumber"
         Me.KindNumber.Text = "رقم الوثيقة - المستند"
         Me.KindNumber.Width = 0
         '
         'TblName
         '
+        Me.TblName.Tag = "TblName"
         Me.TblName.Text = "TblName"
         Me.TblName.Width = 0
         '
