@@ -41,15 +41,42 @@ Public MustInherit Class AlertsSeed
         Return prefix & "95" & (Date.Now.Ticks \ 10000 Mod 10000000).ToString & n
     End Function
 
-    Protected Const SanctionType As String = "توقيع جزاء 95301"
+    Protected Const SanctionType As String = "توقيع جزاء"
 
-    ''' <summary>A new request from the menu for this employee, of the sanction type whose one step is position 95301, a violation picked (ID 2, filter "تنظيم العمل").</summary>
+    ''' <summary>
+    ''' The seeded sanction type's path set in settings as an administrator does: its row in props edited (Button29),
+    ''' the old steps removed, positions 95301 and 95302 picked as steps 1 and 2, saved (Button4).
+    ''' </summary>
+    Protected Shared Sub SanctionPath()
+        Exec("DELETE FROM PropStructure WHERE PositionID IN (95301, 95302)")
+        Exec("INSERT INTO PropStructure (PositionID, PositionPerID, PositionName) VALUES (95301, 0, N'مدير 95301'), (95302, 0, N'مدير 95302')")
+        Dim main = MainWindow()
+        Answering(Sub() main.propsMenu.PerformClick())
+        Dim p = HR.My.MyProject.Forms.props
+        p.NavPane1.SelectedPage = p.Nav12
+        p.ListPropRequest.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(2).Text = SanctionType).Selected = True
+        Answering(Sub() p.Button29.PerformClick())
+        Dim r = Newest(Of PropRequestAdd)()
+        Do While r.ListPropRequestSub.Items.Count > 0
+            r.ListPropRequestSub.Items(0).Selected = True
+            r.Button2.PerformClick()
+        Loop
+        For Each id In {"95301", "95302"}
+            Choosing(Of Position_in)(Sub() r.Button16.PerformClick(),
+                                     Sub(d)
+                                         d.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = id).Selected = True
+                                         d.DialogResult = DialogResult.OK
+                                     End Sub)
+            r.Button3.PerformClick()
+        Next
+        Answering(Sub() r.Button4.PerformClick())
+        p.Close()
+    End Sub
+
+    ''' <summary>A new request from the menu for this employee, of the seeded sanction type with its path set (SanctionPath), a violation picked (ID 2, filter "تنظيم العمل").</summary>
     Protected Shared Function SanctionRequest(gid As Integer) As Request
         Dim name = Person(gid)
-        Exec("DELETE FROM PropRequest WHERE RequestID=95301")
-        Exec("DELETE FROM PropRequestSub WHERE RequestID=95301")
-        Exec("INSERT INTO PropRequest (RequestID, RequestType, RequestLinkTable, RequestName) VALUES (95301, N'داخلي', N'EmploPunishment', @p0)", SanctionType)
-        Exec("INSERT INTO PropRequestSub (RequestID, RequestStep, PositionID, PositionName, SMSToMe, SMSToNext, EmailToNext) VALUES (95301, 1, 95301, N'مدير 95301', 0, 0, 0)")
+        SanctionPath()
         Dim main = MainWindow()
         Answering(Sub() main.NewRequestMenu.PerformClick())
         Dim f = Newest(Of Request)()
@@ -356,37 +383,58 @@ Public Class RequestApprovalTests
         Return id
     End Function
 
+    ''' <summary>Both steps approved from the inbox, the copy to the employee file offered and ticked on the last only; the last step opened twice and approved in both windows.</summary>
     <Fact> Public Sub InboxListsStepAndApprovalCopiesPenalty()
         SignIn()
         Exec("DELETE FROM EmploPunishment WHERE EmploGID=95201")
+        ' An earlier violation of the same kind, so this one's penalty is a deduction.
+        Exec("DELETE FROM RequestMain WHERE RequestEmploGID=95201")
+        Exec("INSERT INTO RequestMain (RequestEmploGID, SanctionsID, SanctionsDate) VALUES (95201, 2, '2026-01-10')")
         Dim id = SavedRequest(95201)
-        Dim row = InboxRow(id)
-        Assert.Equal("مدير 95301", CStr(row.Cells("AprovePositionName").Value))
+        Assert.Equal("EmploPunishment", Scalar("SELECT RequestLinkTable FROM PropRequest WHERE RequestName=N'" & SanctionType & "'"))
+        Assert.Equal(3, Scalar("SELECT COUNT(*) FROM RequestAproves WHERE RequestID=" & id))
+        Assert.Equal("مدير 95301", CStr(InboxRow(id).Cells("AprovePositionName").Value))
         Dim a = OpenFromInbox(id)
         Assert.Equal(id, a.RequestID.Text)
         Assert.True(a.AproveCaseIN.Visible)
+        Assert.False(a.MoveAfterLastAprove.Enabled)
         Dim amount = CDec(a.SanctionsAmount.Text)
-        a.MoveAfterLastAprove.Checked = True
+        Assert.True(amount > 0)
         a.Rad3.Checked = True
         Answering(Sub() a.Button3.PerformClick())
         Assert.Equal(2, Scalar("SELECT AproveCaseID FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
         Assert.Equal("قبول", Scalar("SELECT AproveCase FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
+        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM EmploPunishment WHERE PunishmentRequestID=" & id))
+        Assert.Equal("مدير 95302", CStr(InboxRow(id).Cells("AprovePositionName").Value))
+        Dim last = OpenFromInbox(id)
+        Dim again = OpenFromInbox(id)
+        For Each f In {last, again}
+            Assert.True(f.MoveAfterLastAprove.Enabled)
+            f.MoveAfterLastAprove.Checked = True
+            f.Rad3.Checked = True
+            Answering(Sub() f.Button3.PerformClick())
+            Assert.Equal(1, Scalar("SELECT COUNT(*) FROM EmploPunishment WHERE PunishmentRequestID=" & id))
+        Next
+        Assert.Equal(2, Scalar("SELECT AproveCaseID FROM RequestAproves WHERE AproveOrder=2 AND RequestID=" & id))
         Assert.Equal(95201, Scalar("SELECT EmploGID FROM EmploPunishment WHERE PunishmentRequestID=" & id))
         Assert.Equal(amount, CDec(Scalar("SELECT PunishmentAmount FROM EmploPunishment WHERE PunishmentRequestID=" & id)))
         Assert.Null(InboxRow(id))
         HR.My.MyProject.Forms.RequestControl.Close()
     End Sub
 
+    ''' <summary>A refusal on the first step, where the copy is not offered, ends the request: no penalty, no later step in the inbox.</summary>
     <Fact> Public Sub RefusalIsRecordedWithoutPenalty()
         SignIn()
         Dim id = SavedRequest(95203)
         Dim a = OpenFromInbox(id)
+        Assert.False(a.MoveAfterLastAprove.Enabled)
         a.Rad1.Checked = True
         a.AproveMemoIN.Text = "مرفوض"
         Answering(Sub() a.Button3.PerformClick())
         Assert.Equal(3, Scalar("SELECT AproveCaseID FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
         Assert.Equal("مرفوض", Scalar("SELECT AproveMemo FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
         Assert.Equal(0, Scalar("SELECT COUNT(*) FROM EmploPunishment WHERE PunishmentRequestID=" & id))
+        Assert.Null(InboxRow(id))
         HR.My.MyProject.Forms.RequestControl.Close()
     End Sub
 

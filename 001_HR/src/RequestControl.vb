@@ -45,6 +45,8 @@ Public Class RequestControl
     ''' <summary>
     ''' Opens the request for the approver's decision on this step: Aprove_otoS is the step that
     ''' Request's Button3 stamps, and its decision box AproveCaseIN (hidden by default) is shown.
+    ''' On the request's last step (steps run 0, 1, 2 … as Request saves them) the copy to the
+    ''' employee file, MoveAfterLastAprove, can be ticked.
     ''' </summary>
     Private Sub dg_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dg.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
@@ -57,6 +59,7 @@ Public Class RequestControl
         f.t_Open_RequestMain()
         f.Aprove_otoS.Text = dg.Rows(e.RowIndex).Cells("Aprove_oto").Value.ToString
         f.AproveCaseIN.Visible = True
+        f.MoveAfterLastAprove.Enabled = (f.ListAprove.FindItemWithText(f.Aprove_otoS.Text, False, 0, False).SubItems(1).Text = CStr(f.ListAprove.Items.Count - 1))
         f.lok_docs()
     End Sub
 End Class
