@@ -537,6 +537,54 @@ Public Class CardDesignTests
             Exec("UPDATE EmploCardDi SET CardWidth=@p0", CInt(old))
         End Try
     End Sub
+
+    ''' <summary>A logo (Button24) and a signature (Button3) chosen are there after save and reopen and on the printed card; cleared (Button25, Button2) they leave the preview, and after saving are gone from both.</summary>
+    <Fact> Public Sub LogoAndSignatureAreSavedAndCleared()
+        SignIn()
+        Dim oldLogo = Scalar("SELECT Logo FROM EmploCardDi"), oldSign = Scalar("SELECT Sign FROM EmploCardDi")
+        Dim logo = TestFile("card-logo.png"), sign = TestFile("card-sign.png")
+        Call New Bitmap(20, 10).Save(logo, Imaging.ImageFormat.Png)
+        Call New Bitmap(30, 12).Save(sign, Imaging.ImageFormat.Png)
+        Try
+            Dim f = Design()
+            Driving(Sub() f.Button24.PerformClick(), OpeningFile(logo))
+            Driving(Sub() f.Button3.PerformClick(), OpeningFile(sign))
+            Answering(Sub() f.Button7.PerformClick())
+            f = Design()
+            Assert.Equal({New Size(20, 10), New Size(30, 12)}, {f.LogoPic.Image.Size, f.SignPic.Image.Size})
+            Dim card = Printed(f)
+            Assert.Equal({New Size(20, 10), New Size(30, 12)}, {card.LogoPic.Image.Size, card.SignPic.Image.Size})
+            f.Button25.PerformClick()
+            f.Button2.PerformClick()
+            Assert.Equal({Nothing, Nothing}, {f.LogoPicV.Image, f.SignPicV.Image})
+            Answering(Sub() f.Button7.PerformClick())
+            f = Design()
+            Assert.Equal({Nothing, Nothing}, {f.LogoPic.Image, f.SignPic.Image})
+            card = Printed(f)
+            Assert.Equal({Nothing, Nothing}, {card.LogoPic.Image, card.SignPic.Image})
+            f.Close()
+        Finally
+            Exec("UPDATE EmploCardDi SET Logo=@p0, Sign=@p1", oldLogo, oldSign)
+        End Try
+    End Sub
+
+    Private Shared Function Design() As CardDisgn
+        Answering(Sub() MainWindow().CardDisgnMenu.PerformClick())
+        Return HR.My.MyProject.Forms.CardDisgn
+    End Function
+
+    ''' <summary>The card printed from the design (Button17, then print_Card's Button17): the report shown in the preview.</summary>
+    Private Shared Function Printed(f As CardDisgn) As Card_p
+        Shown.Clear()
+        Answering(Sub() f.Button17.PerformClick())
+        Dim card = Newest(Of print_Card)()
+        Answering(Sub() card.Button17.PerformClick())
+        Assert.Empty(Shown)
+        Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+        preview.Close()
+        card.Close()
+        Return CType(preview.Report, Card_p)
+    End Function
 End Class
 
 ''' <summary>Request: a document attached to a saved request (Button16) and viewed (Button17), the chosen employee cleared (Button11).</summary>

@@ -24,6 +24,30 @@ Public MustInherit Class EmployeeFileSteps
     Protected Shared Function PreviewLines() As List(Of String)
         Return Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Report.RenderedPages.SelectMany(Function(p) p).ToList()
     End Function
+
+    ''' <summary>The file's scan button (Button3, NavP13) starts Scanner.exe from the program folder; waits until it has stored its page.</summary>
+    Protected Shared Sub Scan(file As EmploFile)
+        ' Under the test host the program folder is the host's: the scanner and what it loads go there meanwhile.
+        Dim copied As New List(Of String)
+        For Each name In {"Scanner.exe", "ConnectionStringDialogTest.exe", "ConnectionStringDialog.dll", "DevExpress.dll"}
+            Dim target = IO.Path.Combine(Application.StartupPath, name)
+            If Not IO.File.Exists(target) Then
+                IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), target)
+                copied.Add(target)
+            End If
+        Next
+        Try
+            Dim stored = "SELECT COUNT(*) FROM Tb_Files WHERE folder1='Emplo' AND id_ky='" & file.GID.Text & "'"
+            Dim before = CInt(Scalar(stored))
+            Answering(Sub() file.Button3.PerformClick())
+            Dim until = Date.Now.AddSeconds(30)
+            Do While CInt(Scalar(stored)) = before AndAlso Date.Now < until
+                Threading.Thread.Sleep(200)
+            Loop
+        Finally
+            copied.ForEach(AddressOf IO.File.Delete)
+        End Try
+    End Sub
 End Class
 
 ''' <summary>EmploFile NavP1: position and site pickers, photo clear, ID card print.</summary>
@@ -77,16 +101,21 @@ Public Class EmploFileBasicTabTests
         file.Close()
     End Sub
 
+    ''' <summary>The texts are printed in the seeded layout's colour (black), not a transparent one.</summary>
     <Fact> Public Sub IdCardShowsNameNumberAndIdentity()
         SignIn()
         Dim file As EmploFile = SaveNewEmployee(94004, "موظف ملف 94004")
         Exec("INSERT INTO EmploAttention (EmploGID, ArName, AttentionID, AttentionType, AttentionNum) VALUES (94004, N'موظف ملف 94004', 94004, N'الهوية', N'1094004')")
         file.NavigationPane1.SelectedPage = file.NavP1
+        file.Job.Text = "محاسب 94004"
         Answering(Sub() file.Button5.PerformClick())
         Dim card As print_Card = Newest(Of print_Card)()
+        Assert.Equal(Color.Black.ToArgb(), card.EmploNameV.ForeColor.ToArgb())
         Answering(Sub() card.Button17.PerformClick())
         Dim lines = PreviewLines()
-        Assert.Contains(lines, Function(l) l.Contains("موظف ملف 94004") AndAlso l.Contains("1094004") AndAlso l.Split("|"c).Any(Function(c) c.Trim() = "94004"))
+        Assert.Contains(lines, Function(l) l.Contains("موظف ملف 94004") AndAlso l.Contains("محاسب 94004") AndAlso l.Contains("1094004") AndAlso l.Split("|"c).Any(Function(c) c.Trim() = "94004"))
+        Dim printed = CType(Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Report, Card_p)
+        Assert.All({printed.EmploName, printed.EmploJob, printed.ID, printed.GID}, Sub(l) Assert.Equal(Color.Black.ToArgb(), l.ForeColor.ToArgb()))
         Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Close()
         card.Close()
         file.Close()
@@ -400,26 +429,12 @@ Public Class EmploFileLedgerTabsTests
     <Fact> Public Sub ScannedPageShowsAfterRefresh()
         SignIn()
         Dim file As EmploFile = SaveNewEmployee(94022, "موظف ملف 94022")
-        ' Under the test host the program folder is the host's: the scanner and what it loads go there for this test.
-        Dim copied As New List(Of String)
-        For Each name In {"Scanner.exe", "ConnectionStringDialogTest.exe", "ConnectionStringDialog.dll", "DevExpress.dll"}
-            Dim target = IO.Path.Combine(Application.StartupPath, name)
-            If Not IO.File.Exists(target) Then
-                IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), target)
-                copied.Add(target)
-            End If
-        Next
         Try
             file.NavigationPane1.SelectedPage = file.NavP13
-            Answering(Sub() file.Button3.PerformClick())
-            Dim until = Date.Now.AddSeconds(30)
-            Do While CInt(Scalar("SELECT COUNT(*) FROM Tb_Files WHERE folder1='Emplo' AND id_ky='94022'")) = 0 AndAlso Date.Now < until
-                Threading.Thread.Sleep(200)
-            Loop
+            Scan(file)
             Answering(Sub() file.SimpleButton3.PerformClick())
             Assert.Equal(1, file.DataGridView1.RowCount)
         Finally
-            copied.ForEach(AddressOf IO.File.Delete)
             file.Close()
         End Try
     End Sub
@@ -468,6 +483,27 @@ Public Class AllEmploFinancialPrintTests
         Answering(Sub() list.Button17.PerformClick())
         Assert.Contains(PreviewLines(), Function(l) l.Contains("موظف مالي 97001") AndAlso l.Contains("4150"))
         Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Close()
+        list.Close()
+    End Sub
+End Class
+
+''' <summary>All_Emplo: an employee's archive, one document attached (EmploFile Button1) and one scanned (Button3), counted in the list and deleted with him.</summary>
+Public Class AllEmploArchiveTests
+    Inherits EmployeeFileSteps
+    <Fact> Public Sub ArchiveIsCountedAndDeletedWithEmployee()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94211, "موظف أرشيف 94211")
+        file.NavigationPane1.SelectedPage = file.NavP13
+        Dim doc = TestFile("archive94211.png")
+        Call New Bitmap(8, 8).Save(doc, Imaging.ImageFormat.Png)
+        Driving(Sub() file.Button1.PerformClick(), OpeningFile(doc))
+        Scan(file)
+        file.Close()
+        Dim list As All_Emplo = OpenAllEmplo()
+        SearchAndSelect(list, "أرشيف 94211")
+        Assert.Equal("2", list.coo2.Text)
+        Answering(Sub() list.Button1.PerformClick(), DialogResult.Yes)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Tb_Files WHERE id_ky='94211'")))
         list.Close()
     End Sub
 End Class

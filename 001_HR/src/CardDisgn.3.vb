@@ -203,12 +203,15 @@ Partial Public Class CardDisgn
         ' share one object. Each Image keeps the file open until it is disposed.
         LogoPic.Image = Image.FromFile(LogoText.Text)
         LogoPicV.Image = Image.FromFile(LogoText.Text)
+        LogoPic.DataBindings("Image").WriteValue()
         If vi.Checked = True Then Call viw()
     End Sub
 
     Private Sub Button25_Click(sender As System.Object, e As System.EventArgs) Handles Button25.Click
         LogoText.Text = ""
         LogoPic.Image = Nothing
+        LogoPicV.Image = Nothing
+        LogoPic.DataBindings("Image").WriteValue()
         If vi.Checked = True Then Call viw()
     End Sub
 
@@ -361,12 +364,15 @@ Partial Public Class CardDisgn
         SignText.Text = ofd.FileName
         SignPic.Image = Image.FromFile(SignText.Text)
         SignPicV.Image = Image.FromFile(SignText.Text)
+        SignPic.DataBindings("Image").WriteValue()
         If vi.Checked = True Then Call viw()
     End Sub
 
     Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         SignText.Text = ""
         SignPic.Image = Nothing
+        SignPicV.Image = Nothing
+        SignPic.DataBindings("Image").WriteValue()
         If vi.Checked = True Then Call viw()
     End Sub
 

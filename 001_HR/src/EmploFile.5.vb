@@ -228,7 +228,7 @@ Partial Public Class EmploFile
             cmd.Parameters.Add("@Descriptions", SqlDbType.NVarChar).Value = txt_Descriptions.Text
             cmd.Parameters.Add("@Date_Add", SqlDbType.DateTime).Value = Date.Now
             cmd.Parameters.Add("@Add_user", SqlDbType.NVarChar).Value = emplo_name_in
-            cmd.Parameters.Add("@tbl_kind", SqlDbType.NVarChar).Value = "Emplio"
+            cmd.Parameters.Add("@tbl_kind", SqlDbType.NVarChar).Value = "Emplo"
             cmd.Parameters.Add("@tbl_kind2", SqlDbType.NVarChar).Value = ""
             cmd.Parameters.Add("@lvl", SqlDbType.NVarChar).Value = ""
             cmd.Parameters.Add("@edara", SqlDbType.NVarChar).Value = user_edara
@@ -568,12 +568,12 @@ Partial Public Class EmploFile
 
         Dim tbl_knd As System.IO.StreamWriter
         tbl_knd = My.Computer.FileSystem.OpenTextFileWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\tbl_kind.txt", False)
-        tbl_knd.WriteLine("Epmlo")
+        tbl_knd.WriteLine("Emplo")
         tbl_knd.Close()
 
         Dim tbl_knd2 As System.IO.StreamWriter
         tbl_knd2 = My.Computer.FileSystem.OpenTextFileWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\tbl_kind2.txt", False)
-        tbl_knd2.WriteLine("Epmlo")
+        tbl_knd2.WriteLine("Emplo")
         tbl_knd2.Close()
 
         Dim doc_id As System.IO.StreamWriter

@@ -388,7 +388,7 @@ Public Class All_Emplo
         ' Counts attachment rows in Tb_Files for the selected file number. m_GID keeps its last
         ' value when the selection is cleared, so the count goes on showing the previous
         ' employee's attachments.
-        coo2.Text = Dcount("id_ky", "Tb_Files", "fokder1='Emplo' and id_ky='" & m_GID.Text.Replace("'", "''") & "'")
+        coo2.Text = Dcount("id_ky", "Tb_Files", "folder1='Emplo' and id_ky='" & m_GID.Text.Replace("'", "''") & "'")
 
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

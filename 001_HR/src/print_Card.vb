@@ -575,16 +575,20 @@ Public Class print_Card
         dr = cmmd.ExecuteReader()
         dr.Read()
 
-        ' A NULL image column cannot be cast to a byte array and throws.
-        Img = dr("Logo")
-        ' The stream is not disposed, because a bitmap made by FromStream needs its stream to stay
-        ' open for as long as the image is in use.
-        ms = New MemoryStream(Img)
-        LogoPicV.Image = Bitmap.FromStream(ms)
+        ' A NULL image column (a logo or signature cleared in CardDisgn) leaves its box empty.
+        If Not IsDBNull(dr("Logo")) Then
+            Img = dr("Logo")
+            ' The stream is not disposed, because a bitmap made by FromStream needs its stream to stay
+            ' open for as long as the image is in use.
+            ms = New MemoryStream(Img)
+            LogoPicV.Image = Bitmap.FromStream(ms)
+        End If
 
-        Img2 = dr("Sign")
-        ms2 = New MemoryStream(Img2)
-        SignPicV.Image = Bitmap.FromStream(ms2)
+        If Not IsDBNull(dr("Sign")) Then
+            Img2 = dr("Sign")
+            ms2 = New MemoryStream(Img2)
+            SignPicV.Image = Bitmap.FromStream(ms2)
+        End If
 
         dr.Close()
         Conn.Close()
