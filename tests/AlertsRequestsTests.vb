@@ -64,6 +64,7 @@ Public MustInherit Class AlertsSeed
         For Each id In {"95301", "95302"}
             Choosing(Of Position_in)(Sub() r.Button16.PerformClick(),
                                      Sub(d)
+                                         d.s1.Text = "مدير 9530"
                                          d.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = id).Selected = True
                                          d.DialogResult = DialogResult.OK
                                      End Sub)
