@@ -313,7 +313,7 @@ Public Class DocsImageTests
     End Sub
 End Class
 
-''' <summary>Request: a violation picked sets the penalty; a step approved or refused from the inbox; the request printed.</summary>
+''' <summary>Request: a violation picked sets the penalty; a step approved or refused from the inbox; the request printed; the pickers of it and of EmploFile and userscontrol at full size.</summary>
 Public Class RequestApprovalTests
     Inherits AlertsSeed
     <Fact> Public Sub ViolationSetsPenaltyOfItsRepeat()
@@ -388,6 +388,58 @@ Public Class RequestApprovalTests
         Assert.Equal("مرفوض", Scalar("SELECT AproveMemo FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
         Assert.Equal(0, Scalar("SELECT COUNT(*) FROM EmploPunishment WHERE PunishmentRequestID=" & id))
         HR.My.MyProject.Forms.RequestControl.Close()
+    End Sub
+
+    ''' <summary>Double-clicks with the mouse the picker's row that shows text; the size the picker opened at.</summary>
+    Private Shared Function PickWithMouse(picker As Form, text As String) As Size
+        Dim list = picker.Controls.Find("ListView1", True).OfType(Of ListView)().Single()
+        Dim row = list.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(s) s.Text = text))
+        row.EnsureVisible()
+        DoubleClick(list, New Point(list.ClientSize.Width \ 2, row.Bounds.Top + row.Bounds.Height \ 2))
+        Return picker.ClientSize
+    End Function
+
+    ''' <summary>Each picker opens from its screen at least at its designed ClientSize (under Mono the auto-sized ones shrank to a strip), and the name of a row double-clicked there reaches the screen.</summary>
+    <Fact> Public Sub PickersOpenAtDesignedSizeAndTakeADoubleClickedRow()
+        SignIn()
+        Dim r = SanctionRequest(95205)
+        Person(95206)
+        Dim file As New EmploFile
+        file.Show()
+        Dim cases As (open As Action, designed As Size, text As String, reached As Func(Of String))() = {
+            (Sub() r.Button4.PerformClick(), New Size(712, 387), "موظف تنبيهات 95206", Function() r.RequestEmploArName.Text),
+            (Sub() r.Button5.PerformClick(), New Size(1056, 387), CStr(Scalar("SELECT Sanctions FROM PropSanctions WHERE ID=3")), Function() r.SanctionsName.Text),
+            (Sub() file.Button79.PerformClick(), New Size(712, 387), "المدير المباشر", Function() file.PositionName.Text),
+            (Sub() file.Button14.PerformClick(), New Size(712, 387), "الإدارة العامة", Function() file.EOrgArName.Text)}
+        For Each c In cases
+            Dim seen As Size, ticks = 0
+            Driving(c.open, Function(p)
+                                If Not p.Name.EndsWith("_in") Then Return False
+                                ticks += 1
+                                ' The violation picker still filters on the kind picked before; all kinds are listed first.
+                                If ticks = 1 AndAlso TypeOf p Is Sanctions_in Then DirectCast(p, Sanctions_in).RadAll.PerformClick()
+                                If ticks = 1 Then seen = PickWithMouse(p, c.text)
+                                If ticks > 30 Then p.DialogResult = DialogResult.Cancel ' the click missed: fail, not hang
+                                Return True
+                            End Function)
+            Assert.True(seen.Width >= c.designed.Width AndAlso seen.Height >= c.designed.Height, seen.ToString())
+            Assert.Equal(c.text, c.reached())
+        Next
+        r.Close()
+        file.Close()
+        ' The group picker of a user's settings is shown modeless.
+        Dim u = HR.My.MyProject.Forms.userscontrol
+        u.Show()
+        u.Button4.PerformClick()
+        Dim groups = Newest(Of Defults_in)()
+        Dim size = PickWithMouse(groups, "المجموعة الرئيسية")
+        Dim until = Date.Now.AddSeconds(3)
+        Do While groups.Visible AndAlso Date.Now < until
+            Application.DoEvents()
+        Loop
+        Assert.True(size.Width >= 580 AndAlso size.Height >= 376, size.ToString())
+        Assert.Contains(u.ListGroup.Items.Cast(Of ListViewItem), Function(i) i.SubItems(1).Text = "المجموعة الرئيسية")
+        u.Close()
     End Sub
 
     <Fact> Public Sub PrintShowsSanctionRequest()

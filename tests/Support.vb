@@ -99,6 +99,22 @@ Public Module Support
                End Function
     End Function
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (display As IntPtr) As Integer
+    Private Declare Function XTestFakeMotionEvent Lib "libXtst.so.6" (display As IntPtr, screen As Integer, x As Integer, y As Integer, delay As IntPtr) As Integer
+    Private Declare Function XTestFakeButtonEvent Lib "libXtst.so.6" (display As IntPtr, button As Integer, press As Integer, delay As IntPtr) As Integer
+
+    ''' <summary>Double-clicks a point of a control with the X server's own mouse (XTEST), as a user does; the form gets it once messages are pumped.</summary>
+    Public Sub DoubleClick(c As Control, at As Point)
+        Dim p = c.PointToScreen(at)
+        Dim d = XOpenDisplay(IntPtr.Zero)
+        XTestFakeMotionEvent(d, -1, p.X, p.Y, IntPtr.Zero)
+        For Each press In {1, 0, 1, 0}
+            XTestFakeButtonEvent(d, 1, press, IntPtr.Zero)
+        Next
+        XCloseDisplay(d)
+    End Sub
+
     ''' <summary>A path in a folder of the tests' own, so a file dialog has little to list.</summary>
     Public Function TestFile(name As String) As String
         Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "hr-tests")).FullName
