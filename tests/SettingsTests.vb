@@ -299,7 +299,7 @@ Public Class PropsListsTests
     End Sub
 End Class
 
-''' <summary>userscontrol: a saved user signs in through Admin with his rights, his log is shown, his view groups are added and removed.</summary>
+''' <summary>userscontrol: a saved user signs in through Admin with his rights (the settings screen only with its right, not while suspended), his sign-ins are logged and shown, his view groups are added and removed.</summary>
 Public Class UsersControlTests
     Inherits SettingsSteps
 
@@ -326,7 +326,7 @@ Public Class UsersControlTests
         Assert.Equal("مسئول نظام", U_ULevel)
     End Sub
 
-    ''' <summary>The main window's Lock menu (g_mainform.sign_in), its Admin window answered once with these; a refused sign-in is cancelled.</summary>
+    ''' <summary>The main window's Lock menu (g_mainform.sign_in), its Admin window answered once with these; its wrong-user message answered, a refused sign-in is cancelled.</summary>
     Shared Sub SignInFromLock(user As String, password As String)
         Dim m = MainWindow()
         Dim tries = 0
@@ -339,21 +339,95 @@ Public Class UsersControlTests
                                End If
                                w.txt_userName.Text = user
                                w.txt_Password.Text = password
-                               w.btn_ok.PerformClick()
+                               Answering(Sub() w.btn_ok.PerformClick())
                            End Sub)
     End Sub
 
-    <Fact> Public Sub UserLogIsShown()
+    ''' <summary>Each good sign-in is logged; the user's log, opened from the users page, lists them newest first.</summary>
+    <Fact> Public Sub SignInsAreLoggedAndShown()
         SignIn()
         Dim name = "u96102" & Date.Now.Ticks Mod 100000
-        Exec("INSERT INTO logs (user_name, m_name, date_time) VALUES (@p0, N'فتح ملف 96102', '2025-03-01 10:00'), (@p0, N'حفظ 96102', '2025-03-02 10:00')", name)
         Dim f = OpenProps(Function(p) p.Nav7)
         Dim u = NewUser(f, name, 1)
-        u.XTabCl1.SelectedTabPage = u.Page3
-        u.Button16.PerformClick()
-        Assert.Equal({"حفظ 96102", "فتح ملف 96102"}, u.logs.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
-        u.Close()
+        Answering(Sub() u.Button2.PerformClick())
         f.Close()
+        Dim before = CDate(Scalar("SELECT GETDATE()")).AddSeconds(-1)
+        Try
+            SignInFromLock(name, "pw" & name)
+            SignInFromLock(name, "pw" & name)
+        Finally
+            SignInFromLock("admin", "admin")
+        End Try
+        Dim edit = EditUser(name)
+        edit.XTabCl1.SelectedTabPage = edit.Page3
+        edit.Button16.PerformClick()
+        Dim rows = edit.logs.Items.Cast(Of ListViewItem).ToList()
+        Assert.Equal({Environment.MachineName, Environment.MachineName}, rows.Select(Function(i) i.Text).ToArray())
+        Dim times = rows.Select(Function(i) CDate(i.SubItems(1).Text)).ToArray()
+        Assert.InRange(times(1), before, times(0))
+        edit.Close()
+        HR.My.MyProject.Forms.props.Close()
+    End Sub
+
+    ''' <summary>The users page of props from the main menu, the user picked in its list and opened with Button25.</summary>
+    Shared Function EditUser(name As String) As userscontrol
+        Dim f = OpenProps(Function(p) p.Nav7)
+        f.users_list.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = name).Selected = True
+        f.Button25.PerformClick()
+        Return HR.My.MyProject.Forms.userscontrol
+    End Function
+
+    <Fact> Public Sub SettingsScreenNeedsTheSettingsRight()
+        SignIn()
+        Dim name = "u96104" & Date.Now.Ticks Mod 100000
+        Dim f = OpenProps(Function(p) p.Nav7)
+        For Each granted In {False, True}
+            Dim u = NewUser(f, name & If(granted, "p", ""), 1)
+            u.PropEdit.Checked = granted
+            Answering(Sub() u.Button2.PerformClick())
+        Next
+        f.Close()
+        Dim main = MainWindow()
+        Try
+            SignInFromLock(name, "pw" & name)
+            Shown.Clear()
+            Answering(Sub() main.propsMenu.PerformClick())
+            Assert.Contains(Shown, Function(s) s.Contains("ليس لديك صلاحية"))
+            Assert.Empty(Application.OpenForms.OfType(Of props)())
+            SignInFromLock(name & "p", "pw" & name & "p")
+            Answering(Sub() main.propsMenu.PerformClick())
+            Assert.Single(Application.OpenForms.OfType(Of props)()).Close()
+        Finally
+            SignInFromLock("admin", "admin")
+        End Try
+    End Sub
+
+    ''' <summary>A suspended user is refused as a wrong user (the refused Lock sign-in closes the main window); once the box is cleared he signs in.</summary>
+    <Fact> Public Sub SuspendedUserCannotSignIn()
+        SignIn()
+        Dim name = "u96105" & Date.Now.Ticks Mod 100000
+        Dim f = OpenProps(Function(p) p.Nav7)
+        Dim u = NewUser(f, name, 1)
+        u.Stop0.Checked = True
+        Answering(Sub() u.Button2.PerformClick())
+        f.Close()
+        Shown.Clear()
+        SignInFromLock(name, "pw" & name)
+        Assert.Contains(Shown, Function(s) s.Contains("اسم المستخدم أو كلمة المرور غير صحيحة"))
+        Assert.NotEqual(name, U_UserName)
+        Dim edit = EditUser(name)
+        Assert.True(edit.Stop0.Checked)
+        edit.Stop0.Checked = False
+        ' A new user's position name is not saved (the INSERT leaves it out), and the editor asks for it.
+        edit.UserPositionName.Text = "موظف"
+        Answering(Sub() edit.Button2.PerformClick())
+        HR.My.MyProject.Forms.props.Close()
+        Try
+            SignInFromLock(name, "pw" & name)
+            Assert.Equal(name, U_UserName)
+        Finally
+            SignInFromLock("admin", "admin")
+        End Try
     End Sub
 
     <Fact> Public Sub GroupRemovedBeforeSaveIsNotKept()

@@ -1163,11 +1163,13 @@ CREATE TABLE [dbo].[Users] (
 )
 GO
 
--- The sign-in window reads Tb_Users; the users it signs in are the ones userscontrol saves in Users.
+-- The sign-in window reads Tb_Users; the users it signs in are the ones userscontrol saves in Users,
+-- but not those marked suspended (Stop0, موقوف).
 CREATE VIEW [dbo].[Tb_Users] AS
 SELECT [UserID] AS [Id], [FullName] AS [UsrName], [UserName] AS [User_Id], [Password] AS [User_Pwd],
     CAST(1 AS bit) AS [AllowAdd], CAST(1 AS bit) AS [AlowUpdate], CAST(1 AS bit) AS [EditImages], CAST(1 AS bit) AS [allowdelete]
 FROM [dbo].[Users]
+WHERE [Stop0] IS NULL OR [Stop0] = 0
 GO
 
 CREATE TABLE [dbo].[UsersSecurityGroups] (

@@ -11,6 +11,13 @@ Public Class g_mainform
         f.ShowDialog()
         If userinfo.user_UId & "" = "" Then Return False
         load_user(f.txt_userName.Text, f.txt_Password.Text)
+        ' Each good sign-in is logged for the users page (userscontrol fill_logs).
+        Dim log As New SqlCommand("INSERT INTO logs (user_name, m_name, date_time) VALUES (@user_name, @m_name, GETDATE())", Conn)
+        log.Parameters.AddWithValue("@user_name", U_UserName)
+        log.Parameters.AddWithValue("@m_name", Environment.MachineName)
+        Conn.Open()
+        log.ExecuteNonQuery()
+        Conn.Close()
         Return True
     End Function
 
@@ -115,6 +122,10 @@ Public Class g_mainform
     End Sub
 
     Private Sub propsMenu_Click(sender As Object, e As EventArgs) Handles propsMenu.Click
+        If U_ULevel = "مستخدم" And U_PropEdit <> "True" Then
+            msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+            Exit Sub
+        End If
         open_child(props)
     End Sub
 
