@@ -119,6 +119,7 @@ Public Class PayrollTests
         f.Close()
     End Sub
 
+    ''' <summary>Registered, the screen closed and opened again, the listed rows approved: the instalment is posted, dated the month's last day.</summary>
     <Fact> Public Sub ApprovingTemporaryPayrollPostsTheLoanInstalment()
         SignIn()
         Employee(92007, "مقيم", 250)
@@ -130,6 +131,11 @@ Public Class PayrollTests
         f.SimpleButton1.PerformClick()
         Assert.Equal(250D, CDec(f.PayrollLoans.Text))
         Answering(Sub() f.SimpleButton2.PerformClick())
+        ' Approved after the screen is closed and opened again, as registered rows are.
+        f.Close()
+        f = New ADDPayroll
+        f.Show()
+        f.atoz.PerformClick()
         ' Others' temporary rows in the shared database stay out of this approval.
         For Each i In f.ListPayroll.Items.Cast(Of ListViewItem).Where(Function(x) x.SubItems(2).Text <> "92007").ToList()
             f.ListPayroll.Items.Remove(i)
@@ -137,29 +143,7 @@ Public Class PayrollTests
         Answering(Sub() f.RadioButton1.Checked = True)
         Assert.True(CBool(Scalar("SELECT Aproved FROM EmploPayroll WHERE EmploGID=92007")))
         Assert.Equal(250D, CDec(Scalar("SELECT LoanCreditD FROM EmploLoans WHERE EmploGID=92007 AND LoanSource=N'رواتب'")))
-        f.Close()
-    End Sub
-
-    ''' <summary>Registered, the screen closed and opened again, the listed rows approved: the instalment is dated the month's last day.</summary>
-    <Fact> Public Sub ApprovingAfterReopeningDatesInstalmentOnMonthsLastDay()
-        SignIn()
-        Employee(92221, "مقيم", 250)
-        Exec("INSERT INTO EmploLoans (EmploGID, LoanID, LoanEmploSeq, LoanDate, LoanType, LoanDebitM, LoanCreditD) VALUES (92221, 922211, 1, '2025-01-10', N'سلفة', 1000, 0)")
-        Dim f = PayrollForMarch()
-        f.S_GID.Text = "92221"
-        f.Button2.PerformClick()
-        f.RadioButton4.Checked = True
-        f.SimpleButton1.PerformClick()
-        Answering(Sub() f.SimpleButton2.PerformClick())
-        f.Close()
-        f = New ADDPayroll
-        f.Show()
-        f.atoz.PerformClick()
-        For Each i In f.ListPayroll.Items.Cast(Of ListViewItem).Where(Function(x) x.SubItems(2).Text <> "92221").ToList()
-            f.ListPayroll.Items.Remove(i)
-        Next
-        Answering(Sub() f.RadioButton1.Checked = True)
-        Assert.Equal(New Date(2025, 3, 31), CDate(Scalar("SELECT LoanDate FROM EmploLoans WHERE EmploGID=92221 AND LoanSource=N'رواتب'")))
+        Assert.Equal(New Date(2025, 3, 31), CDate(Scalar("SELECT LoanDate FROM EmploLoans WHERE EmploGID=92007 AND LoanSource=N'رواتب'")))
         f.Close()
     End Sub
 
