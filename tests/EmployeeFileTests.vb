@@ -32,7 +32,7 @@ Public MustInherit Class EmployeeFileSteps
         For Each name In {"Scanner.exe", "ConnectionStringDialogTest.exe", "ConnectionStringDialog.dll", "DevExpress.dll"}
             Dim target = IO.Path.Combine(Application.StartupPath, name)
             If Not IO.File.Exists(target) Then
-                IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), target)
+                IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Support).Assembly.Location), name), target)
                 copied.Add(target)
             End If
         Next
