@@ -10,9 +10,19 @@ build() { dotnet build "$1" -nologo -v q -clp:NoSummary; }
 case "${1:-test}" in
   test)
     build tests/HR.Tests.vbproj
-    stubs/SqlServer/start-db.sh --fresh AspEmplo_test
     stubs/Printer/start-printer.sh
-    xvfb-run -a dotnet test tests/HR.Tests.vbproj --no-build -nologo --blame-hang-timeout 5min --blame-hang-dump-type none ;;
+    # libgdiplus can crash while the GC finalizes fonts (a double free), which aborts the test host whatever the
+    # test; such an aborted run is run once more on a fresh database. no-gdb-backtrace: the crash ends the host at
+    # once instead of hanging in Mono's crash report.
+    export MONO_DEBUG=no-gdb-backtrace
+    log=$(mktemp)
+    for run in 1 2; do
+      stubs/SqlServer/start-db.sh --fresh AspEmplo_test
+      rc=0
+      xvfb-run -a dotnet test tests/HR.Tests.vbproj --no-build -nologo --blame-hang-timeout 5min --blame-hang-dump-type none 2>&1 | tee "$log" || rc=$?
+      grep -q "Test Run Aborted" "$log" || break
+    done
+    exit $rc ;;
   hr)
     build 001_HR/src/HR.vbproj
     build stubs/Scanner/Scanner.vbproj
