@@ -609,10 +609,7 @@ Public Class BulkInputRemoveRowTests
             Answering(Sub() b.SimpleButton2.PerformClick())
         Next
         Assert.Equal(2, b.dg.RowCount)
-        ' The user clicks the first row's delete cell and answers Yes.
-        b.dg.CurrentCell = b.dg("Dell", 0)
-        Dim click = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Answering(Sub() click.Invoke(b.dg, {New DataGridViewCellEventArgs(b.dg.Columns("Dell").Index, 0)}))
+        ClickFirstDelete(b.dg)
         Assert.Equal(1, b.dg.RowCount)
         Answering(Sub() b.Button4.PerformClick())
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploAbsence WHERE EmploGID=97005")))
@@ -640,9 +637,7 @@ Public Class GovSpendingRemoveLineTests
             g.Button1.PerformClick()
         Next
         Assert.Equal(2, g.dg.RowCount)
-        g.dg.CurrentCell = g.dg("Dell", 0)
-        Dim click = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Answering(Sub() click.Invoke(g.dg, {New DataGridViewCellEventArgs(g.dg.Columns("Dell").Index, 0)}))
+        ClickFirstDelete(g.dg)
         Assert.Equal(1, g.dg.RowCount)
         Answering(Sub() g.Button4.PerformClick())
         Dim id = g.GovSpendingID.Text
@@ -673,9 +668,7 @@ Public Class GovSpendingRemoveLineTests
         Dim g = MainWindow().MdiChildren.OfType(Of GovSpending)().Last()
         Assert.Equal(2, g.dg.RowCount)
         Dim first = CDec(g.dg("GovSpendingAmount", 0).Value)
-        g.dg.CurrentCell = g.dg("Dell", 0)
-        Dim click = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Answering(Sub() click.Invoke(g.dg, {New DataGridViewCellEventArgs(g.dg.Columns("Dell").Index, 0)}))
+        ClickFirstDelete(g.dg)
         Assert.Equal(1, g.dg.RowCount)
         Answering(Sub() g.Button4.PerformClick())
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploGrovSpendingSub WHERE GovSpendingIDMain=972211")))

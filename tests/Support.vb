@@ -115,6 +115,13 @@ Public Module Support
         XCloseDisplay(d)
     End Sub
 
+    ''' <summary>The user clicks the first row's delete cell ("Dell") and answers Yes.</summary>
+    Public Sub ClickFirstDelete(dg As DataGridView)
+        dg.CurrentCell = dg("Dell", 0)
+        Dim click = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Answering(Sub() click.Invoke(dg, {New DataGridViewCellEventArgs(dg.Columns("Dell").Index, 0)}))
+    End Sub
+
     ''' <summary>A path in a folder of the tests' own, so a file dialog has little to list.</summary>
     Public Function TestFile(name As String) As String
         Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "hr-tests")).FullName
