@@ -71,6 +71,22 @@ Public Class AllEmploTests
         Assert.Equal(0, list.ListView1.Items.Count)
         list.Close()
     End Sub
+
+    <Fact> Public Sub FileWithoutBirthDateOrCostCentreClosesInViewAndEdit()
+        SignIn()
+        SaveNewEmployee(91010, "موظف إغلاق 91010").Close()
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploMain WHERE GID=91010 AND BirthDate IS NULL AND CostCenterID IS NULL")))
+        Dim list As All_Emplo = OpenAllEmplo()
+        SearchAndSelect(list, "إغلاق 91010")
+        Dim view As Action = Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.ListView1, {EventArgs.Empty})
+        For Each open As Action In {view, AddressOf list.Button2.PerformClick}
+            Answering(open)
+            Dim f As EmploFile = Newest(Of EmploFile)()
+            f.Button10.PerformClick()
+            Assert.True(f.IsDisposed)
+        Next
+        list.Close()
+    End Sub
 End Class
 
 ''' <summary>EmploVacations: a vacation recorded from the employee's file.</summary>

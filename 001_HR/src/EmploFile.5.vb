@@ -69,6 +69,10 @@ Partial Public Class EmploFile
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Close()
     End Sub
+    ' Mono validates every bound box on closing, and an empty number or date box cancels the close.
+    Private Sub EmploFile_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+    End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         If hala.Text = "new" Then
