@@ -72,20 +72,23 @@ Public Class AllEmploTests
         list.Close()
     End Sub
 
-    <Fact> Public Sub FileWithoutBirthDateOrCostCentreClosesInViewAndEdit()
+    <Fact> Public Sub FileWithoutBirthDateOrCostCentreClosesAndHRExits()
         SignIn()
         SaveNewEmployee(91010, "موظف إغلاق 91010").Close()
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploMain WHERE GID=91010 AND BirthDate IS NULL AND CostCenterID IS NULL")))
         Dim list As All_Emplo = OpenAllEmplo()
         SearchAndSelect(list, "إغلاق 91010")
-        Dim view As Action = Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.ListView1, {EventArgs.Empty})
-        For Each open As Action In {view, AddressOf list.Button2.PerformClick}
-            Answering(open)
-            Dim f As EmploFile = Newest(Of EmploFile)()
-            f.Button10.PerformClick()
-            Assert.True(f.IsDisposed)
-        Next
-        list.Close()
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.ListView1, {EventArgs.Empty})
+        Dim f As EmploFile = Newest(Of EmploFile)()
+        f.Button10.PerformClick()
+        Assert.True(f.IsDisposed)
+        ' Left open in edit, the file closes with the main window (النظام → خروج).
+        Answering(AddressOf list.Button2.PerformClick)
+        f = Newest(Of EmploFile)()
+        Dim main As g_mainform = MainWindow()
+        main.ExitMenu.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.True(main.IsDisposed)
     End Sub
 End Class
 

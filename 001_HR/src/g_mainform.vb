@@ -153,4 +153,9 @@ Public Class g_mainform
     Private Sub ExitMenu_Click(sender As Object, e As EventArgs) Handles ExitMenu.Click
         Me.Close()
     End Sub
+
+    ' Mono validates the bound boxes of the open screens too, and an empty number or date box cancels the exit.
+    Private Sub g_mainform_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        e.Cancel = False
+    End Sub
 End Class
