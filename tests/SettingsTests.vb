@@ -186,6 +186,7 @@ Public Class PropsListsTests
         Answering(Sub() u.Button2.PerformClick())
         Assert.True(u.IsDisposed)
         Dim row = f.users_list.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = name)
+        Assert.Equal("موظف", row.SubItems(4).Text)
         row.Selected = True
         Answering(Sub() f.Button32.PerformClick())
         Assert.Equal(0, Scalar("SELECT COUNT(*) FROM Users WHERE UserName='" & name & "'"))
@@ -377,6 +378,7 @@ Public Class UsersControlTests
         Return HR.My.MyProject.Forms.userscontrol
     End Function
 
+    ''' <summary>The settings screen opens only with its right; a مستخدم with it is refused the users page's new, edit and delete.</summary>
     <Fact> Public Sub SettingsScreenNeedsTheSettingsRight()
         SignIn()
         Dim name = "u96104" & Date.Now.Ticks Mod 100000
@@ -396,7 +398,17 @@ Public Class UsersControlTests
             Assert.Empty(Application.OpenForms.OfType(Of props)())
             SignInFromLock(name & "p", "pw" & name & "p")
             Answering(Sub() main.propsMenu.PerformClick())
-            Assert.Single(Application.OpenForms.OfType(Of props)()).Close()
+            Dim p = Assert.Single(Application.OpenForms.OfType(Of props)())
+            p.NavPane1.SelectedPage = p.Nav7
+            p.users_list.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = name).Selected = True
+            Shown.Clear()
+            For Each b In {p.Button17, p.Button25, p.Button32}
+                Answering(Sub() b.PerformClick())
+            Next
+            Assert.Equal(3, Shown.Where(Function(s) s.Contains("ليس لديك صلاحية")).Count())
+            Assert.Empty(Application.OpenForms.OfType(Of userscontrol)())
+            Assert.Equal(1, Scalar("SELECT COUNT(*) FROM Users WHERE UserName='" & name & "'"))
+            p.Close()
         Finally
             SignInFromLock("admin", "admin")
         End Try
@@ -418,8 +430,6 @@ Public Class UsersControlTests
         Dim edit = EditUser(name)
         Assert.True(edit.Stop0.Checked)
         edit.Stop0.Checked = False
-        ' A new user's position name is not saved (the INSERT leaves it out), and the editor asks for it.
-        edit.UserPositionName.Text = "موظف"
         Answering(Sub() edit.Button2.PerformClick())
         HR.My.MyProject.Forms.props.Close()
         Try

@@ -381,6 +381,10 @@ Partial Public Class props
 
     ''' <summary>userscontrol refreshes the list itself only after an edit, so a new user is listed when its form closes.</summary>
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        If GlobalVariables2.U_ULevel = "مستخدم" Then
+            msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+            Exit Sub
+        End If
         Dim OBJ17 As userscontrol = userscontrol
         OBJ17.hala.Text = ("new")
         OBJ17.hala2.Text = ("جديد")
@@ -394,6 +398,10 @@ Partial Public Class props
     End Sub
 
     Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
+        If GlobalVariables2.U_ULevel = "مستخدم" Then
+            msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+            Exit Sub
+        End If
         If String.IsNullOrEmpty(a33.Text) Then
             msgbox_f0("يرجى اختيار مستخدم للتعديل عليه ")
         Else
@@ -407,6 +415,10 @@ Partial Public Class props
     End Sub
 
     Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
+        If GlobalVariables2.U_ULevel = "مستخدم" Then
+            msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+            Exit Sub
+        End If
         dell_u()
     End Sub
 #End Region

@@ -56,7 +56,7 @@ Partial Public Class userscontrol
                                                 ,EmploAttentionExplor,EmploAttentionAdd,EmploAttentionEdit,EmploAttentionDell
                                                 ,EmploDocumentsExplor,EmploDocumentsAdd,EmploDocumentsEdit,EmploDocumentsDell,EmploDocumentsMerg
                                                 ,EmploAttentionProsExplor,EmploAttentionProsEdit,EmploAttentionPupUp                                        
-                                                ,UserPositionID
+                                                ,UserPositionID,UserPositionName
                                                 ,CarsEplor,CarsAdd,CarsEdit,CarsDell
                                                 ,GPayRollExplor,GPayRollAdd,GPayRollEdit,GPayRollDell,GPayRollPrint,GPayRollAprove
                                                 ,SpendExplor,SpendAdd,SpendEdit,SpendDell,SpendPind
@@ -84,7 +84,7 @@ Partial Public Class userscontrol
                                                 ,@EmploAttentionExplor,@EmploAttentionAdd,@EmploAttentionEdit,@EmploAttentionDell
                                                 ,@EmploDocumentsExplor,@EmploDocumentsAdd,@EmploDocumentsEdit,@EmploDocumentsDell,@EmploDocumentsMerg
                                                 ,@EmploAttentionProsExplor,@EmploAttentionProsEdit,@EmploAttentionPupUp                                        
-                                                ,@UserPositionID
+                                                ,@UserPositionID,@UserPositionName
                                                 ,@CarsEplor,@CarsAdd,@CarsEdit,@CarsDell
                                                 ,@GPayRollExplor,@GPayRollAdd,@GPayRollEdit,@GPayRollDell,@GPayRollPrint,@GPayRollAprove
                                                 ,@SpendExplor,@SpendAdd,@SpendEdit,@SpendDell,@SpendPind
@@ -182,6 +182,7 @@ Partial Public Class userscontrol
                                 CommandName1.Parameters.Add("@EmploAttentionPupUp", SqlDbType.Bit).Value = EmploAttentionPupUp.Checked
 
                                 CommandName1.Parameters.Add("@UserPositionID", SqlDbType.Int).Value = UserPositionID.Text
+                                CommandName1.Parameters.Add("@UserPositionName", SqlDbType.NVarChar).Value = UserPositionName.Text
 
 
                                 CommandName1.Parameters.Add("@CarsEplor", SqlDbType.Bit).Value = CarsEplor.Checked
