@@ -599,6 +599,9 @@ Public Class SendMailTests
         Driving(Sub() f.AddNewAttachment.PerformClick(), OpeningFile("""" & kept & """ """ & removed & """"))
         Assert.Equal(2, f.Attachment_ListBox.Items.Count)
         Assert.Equal(2, IO.Directory.GetFiles(folder).Length)
+        Driving(Sub() f.AddNewAttachment.PerformClick(), Function(d) False, DialogResult.Cancel)
+        Assert.Equal(2, f.Attachment_ListBox.Items.Count)
+        Assert.Equal(2, IO.Directory.GetFiles(folder).Length)
         f.Attachment_ListBox.SelectedIndex = 1
         f.DeleteSelectedAttachment.PerformClick()
         Dim names = IO.Directory.GetFiles(Send(f)).Select(Function(x) IO.Path.GetFileName(x)).ToList()

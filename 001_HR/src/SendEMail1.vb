@@ -34,13 +34,13 @@ Public Class SendEMail1
         MsgBox("تم إرسال البريد بنجاح ..")
     End Sub
     Private Sub AddNewAttachment_Click(sender As Object, e As EventArgs) Handles AddNewAttachment.Click
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Multiselect = True
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         DeleteFiles()
         ' The list holds the copies in etsalat, so it is emptied with the folder.
         Attachment_ListBox.Items.Clear()
         AttachmentCollection.Clear()
-        OpenFileDialog1.FileName = ""
-        OpenFileDialog1.Multiselect = True
-        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         For Each f As String In OpenFileDialog1.FileNames
             Dim copy As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\etsalat\" & Path.GetFileName(f)
             File.Copy(f, copy, True)
