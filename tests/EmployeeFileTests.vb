@@ -120,6 +120,34 @@ Public Class EmploFileBasicTabTests
         card.Close()
         file.Close()
     End Sub
+
+    ''' <summary>Long names print whole on the seeded card: no printed box lies over a text's box, and each text fits its box on one line (measured in the report's tenths of a millimetre).</summary>
+    <Fact> Public Sub LongNamesPrintWholeOnTheCard()
+        SignIn()
+        For Each e In New Dictionary(Of Integer, String) From {{94081, "فاطمة خالد الزهراني"}, {94082, "عبد الرحمن محمد العتيبي"}}
+            Dim file As EmploFile = SaveNewEmployee(e.Key, e.Value)
+            Exec("INSERT INTO EmploAttention (EmploGID, ArName, AttentionID, AttentionType, AttentionNum) VALUES (@p0, @p1, @p0, N'الهوية', @p2)", e.Key, e.Value, "10" & e.Key & "123")
+            file.NavigationPane1.SelectedPage = file.NavP1
+            file.Job.Text = "أخصائي موارد بشرية أول"
+            Answering(Sub() file.Button5.PerformClick())
+            Dim card As print_Card = Newest(Of print_Card)()
+            Answering(Sub() card.Button17.PerformClick())
+            Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+            Dim printed = CType(preview.Report, Card_p)
+            Assert.Equal(e.Value, printed.EmploName.Text)
+            Dim boxes = printed.Detail.Controls.Cast(Of DevExpress.XtraReports.UI.XRControl).Where(Function(c) c.Visible).ToDictionary(Function(c) c, Function(c) New RectangleF(c.LocationFloat.X, c.LocationFloat.Y, c.WidthF, c.HeightF))
+            Using g = Graphics.FromImage(New Bitmap(1, 1))
+                For Each l In boxes.Keys.OfType(Of DevExpress.XtraReports.UI.XRLabel).Where(Function(c) c.Text <> "")
+                    Assert.DoesNotContain(boxes, Function(o) o.Key IsNot l AndAlso o.Value.IntersectsWith(boxes(l)))
+                    Dim size = g.MeasureString(l.Text, New Font(l.Font.FontFamily, l.Font.SizeInPoints * 254 / 72, l.Font.Style, GraphicsUnit.Pixel))
+                    Assert.True(size.Width <= boxes(l).Width AndAlso size.Height <= boxes(l).Height, l.Name & " " & size.ToString() & " in " & boxes(l).ToString())
+                Next
+            End Using
+            preview.Close()
+            card.Close()
+            file.Close()
+        Next
+    End Sub
 End Class
 
 ''' <summary>EmploFile NavP3: official documents (EmploAttention) added, edited, listed and deleted.</summary>
