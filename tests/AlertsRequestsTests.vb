@@ -255,7 +255,9 @@ Public Class CarsPopupTests
         Dim car = Newest(Of CarsAndLicen)()
         Assert.Equal("edit", car.hala.Text)
         Assert.Equal(number, car.CALNumber.Text)
+        ' Its start and Hijri dates were left empty.
         car.Close()
+        Assert.True(car.IsDisposed)
         popup.Close()
     End Sub
 
@@ -387,7 +389,7 @@ Public Class DocsImageTests
     End Sub
 End Class
 
-''' <summary>Request: a violation picked sets the penalty; a step approved or refused from the inbox; the request printed; the pickers of it and of EmploFile and userscontrol at full size.</summary>
+''' <summary>Request: a violation picked sets the penalty; a step approved or refused from the inbox; the request printed; a request without its date closed from the inbox; the pickers of it and of EmploFile and userscontrol at full size.</summary>
 Public Class RequestApprovalTests
     Inherits AlertsSeed
     <Fact> Public Sub ViolationSetsPenaltyOfItsRepeat()
@@ -550,6 +552,27 @@ Public Class RequestApprovalTests
         Assert.Contains(lines, Function(l) l.Contains("مدير 95301"))
         preview.Close()
         f.Close()
+    End Sub
+
+    ''' <summary>A request of a type other than a sanction, saved without its request date, closes when opened from the inbox.</summary>
+    <Fact> Public Sub RequestWithoutDateClosesFromInbox()
+        SignIn()
+        Dim name = Person(95230)
+        Exec("DELETE FROM PropRequest WHERE RequestID=95230")
+        Exec("DELETE FROM PropRequestSub WHERE RequestID=95230")
+        Exec("INSERT INTO PropRequest (RequestID, RequestType, RequestName, RequestTemplata, RequestTemplataLok) VALUES (95230, N'داخلي', N'طلب 95230', N'', 0)")
+        Exec("INSERT INTO PropRequestSub (RequestID, RequestStep, PositionID, PositionName, PositionPerID, SMSToMe, SMSToNext, EmailToNext) VALUES (95230, 1, 95301, N'مدير 95301', 0, 0, 0, 0)")
+        Answering(Sub() MainWindow().NewRequestMenu.PerformClick())
+        Dim f = Newest(Of Request)()
+        f.RequestType.Text = "طلب 95230"
+        f.RequestDate.Text = "20/03/2026"
+        Choosing(Of EmploIN_in)(Sub() f.Button4.PerformClick(), PickEmployee(name))
+        Answering(Sub() f.Button2.PerformClick())
+        Dim a = OpenFromInbox(f.RequestID.Text)
+        f.Close()
+        a.Close()
+        Assert.True(a.IsDisposed)
+        HR.My.MyProject.Forms.RequestControl.Close()
     End Sub
 End Class
 

@@ -210,7 +210,7 @@ Public Class EmploFileContractsTabTests
     End Sub
 End Class
 
-''' <summary>EmploFile NavP6 and EmploVacations: a vacation deleted, the vacation balance recomputed in the file and in the vacation form, the list's return column.</summary>
+''' <summary>EmploFile NavP6 and EmploVacations: a vacation deleted, the vacation balance recomputed in the file and in the vacation form, the list's return column, a vacation not yet returned closed again.</summary>
 Public Class EmploFileVacationsTabTests
     Inherits EmployeeFileSteps
     <Fact> Public Sub VacationDeleteRemovesIt()
@@ -281,6 +281,32 @@ Public Class EmploFileVacationsTabTests
         Dim returned = Function(id As String) file.ListVacations.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = id).SubItems(8).Text
         Assert.Equal("نعم", returned("942211"))
         Assert.Equal("لا", returned("942212"))
+        file.Close()
+    End Sub
+
+    ''' <summary>A vacation saved before the employee's return (its return and hiring date boxes empty) closes when opened from the list and for edit.</summary>
+    <Fact> Public Sub VacationNotReturnedClosesInViewAndEdit()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94230, "موظف ملف 94230")
+        file.NavigationPane1.SelectedPage = file.NavP6
+        Answering(Sub() file.Button6.PerformClick())
+        Dim v As EmploVacations = Newest(Of EmploVacations)()
+        v.VacationTtype.SelectedItem = "اعتيادية"
+        v.VacationCalculation.SelectedItem = "تخصم من الراتب"
+        v.VacationFromDate.Text = "01/03/2026"
+        v.VacationToDate.Text = "05/03/2026"
+        Answering(Sub() v.Button2.PerformClick())
+        v.Close()
+        file.HiringDate.Text = "01/01/2024"
+        Answering(Sub() file.Button9.PerformClick())
+        Dim view As Action = Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(file.ListVacations, {EventArgs.Empty})
+        For Each open As Action In {view, AddressOf file.Button7.PerformClick}
+            file.ListVacations.Items(0).Selected = True
+            Answering(open)
+            Dim f As EmploVacations = Newest(Of EmploVacations)()
+            f.Close()
+            Assert.True(f.IsDisposed)
+        Next
         file.Close()
     End Sub
 End Class

@@ -594,7 +594,9 @@ Public Class PayrollExtrasTests
         Assert.Equal("منتهي الخدمة", Scalar("SELECT EmploStatus FROM EmploMain WHERE GID=96207"))
         Assert.Equal(True, Scalar("SELECT StopEmployeeSalary FROM EmploMain WHERE GID=96207"))
         Assert.Equal(True, Scalar("SELECT TurnOffAlerts FROM EmploMain WHERE GID=96207"))
+        ' Its hiring dates are empty, as in a settlement saved before it was computed.
         e.Close()
+        Assert.True(e.IsDisposed)
         l.Close()
     End Sub
 End Class

@@ -60,6 +60,10 @@ Public Class CarsAndLicen
         Me.Close()
         Me.Dispose()
     End Sub
+    ' Mono validates every bound box on closing, and an empty number or date box cancels the close.
+    Private Sub CarsAndLicen_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+    End Sub
 
     Sub lok_docs()
         ' Attachments are keyed by CALID, so they stay disabled until the record exists. Any mode

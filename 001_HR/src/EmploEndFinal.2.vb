@@ -152,6 +152,10 @@ Partial Public Class EmploEndFinal
         ' dialog returns.
         Me.Dispose()
     End Sub
+    ' Mono validates every bound box on closing, and an empty number or date box cancels the close.
+    Private Sub EmploEndFinal_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+    End Sub
     Sub lok_docs()
         ' The mode names must match exactly in lowercase. Any other value of hala.Text leaves
         ' every button as it was.

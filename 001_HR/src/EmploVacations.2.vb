@@ -99,6 +99,10 @@ Partial Public Class EmploVacations
         Me.Close()
         Me.Dispose()
     End Sub
+    ' Mono validates every bound box on closing, and an empty number or date box cancels the close.
+    Private Sub EmploVacations_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+    End Sub
     Sub lok_docs()
 
         ' Only the exact lowercase values view, new and edit are handled. Any other value leaves

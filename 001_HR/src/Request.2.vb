@@ -104,6 +104,10 @@ Partial Public Class Request
         Me.Close()
         Me.Dispose()
     End Sub
+    ' Mono validates every bound box on closing, and an empty number or date box cancels the close.
+    Private Sub Request_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+    End Sub
     Sub lok_docs()
 
         ' The match is case-sensitive, and any other value leaves both buttons in their current
