@@ -389,7 +389,7 @@ Public Class EmploFileRecordTabsTests
     End Sub
 End Class
 
-''' <summary>EmploFile NavP11–Navp14: attendance punches, payroll rows, scanned documents, loaded expenses.</summary>
+''' <summary>EmploFile NavP11–Navp14: attendance punches, payroll rows, scanned documents, loaded expenses; the archive page reached with the mouse.</summary>
 Public Class EmploFileLedgerTabsTests
     Inherits EmployeeFileSteps
     <Fact> Public Sub AttendanceListsPunchesInRange()
@@ -503,6 +503,37 @@ Public Class EmploFileLedgerTabsTests
         Assert.Equal(900D, CDec(file.TotalSpend.Text))
         Assert.Equal(300D, CDec(file.TotalBind.Text))
         Assert.Equal(600D, CDec(file.SpendBalance.Text))
+        file.Close()
+    End Sub
+
+    ''' <summary>The file, maximized in the main window, is too low for its 13 page buttons: the strip is scrolled with the mouse and the archive page's button, the last, clicked.</summary>
+    <Fact> Public Sub ArchivePageOpenedWithMouseInLowWindow()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94225, "موظف ملف 94225")
+        ' the start-up alert pop-ups, over the file, are closed first
+        For Each popup In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is PupUpAttention OrElse TypeOf f Is PupUpCarsAttention).ToList()
+            popup.Close()
+        Next
+        Dim pane = file.NavigationPane1
+        Dim archive = pane.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of Button)().Single(Function(b) b.Text = "أرشيف الوثائق والمستندات")
+        Dim pump As Action = Sub()
+                                 Dim until = Date.Now.AddMilliseconds(500)
+                                 Do While Date.Now < until
+                                     Application.DoEvents()
+                                 Loop
+                             End Sub
+        pump()
+        Dim bar = pane.Controls.OfType(Of VScrollBar)().SingleOrDefault(Function(b) b.Visible)
+        Assert.NotNull(bar)
+        ' a click in the bar's trough above its down arrow pages down, until the button shows whole
+        For page = 1 To 5
+            If pane.RectangleToScreen(pane.ClientRectangle).Contains(archive.RectangleToScreen(archive.ClientRectangle)) Then Exit For
+            Click(bar, New Point(bar.Width \ 2, bar.Height - bar.Width - 4))
+            pump()
+        Next
+        Click(archive, New Point(10, archive.Height \ 2))
+        pump()
+        Assert.Same(file.NavP13, pane.SelectedPage)
         file.Close()
     End Sub
 End Class

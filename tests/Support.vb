@@ -106,10 +106,15 @@ Public Module Support
 
     ''' <summary>Double-clicks a point of a control with the X server's own mouse (XTEST), as a user does; the form gets it once messages are pumped.</summary>
     Public Sub DoubleClick(c As Control, at As Point)
+        Click(c, at, {1, 0, 1, 0})
+    End Sub
+
+    ''' <summary>Clicks a point of a control with the X server's own mouse (XTEST), as DoubleClick does.</summary>
+    Public Sub Click(c As Control, at As Point, Optional presses As Integer() = Nothing)
         Dim p = c.PointToScreen(at)
         Dim d = XOpenDisplay(IntPtr.Zero)
         XTestFakeMotionEvent(d, -1, p.X, p.Y, IntPtr.Zero)
-        For Each press In {1, 0, 1, 0}
+        For Each press In If(presses, {1, 0})
             XTestFakeButtonEvent(d, 1, press, IntPtr.Zero)
         Next
         XCloseDisplay(d)

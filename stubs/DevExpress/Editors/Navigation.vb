@@ -74,6 +74,7 @@ Namespace DevExpress.XtraBars.Navigation
         Private _selected As NavigationPageBase
         Private _stripSize As Integer
         Protected ReadOnly Strip As New FlowLayoutPanel With {.WrapContents = False}
+        Private ReadOnly StripBar As New VScrollBar With {.Visible = False}
 
         Public ReadOnly Property Pages As New DevExpress.Utils.OwnedCollection(Of NavigationPageBase)(AddressOf PagesChanged)
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
@@ -82,6 +83,8 @@ Namespace DevExpress.XtraBars.Navigation
 
         Protected Sub New()
             Controls.Add(Strip)
+            Controls.Add(StripBar)
+            AddHandler StripBar.ValueChanged, Sub() PerformLayout()
         End Sub
 
         ''' <summary>True: buttons in a column at the side; False: in a row on top.</summary>
@@ -152,9 +155,16 @@ Namespace DevExpress.XtraBars.Navigation
             If Vertical Then
                 Dim w = band
                 Dim x = If(RightToLeft = RightToLeft.Yes, area.Right - w, area.Left)
-                Strip.SetBounds(x, area.Top, w, area.Height)
-                area.Width -= w
-                If RightToLeft <> RightToLeft.Yes Then area.X += w
+                ' a column taller than the pane slides under a scroll bar on its inner side
+                Dim tall = Math.Max(area.Height, Strip.PreferredSize.Height)
+                StripBar.Visible = tall > area.Height
+                StripBar.Maximum = tall
+                StripBar.LargeChange = area.Height
+                Dim bar = If(StripBar.Visible, SystemInformation.VerticalScrollBarWidth, 0)
+                StripBar.SetBounds(If(RightToLeft = RightToLeft.Yes, x - bar, x + w), area.Top, bar, area.Height)
+                Strip.SetBounds(x, area.Top - Math.Min(StripBar.Value, tall - area.Height), w, tall)
+                area.Width -= w + bar
+                If RightToLeft <> RightToLeft.Yes Then area.X += w + bar
             Else
                 Strip.SetBounds(area.Left, area.Top, area.Width, band)
                 area.Y += band
