@@ -564,10 +564,13 @@ Public Class EmploFileLedgerTabsTests
     <Fact> Public Sub ArchivePageOpenedWithMouseInLowWindow()
         SignIn()
         Dim file As EmploFile = SaveNewEmployee(94225, "موظف ملف 94225")
-        ' the start-up alert pop-ups, over the file, are closed first
+        ' the start-up alert pop-ups, over the file, are closed first; with no window manager to maximize it, the
+        ' main window is moved so that its right side, where the strip lies, is on the screen
         For Each popup In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is PupUpAttention OrElse TypeOf f Is PupUpCarsAttention).ToList()
             popup.Close()
         Next
+        Dim main As g_mainform = MainWindow()
+        main.Left = Screen.PrimaryScreen.Bounds.Right - main.Width
         Dim pane = file.NavigationPane1
         Dim archive = pane.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of Button)().Single(Function(b) b.Text = "أرشيف الوثائق والمستندات")
         Dim pump As Action = Sub()
@@ -580,13 +583,15 @@ Public Class EmploFileLedgerTabsTests
         Dim bar = pane.Controls.OfType(Of VScrollBar)().SingleOrDefault(Function(b) b.Visible)
         Assert.NotNull(bar)
         ' a click in the bar's trough above its down arrow pages down, until the button shows whole
-        For page = 1 To 5
-            If pane.RectangleToScreen(pane.ClientRectangle).Contains(archive.RectangleToScreen(archive.ClientRectangle)) Then Exit For
-            Click(bar, New Point(bar.Width \ 2, bar.Height - bar.Width - 4))
-            pump()
-        Next
-        Click(archive, New Point(10, archive.Height \ 2))
-        pump()
+        Answering(Sub()
+                      For page = 1 To 5
+                          If pane.RectangleToScreen(pane.ClientRectangle).Contains(archive.RectangleToScreen(archive.ClientRectangle)) Then Exit For
+                          Click(bar, New Point(bar.Width \ 2, bar.Height - bar.Width - 4))
+                          pump()
+                      Next
+                      Click(archive, New Point(archive.Width \ 2, archive.Height \ 2))
+                      pump()
+                  End Sub)
         Assert.Same(file.NavP13, pane.SelectedPage)
         file.Close()
     End Sub
