@@ -121,16 +121,18 @@ Public Class EmploFileBasicTabTests
         file.Close()
     End Sub
 
-    ''' <summary>Long names print whole on the seeded card: no printed box lies over a text's box, and each text fits its box on one line (measured in the report's tenths of a millimetre).</summary>
+    ''' <summary>Long names print whole on the seeded card: no printed box lies over a text's box, and each text, wrapped, fits its box (measured in the report's tenths of a millimetre); on screen the card lies inside its panel.</summary>
     <Fact> Public Sub LongNamesPrintWholeOnTheCard()
         SignIn()
-        For Each e In New Dictionary(Of Integer, String) From {{94081, "فاطمة خالد الزهراني"}, {94082, "عبد الرحمن محمد العتيبي"}}
+        For Each e In New Dictionary(Of Integer, String) From {{94081, "فاطمة عبدالله سليمان العبدالكريم الزهراني"}, {94082, "عبدالرحمن عبدالعزيز الشمراني القحطاني العتيبي"}}
             Dim file As EmploFile = SaveNewEmployee(e.Key, e.Value)
             Exec("INSERT INTO EmploAttention (EmploGID, ArName, AttentionID, AttentionType, AttentionNum) VALUES (@p0, @p1, @p0, N'الهوية', @p2)", e.Key, e.Value, "10" & e.Key & "123")
             file.NavigationPane1.SelectedPage = file.NavP1
-            file.Job.Text = "أخصائي موارد بشرية أول"
+            file.Job.Text = "مدير إدارة الحسابات والشؤون المالية"
             Answering(Sub() file.Button5.PerformClick())
             Dim card As print_Card = Newest(Of print_Card)()
+            Assert.True(card.Panel5.ClientRectangle.Contains(card.Card_pan.Bounds), card.Card_pan.Bounds.ToString())
+            Assert.All(card.Card_pan.Controls.Cast(Of Control).Where(Function(c) c.Visible), Sub(c) Assert.True(card.Card_pan.ClientRectangle.Contains(c.Bounds), c.Name & " " & c.Bounds.ToString()))
             Answering(Sub() card.Button17.PerformClick())
             Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
             Dim printed = CType(preview.Report, Card_p)
@@ -139,7 +141,7 @@ Public Class EmploFileBasicTabTests
             Using g = Graphics.FromImage(New Bitmap(1, 1))
                 For Each l In boxes.Keys.OfType(Of DevExpress.XtraReports.UI.XRLabel).Where(Function(c) c.Text <> "")
                     Assert.DoesNotContain(boxes, Function(o) o.Key IsNot l AndAlso o.Value.IntersectsWith(boxes(l)))
-                    Dim size = g.MeasureString(l.Text, New Font(l.Font.FontFamily, l.Font.SizeInPoints * 254 / 72, l.Font.Style, GraphicsUnit.Pixel))
+                    Dim size = g.MeasureString(l.Text, New Font(l.Font.FontFamily, l.Font.SizeInPoints * 254 / 72, l.Font.Style, GraphicsUnit.Pixel), CInt(boxes(l).Width))
                     Assert.True(size.Width <= boxes(l).Width AndAlso size.Height <= boxes(l).Height, l.Name & " " & size.ToString() & " in " & boxes(l).ToString())
                 Next
             End Using
