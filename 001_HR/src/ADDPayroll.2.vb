@@ -132,6 +132,7 @@ Partial Public Class ADDPayroll
     End Sub
 
     Private Sub S_MonthName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles S_MonthName.SelectedIndexChanged
+        S_MonthID.Text = ""
         On Error Resume Next
         ' Quotes are doubled so a month name containing an apostrophe cannot break the criteria
         ' string.
