@@ -30,7 +30,7 @@ Partial Public Class ADDPayroll
         Dim FileSalaryAll As Integer
         Dim FileLoanInstallment As Decimal
         Dim FileCitizenNo As String
-        Dim FileSalaryInsurance As Integer
+        Dim FileSalaryInsurance As Decimal
         Dim InDayes As Decimal
 
         ' The reader opened here stays open on this one row until the end of the method, because
@@ -88,15 +88,17 @@ Partial Public Class ADDPayroll
             'موظف في
             InDayes = DaysInMOnth
         ElseIf FileHiringDate >= FileFromDate And FileHiringDate <= ToDATE Then
-            ' For a hire within the month, DateDiff leaves out one end. For example, hired 10/04
-            ' with the month ending 30/04 gives 20 days.
-            InDayes = DateDiff(DateInterval.Day, FileHiringDate, ToDATE)
+            ' For a hire within the month, one is added to DateDiff so both ends count. For example,
+            ' hired 10/04 with the month ending 30/04 gives 21 days.
+            InDayes = DateDiff(DateInterval.Day, FileHiringDate, ToDATE) + 1
             PayrollMemo.Text = "تاريخ التعيين" & FileHiringDate
         ElseIf FileHiringDate > ToDATE Then
             InDayes = 0
             PayrollMemo.Text = "تاريخ التعيين" & FileHiringDate
             ' For someone hired after the month, the method stops here, so no pay, deductions or
             ' totals are worked out.
+            dr.Close()
+            Conn2.Close()
             Exit Sub
         End If
 
@@ -110,86 +112,91 @@ Partial Public Class ADDPayroll
         Dim sqlDataAdapter As SqlDataAdapter
         Dim DataSet As DataSet
         Conn.Open()
+        Try
 
-        Dim strSQL As String = String.Empty
-        ' AND binds tighter than OR, so each half is a full condition of its own. Vacations that
-        ' start in the month or end in it are fetched.
-        strSQL = "SELECT  * FROM EmploVacations  where (VacationCalculationID = 1) AND (Year(VacationFromDate) = @HYear) AND (MONTH(VacationFromDate) = @HMontheID) And (EmploGID = @EmploGID)  "
-        strSQL &= " Or (VacationCalculationID = 1) AND (Year(VacationToDate) = @HYear) AND (MONTH(VacationToDate) = @HMontheID) And (EmploGID = @EmploGID)  "
-        ASqlCommand = New SqlCommand(strSQL, Conn)
-        ASqlCommand.Parameters.AddWithValue("@EmploGID", GID.Text)
-        ASqlCommand.Parameters.AddWithValue("@HYear", HYear)
-        ASqlCommand.Parameters.AddWithValue("@HMontheID", HMontheID)
-        sqlDataAdapter = New SqlDataAdapter(ASqlCommand)
-        DataSet = New DataSet
-        DataSet.Clear()
-        sqlDataAdapter.Fill(DataSet, "Table1")
-        Dim ICount As Integer = 0
-        VacDayesCout.Text = 0
-        While ICount <= DataSet.Tables(0).Rows.Count - 1
+            Dim strSQL As String = String.Empty
+            ' AND binds tighter than OR, so each part is a full condition of its own. Vacations that
+            ' start in the month, end in it, or cover the whole month are fetched.
+            strSQL = "SELECT  * FROM EmploVacations  where (VacationCalculationID = 1) AND (Year(VacationFromDate) = @HYear) AND (MONTH(VacationFromDate) = @HMontheID) And (EmploGID = @EmploGID)  "
+            strSQL &= " Or (VacationCalculationID = 1) AND (Year(VacationToDate) = @HYear) AND (MONTH(VacationToDate) = @HMontheID) And (EmploGID = @EmploGID)  "
+            strSQL &= " Or (VacationCalculationID = 1) AND (VacationFromDate < @MonthFrom) AND (VacationToDate >= DATEADD(month, 1, @MonthFrom)) And (EmploGID = @EmploGID)  "
+            ASqlCommand = New SqlCommand(strSQL, Conn)
+            ASqlCommand.Parameters.AddWithValue("@MonthFrom", FileFromDate)
+            ASqlCommand.Parameters.AddWithValue("@EmploGID", GID.Text)
+            ASqlCommand.Parameters.AddWithValue("@HYear", HYear)
+            ASqlCommand.Parameters.AddWithValue("@HMontheID", HMontheID)
+            sqlDataAdapter = New SqlDataAdapter(ASqlCommand)
+            DataSet = New DataSet
+            DataSet.Clear()
+            sqlDataAdapter.Fill(DataSet, "Table1")
+            Dim ICount As Integer = 0
+            VacDayesCout.Text = 0
+            While ICount <= DataSet.Tables(0).Rows.Count - 1
 
-            Dim VacFrom As Date = DataSet.Tables(0).Rows(ICount).Item("VacationFromDate").ToString
-            Dim VacTo As Date = DataSet.Tables(0).Rows(ICount).Item("VacationToDate").ToString
-            Dim DiffCount As Long = DateDiff(DateInterval.Day, VacFrom, VacTo)
-            Dim I As Long = 0
-            ' Every day from start to end is walked, both ends included, but only days in the
-            ' chosen month are counted. For example, 28/03 to 03/04 for April counts 3 days.
-            While I <= DiffCount
-                Dim Arr(2) As String
-                Arr(0) = DataSet.Tables(0).Rows(ICount).Item("EmploGID").ToString
-                Arr(1) = CDate(DataSet.Tables(0).Rows(ICount).Item("VacationFromDate").ToString).AddDays(I)
-                Arr(2) = "Noraml"
-                Dim ItemList As New ListViewItem(Arr)
-                If Month(CDate(DataSet.Tables(0).Rows(ICount).Item("VacationFromDate").ToString).AddDays(I)) = HMontheID Then
-                    VacDayesCout.Text = Val(VacDayesCout.Text) + 1
-                    ListVac.Items.Add(ItemList)
-                End If
-                I += 1
+                Dim VacFrom As Date = DataSet.Tables(0).Rows(ICount).Item("VacationFromDate").ToString
+                Dim VacTo As Date = DataSet.Tables(0).Rows(ICount).Item("VacationToDate").ToString
+                Dim DiffCount As Long = DateDiff(DateInterval.Day, VacFrom, VacTo)
+                Dim I As Long = 0
+                ' Every day from start to end is walked, both ends included, but only days in the
+                ' chosen month are counted. For example, 28/03 to 03/04 for April counts 3 days.
+                While I <= DiffCount
+                    Dim Arr(2) As String
+                    Arr(0) = DataSet.Tables(0).Rows(ICount).Item("EmploGID").ToString
+                    Arr(1) = CDate(DataSet.Tables(0).Rows(ICount).Item("VacationFromDate").ToString).AddDays(I)
+                    Arr(2) = "Noraml"
+                    Dim ItemList As New ListViewItem(Arr)
+                    If Month(CDate(DataSet.Tables(0).Rows(ICount).Item("VacationFromDate").ToString).AddDays(I)) = HMontheID Then
+                        VacDayesCout.Text = Val(VacDayesCout.Text) + 1
+                        ListVac.Items.Add(ItemList)
+                    End If
+                    I += 1
+                End While
+                ICount += 1
             End While
-            ICount += 1
-        End While
-        Conn.Close()
+            Conn.Close()
 
-        '=================
-        Conn.Open()
-        strSQL = String.Empty
-        ' These are the days overstayed past a vacation, from the day after VacationToDate up to
-        ' the day before VacationReturnDate.
-        strSQL = "SELECT  EmploGID ,VacationReturnDate, DATEADD(day, 1, VacationToDate) as DateFrom  FROM EmploVacations  where (VacationOverCut = 1) AND (Year(DATEADD(day, 1, VacationToDate)) = @HYear) AND (MONTH(DATEADD(day, 1, VacationToDate) ) = @HMontheID) And (EmploGID = @EmploGID)  "
-        strSQL &= " Or (VacationOverCut = 1) AND (Year(DATEADD(day, -1, VacationReturnDate)) = @HYear) AND (MONTH(DATEADD(day, -1, VacationReturnDate)) = @HMontheID) And (EmploGID = @EmploGID)  "
-        ASqlCommand = New SqlCommand(strSQL, Conn)
-        ASqlCommand.Parameters.AddWithValue("@EmploGID", GID.Text)
-        ASqlCommand.Parameters.AddWithValue("@HYear", HYear)
-        ASqlCommand.Parameters.AddWithValue("@HMontheID", HMontheID)
-        sqlDataAdapter = New SqlDataAdapter(ASqlCommand)
-        DataSet = New DataSet
-        DataSet.Clear()
-        sqlDataAdapter.Fill(DataSet, "Table1")
-        ICount = 0
-        While ICount <= DataSet.Tables(0).Rows.Count - 1
-            Dim VacFrom As Date = DataSet.Tables(0).Rows(ICount).Item("DateFrom").ToString
-            Dim VacTo As Date = DataSet.Tables(0).Rows(ICount).Item("VacationReturnDate").ToString
-            ' Subtracting 1 leaves out the return day. For example, a vacation ending 10/05 with
-            ' return 14/05 counts 11, 12 and 13, which is 3 days.
-            Dim DiffCount As Long = DateDiff(DateInterval.Day, VacFrom, VacTo) - 1
-            Dim I As Long = 0
+            '=================
+            Conn.Open()
+            strSQL = String.Empty
+            ' These are the days overstayed past a vacation, from the day after VacationToDate up to
+            ' the day before VacationReturnDate.
+            strSQL = "SELECT  EmploGID ,VacationReturnDate, DATEADD(day, 1, VacationToDate) as DateFrom  FROM EmploVacations  where (VacationOverCut = 1) AND (Year(DATEADD(day, 1, VacationToDate)) = @HYear) AND (MONTH(DATEADD(day, 1, VacationToDate) ) = @HMontheID) And (EmploGID = @EmploGID)  "
+            strSQL &= " Or (VacationOverCut = 1) AND (Year(DATEADD(day, -1, VacationReturnDate)) = @HYear) AND (MONTH(DATEADD(day, -1, VacationReturnDate)) = @HMontheID) And (EmploGID = @EmploGID)  "
+            ASqlCommand = New SqlCommand(strSQL, Conn)
+            ASqlCommand.Parameters.AddWithValue("@EmploGID", GID.Text)
+            ASqlCommand.Parameters.AddWithValue("@HYear", HYear)
+            ASqlCommand.Parameters.AddWithValue("@HMontheID", HMontheID)
+            sqlDataAdapter = New SqlDataAdapter(ASqlCommand)
+            DataSet = New DataSet
+            DataSet.Clear()
+            sqlDataAdapter.Fill(DataSet, "Table1")
+            ICount = 0
+            While ICount <= DataSet.Tables(0).Rows.Count - 1
+                Dim VacFrom As Date = DataSet.Tables(0).Rows(ICount).Item("DateFrom").ToString
+                Dim VacTo As Date = DataSet.Tables(0).Rows(ICount).Item("VacationReturnDate").ToString
+                ' Subtracting 1 leaves out the return day. For example, a vacation ending 10/05 with
+                ' return 14/05 counts 11, 12 and 13, which is 3 days.
+                Dim DiffCount As Long = DateDiff(DateInterval.Day, VacFrom, VacTo) - 1
+                Dim I As Long = 0
 
-            While I <= DiffCount
-                Dim Arr(2) As String
-                Arr(0) = DataSet.Tables(0).Rows(ICount).Item("EmploGID").ToString
-                Arr(1) = CDate(DataSet.Tables(0).Rows(ICount).Item("DateFrom").ToString).AddDays(I)
-                Arr(2) = "Over"
-                Dim ItemList As New ListViewItem(Arr)
-                If Month(CDate(DataSet.Tables(0).Rows(ICount).Item("DateFrom").ToString).AddDays(I)) = HMontheID Then
-                    ListVac.Items.Add(ItemList)
-                    VacDayesCout.Text = Val(VacDayesCout.Text) + 1
+                While I <= DiffCount
+                    Dim Arr(2) As String
+                    Arr(0) = DataSet.Tables(0).Rows(ICount).Item("EmploGID").ToString
+                    Arr(1) = CDate(DataSet.Tables(0).Rows(ICount).Item("DateFrom").ToString).AddDays(I)
+                    Arr(2) = "Over"
+                    Dim ItemList As New ListViewItem(Arr)
+                    If Month(CDate(DataSet.Tables(0).Rows(ICount).Item("DateFrom").ToString).AddDays(I)) = HMontheID Then
+                        ListVac.Items.Add(ItemList)
+                        VacDayesCout.Text = Val(VacDayesCout.Text) + 1
 
-                End If
-                I += 1
+                    End If
+                    I += 1
+                End While
+                ICount += 1
             End While
-            ICount += 1
-        End While
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
 
         '========================
