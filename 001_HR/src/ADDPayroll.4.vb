@@ -4,6 +4,7 @@ Imports DevExpress.XtraReports.UI
 Imports System.Data.OleDb
 Partial Public Class ADDPayroll
     Inherits Form
+    Private PayrollSaved As Boolean
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Text is converted to Integer here, so an empty or non-numeric year or month throws
@@ -13,93 +14,98 @@ Partial Public Class ADDPayroll
         'يتم جلب  أيام الأجازه الفعليه
         ListVac.Items.Clear()
         Conn.Open()
-        Dim SQL As String = String.Empty
-        SQL = "SELECT  * FROM EmploVacations  where (VacationCalculationID = 1) AND (Year(VacationFromDate) ='" _
-   & y & "') AND (MONTH(VacationFromDate) ='" _
-   & m & "') And (EmploGID = @GID)  "
-        ' AND binds tighter than OR, so each half carries its own employee filter. A vacation that
-        ' starts and ends in the month matches both halves but is still returned as one row.
-        SQL &= " Or (VacationCalculationID = 1) AND (Year(VacationToDate) ='" _
-            & y & "') AND (MONTH(VacationToDate) ='" _
-            & m & "') And (EmploGID = @GID)  "
+        Try
+            Dim SQL As String = String.Empty
+            SQL = "SELECT  * FROM EmploVacations  where (VacationCalculationID = 1) AND (Year(VacationFromDate) ='" _
+       & y & "') AND (MONTH(VacationFromDate) ='" _
+       & m & "') And (EmploGID = @GID)  "
+            ' AND binds tighter than OR, so each part carries its own employee filter. A vacation that
+            ' starts and ends in the month matches the first two parts but is still returned as one row.
+            SQL &= " Or (VacationCalculationID = 1) AND (Year(VacationToDate) ='" _
+                & y & "') AND (MONTH(VacationToDate) ='" _
+                & m & "') And (EmploGID = @GID)  "
+            SQL &= " Or (VacationCalculationID = 1) AND (VacationFromDate < @MonthFrom) AND (VacationToDate >= DATEADD(month, 1, @MonthFrom)) And (EmploGID = @GID)  "
 
-        Dim Cmd As New SqlClient.SqlCommand(SQL, Conn)
-        Cmd.Parameters.AddWithValue("@GID", GID.Text)
-        Dim SDA As New SqlClient.SqlDataAdapter(Cmd)
-        Dim dbDataSet As New Data.DataSet
-        Dim maxR As Integer
-        dbDataSet.Clear()
-        SDA.Fill(dbDataSet, "Table1")
-        Dim i As Integer = 0
-        ' The count is reset only here. The overstay pass below adds to the same box, so the total
-        ' is normal days plus overstay days.
-        Me.VacDayesCout.Text = 0
-        maxR = dbDataSet.Tables(0).Rows.Count - 1
-        For i = 0 To maxR
-            ' DateDiff gives whole days between the two dates and the loop below runs 0 to
-            ' NumDayes, so both end days are listed. Example: 28 Jan to 3 Feb gives 6, so seven
-            ' days are built, and with m = 2 only 1, 2 and 3 Feb are kept.
-            Dim NumDayes As Long = DateDiff(DateInterval.Day, CDate(dbDataSet.Tables(0).Rows(i)("VacationFromDate").ToString), CDate(dbDataSet.Tables(0).Rows(i)("VacationToDate").ToString))
-            For g = 0 To NumDayes
-                Dim row As String() = New String(2) {}
-                row(0) = dbDataSet.Tables(0).Rows(i)("EmploGID").ToString
-                row(1) = CDate(dbDataSet.Tables(0).Rows(i)("VacationFromDate").ToString).AddDays(g)
-                row(2) = "Noraml"
-                Dim newItem As New ListViewItem(row)
-                ' Days outside the chosen month are built but neither counted nor listed, so a
-                ' vacation crossing a month edge is split between the two months.
-                If Month(CDate(dbDataSet.Tables(0).Rows(i)("VacationFromDate").ToString).AddDays(g)) = m Then
-                    Me.VacDayesCout.Text = Val(VacDayesCout.Text) + 1
-                    ListVac.Items.Add(newItem)
-                End If
+            Dim Cmd As New SqlClient.SqlCommand(SQL, Conn)
+            Cmd.Parameters.AddWithValue("@GID", GID.Text)
+            Cmd.Parameters.AddWithValue("@MonthFrom", New Date(y, m, 1))
+            Dim SDA As New SqlClient.SqlDataAdapter(Cmd)
+            Dim dbDataSet As New Data.DataSet
+            Dim maxR As Integer
+            dbDataSet.Clear()
+            SDA.Fill(dbDataSet, "Table1")
+            Dim i As Integer = 0
+            ' The count is reset only here. The overstay pass below adds to the same box, so the total
+            ' is normal days plus overstay days.
+            Me.VacDayesCout.Text = 0
+            maxR = dbDataSet.Tables(0).Rows.Count - 1
+            For i = 0 To maxR
+                ' DateDiff gives whole days between the two dates and the loop below runs 0 to
+                ' NumDayes, so both end days are listed. Example: 28 Jan to 3 Feb gives 6, so seven
+                ' days are built, and with m = 2 only 1, 2 and 3 Feb are kept.
+                Dim NumDayes As Long = DateDiff(DateInterval.Day, CDate(dbDataSet.Tables(0).Rows(i)("VacationFromDate").ToString), CDate(dbDataSet.Tables(0).Rows(i)("VacationToDate").ToString))
+                For g = 0 To NumDayes
+                    Dim row As String() = New String(2) {}
+                    row(0) = dbDataSet.Tables(0).Rows(i)("EmploGID").ToString
+                    row(1) = CDate(dbDataSet.Tables(0).Rows(i)("VacationFromDate").ToString).AddDays(g)
+                    row(2) = "Noraml"
+                    Dim newItem As New ListViewItem(row)
+                    ' Days outside the chosen month are built but neither counted nor listed, so a
+                    ' vacation crossing a month edge is split between the two months.
+                    If Month(CDate(dbDataSet.Tables(0).Rows(i)("VacationFromDate").ToString).AddDays(g)) = m Then
+                        Me.VacDayesCout.Text = Val(VacDayesCout.Text) + 1
+                        ListVac.Items.Add(newItem)
+                    End If
 
+                Next
             Next
-        Next
-        Conn.Close()
-        '___________________________________________________________
-        Conn.Open()
-        Dim SQL2 As String = String.Empty
-        SQL2 = "SELECT  EmploGID ,VacationReturnDate, DATEADD(day, 1, VacationToDate) as DateFrom " _
-        & " FROM EmploVacations  where (VacationOverCut = 1) AND (Year(DATEADD(day, 1, VacationToDate)) ='" _
-            & y & "') AND (MONTH(DATEADD(day, 1, VacationToDate) ) ='" _
-            & m & "') And (EmploGID = @GID)  "
-        SQL2 &= " Or (VacationOverCut = 1) AND (Year(DATEADD(day, -1, VacationReturnDate)) ='" _
-            & y & "') AND (MONTH(DATEADD(day, -1, VacationReturnDate)) ='" _
-            & m & "') And (EmploGID = @GID)  "
+            Conn.Close()
+            '___________________________________________________________
+            Conn.Open()
+            Dim SQL2 As String = String.Empty
+            SQL2 = "SELECT  EmploGID ,VacationReturnDate, DATEADD(day, 1, VacationToDate) as DateFrom " _
+            & " FROM EmploVacations  where (VacationOverCut = 1) AND (Year(DATEADD(day, 1, VacationToDate)) ='" _
+                & y & "') AND (MONTH(DATEADD(day, 1, VacationToDate) ) ='" _
+                & m & "') And (EmploGID = @GID)  "
+            SQL2 &= " Or (VacationOverCut = 1) AND (Year(DATEADD(day, -1, VacationReturnDate)) ='" _
+                & y & "') AND (MONTH(DATEADD(day, -1, VacationReturnDate)) ='" _
+                & m & "') And (EmploGID = @GID)  "
 
-        Dim Cmd2 As New SqlClient.SqlCommand(SQL2, Conn)
-        Cmd2.Parameters.AddWithValue("@GID", GID.Text)
-        Dim SDA2 As New SqlClient.SqlDataAdapter(Cmd2)
-        Dim dbDataSet2 As New Data.DataSet
-        Dim maxR2 As Integer
-        dbDataSet2.Clear()
-        SDA2.Fill(dbDataSet2, "Table1")
-        Dim i2 As Integer = 0
+            Dim Cmd2 As New SqlClient.SqlCommand(SQL2, Conn)
+            Cmd2.Parameters.AddWithValue("@GID", GID.Text)
+            Dim SDA2 As New SqlClient.SqlDataAdapter(Cmd2)
+            Dim dbDataSet2 As New Data.DataSet
+            Dim maxR2 As Integer
+            dbDataSet2.Clear()
+            SDA2.Fill(dbDataSet2, "Table1")
+            Dim i2 As Integer = 0
 
-        maxR2 = dbDataSet2.Tables(0).Rows.Count - 1
-        For i2 = 0 To maxR2
-            ' Counts the overstay from the day after VacationToDate up to the day before
-            ' VacationReturnDate, and the -1 drops the return day. Example: a to-date of 10 Mar
-            ' and a return of 14 Mar give DateFrom 11 Mar and DateDiff 3, so the loop runs 0 to 2
-            ' and lists 11, 12 and 13 Mar. A return on DateFrom itself makes the loop run zero
-            ' times.
-            Dim NumDayes As Long = DateDiff(DateInterval.Day, CDate(dbDataSet2.Tables(0).Rows(i2)("DateFrom").ToString), CDate(dbDataSet2.Tables(0).Rows(i2)("VacationReturnDate").ToString)) - 1
-            For g = 0 To NumDayes
-                Dim row As String() = New String(2) {}
-                row(0) = dbDataSet2.Tables(0).Rows(i2)("EmploGID").ToString
-                row(1) = CDate(dbDataSet2.Tables(0).Rows(i2)("DateFrom").ToString).AddDays(g)
-                ' "Over" marks days after the vacation end, and "Noraml" marks days inside the
-                ' vacation itself.
-                row(2) = "Over"
-                Dim newItem As New ListViewItem(row)
-                If Month(CDate(dbDataSet2.Tables(0).Rows(i2)("DateFrom").ToString).AddDays(g)) = m Then
-                    ListVac.Items.Add(newItem)
-                    Me.VacDayesCout.Text = Val(VacDayesCout.Text) + 1
-                End If
+            maxR2 = dbDataSet2.Tables(0).Rows.Count - 1
+            For i2 = 0 To maxR2
+                ' Counts the overstay from the day after VacationToDate up to the day before
+                ' VacationReturnDate, and the -1 drops the return day. Example: a to-date of 10 Mar
+                ' and a return of 14 Mar give DateFrom 11 Mar and DateDiff 3, so the loop runs 0 to 2
+                ' and lists 11, 12 and 13 Mar. A return on DateFrom itself makes the loop run zero
+                ' times.
+                Dim NumDayes As Long = DateDiff(DateInterval.Day, CDate(dbDataSet2.Tables(0).Rows(i2)("DateFrom").ToString), CDate(dbDataSet2.Tables(0).Rows(i2)("VacationReturnDate").ToString)) - 1
+                For g = 0 To NumDayes
+                    Dim row As String() = New String(2) {}
+                    row(0) = dbDataSet2.Tables(0).Rows(i2)("EmploGID").ToString
+                    row(1) = CDate(dbDataSet2.Tables(0).Rows(i2)("DateFrom").ToString).AddDays(g)
+                    ' "Over" marks days after the vacation end, and "Noraml" marks days inside the
+                    ' vacation itself.
+                    row(2) = "Over"
+                    Dim newItem As New ListViewItem(row)
+                    If Month(CDate(dbDataSet2.Tables(0).Rows(i2)("DateFrom").ToString).AddDays(g)) = m Then
+                        ListVac.Items.Add(newItem)
+                        Me.VacDayesCout.Text = Val(VacDayesCout.Text) + 1
+                    End If
 
+                Next
             Next
-        Next
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
     End Sub
     ''' <summary>
@@ -127,9 +133,10 @@ Partial Public Class ADDPayroll
         If RadioButton4.Checked Then
             msgbox_in0(" سيتم تسجيل الراتب  .... هل أنت متأكد من هذا الإجراء")
             If My.Forms.msgbox_In.DialogResult = DialogResult.Yes Then
-                ' AddToPayrool shows its own error message and does not rethrow. The list refresh
-                ' and clearing below therefore run whether or not the row was stored.
+                ' AddToPayrool shows its own error message and does not rethrow, so PayrollSaved
+                ' tells whether the row was stored. The list refresh and clearing below run only then.
                 AddToPayrool()
+                If Not PayrollSaved Then Return
                 fill_PayRoll()
                 List1.Items.Clear()
                 S_GID.Text = ""
@@ -150,6 +157,7 @@ Partial Public Class ADDPayroll
             End If
         Next
         '__________END Set All Value To Zero if Contain Eny NULL_______
+        PayrollSaved = False
         Try
 
             ' SUM returns NULL when the employee has no rows for that year and month, so the
@@ -268,6 +276,7 @@ Partial Public Class ADDPayroll
             CMD.Parameters.Add("@Aproved", SqlDbType.Bit).Value = False ' Aproved
 
             CMD.ExecuteNonQuery()
+            PayrollSaved = True
             Conn.Close()
 
         Catch ex As Exception
