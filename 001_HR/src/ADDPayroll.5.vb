@@ -26,6 +26,7 @@ Partial Public Class ADDPayroll
         ds2 = New DataSet()
         ds2.Clear()
         da2.Fill(ds2, "Table1")
+        Me.coo.Text = "0"
         For a = 0 To ds2.Tables(0).Rows.Count - 1
             ' Indexes 0 to 17 give 18 slots; index 17 is never filled.
             Dim piz(17) As String
@@ -56,7 +57,7 @@ Partial Public Class ADDPayroll
             Me.ListPayroll.Items.Add(lvi)
             ListPayroll.EndUpdate()
             ' Shows the count of listed rows. When the query returns no rows the loop never runs,
-            ' so the old count stays.
+            ' so the count set to zero before the loop stays.
             Me.coo.Text = (a + 1)
 
         Next
@@ -100,8 +101,8 @@ Partial Public Class ADDPayroll
                 Conn.Open()
                 Dim X As Integer
                 X = Delete_Command.ExecuteNonQuery()
+                Conn.Close()
                 If X Then
-                    Conn.Close()
                     msgbox_save2n("تم حذف السجل الذي اخترته بجميع ملحقاته")
                     EmploPayroll_oto.Text = ""
                     fill_PayRoll()
@@ -141,69 +142,74 @@ Partial Public Class ADDPayroll
         msgbox_30("هل أنت متأكد من هذا الإجراء. لا يمكن التراجع ")
         If msgbox_3.DialogResult = DialogResult.Yes Then
 
-            For Each lvi As ListViewItem In ListPayroll.Items
-                Dim SQL As String
-                SQL = "UPDATE EmploPayroll SET Aproved=@Aproved WHERE oto=@oto "
-                Dim CMD_Update_Stor As New SqlCommand(SQL, Conn)
-                CMD_Update_Stor.Parameters.Add("@oto", SqlDbType.Int).Value = lvi.SubItems(0).Text
-                CMD_Update_Stor.Parameters.Add("@Aproved", SqlDbType.Bit).Value = True
-                Conn.Open()
-                Dim X As Integer
-                X = CMD_Update_Stor.ExecuteNonQuery()
-                ' A repayment row is inserted only when the approval UPDATE changed a row.
-                If X Then
+            Try
+                For Each lvi As ListViewItem In ListPayroll.Items
+                    Dim SQL As String
+                    SQL = "UPDATE EmploPayroll SET Aproved=@Aproved WHERE oto=@oto "
+                    Dim CMD_Update_Stor As New SqlCommand(SQL, Conn)
+                    CMD_Update_Stor.Parameters.Add("@oto", SqlDbType.Int).Value = lvi.SubItems(0).Text
+                    CMD_Update_Stor.Parameters.Add("@Aproved", SqlDbType.Bit).Value = True
+                    Conn.Open()
+                    Dim X As Integer
+                    X = CMD_Update_Stor.ExecuteNonQuery()
+                    ' A repayment row is inserted only when the approval UPDATE changed a row.
+                    If X Then
 
-                    Dim SQL2 As String
-                    SQL2 = "INSERT INTO EmploLoans (EmploGID,LoanID,LoanEmploSeq,LoanRequestID,LoanSource
-                                                        ,LoanDate,LoanType,LoanDebitM,LoanCreditD,LoanPaymentMethod
-                                                        ,LoanMemo,ArName 
-                                                        ,UserCreated,DateCreated
-                                                    )values (
-                                                         @EmploGID,@LoanID,@LoanEmploSeq,@LoanRequestID,@LoanSource
-                                                        ,@LoanDate,@LoanType,@LoanDebitM,@LoanCreditD,@LoanPaymentMethod
-                                                        ,@LoanMemo,@ArName 
-                                                        ,@UserCreated,@DateCreated
-                                                    )"
+                        Dim SQL2 As String
+                        SQL2 = "INSERT INTO EmploLoans (EmploGID,LoanID,LoanEmploSeq,LoanRequestID,LoanSource
+                                                            ,LoanDate,LoanType,LoanDebitM,LoanCreditD,LoanPaymentMethod
+                                                            ,LoanMemo,ArName 
+                                                            ,UserCreated,DateCreated
+                                                        )values (
+                                                             @EmploGID,@LoanID,@LoanEmploSeq,@LoanRequestID,@LoanSource
+                                                            ,@LoanDate,@LoanType,@LoanDebitM,@LoanCreditD,@LoanPaymentMethod
+                                                            ,@LoanMemo,@ArName 
+                                                            ,@UserCreated,@DateCreated
+                                                        )"
 
-                    maxid_LoanID()
-                    ' EmploGIDForLoan must be set before maxid_LoanEmploSeq runs, because that
-                    ' lookup filters on this textbox.
-                    EmploGIDForLoan.Text = lvi.SubItems(2).Text
-                    maxid_LoanEmploSeq()
-                    ' Conn stays open for the UPDATE, so the INSERT and the two id lookups use
-                    ' Conn2, Conn3 and Conn4.
-                    Dim CMD2 As New SqlCommand(SQL2, Conn2)
+                        maxid_LoanID()
+                        ' EmploGIDForLoan must be set before maxid_LoanEmploSeq runs, because that
+                        ' lookup filters on this textbox.
+                        EmploGIDForLoan.Text = lvi.SubItems(2).Text
+                        maxid_LoanEmploSeq()
+                        ' Conn stays open for the UPDATE, so the INSERT and the two id lookups use
+                        ' Conn2, Conn3 and Conn4.
+                        Dim CMD2 As New SqlCommand(SQL2, Conn2)
 
-                    CMD2.Parameters.Add("@EmploGID", SqlDbType.Int).Value = lvi.SubItems(2).Text
-                    CMD2.Parameters.Add("@LoanID", SqlDbType.Int).Value = LoanID.Text
-                    CMD2.Parameters.Add("@LoanEmploSeq", SqlDbType.Int).Value = LoanEmploSeq.Text
-                    CMD2.Parameters.Add("@LoanRequestID", SqlDbType.Int).Value = 0
-                    CMD2.Parameters.Add("@LoanSource", SqlDbType.NVarChar).Value = "رواتب"
-                    ' The last day of the row's month: the month comes from column 6 and the year from
-                    ' column 5. CDate parses this text with the current culture's date order.
-                    CMD2.Parameters.Add("@LoanDate", SqlDbType.Date).Value = CDate(DateTime.DaysInMonth(lvi.SubItems(5).Text, lvi.SubItems(6).Text) & "/" & lvi.SubItems(6).Text & "/" & lvi.SubItems(5).Text)
+                        CMD2.Parameters.Add("@EmploGID", SqlDbType.Int).Value = lvi.SubItems(2).Text
+                        CMD2.Parameters.Add("@LoanID", SqlDbType.Int).Value = LoanID.Text
+                        CMD2.Parameters.Add("@LoanEmploSeq", SqlDbType.Int).Value = LoanEmploSeq.Text
+                        CMD2.Parameters.Add("@LoanRequestID", SqlDbType.Int).Value = 0
+                        CMD2.Parameters.Add("@LoanSource", SqlDbType.NVarChar).Value = "رواتب"
+                        ' The last day of the row's month: the month comes from column 6 and the year from
+                        ' column 5. CDate parses this text with the current culture's date order.
+                        CMD2.Parameters.Add("@LoanDate", SqlDbType.Date).Value = CDate(DateTime.DaysInMonth(lvi.SubItems(5).Text, lvi.SubItems(6).Text) & "/" & lvi.SubItems(6).Text & "/" & lvi.SubItems(5).Text)
 
-                    CMD2.Parameters.Add("@LoanType", SqlDbType.NVarChar).Value = "سداد"
-                    CMD2.Parameters.Add("@LoanDebitM", SqlDbType.Decimal).Value = 0
-                    ' The repayment is booked as a credit equal to the record's PayrollLoans
-                    ' column, with a zero debit.
-                    CMD2.Parameters.Add("@LoanCreditD", SqlDbType.Decimal).Value = lvi.SubItems(16).Text
-                    CMD2.Parameters.Add("@LoanPaymentMethod", SqlDbType.NVarChar).Value = "خصم من الراتب"
+                        CMD2.Parameters.Add("@LoanType", SqlDbType.NVarChar).Value = "سداد"
+                        CMD2.Parameters.Add("@LoanDebitM", SqlDbType.Decimal).Value = 0
+                        ' The repayment is booked as a credit equal to the record's PayrollLoans
+                        ' column, with a zero debit.
+                        CMD2.Parameters.Add("@LoanCreditD", SqlDbType.Decimal).Value = lvi.SubItems(16).Text
+                        CMD2.Parameters.Add("@LoanPaymentMethod", SqlDbType.NVarChar).Value = "خصم من الراتب"
 
-                    CMD2.Parameters.Add("@LoanMemo", SqlDbType.NVarChar).Value = "سداد قسط من السلفة " &
-                        "من راتب شهر " & lvi.SubItems(6).Text & "/" & lvi.SubItems(5).Text
-                    CMD2.Parameters.Add("@ArName", SqlDbType.NVarChar).Value = lvi.SubItems(3).Text
-                    CMD2.Parameters.Add("@UserCreated", SqlDbType.NVarChar).Value = My.Settings.user_in
-                    CMD2.Parameters.Add("@DateCreated", SqlDbType.DateTime).Value = DateTime.Now
+                        CMD2.Parameters.Add("@LoanMemo", SqlDbType.NVarChar).Value = "سداد قسط من السلفة " &
+                            "من راتب شهر " & lvi.SubItems(6).Text & "/" & lvi.SubItems(5).Text
+                        CMD2.Parameters.Add("@ArName", SqlDbType.NVarChar).Value = lvi.SubItems(3).Text
+                        CMD2.Parameters.Add("@UserCreated", SqlDbType.NVarChar).Value = My.Settings.user_in
+                        CMD2.Parameters.Add("@DateCreated", SqlDbType.DateTime).Value = DateTime.Now
 
-                    Conn2.Open()
-                    CMD2.ExecuteNonQuery()
-                    Conn2.Close()
+                        Conn2.Open()
+                        CMD2.ExecuteNonQuery()
+                        Conn2.Close()
 
-                End If
+                    End If
+                    Conn.Close()
+
+                Next
+            Finally
+                Conn2.Close()
                 Conn.Close()
-
-            Next
+            End Try
 
             ' Approved records drop out on reload, because the list shows only Aproved='False'.
             fill_PayRoll()
