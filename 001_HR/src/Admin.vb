@@ -18,7 +18,7 @@ Public Class Admin
                 userinfo.UsrName = "Administrator"
             Else
 
-                userinfo.users_add_Groups = recSetting(0)("users_add_Groups")
+                If recSetting.Length > 0 Then userinfo.users_add_Groups = recSetting(0)("users_add_Groups")
                 Dim strsql As String = "SELECT     Id, UsrName, AllowAdd, AlowUpdate, EditImages,allowdelete, User_Id, User_Pwd FROM         Tb_Users where USER_ID ='" & Replace(Trim(txt_userName.Text), "'", "''") & "' and User_Pwd ='" & Replace(Trim(txt_Password.Text), "'", "''") & "'"
                 Dim recuser As DataRow() = cls_general.excute(strsql).Select()
                 If recuser.Length > 0 Then
