@@ -20,89 +20,96 @@ Public Class AllEndFinal
 
     Public Sub fill_alle_Emplo()
         ListView1.Items.Clear()
-        ' CDate throws on an empty or partly filled mask. That happens before Conn.Open, so no
-        ' connection is left open. The dates go to SQL as month-first strings.
+        ' An empty or partly filled mask stops the search here, before Conn.Open. The dates go to
+        ' SQL as month-first strings.
+        If Not IsDate(DateFrom.Text) Or Not IsDate(DateTo.Text) Then
+            msgbox_f0("يرجى إدخال التاريخ بشكل صحيح ")
+            Exit Sub
+        End If
         Dim Sdfd As String = Format(CDate(DateFrom.Text), "MM/dd/yyyy")
         Dim Edfd As String = Format(CDate(DateTo.Text), "MM/dd/yyyy")
         Conn.Open()
-        Dim sSelect As String = String.Empty
-        sSelect = "SELECT * from EmploEndFinal  "
-        sSelect &= " WHERE EndEditDate >=@DateFrom and  EndEditDate <=@DateTo"
-        ' An empty filter box still binds its parameter, so the LIKE pattern becomes '%%' and
-        ' matches every non-null value in that column. A filled box switches to an exact match.
-        ' The same rule applies to the employee and termination-type filters below.
-        If String.IsNullOrEmpty(S_CostCenterID.Text) Then
-            sSelect &= " and PayrollCostCenterID like '%' + @CostCenterID + '%'"
-        Else
-            sSelect &= " and PayrollCostCenterID =@CostCenterID"
-        End If
-        If String.IsNullOrEmpty(EmploGIDS.Text) Then
-            sSelect &= " and EmploGID like '%' + @EmploGID + '%'"
-        Else
-            sSelect &= " and EmploGID =@EmploGID"
-        End If
-        If String.IsNullOrEmpty(EndTtypeIDS.Text) Then
-            sSelect &= " and EndTtypeID like '%' + @EndTtypeID + '%'"
-        Else
-            sSelect &= " and EndTtypeID =@EndTtypeID"
-        End If
-
-        ' ImageIndex 2 sorts newest first and 1 oldest first. Any other index leaves the result
-        ' without an ORDER BY.
-        If atoz.ImageIndex = 2 Then
-            sSelect &= "  ORDER BY EndEditDate DESC "
-        ElseIf atoz.ImageIndex = 1 Then
-            sSelect &= "  ORDER BY EndEditDate  "
-        End If
-        cmd = New SqlCommand(sSelect, Conn)
-        cmd.Parameters.AddWithValue("@DateFrom", Sdfd)
-        cmd.Parameters.AddWithValue("@DateTo", Edfd)
-        cmd.Parameters.AddWithValue("@CostCenterID", S_CostCenterID.Text)
-        cmd.Parameters.AddWithValue("@EmploGID", EmploGIDS.Text)
-        cmd.Parameters.AddWithValue("@EndTtypeID", EndTtypeIDS.Text)
-        da = New SqlDataAdapter(cmd)
-
-        ' Clear empties the rows but keeps the "Table1" schema. print_report reuses this same ds
-        ' and da, so the report shows whatever the last search loaded.
-        ds.Clear()
-        da.Fill(ds, "Table1")
-
-        Dim i As Integer = 0
-        For i = 0 To ds.Tables(0).Rows.Count - 1 Step 1
-            ' The positions follow the column order of ListView1: 0 is the hidden oto key and 1 is
-            ' EndID. The selection handler and FromListView read the columns by these positions.
-            Dim strarr(0 To 13) As String
-            strarr(0) = ds.Tables(0).Rows(i).Item("oto").ToString()
-            strarr(1) = ds.Tables(0).Rows(i).Item("EndID").ToString()
-            strarr(2) = ds.Tables(0).Rows(i).Item("EndTtype").ToString()
-
-            ' A null date gives an empty ToString, so only real dates go through
-            ' ToShortDateString. Null dates show as blank.
-            If String.IsNullOrEmpty(ds.Tables(0).Rows(i).Item("EndEditDate").ToString()) = False Then
-                strarr(3) = ds.Tables(0).Rows(i).Item("EndEditDate").ToShortDateString()
+        Try
+            Dim sSelect As String = String.Empty
+            sSelect = "SELECT * from EmploEndFinal  "
+            sSelect &= " WHERE EndEditDate >=@DateFrom and  EndEditDate <=@DateTo"
+            ' An empty filter box still binds its parameter, so the LIKE pattern becomes '%%' and
+            ' matches every non-null value in that column. A filled box switches to an exact match.
+            ' The same rule applies to the employee and termination-type filters below.
+            If String.IsNullOrEmpty(S_CostCenterID.Text) Then
+                sSelect &= " and PayrollCostCenterID like '%' + @CostCenterID + '%'"
             Else
-                strarr(3) = ds.Tables(0).Rows(i).Item("EndEditDate").ToString()
+                sSelect &= " and PayrollCostCenterID =@CostCenterID"
             End If
-            If String.IsNullOrEmpty(ds.Tables(0).Rows(i).Item("EndTargetDate").ToString()) = False Then
-                strarr(4) = ds.Tables(0).Rows(i).Item("EndTargetDate").ToShortDateString()
+            If String.IsNullOrEmpty(EmploGIDS.Text) Then
+                sSelect &= " and EmploGID like '%' + @EmploGID + '%'"
             Else
-                strarr(4) = ds.Tables(0).Rows(i).Item("EndTargetDate").ToString()
+                sSelect &= " and EmploGID =@EmploGID"
             End If
-            strarr(5) = ds.Tables(0).Rows(i).Item("EmploGID").ToString()
-            strarr(6) = ds.Tables(0).Rows(i).Item("ArName").ToString()
-            strarr(7) = ds.Tables(0).Rows(i).Item("PayrollCostCenterID").ToString()
-            strarr(8) = ds.Tables(0).Rows(i).Item("PayrollCostCenterName").ToString()
-            strarr(9) = ds.Tables(0).Rows(i).Item("FinalEndNet").ToString()
+            If String.IsNullOrEmpty(EndTtypeIDS.Text) Then
+                sSelect &= " and EndTtypeID like '%' + @EndTtypeID + '%'"
+            Else
+                sSelect &= " and EndTtypeID =@EndTtypeID"
+            End If
 
-            strarr(10) = ds.Tables(0).Rows(i).Item("FinalEndMemo").ToString()
+            ' ImageIndex 2 sorts newest first and 1 oldest first. Any other index leaves the result
+            ' without an ORDER BY.
+            If atoz.ImageIndex = 2 Then
+                sSelect &= "  ORDER BY EndEditDate DESC "
+            ElseIf atoz.ImageIndex = 1 Then
+                sSelect &= "  ORDER BY EndEditDate  "
+            End If
+            cmd = New SqlCommand(sSelect, Conn)
+            cmd.Parameters.AddWithValue("@DateFrom", Sdfd)
+            cmd.Parameters.AddWithValue("@DateTo", Edfd)
+            cmd.Parameters.AddWithValue("@CostCenterID", S_CostCenterID.Text)
+            cmd.Parameters.AddWithValue("@EmploGID", EmploGIDS.Text)
+            cmd.Parameters.AddWithValue("@EndTtypeID", EndTtypeIDS.Text)
+            da = New SqlDataAdapter(cmd)
+
+            ' Clear empties the rows but keeps the "Table1" schema. print_report reuses this same ds
+            ' and da, so the report shows whatever the last search loaded.
+            ds.Clear()
+            da.Fill(ds, "Table1")
+
+            Dim i As Integer = 0
+            For i = 0 To ds.Tables(0).Rows.Count - 1 Step 1
+                ' The positions follow the column order of ListView1: 0 is the hidden oto key and 1 is
+                ' EndID. The selection handler and FromListView read the columns by these positions.
+                Dim strarr(0 To 13) As String
+                strarr(0) = ds.Tables(0).Rows(i).Item("oto").ToString()
+                strarr(1) = ds.Tables(0).Rows(i).Item("EndID").ToString()
+                strarr(2) = ds.Tables(0).Rows(i).Item("EndTtype").ToString()
+
+                ' A null date gives an empty ToString, so only real dates go through
+                ' ToShortDateString. Null dates show as blank.
+                If String.IsNullOrEmpty(ds.Tables(0).Rows(i).Item("EndEditDate").ToString()) = False Then
+                    strarr(3) = ds.Tables(0).Rows(i).Item("EndEditDate").ToShortDateString()
+                Else
+                    strarr(3) = ds.Tables(0).Rows(i).Item("EndEditDate").ToString()
+                End If
+                If String.IsNullOrEmpty(ds.Tables(0).Rows(i).Item("EndTargetDate").ToString()) = False Then
+                    strarr(4) = ds.Tables(0).Rows(i).Item("EndTargetDate").ToShortDateString()
+                Else
+                    strarr(4) = ds.Tables(0).Rows(i).Item("EndTargetDate").ToString()
+                End If
+                strarr(5) = ds.Tables(0).Rows(i).Item("EmploGID").ToString()
+                strarr(6) = ds.Tables(0).Rows(i).Item("ArName").ToString()
+                strarr(7) = ds.Tables(0).Rows(i).Item("PayrollCostCenterID").ToString()
+                strarr(8) = ds.Tables(0).Rows(i).Item("PayrollCostCenterName").ToString()
+                strarr(9) = ds.Tables(0).Rows(i).Item("FinalEndNet").ToString()
+
+                strarr(10) = ds.Tables(0).Rows(i).Item("FinalEndMemo").ToString()
 
 
-            Dim lvitem = New ListViewItem(strarr)
-            ListView1.Items.Add(lvitem)
-            ListView1.EndUpdate()
-            coo.Text = i + 1
-        Next
-        Conn.Close()
+                Dim lvitem = New ListViewItem(strarr)
+                ListView1.Items.Add(lvitem)
+                ListView1.EndUpdate()
+                coo.Text = i + 1
+            Next
+        Finally
+            Conn.Close()
+        End Try
     End Sub
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         ' The selected keys are cleared so that edit or delete cannot act on a row from the
@@ -374,6 +381,8 @@ Public Class AllEndFinal
                     Button9.PerformClick()
 
 
+                Else
+                    Conn.Close()
                 End If
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
@@ -386,7 +395,7 @@ Public Class AllEndFinal
         End If
     End Sub
     ''' <summary>
-    ''' This removes the detail rows for the EndID in S_EndID. Any failure is swallowed.
+    ''' This removes the detail rows for the EndID in S_EndID. Any failure shows a message and closes the connection.
     ''' </summary>
     Public Sub dell_desc()
         Try
@@ -403,7 +412,8 @@ Public Class AllEndFinal
             d = cmd2.ExecuteNonQuery
             Conn.Close()
         Catch ex As Exception
-
+            msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+            Conn.Close()
             Exit Sub
         End Try
     End Sub
