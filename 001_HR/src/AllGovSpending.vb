@@ -27,99 +27,106 @@ Public Class AllGovSpending
         Me.ListView1.Items.Clear()
         Dim DT3 As String
         ' CDate parses the masked text in the current culture and the result is re-sent as
-        ' MM/dd/yyyy. An empty or partly filled mask throws here, before the connection is opened.
+        ' MM/dd/yyyy. An empty or partly filled mask stops the search here, before the connection is opened.
+        If Not IsDate(DateFrom.Text) Or Not IsDate(DateTo.Text) Then
+            msgbox_f0("يرجى إدخال التاريخ بشكل صحيح ")
+            Exit Sub
+        End If
         DT3 = Format(CDate(DateFrom.Text), "MM/dd/yyyy")
         Dim DT4 As String
         DT4 = Format(CDate(DateTo.Text), "MM/dd/yyyy")
         Conn.Open()
+        Try
 
-        Dim WhereClause As String = String.Empty
-        WhereClause = "SELECT EmploGovSpendingMain.*, EmploGrovSpendingSub.* FROM EmploGovSpendingMain "
-        WhereClause &= " INNER Join EmploGrovSpendingSub ON EmploGovSpendingMain.GovSpendingID = EmploGrovSpendingSub.GovSpendingIDMain "
-        WhereClause &= " WHERE GovSpendingDate >=@DT3 and  GovSpendingDate <=@DT4"
-        ' An empty employee number becomes LIKE '%%', which matches every non-null EmploGID. A
-        ' filled one must match exactly, so a partial number finds nothing. Rows whose EmploGID is
-        ' NULL are dropped either way.
-        If String.IsNullOrEmpty(S_GID.Text) Then
-            WhereClause &= " and EmploGID like '%' + @EmploGID + '%'"
-        Else
-            WhereClause &= " and EmploGID =@EmploGID"
-        End If
-
-        ' The name is always a substring match. An empty box matches every row with a non-null
-        ' ArName.
-        WhereClause &= " and ArName like '%' + @ArName + '%'"
-        ' GovName follows the same rule: an empty combo matches every non-null value, and a chosen
-        ' body must match exactly.
-        If String.IsNullOrEmpty(S_PropGovName.Text) Then
-            WhereClause &= " and GovName like '%' + @GovName + '%'"
-        Else
-            WhereClause &= " and GovName =@GovName"
-        End If
-
-        ' S_CostCenterID is read-only, so it is set only by the picker and cleared only by
-        ' Button11. Empty means any non-null cost center.
-        If String.IsNullOrEmpty(S_CostCenterID.Text) Then
-            WhereClause &= " and CostCenterID like '%' + @CostCenterID + '%'"
-        Else
-            WhereClause &= " and CostCenterID =@CostCenterID"
-        End If
-
-        ' The sort direction is carried by atoz.ImageIndex: 2 sorts newest first and 1 oldest
-        ' first. Any other index adds no ORDER BY, so the row order is whatever the server
-        ' returns.
-        If atoz.ImageIndex = 2 Then
-            WhereClause &= "  ORDER BY GovSpendingDate DESC "
-        ElseIf atoz.ImageIndex = 1 Then
-            WhereClause &= "  ORDER BY GovSpendingDate  "
-
-        End If
-
-        cmd = New SqlCommand(WhereClause, Conn)
-        cmd.Parameters.AddWithValue("@DT3", DT3)
-        cmd.Parameters.AddWithValue("@DT4", DT4)
-        cmd.Parameters.AddWithValue("@EmploGID", S_GID.Text)
-        cmd.Parameters.AddWithValue("@ArName", S_ArName.Text)
-        cmd.Parameters.AddWithValue("@GovName", S_PropGovName.Text)
-        cmd.Parameters.AddWithValue("@CostCenterID", S_CostCenterID.Text)
-        da = New SqlDataAdapter(cmd)
-        ' The DataSet is reused across searches. Clearing it first keeps earlier results from
-        ' piling up under Table1.
-        ds.Clear()
-        da.Fill(ds, "Table1")
-
-        Dim i As Integer = 0
-        ' Table1 is the only table in ds, so Tables(0) is the one just filled.
-        For i = 0 To ds.Tables(0).Rows.Count - 1
-
-            Dim s(13) As String
-            ' The order of s must follow the column order set in the designer. Item 0 (oto_sub)
-            ' sits in the zero-width oto column and item 1 is the main id. The selection handler
-            ' and delete read them by these positions.
-            s(0) = ds.Tables(0).Rows(i).Item("oto_sub").ToString
-            s(1) = ds.Tables(0).Rows(i).Item("GovSpendingIDMain").ToString
-            ' A NULL date gives an empty cell. Otherwise the short date is built in the current
-            ' culture.
-            If Not String.IsNullOrEmpty(ds.Tables(0).Rows(i).Item("GovSpendingDate").ToString) Then
-                s(2) = ds.Tables(0).Rows(i).Item("GovSpendingDate").ToShortDateString
+            Dim WhereClause As String = String.Empty
+            WhereClause = "SELECT EmploGovSpendingMain.*, EmploGrovSpendingSub.* FROM EmploGovSpendingMain "
+            WhereClause &= " INNER Join EmploGrovSpendingSub ON EmploGovSpendingMain.GovSpendingID = EmploGrovSpendingSub.GovSpendingIDMain "
+            WhereClause &= " WHERE GovSpendingDate >=@DT3 and  GovSpendingDate <=@DT4"
+            ' An empty employee number becomes LIKE '%%', which matches every non-null EmploGID. A
+            ' filled one must match exactly, so a partial number finds nothing. Rows whose EmploGID is
+            ' NULL are dropped either way.
+            If String.IsNullOrEmpty(S_GID.Text) Then
+                WhereClause &= " and EmploGID like '%' + @EmploGID + '%'"
             Else
-                s(2) = ds.Tables(0).Rows(i).Item("GovSpendingDate").ToString
+                WhereClause &= " and EmploGID =@EmploGID"
             End If
-            s(3) = ds.Tables(0).Rows(i).Item("EmploGID").ToString
-            s(4) = ds.Tables(0).Rows(i).Item("ArName").ToString
-            s(5) = ds.Tables(0).Rows(i).Item("GovName").ToString
-            s(6) = ds.Tables(0).Rows(i).Item("GovSpendingAmount").ToString
-            s(7) = ds.Tables(0).Rows(i).Item("GovSpendingCut").ToString
-            s(8) = ds.Tables(0).Rows(i).Item("GovSpendingMemoSub").ToString
+
+            ' The name is always a substring match. An empty box matches every row with a non-null
+            ' ArName.
+            WhereClause &= " and ArName like '%' + @ArName + '%'"
+            ' GovName follows the same rule: an empty combo matches every non-null value, and a chosen
+            ' body must match exactly.
+            If String.IsNullOrEmpty(S_PropGovName.Text) Then
+                WhereClause &= " and GovName like '%' + @GovName + '%'"
+            Else
+                WhereClause &= " and GovName =@GovName"
+            End If
+
+            ' S_CostCenterID is read-only, so it is set only by the picker and cleared only by
+            ' Button11. Empty means any non-null cost center.
+            If String.IsNullOrEmpty(S_CostCenterID.Text) Then
+                WhereClause &= " and CostCenterID like '%' + @CostCenterID + '%'"
+            Else
+                WhereClause &= " and CostCenterID =@CostCenterID"
+            End If
+
+            ' The sort direction is carried by atoz.ImageIndex: 2 sorts newest first and 1 oldest
+            ' first. Any other index adds no ORDER BY, so the row order is whatever the server
+            ' returns.
+            If atoz.ImageIndex = 2 Then
+                WhereClause &= "  ORDER BY GovSpendingDate DESC "
+            ElseIf atoz.ImageIndex = 1 Then
+                WhereClause &= "  ORDER BY GovSpendingDate  "
+
+            End If
+
+            cmd = New SqlCommand(WhereClause, Conn)
+            cmd.Parameters.AddWithValue("@DT3", DT3)
+            cmd.Parameters.AddWithValue("@DT4", DT4)
+            cmd.Parameters.AddWithValue("@EmploGID", S_GID.Text)
+            cmd.Parameters.AddWithValue("@ArName", S_ArName.Text)
+            cmd.Parameters.AddWithValue("@GovName", S_PropGovName.Text)
+            cmd.Parameters.AddWithValue("@CostCenterID", S_CostCenterID.Text)
+            da = New SqlDataAdapter(cmd)
+            ' The DataSet is reused across searches. Clearing it first keeps earlier results from
+            ' piling up under Table1.
+            ds.Clear()
+            da.Fill(ds, "Table1")
+
+            Dim i As Integer = 0
+            ' Table1 is the only table in ds, so Tables(0) is the one just filled.
+            For i = 0 To ds.Tables(0).Rows.Count - 1
+
+                Dim s(13) As String
+                ' The order of s must follow the column order set in the designer. Item 0 (oto_sub)
+                ' sits in the zero-width oto column and item 1 is the main id. The selection handler
+                ' and delete read them by these positions.
+                s(0) = ds.Tables(0).Rows(i).Item("oto_sub").ToString
+                s(1) = ds.Tables(0).Rows(i).Item("GovSpendingIDMain").ToString
+                ' A NULL date gives an empty cell. Otherwise the short date is built in the current
+                ' culture.
+                If Not String.IsNullOrEmpty(ds.Tables(0).Rows(i).Item("GovSpendingDate").ToString) Then
+                    s(2) = ds.Tables(0).Rows(i).Item("GovSpendingDate").ToShortDateString
+                Else
+                    s(2) = ds.Tables(0).Rows(i).Item("GovSpendingDate").ToString
+                End If
+                s(3) = ds.Tables(0).Rows(i).Item("EmploGID").ToString
+                s(4) = ds.Tables(0).Rows(i).Item("ArName").ToString
+                s(5) = ds.Tables(0).Rows(i).Item("GovName").ToString
+                s(6) = ds.Tables(0).Rows(i).Item("GovSpendingAmount").ToString
+                s(7) = ds.Tables(0).Rows(i).Item("GovSpendingCut").ToString
+                s(8) = ds.Tables(0).Rows(i).Item("GovSpendingMemoSub").ToString
 
 
-            Dim lvi As New ListViewItem(s)
-            Me.ListView1.Items.Add(lvi)
-            Me.ListView1.EndUpdate()
-            coo.Text = i + 1
+                Dim lvi As New ListViewItem(s)
+                Me.ListView1.Items.Add(lvi)
+                Me.ListView1.EndUpdate()
+                coo.Text = i + 1
 
-        Next
-        Conn.Close()
+            Next
+        Finally
+            Conn.Close()
+        End Try
     End Sub
 
 
@@ -376,8 +383,8 @@ Public Class AllGovSpending
                     Dim myResult2 As Integer = cmds2.ExecuteNonQuery()
                     ' A non-zero row count triggers the refresh through Button9, which clears the
                     ' stored keys and reloads the list with the current filters.
+                    Conn.Close()
                     If myResult2 Then
-                        Conn.Close()
                         msgbox_save2n("تم حذف البيان الذي اخترته ")
                         Button9.PerformClick()
 
