@@ -83,12 +83,12 @@ Public Class All_Attention
             ListView1.Items.Clear()
             Dim DateFrom1 As String
             DateFrom1 = DateFrom.Text
-            Dim Fromday As DateTime = CDate(DateFrom1)
+            Dim Fromday As DateTime = If(IsDate(DateFrom1), CDate(DateFrom1), Date.MinValue)
             Dim FROMday1 As String = Format(Fromday, "MM/dd/yyyy")
 
             Dim DateTo2 As String
             DateTo2 = DateTo.Text
-            Dim To2day As DateTime = CDate(DateTo2)
+            Dim To2day As DateTime = If(IsDate(DateTo2), CDate(DateTo2), Date.MinValue)
             Dim To2day1 As String = Format(To2day, "MM/dd/yyyy")
 
             Conn.Open()
@@ -108,7 +108,7 @@ Public Class All_Attention
             ' Ordinary users only see alerts whose GropID is in their security groups. GroupsText
             ' holds that list, filled by get_User_groups at load.
             If U_ULevel = "مستخدم" Then
-                MySql = MySql & " and GropID in (" & GroupsText.Text & ") "
+                MySql = MySql & " and GropID in (" & If(String.IsNullOrEmpty(GroupsText.Text), "NULL", GroupsText.Text) & ") "
             End If
 
             If String.IsNullOrEmpty(S_SpecialID.Text) Then
@@ -290,7 +290,7 @@ Public Class All_Attention
 
         fmed3dils.Stu.Text = ListView1.SelectedItems(0).SubItems(9).Text
         fmed3dils.Dayes.Text = ListView1.SelectedItems(0).SubItems(10).Text
-        fmed3dils.KindNumber.Text = ListView1.SelectedItems(0).SubItems(11).Text
+        fmed3dils.KindNumber.Text = ListView1.SelectedItems(0).SubItems(12).Text
         fmed3dils.TblName.Text = ListView1.SelectedItems(0).SubItems(13).Text
         fmed3dils.Show()
 
