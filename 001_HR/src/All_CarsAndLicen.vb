@@ -168,13 +168,13 @@ Public Class All_CarsAndLicen
                 ListView1.Items(i).UseItemStyleForSubItems = False
 
                 If ListView1.Items(i).SubItems.Count > 1 Then
-                    If ListView1.Items(i).SubItems.Item(10).Text = 0 Then
+                    If Val(ListView1.Items(i).SubItems.Item(10).Text) = 0 Then
                         ListView1.Items(i).SubItems.Item(10).BackColor = Color.RoyalBlue
                         ListView1.Items(i).SubItems.Item(10).ForeColor = Color.White
-                    ElseIf ListView1.Items(i).SubItems.Item(10).Text > 0 Then
+                    ElseIf Val(ListView1.Items(i).SubItems.Item(10).Text) > 0 Then
                         ListView1.Items(i).SubItems.Item(10).BackColor = Color.SeaGreen
                         ListView1.Items(i).SubItems.Item(10).ForeColor = Color.White
-                    ElseIf ListView1.Items(i).SubItems.Item(10).Text < 0 Then
+                    ElseIf Val(ListView1.Items(i).SubItems.Item(10).Text) < 0 Then
                         ListView1.Items(i).SubItems.Item(10).BackColor = Color.IndianRed
                         ListView1.Items(i).SubItems.Item(10).ForeColor = Color.White
                     End If
@@ -236,7 +236,8 @@ Public Class All_CarsAndLicen
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim dt As New DataTable
         FromListView(dt, ListView1)
-        ' Each click adds a new unnamed table to dsa, while the report binds by the name table1.
+        ' Each click adds a new unnamed table to a fresh dsa, so it is named Table1 and the report binds to it.
+        dsa = New DataSet
         dsa.Tables.Add(dt)
         print_report()
 
@@ -416,6 +417,7 @@ Public Class All_CarsAndLicen
 
 
                 Dim record As Integer = dc.ExecuteNonQuery
+                Conn.Close()
 
 
                 ' Attachments are removed and the list is refreshed only when the main row was
@@ -423,7 +425,6 @@ Public Class All_CarsAndLicen
                 If record <> 0 Then
 
 
-                    Conn.Close()
                     ' Conn is closed first because dell_sub_docs opens the same shared connection
                     ' itself, and SqlConnection.Open throws on a connection that is already open.
                     dell_sub_docs()
