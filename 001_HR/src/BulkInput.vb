@@ -78,11 +78,12 @@ Public Class BulkInput
         Next
     End Function
     Sub leave_code()
-        ' Matches any employee whose ArName contains the typed text. Quotes are doubled so the
-        ' text stays inside the SQL literal. When the lookup gives 0, EmploGIDS keeps its current
-        ' value.
-        If NZ(DLookup("GID", "EmploMain", "ArName like '%" & Replace(ArNameS.Text, "'", "''") & "%'")) <> 0 Then
-            EmploGIDS.Text = DLookup("GID", "EmploMain", "ArName like '%" & Replace(ArNameS.Text, "'", "''") & "%'")
+        ' Matches the employee whose ArName equals the typed text. Quotes are doubled so the
+        ' text stays inside the SQL literal. When the lookup gives 0, EmploGIDS is cleared.
+        If NZ(DLookup("GID", "EmploMain", "ArName = '" & Replace(ArNameS.Text, "'", "''") & "'")) <> 0 Then
+            EmploGIDS.Text = DLookup("GID", "EmploMain", "ArName = '" & Replace(ArNameS.Text, "'", "''") & "'")
+        Else
+            EmploGIDS.Text = ""
         End If
 
     End Sub
@@ -174,8 +175,8 @@ Public Class BulkInput
             in_EmploPunishments()
 
 
-            ' The form closes after the four passes. Errors inside them are caught and dropped, so
-            ' closing does not mean every record was written.
+            ' The form closes after the four passes. Errors inside them are caught and shown in a
+            ' message, so closing does not mean every record was written.
             Me.Close()
         Else
             msgbox_f0("لا يمكن الحفظ بدون تسجيل عمليات   It is not possible to save an invoice that does not contain items")
@@ -385,9 +386,9 @@ Public Class BulkInput
 
 
             For i = 0 To dg.RowCount - 1
-                ' The cell holds the text typed at entry, and it is compared to 0 through late
-                ' binding.
-                If dg("AbsenceDay", i).Value > 0 Then
+                ' The cell holds the text typed at entry, and Val reads it as a number, so empty
+                ' text counts as 0.
+                If Val(dg("AbsenceDay", i).Value) > 0 Then
                     EmploGIDS_S.Text = "0"
                     ' Must be set before the two max queries, because the sequence query reads the
                     ' GID from EmploGIDS_S.
@@ -466,8 +467,9 @@ Public Class BulkInput
                 End If
             Next
 
-        Catch
+        Catch ex As Exception
             Conn.Close()
+            msgbox_f0(ex.Message)
         End Try
 
     End Sub
@@ -478,7 +480,7 @@ Public Class BulkInput
         Try
 
             For i = 0 To dg.RowCount - 1
-                If dg("OvertimeHours", i).Value > 0 Then
+                If Val(dg("OvertimeHours", i).Value) > 0 Then
 
                     EmploGIDS_S.Text = "0"
                     EmploGIDS_S.Text = dg("EmploGID", i).Value
@@ -535,6 +537,7 @@ Public Class BulkInput
             Next
         Catch ex As Exception
             Conn.Close()
+            msgbox_f0(ex.Message)
         End Try
 
     End Sub
@@ -546,7 +549,7 @@ Public Class BulkInput
         Try
 
             For i = 0 To dg.RowCount - 1
-                If dg("RewardAmount", i).Value > 0 Then
+                If Val(dg("RewardAmount", i).Value) > 0 Then
                     EmploGIDS_S.Text = "0"
                     EmploGIDS_S.Text = dg("EmploGID", i).Value
 
@@ -607,8 +610,9 @@ Public Class BulkInput
                 End If
 
             Next
-        Catch
+        Catch ex As Exception
             Conn.Close()
+            msgbox_f0(ex.Message)
         End Try
 
 
@@ -621,7 +625,7 @@ Public Class BulkInput
         Try
 
             For i = 0 To dg.RowCount - 1
-                If dg("PunishmentAmount", i).Value > 0 Then
+                If Val(dg("PunishmentAmount", i).Value) > 0 Then
                     EmploGIDS_S.Text = "0"
                     EmploGIDS_S.Text = dg("EmploGID", i).Value
                     maxid_PunishmentID()
@@ -683,6 +687,7 @@ Public Class BulkInput
             Next
         Catch ex As Exception
             Conn.Close()
+            msgbox_f0(ex.Message)
         End Try
 
 
@@ -824,11 +829,10 @@ Public Class BulkInput
 
                 Dim icon_bitmap As Bitmap
                 icon_bitmap = My.Resources.delete
-                Dim iconHandle As IntPtr = icon_bitmap.GetHicon()
-                Dim newIcon As Icon = Icon.FromHandle(iconHandle)
 
 
-                e.Graphics.DrawIcon(newIcon, e.CellBounds.Left + 9, e.CellBounds.Top + 3)
+                e.Graphics.DrawImage(icon_bitmap, e.CellBounds.Left + 9, e.CellBounds.Top + 3, icon_bitmap.Width, icon_bitmap.Height)
+                icon_bitmap.Dispose()
                 e.Handled = True
 
             End If
@@ -852,8 +856,9 @@ Public Class BulkInput
 
     Private Sub S_MonthName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles S_MonthName.SelectedIndexChanged
 
+        S_MonthID.Text = ""
         On Error Resume Next
-        ' If the lookup fails, On Error Resume Next leaves S_MonthID at its previous value.
+        ' If the lookup fails, S_MonthID stays empty, so adding a row is refused.
         S_MonthID.Text = DLookup("PropMonthID", "propMonthes", "PropMonthName='" & Replace(S_MonthName.Text, "'", "''") & "'")
     End Sub
 
@@ -875,8 +880,8 @@ Public Class BulkInput
             Exit Sub
         End If
 
-        ' A day of 0 or above 30 becomes 1, so day 31 is also replaced by 1.
-        If CInt(S_Day.Text) = 0 Or CInt(S_Day.Text) > 30 Then
+        ' A day of 0, above 30 or past the month's end becomes 1, so day 31 is also replaced by 1.
+        If CInt(S_Day.Text) = 0 Or CInt(S_Day.Text) > 30 Or CInt(S_Day.Text) > Date.DaysInMonth(CInt(S_Year.Text), CInt(S_MonthID.Text)) Then
 
             S_Day.Text = 1
 
@@ -890,9 +895,9 @@ Public Class BulkInput
             .Rows(.Rows.Count - 1).Cells("PayrollYear").Value = S_Year.Text
             .Rows(.Rows.Count - 1).Cells("PayrollMonthNum").Value = S_MonthID.Text
             .Rows(.Rows.Count - 1).Cells("PayrollMonthName").Value = S_MonthName.Text
-            ' The date string is built as day/month/year and parsed by CDate, then stored as
+            ' The date is built from year, month and day, then stored as
             ' dd/MM/yyyy text. For example, day 5 and month 3 give 05/03 followed by the year.
-            .Rows(.Rows.Count - 1).Cells("GDate").Value = Format(CDate(S_Day.Text & "/" & S_MonthID.Text & "/" & S_Year.Text), "dd/MM/yyyy")
+            .Rows(.Rows.Count - 1).Cells("GDate").Value = Format(New Date(CInt(S_Year.Text), CInt(S_MonthID.Text), CInt(S_Day.Text)), "dd/MM/yyyy")
 
             .Rows(.Rows.Count - 1).Cells("AbsenceDay").Value = AbsenceDaysS.Text
             .Rows(.Rows.Count - 1).Cells("OvertimeHours").Value = OvertimeHoursS.Text
