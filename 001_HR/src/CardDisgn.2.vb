@@ -202,5 +202,6 @@ Partial Public Class CardDisgn
             IDFont.Items.Add(fam.Name)
             GIDFont.Items.Add(fam.Name)
         Next
+        fonts.Dispose()
     End Sub
 End Class
