@@ -15,7 +15,7 @@ Partial Public Class CardDisgn
         End Try
         ' This line sits outside the Try, so it runs whether or not listing the printers
         ' succeeded.
-        CardPrinter.SelectedIndex = 0
+        If CardPrinter.Items.Count > 0 Then CardPrinter.SelectedIndex = 0
     End Sub
 
     Sub save_par()
@@ -201,15 +201,21 @@ Partial Public Class CardDisgn
         LogoText.Text = ofd.FileName
         ' Each call loads its own Image from the file, so the thumbnail and the preview do not
         ' share one object. Each Image keeps the file open until it is disposed.
+        Dim oldLogo As Image = LogoPic.Image
+        Dim oldLogoV As Image = LogoPicV.Image
         LogoPic.Image = Image.FromFile(LogoText.Text)
         LogoPicV.Image = Image.FromFile(LogoText.Text)
+        If oldLogo IsNot Nothing AndAlso oldLogo IsNot LogoPic.Image Then oldLogo.Dispose()
+        If oldLogoV IsNot Nothing AndAlso oldLogoV IsNot LogoPicV.Image Then oldLogoV.Dispose()
         LogoPic.DataBindings("Image").WriteValue()
         If vi.Checked = True Then Call viw()
     End Sub
 
     Private Sub Button25_Click(sender As System.Object, e As System.EventArgs) Handles Button25.Click
         LogoText.Text = ""
+        If LogoPic.Image IsNot Nothing Then LogoPic.Image.Dispose()
         LogoPic.Image = Nothing
+        If LogoPicV.Image IsNot Nothing Then LogoPicV.Image.Dispose()
         LogoPicV.Image = Nothing
         LogoPic.DataBindings("Image").WriteValue()
         If vi.Checked = True Then Call viw()
@@ -362,15 +368,21 @@ Partial Public Class CardDisgn
         ofd.RestoreDirectory = True
         ofd.ShowDialog()
         SignText.Text = ofd.FileName
+        Dim oldSign As Image = SignPic.Image
+        Dim oldSignV As Image = SignPicV.Image
         SignPic.Image = Image.FromFile(SignText.Text)
         SignPicV.Image = Image.FromFile(SignText.Text)
+        If oldSign IsNot Nothing AndAlso oldSign IsNot SignPic.Image Then oldSign.Dispose()
+        If oldSignV IsNot Nothing AndAlso oldSignV IsNot SignPicV.Image Then oldSignV.Dispose()
         SignPic.DataBindings("Image").WriteValue()
         If vi.Checked = True Then Call viw()
     End Sub
 
     Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         SignText.Text = ""
+        If SignPic.Image IsNot Nothing Then SignPic.Image.Dispose()
         SignPic.Image = Nothing
+        If SignPicV.Image IsNot Nothing Then SignPicV.Image.Dispose()
         SignPicV.Image = Nothing
         SignPic.DataBindings("Image").WriteValue()
         If vi.Checked = True Then Call viw()
