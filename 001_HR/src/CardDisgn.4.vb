@@ -189,6 +189,8 @@ Partial Public Class CardDisgn
             ' wrapped onto the next item.
             e.Graphics.DrawString(font_name, new_font,
                 local_brush, e.Bounds)
+            new_font.Dispose()
+            font_family.Dispose()
 
         Finally
             ' Dispose of the local brush.
@@ -302,6 +304,8 @@ Partial Public Class CardDisgn
 
             e.Graphics.DrawString(font_name, new_font,
                 local_brush, e.Bounds)
+            new_font.Dispose()
+            font_family.Dispose()
 
         Finally
             ' Dispose of the local brush.
@@ -342,6 +346,8 @@ Partial Public Class CardDisgn
 
             e.Graphics.DrawString(font_name, new_font,
                 local_brush, e.Bounds)
+            new_font.Dispose()
+            font_family.Dispose()
 
         Finally
             ' Dispose of the local brush.
@@ -382,6 +388,8 @@ Partial Public Class CardDisgn
 
             e.Graphics.DrawString(font_name, new_font,
                 local_brush, e.Bounds)
+            new_font.Dispose()
+            font_family.Dispose()
 
         Finally
             ' Dispose of the local brush.
@@ -422,6 +430,8 @@ Partial Public Class CardDisgn
 
             e.Graphics.DrawString(font_name, new_font,
                 local_brush, e.Bounds)
+            new_font.Dispose()
+            font_family.Dispose()
 
         Finally
             ' Dispose of the local brush.
@@ -462,6 +472,8 @@ Partial Public Class CardDisgn
 
             e.Graphics.DrawString(font_name, new_font,
                 local_brush, e.Bounds)
+            new_font.Dispose()
+            font_family.Dispose()
 
         Finally
             ' Dispose of the local brush.
