@@ -11,44 +11,47 @@ Public Class Defults_in
         ListView1.Items.Clear()
 
         Conn.Open()
+        Try
 
-        Dim commandstr As String = String.Empty
-        Dim ds As SqlDataAdapter
-        Dim da As DataSet
-        Dim cs As SqlCommand
+            Dim commandstr As String = String.Empty
+            Dim ds As SqlDataAdapter
+            Dim da As DataSet
+            Dim cs As SqlCommand
 
-        Dim i As Integer = 0
-        Dim k As Integer = 0
+            Dim i As Integer = 0
+            Dim k As Integer = 0
 
-        ' Tkind.Text must be set to "UsreGroups" before the form loads. The designer default "0"
-        ' matches no case, so no query text is set.
-        Select Case Tkind.Text
-            Case "UsreGroups"
-                ' The ID and Name aliases are the column names read when filling the list, so
-                ' renaming them here requires changing those reads too.
-                commandstr = "SELECT SecurityGroupsID as ID , SecurityGroupsName  as Name from EmploSecurityGroups "
-            Case "empoappliction"
+            ' Tkind.Text must be set to "UsreGroups" before the form loads. The designer default "0"
+            ' matches no case, so no query text is set.
+            Select Case Tkind.Text
+                Case "UsreGroups"
+                    ' The ID and Name aliases are the column names read when filling the list, so
+                    ' renaming them here requires changing those reads too.
+                    commandstr = "SELECT SecurityGroupsID as ID , SecurityGroupsName  as Name from EmploSecurityGroups "
+                Case "empoappliction"
 
-        End Select
+            End Select
 
 
-        cs = New SqlClient.SqlCommand(commandstr, Conn)
-        ds = New SqlDataAdapter(cs)
-        da = New DataSet
-        ds.Fill(da, "Table")
+            cs = New SqlClient.SqlCommand(commandstr, Conn)
+            ds = New SqlDataAdapter(cs)
+            da = New DataSet
+            ds.Fill(da, "Table")
 
-        For i = 0 To da.Tables(0).Rows.Count - 1
+            For i = 0 To da.Tables(0).Rows.Count - 1
 
-            Dim subitm(4) As String
+                Dim subitm(4) As String
 
-            subitm(0) = da.Tables(0).Rows(i)("ID").ToString
-            subitm(1) = da.Tables(0).Rows(i)("Name").ToString
-            Dim itm As New ListViewItem(subitm)
-            ListView1.Items.Add(itm)
+                subitm(0) = da.Tables(0).Rows(i)("ID").ToString
+                subitm(1) = da.Tables(0).Rows(i)("Name").ToString
+                Dim itm As New ListViewItem(subitm)
+                ListView1.Items.Add(itm)
 
-        Next
+            Next
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.Close()
