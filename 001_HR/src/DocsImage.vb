@@ -71,16 +71,16 @@ Public Class DocsImage
             If e.RowIndex < 0 Then Exit Sub
             e.Paint(e.CellBounds, DataGridViewPaintParts.All)
             Dim image As Bitmap = My.Resources.delete
-            Dim ic As Icon = Icon.FromHandle(image.GetHicon)
-            e.Graphics.DrawIcon(ic, e.CellBounds.Left + 9, e.CellBounds.Top + 3)
+            e.Graphics.DrawImage(image, e.CellBounds.Left + 9, e.CellBounds.Top + 3, image.Width, image.Height)
+            image.Dispose()
             e.Handled = True
         End If
         If e.ColumnIndex = 4 Then
             If e.RowIndex < 0 Then Exit Sub
             e.Paint(e.CellBounds, DataGridViewPaintParts.All)
             Dim image As Bitmap = My.Resources.view
-            Dim ic As Icon = Icon.FromHandle(image.GetHicon)
-            e.Graphics.DrawIcon(ic, e.CellBounds.Left + 22, e.CellBounds.Top + 3)
+            e.Graphics.DrawImage(image, e.CellBounds.Left + 22, e.CellBounds.Top + 3, image.Width, image.Height)
+            image.Dispose()
             e.Handled = True
         End If
     End Sub
@@ -95,6 +95,7 @@ Public Class DocsImage
         Dim a_2 As Boolean
 
 
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         If DataGridView1.Columns(e.ColumnIndex).Name = "col4" Then
             If DataGridView1.Rows.Count > 0 Then
 
@@ -168,7 +169,14 @@ Public Class DocsImage
         Conn.Open()
         Dim red = comman.ExecuteReader
 
-        red.Read()
+        Dim found As Boolean
+        found = red.Read()
+        If Not found Then
+            txt_FileNameUniques.Text = ""
+            OldFileName.Text = ""
+            Conn.Close()
+            Exit Sub
+        End If
 
         txt_autoId.Text = red("autoId").ToString
         txt_FileName.Text = red("FileName").ToString
@@ -286,7 +294,7 @@ Public Class DocsImage
         ' The save dialog proposes the original file name, not the temp GUID name.
         SaveFileDialog1.FileName = IO.Path.GetFileName(OldFileName.Text)
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            System.IO.File.Copy(txt_FileNameUniques.Text, SaveFileDialog1.FileName)
+            System.IO.File.Copy(txt_FileNameUniques.Text, SaveFileDialog1.FileName, True)
         End If
 
 
@@ -336,12 +344,12 @@ Public Class DocsImage
         If Trim(txt_FileNameUniques.Text) = "" Then
             Exit Sub
         End If
-        Dim binaryData As Byte() = System.IO.File.ReadAllBytes(fill_full_Path)
         Dim fileType As String = IO.Path.GetExtension(txt_FileNameUniques.Text)
         Dim fileName As String = Guid.NewGuid().ToString()
         fileName = IO.Path.GetFileNameWithoutExtension(txt_FileNameUniques.Text)
 
         Try
+            Dim binaryData As Byte() = System.IO.File.ReadAllBytes(fill_full_Path)
             Dim insrt As String = ""
             insrt += " "
             insrt += " INSERT INTO [Tb_Files]"
