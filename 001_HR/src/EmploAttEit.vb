@@ -42,10 +42,10 @@ Public Class EmploAttEit
             command.Parameters.Add("@" & Fldoto, SqlDbType.Int).Value = Valdoto
             Conn.Open()
             Dim ExcQuery As Integer = command.ExecuteNonQuery
+            Conn.Close()
 
             ' When no row matches, no message is shown and the form stays open.
             If ExcQuery <> 0 Then
-                Conn.Close()
                 msgbox_save2n("تم التحديث بنجاح")
                 Me.Close()
             End If
