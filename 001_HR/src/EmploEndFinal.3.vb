@@ -48,7 +48,9 @@ Partial Public Class EmploEndFinal
             If deleteCommand.ExecuteNonQuery Then
                 Conn.Close()
             End If
+            Conn.Close()
         Catch
+            Conn.Close()
         End Try
     End Sub
     ''' <summary>
@@ -84,7 +86,7 @@ Partial Public Class EmploEndFinal
                 ' did not run. Closing a connection that is already closed does nothing.
                 Conn.Close()
             Catch ex As Exception
-
+                Conn.Close()
             End Try
         End If
         ' The gratuity row and the advance-payment deduction row are both driven by EndCalc, so
@@ -108,7 +110,7 @@ Partial Public Class EmploEndFinal
 
                 Conn.Close()
             Catch ex As Exception
-
+                Conn.Close()
             End Try
         End If
         If EndCalc.Checked = True Then
@@ -132,7 +134,7 @@ Partial Public Class EmploEndFinal
 
                 Conn.Close()
             Catch ex As Exception
-
+                Conn.Close()
             End Try
         End If
         ' Final-month salary row, described by the day count in PayrollInDayes and valued at
@@ -156,7 +158,7 @@ Partial Public Class EmploEndFinal
 
                 Conn.Close()
             Catch ex As Exception
-
+                Conn.Close()
             End Try
         End If
         If TicketCalc.Checked = True Then
@@ -168,7 +170,7 @@ Partial Public Class EmploEndFinal
                 Dim insertCMD As New SqlCommand(sSQL, Conn)
                 insertCMD.Parameters.Add("@EndID", SqlDbType.Int).Value = EndID.Text
                 insertCMD.Parameters.Add("@Type", SqlDbType.NVarChar).Value = "تذاكر سفر"
-                insertCMD.Parameters.Add("@Description", SqlDbType.NVarChar).Value = "عن عدد تذاكر :" & TicketsFull.Text & TicketsHalf.Text
+                insertCMD.Parameters.Add("@Description", SqlDbType.NVarChar).Value = "عن عدد تذاكر :" & TicketsFull.Text & " / " & TicketsHalf.Text
                 insertCMD.Parameters.Add("@AmountM", SqlDbType.Decimal).Value = "0"
                 insertCMD.Parameters.Add("@AmountD", SqlDbType.Decimal).Value = TicketTotal.Text
                 Conn.Open()
@@ -178,7 +180,7 @@ Partial Public Class EmploEndFinal
 
                 Conn.Close()
             Catch ex As Exception
-
+                Conn.Close()
             End Try
         End If
         ' From here on no row has a check-box condition.
@@ -202,7 +204,7 @@ Partial Public Class EmploEndFinal
 
             Conn.Close()
         Catch ex As Exception
-
+            Conn.Close()
         End Try
         Try
             Dim sSQL As String = "INSERT INTO EmploEndFinalDessc (EndID,Type,Description,AmountM,AmountD
@@ -224,7 +226,7 @@ Partial Public Class EmploEndFinal
 
             Conn.Close()
         Catch ex As Exception
-
+            Conn.Close()
         End Try
         Try
             Dim sSQL As String = "INSERT INTO EmploEndFinalDessc (EndID,Type,Description,AmountM,AmountD
@@ -245,7 +247,7 @@ Partial Public Class EmploEndFinal
 
             Conn.Close()
         Catch ex As Exception
-
+            Conn.Close()
         End Try
         Try
             Dim sSQL As String = "INSERT INTO EmploEndFinalDessc (EndID,Type,Description,AmountM,AmountD
@@ -266,7 +268,7 @@ Partial Public Class EmploEndFinal
 
             Conn.Close()
         Catch ex As Exception
-
+            Conn.Close()
         End Try
         Try
             Dim sSQL As String = "INSERT INTO EmploEndFinalDessc (EndID,Type,Description,AmountM,AmountD
@@ -287,7 +289,7 @@ Partial Public Class EmploEndFinal
 
             Conn.Close()
         Catch ex As Exception
-
+            Conn.Close()
         End Try
     End Sub
 

@@ -353,12 +353,8 @@ Partial Public Class EmploEndFinal
         Next
     End Sub
 
-    ''' <summary>
-    ''' dell_desc leaves Conn open when there was no line to delete, so it is closed before add_desc.
-    ''' </summary>
     Sub save_desc()
         dell_desc()
-        Conn.Close()
         add_desc()
     End Sub
 
