@@ -18,13 +18,13 @@ Partial Public Class EmploEndFinal
         Dim CostCenterID As Integer
         Dim CostCenterName As String = ""
         Dim HiringDate As Date
-        Dim SalaryBasic As Integer
-        Dim SalaryInsurance As Integer
-        Dim SalaryHousing As Integer
-        Dim SalaryTransportation As Integer
-        Dim SalaryFood As Integer
-        Dim SalaryContact As Integer
-        Dim SalaryOther As Integer
+        Dim SalaryBasic As Decimal
+        Dim SalaryInsurance As Decimal
+        Dim SalaryHousing As Decimal
+        Dim SalaryTransportation As Decimal
+        Dim SalaryFood As Decimal
+        Dim SalaryContact As Decimal
+        Dim SalaryOther As Decimal
         Dim SalaryAll As Integer
 
         Dim WorkingHours As Decimal
@@ -90,20 +90,22 @@ Partial Public Class EmploEndFinal
         ' These strings are day/month/year, so they parse as intended only under a day-first
         ' culture.
         Dim startMonthDate As Date = CDate("01/" & MyMonth & "/" & MyYear)
-        Dim EndMonthDate As Date = CDate(MouthDays & "/" & Val(MyMonth) & "/" & MyYear)
+        Dim EndMonthDate As Date = CDate(Math.Min(MouthDays, Date.DaysInMonth(MyYear, MyMonth)) & "/" & Val(MyMonth) & "/" & MyYear)
         Dim DateDayes As Decimal = 0
         If HiringDate < startMonthDate Then
             DateDayes = MouthDays
         ElseIf HiringDate >= startMonthDate And HiringDate <= EndMonthDate Then
-            ' The hiring day itself is not counted, so hiring on the 10th of a 30-day month gives
-            ' 20 days.
-            DateDayes = DateDiff(DateInterval.Day, HiringDate, EndMonthDate)
+            ' The hiring day itself is counted, so hiring on the 10th of a 30-day month gives
+            ' 21 days.
+            DateDayes = DateDiff(DateInterval.Day, HiringDate, EndMonthDate) + 1
             PayrollMemo.Text = "تاريخ التعيين" & HiringDate
         ElseIf HiringDate > EndMonthDate Then
             DateDayes = 0
             PayrollMemo.Text = "تاريخ التعيين" & HiringDate
             ' This returns before vacations, overtime, absences and ClcSum run, so those fields
             ' keep their earlier values.
+            dr.Close()
+            Conn2.Close()
             Exit Sub
         End If
         PayrollInDayes.Text = DateDayes
@@ -112,86 +114,93 @@ Partial Public Class EmploEndFinal
         ListVac.Items.Clear()
 
         Conn.Open()
+        Try
 
-        Dim SqlCom As SqlCommand
-        Dim da As SqlDataAdapter
-        Dim ds As DataSet
+            Dim SqlCom As SqlCommand
+            Dim da As SqlDataAdapter
+            Dim ds As DataSet
 
-        Dim SqlText As String = String.Empty
+            Dim SqlText As String = String.Empty
 
-        ' SQL binds AND tighter than OR, so each half repeats the employee and calculation
-        ' filters. Only vacations that start or end in the month are returned.
-        SqlText = "SELECT  * FROM EmploVacations  where (VacationCalculationID = 1) AND (Year(VacationFromDate) ='" & MyYear & "') AND (MONTH(VacationFromDate) ='" & MyMonth & "') And (EmploGID = @EmploGID)  "
-        SqlText = SqlText & " Or (VacationCalculationID = 1) AND (Year(VacationToDate) ='" & MyYear & "') AND (MONTH(VacationToDate) ='" & MyMonth & "') And (EmploGID = @EmploGID)  "
+            ' SQL binds AND tighter than OR, so each part repeats the employee and calculation
+            ' filters. Only vacations that start or end in the month, or cover it whole, are returned.
+            SqlText = "SELECT  * FROM EmploVacations  where (VacationCalculationID = 1) AND (Year(VacationFromDate) ='" & MyYear & "') AND (MONTH(VacationFromDate) ='" & MyMonth & "') And (EmploGID = @EmploGID)  "
+            SqlText = SqlText & " Or (VacationCalculationID = 1) AND (Year(VacationToDate) ='" & MyYear & "') AND (MONTH(VacationToDate) ='" & MyMonth & "') And (EmploGID = @EmploGID)  "
+            SqlText = SqlText & " Or (VacationCalculationID = 1) AND (VacationFromDate < @MonthStart) AND (VacationToDate >= @NextMonthStart) And (EmploGID = @EmploGID)  "
 
-        SqlCom = New SqlCommand(SqlText, Conn)
-        SqlCom.Parameters.AddWithValue("@EmploGID", EmploGID.Text)
-        da = New SqlDataAdapter(SqlCom)
-        ds = New DataSet
+            SqlCom = New SqlCommand(SqlText, Conn)
+            SqlCom.Parameters.AddWithValue("@EmploGID", EmploGID.Text)
+            SqlCom.Parameters.AddWithValue("@MonthStart", startMonthDate)
+            SqlCom.Parameters.AddWithValue("@NextMonthStart", startMonthDate.AddMonths(1))
+            da = New SqlDataAdapter(SqlCom)
+            ds = New DataSet
 
-        ds.Clear()
-        da.Fill(ds, "Table1")
+            ds.Clear()
+            da.Fill(ds, "Table1")
 
-        Dim p As Integer = 0
+            Dim p As Integer = 0
 
-        VacDayesCout.Text = 0
+            VacDayesCout.Text = 0
 
-        ' Each vacation is expanded day by day, including both ends. Only days that fall in
-        ' MyMonth are counted and listed, so 28 Jan to 3 Feb counted for February gives 3 days.
-        For p = 0 To ds.Tables(0).Rows.Count - 1
-            Dim DiffDays As Long = DateDiff(DateInterval.Day, CDate(ds.Tables(0).Rows(p)("VacationFromDate").ToString), CDate(ds.Tables(0).Rows(p)("VacationToDate").ToString))
-            For t As Long = 0 To DiffDays
-                Dim itmx(2) As String
-                itmx(0) = ds.Tables(0).Rows(p)("EmploGID").ToString
-                itmx(1) = CDate(ds.Tables(0).Rows(p)("VacationFromDate").ToString).AddDays(t)
-                itmx(2) = "Noraml"
-                Dim Lvi = New ListViewItem(itmx)
-                If Month(CDate(ds.Tables(0).Rows(p)("VacationFromDate").ToString).AddDays(t)) = MyMonth Then
-                    VacDayesCout.Text = Val(VacDayesCout.Text) + 1
-                    ListVac.Items.Add(Lvi)
-                End If
+            ' Each vacation is expanded day by day, including both ends. Only days that fall in
+            ' MyMonth are listed, and only those up to the target date are counted, so 28 Jan to
+            ' 3 Feb counted for February gives 3 days.
+            For p = 0 To ds.Tables(0).Rows.Count - 1
+                Dim DiffDays As Long = DateDiff(DateInterval.Day, CDate(ds.Tables(0).Rows(p)("VacationFromDate").ToString), CDate(ds.Tables(0).Rows(p)("VacationToDate").ToString))
+                For t As Long = 0 To DiffDays
+                    Dim itmx(2) As String
+                    itmx(0) = ds.Tables(0).Rows(p)("EmploGID").ToString
+                    itmx(1) = CDate(ds.Tables(0).Rows(p)("VacationFromDate").ToString).AddDays(t)
+                    itmx(2) = "Noraml"
+                    Dim Lvi = New ListViewItem(itmx)
+                    If Month(CDate(ds.Tables(0).Rows(p)("VacationFromDate").ToString).AddDays(t)) = MyMonth Then
+                        If CDate(ds.Tables(0).Rows(p)("VacationFromDate").ToString).AddDays(t).Date <= CDate(EndTargetDate.Text).Date Then VacDayesCout.Text = Val(VacDayesCout.Text) + 1
+                        ListVac.Items.Add(Lvi)
+                    End If
 
+                Next
             Next
-        Next
-        Conn.Close()
+            Conn.Close()
 
-        '''''over
-        Conn.Open()
+            '''''over
+            Conn.Open()
 
-        SqlText = String.Empty
+            SqlText = String.Empty
 
-        ' This covers the days between the day after VacationToDate and the day before
-        ' VacationReturnDate. For example, ending on the 10th and returning on the 14th gives
-        ' DateFrom = 11th and DiffDays = 3 - 1 = 2, so the 11th, 12th and 13th are counted.
-        SqlText = "SELECT  EmploGID ,VacationReturnDate, DATEADD(day, 1, VacationToDate) as DateFrom  FROM EmploVacations  where (VacationOverCut = 1) AND (Year(DATEADD(day, 1, VacationToDate)) ='" & MyYear & "') AND (MONTH(DATEADD(day, 1, VacationToDate) ) ='" & MyMonth & "') And (EmploGID = @EmploGID)  "
-        SqlText = SqlText & " Or (VacationOverCut = 1) AND (Year(DATEADD(day, -1, VacationReturnDate)) ='" & MyYear & "') AND (MONTH(DATEADD(day, -1, VacationReturnDate)) ='" & MyMonth & "') And (EmploGID = @EmploGID)  "
+            ' This covers the days between the day after VacationToDate and the day before
+            ' VacationReturnDate. For example, ending on the 10th and returning on the 14th gives
+            ' DateFrom = 11th and DiffDays = 3 - 1 = 2, so the 11th, 12th and 13th are counted.
+            SqlText = "SELECT  EmploGID ,VacationReturnDate, DATEADD(day, 1, VacationToDate) as DateFrom  FROM EmploVacations  where (VacationOverCut = 1) AND (Year(DATEADD(day, 1, VacationToDate)) ='" & MyYear & "') AND (MONTH(DATEADD(day, 1, VacationToDate) ) ='" & MyMonth & "') And (EmploGID = @EmploGID)  "
+            SqlText = SqlText & " Or (VacationOverCut = 1) AND (Year(DATEADD(day, -1, VacationReturnDate)) ='" & MyYear & "') AND (MONTH(DATEADD(day, -1, VacationReturnDate)) ='" & MyMonth & "') And (EmploGID = @EmploGID)  "
 
-        SqlCom = New SqlCommand(SqlText, Conn)
-        SqlCom.Parameters.AddWithValue("@EmploGID", EmploGID.Text)
-        da = New SqlDataAdapter(SqlCom)
-        ds = New DataSet
+            SqlCom = New SqlCommand(SqlText, Conn)
+            SqlCom.Parameters.AddWithValue("@EmploGID", EmploGID.Text)
+            da = New SqlDataAdapter(SqlCom)
+            ds = New DataSet
 
-        ds.Clear()
-        da.Fill(ds, "Table1")
+            ds.Clear()
+            da.Fill(ds, "Table1")
 
-        p = 0
-        For p = 0 To ds.Tables(0).Rows.Count - 1
-            Dim DiffDays As Long = DateDiff(DateInterval.Day, CDate(ds.Tables(0).Rows(p)("DateFrom").ToString), CDate(ds.Tables(0).Rows(p)("VacationReturnDate").ToString)) - 1
-            For k As Long = 0 To DiffDays
-                Dim itmx(2) As String
-                itmx(0) = ds.Tables(0).Rows(p)("EmploGID").ToString
-                itmx(1) = CDate(ds.Tables(0).Rows(p)("DateFrom").ToString).AddDays(k)
-                itmx(2) = "Over"
-                Dim Lvi = New ListViewItem(itmx)
+            p = 0
+            For p = 0 To ds.Tables(0).Rows.Count - 1
+                Dim DiffDays As Long = DateDiff(DateInterval.Day, CDate(ds.Tables(0).Rows(p)("DateFrom").ToString), CDate(ds.Tables(0).Rows(p)("VacationReturnDate").ToString)) - 1
+                For k As Long = 0 To DiffDays
+                    Dim itmx(2) As String
+                    itmx(0) = ds.Tables(0).Rows(p)("EmploGID").ToString
+                    itmx(1) = CDate(ds.Tables(0).Rows(p)("DateFrom").ToString).AddDays(k)
+                    itmx(2) = "Over"
+                    Dim Lvi = New ListViewItem(itmx)
 
-                If Month(CDate(ds.Tables(0).Rows(p)("DateFrom").ToString).AddDays(k)) = MyMonth Then
-                    ListVac.Items.Add(Lvi)
-                    VacDayesCout.Text = Val(VacDayesCout.Text) + 1
-                End If
+                    If Month(CDate(ds.Tables(0).Rows(p)("DateFrom").ToString).AddDays(k)) = MyMonth Then
+                        ListVac.Items.Add(Lvi)
+                        If CDate(ds.Tables(0).Rows(p)("DateFrom").ToString).AddDays(k).Date <= CDate(EndTargetDate.Text).Date Then VacDayesCout.Text = Val(VacDayesCout.Text) + 1
+                    End If
 
+                Next
             Next
-        Next
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
         ' The final day count is the month's days, minus vacation days, minus the days after the
         ' target date. For example, in a 30-day month with a target of the 20th, x = 10, so a
@@ -223,7 +232,7 @@ Partial Public Class EmploEndFinal
         OvertimeSalaryFood = CBool(dr("OvertimeSalaryFood").ToString)
         OvertimeSalaryContact = CBool(dr("OvertimeSalaryContact").ToString)
         OvertimeSalaryOther = CBool(dr("OvertimeSalaryOther").ToString)
-        DailyOvertimeSalary = CDec(CInt(SalaryBasic) + IIf(OvertimeSalaryHousing = True, SalaryHousing, 0) + IIf(OvertimeSalaryTransportation = True, SalaryTransportation, 0) + IIf(OvertimeSalaryFood = True, SalaryFood, 0) + IIf(OvertimeSalaryContact = True, SalaryContact, 0) + IIf(OvertimeSalaryOther = True, SalaryOther, 0))
+        DailyOvertimeSalary = CDec(CDec(SalaryBasic) + IIf(OvertimeSalaryHousing = True, SalaryHousing, 0) + IIf(OvertimeSalaryTransportation = True, SalaryTransportation, 0) + IIf(OvertimeSalaryFood = True, SalaryFood, 0) + IIf(OvertimeSalaryContact = True, SalaryContact, 0) + IIf(OvertimeSalaryOther = True, SalaryOther, 0))
 
         OvertimeHours = NZ(Dsum("OvertimeHours", "EmploOvertime", "EmploGID='" & SqlTextLiteral(EmploGID.Text) & "' and Year(OvertimeDate)='" & MyYear & "' and Month(OvertimeDate)='" & MyMonth & "'"))
         PayrollOvertimeHours.Text = OvertimeHours
@@ -247,7 +256,7 @@ Partial Public Class EmploEndFinal
         AbsenceSalaryFood = CBool(dr("AbsenceSalaryFood").ToString)
         AbsenceSalaryContact = CBool(dr("AbsenceSalaryContact").ToString)
         AbsenceSalaryOther = CBool(dr("AbsenceSalaryOther").ToString)
-        DailyAbsenceSalary = CDec(CInt(SalaryBasic) + IIf(AbsenceSalaryHousing = True, SalaryHousing, 0) + IIf(AbsenceSalaryTransportation = True, SalaryTransportation, 0) + IIf(AbsenceSalaryFood = True, SalaryFood, 0) + IIf(AbsenceSalaryContact = True, SalaryContact, 0) + IIf(AbsenceSalaryOther = True, SalaryOther, 0))
+        DailyAbsenceSalary = CDec(CDec(SalaryBasic) + IIf(AbsenceSalaryHousing = True, SalaryHousing, 0) + IIf(AbsenceSalaryTransportation = True, SalaryTransportation, 0) + IIf(AbsenceSalaryFood = True, SalaryFood, 0) + IIf(AbsenceSalaryContact = True, SalaryContact, 0) + IIf(AbsenceSalaryOther = True, SalaryOther, 0))
 
         AbsenceDays = NZ(Dsum("AbsenceDays", "EmploAbsence", "EmploGID='" & SqlTextLiteral(EmploGID.Text) & "' and Year(AbsenceFromDate)='" & MyYear & "' and Month(AbsenceFromDate)='" & MyMonth & "' and AbsenceCalculationID='1'"))
         PayrollEmploAbsenceDay.Text = AbsenceDays
@@ -265,13 +274,16 @@ Partial Public Class EmploEndFinal
             PayrollLoans.Text = 0
         End If
         ' Insurance rates are percentages chosen by CitizenNo. For example, 5000 × 10 / 100 = 500.
-        ' Any other value leaves both fields unchanged.
+        ' Any other value sets both fields to 0.
         If CitizenNo = "مواطن" Then
             PayrollCompSocialSecurity.Text = SalaryInsurance * G_PropCitizenCompanySoInsurance / 100
             PayrollEmploSocialSecurity.Text = SalaryInsurance * G_PropCitizenEmploSoInsurance / 100
         ElseIf CitizenNo = "مقيم" Then
             PayrollCompSocialSecurity.Text = SalaryInsurance * G_PropNonCitizenCompanySoInsurance / 100
             PayrollEmploSocialSecurity.Text = SalaryInsurance * G_PropNonCitizenEmploSoInsurance / 100
+        Else
+            PayrollCompSocialSecurity.Text = 0
+            PayrollEmploSocialSecurity.Text = 0
         End If
         ClcSum()
         dr.Close()
@@ -280,17 +292,20 @@ Partial Public Class EmploEndFinal
 
     End Sub
     Sub ClcEnderSum()
-        ' A blank or non-numeric box makes the whole statement that reads it be skipped. For the
-        ' myAdd line, this leaves myAdd at 0.
-        On Error Resume Next
+        ' A blank box counts as 0. A non-numeric box leaves the net empty instead of a partial
+        ' total.
+        On Error GoTo AmountError
 
         Dim myAdd, myCut As Decimal
 
         ' BindAmount counts only with PayRollCalc checked. OtherAdds always counts.
-        myAdd = (CDec(IIf(VacationCalc.Checked = True, EndVacationAmount.Text, 0)) + CDec(IIf(EndCalc.Checked = True, EndAmount.Text, 0)) + CDec(IIf(TicketCalc.Checked = True, TicketTotal.Text, 0)) + CDec(IIf(PayRollCalc.Checked = True, PayrollNet.Text, 0)) + CDec(OtherAdds.Text) + CDec(IIf(PayRollCalc.Checked = True, BindAmount.Text, 0)))
-        myCut = CDec(PaymentHousingCut.Text) + CDec(SpendCut.Text) + CDec(OtherCuts.Text)
+        myAdd = (CDec(IIf(VacationCalc.Checked = True, AmountText(EndVacationAmount.Text), 0)) + CDec(IIf(EndCalc.Checked = True, AmountText(EndAmount.Text), 0)) + CDec(IIf(TicketCalc.Checked = True, AmountText(TicketTotal.Text), 0)) + CDec(IIf(PayRollCalc.Checked = True, AmountText(PayrollNet.Text), 0)) + CDec(AmountText(OtherAdds.Text)) + CDec(IIf(PayRollCalc.Checked = True, AmountText(BindAmount.Text), 0)))
+        myCut = CDec(AmountText(PaymentHousingCut.Text)) + CDec(AmountText(SpendCut.Text)) + CDec(AmountText(OtherCuts.Text))
 
         FinalEndNet.Text = (myAdd - myCut).ToString("N2")
+        Exit Sub
+AmountError:
+        FinalEndNet.Text = String.Empty
 
 
     End Sub
@@ -307,6 +322,11 @@ Partial Public Class EmploEndFinal
     Private Shared Function SqlTextLiteral(value As String) As String
         If value Is Nothing Then Return String.Empty
         Return value.Replace("'", "''")
+    End Function
+
+    Private Shared Function AmountText(value As String) As String
+        If String.IsNullOrWhiteSpace(value) Then Return "0"
+        Return value
     End Function
 
     Private Sub OtherCuts_Leave(sender As Object, e As EventArgs) Handles OtherCuts.Leave
