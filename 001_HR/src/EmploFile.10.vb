@@ -69,7 +69,8 @@ Partial Public Class EmploFile
             adapter.Fill(ds, "Table1")
             Dim x As Integer = 0
             ' Cell positions matter here, because ListPayroll_SelectedIndexChanged reads subitems
-            ' 0 and 1 by index, so oto must stay in column 0.
+            ' 0 and 11 by index, so oto must stay in column 0 and PayrollID in cell 11, which no
+            ' column shows.
             For x = 0 To ds.Tables(0).Rows.Count - 1
                 Dim rowNew(11) As String
                 rowNew(0) = ds.Tables(0).Rows(x).Item("oto").ToString
@@ -83,6 +84,7 @@ Partial Public Class EmploFile
                 rowNew(8) = ds.Tables(0).Rows(x).Item("PayrollTotalCut").ToString
                 rowNew(9) = ds.Tables(0).Rows(x).Item("PayrollNet").ToString
                 rowNew(10) = ds.Tables(0).Rows(x).Item("PayrollMemo").ToString
+                rowNew(11) = ds.Tables(0).Rows(x).Item("PayrollID").ToString
                 Dim lsv As System.Windows.Forms.ListViewItem
                 lsv = New ListViewItem(rowNew)
                 ListPayroll.Items.Add(lsv)
@@ -102,7 +104,7 @@ Partial Public Class EmploFile
         ' still see that row. On Error Resume Next hides any failure in this handler.
         If ListPayroll.SelectedItems.Count > 0 Then
             Payroll_oto.Text = Me.ListPayroll.SelectedItems(0).SubItems(0).Text
-            Payroll_PayrollID.Text = Me.ListPayroll.SelectedItems(0).SubItems(1).Text
+            Payroll_PayrollID.Text = Me.ListPayroll.SelectedItems(0).SubItems(11).Text
         End If
     End Sub
 
@@ -203,10 +205,12 @@ Partial Public Class EmploFile
             ' Linked documents are removed and the list is refreshed only when a row was deleted.
             ' With zero rows, no message is shown.
             If cmd.ExecuteNonQuery Then
-                deeldocs("PaymentHousing", Attention_AttentionID.Text)
+                Conn.Close()
+                deeldocs("Attention", Attention_AttentionID.Text)
                 Mod2.msgbox_save2n("تم حذف السجل الذي اخترته بجميع ملحقاته")
                 fill_list_Attention()
             End If
+            Conn.Close()
 
         Catch ex As Exception
             Mod2.msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
@@ -315,11 +319,11 @@ Partial Public Class EmploFile
         Dim ADDPayroll As HR.ADDPayroll = New HR.ADDPayroll
         ADDPayroll.S_GID.Text = GID.Text
         ADDPayroll.MdiParent = g_mainform
-        ' Year and month number come from ServerDate, but the month name comes from the local
-        ' clock in the current culture. Near a month boundary the two can disagree.
+        ' Year, month number and month name all come from ServerDate, the name in the current
+        ' culture.
         ADDPayroll.S_Year.Text = Year(ServerDate)
         ADDPayroll.S_MonthID.Text = Month(ServerDate)
-        ADDPayroll.S_MonthName.Text = Date.Now.ToString("MMMM")
+        ADDPayroll.S_MonthName.Text = ServerDate.ToString("MMMM")
         ADDPayroll.RadioButton4.Checked = True
         ADDPayroll.RadioButton4.PerformClick()
         ADDPayroll.Show()
@@ -381,10 +385,12 @@ Partial Public Class EmploFile
             ' Same rule as the notice delete: documents are removed and the list refilled only
             ' when a row was actually deleted.
             If cmd.ExecuteNonQuery Then
+                Conn.Close()
                 deeldocs("Payroll", Payroll_PayrollID.Text)
                 Mod2.msgbox_save2n("تم حذف السجل الذي اخترته بجميع ملحقاته")
                 fill_list_Payroll()
             End If
+            Conn.Close()
 
         Catch ex As Exception
             Mod2.msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
