@@ -26,16 +26,23 @@ Partial Public Class EmploFile
         ' The months also pass PropMonthID as the last argument, so their values are IDs rather
         ' than month names.
         Mod2.ComboBoxData_non_orderby(Me.SearchMonth, "propMonthes", "PropMonthName", "PropMonthID")
-        ' From here to the end of Load, any runtime error is skipped and the next statement runs.
+        ' From here to the end of Load, a runtime error is shown to the user and the next step runs.
         ' The list fills above are not covered, so an exception there ends Load before the connect
         ' and cleanup steps.
-        On Error Resume Next
-        ' The result of connect drives nothing here, and the lists above are filled before this
-        ' call.
-        If cls_general.connect(My.MySettings.Default.contodb) = False Then
-        End If
-        ' This runs whether connect returned False or threw, because errors are being skipped at
-        ' this point.
-        Call DeleteFiles()
+        Try
+            ' The result of connect drives nothing here, and the lists above are filled before this
+            ' call.
+            If cls_general.connect(My.MySettings.Default.contodb) = False Then
+            End If
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+        ' This runs whether connect returned False or threw, because each step reports its own
+        ' error.
+        Try
+            Call DeleteFiles()
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
     End Sub
 End Class
