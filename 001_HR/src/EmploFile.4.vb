@@ -148,14 +148,13 @@ Partial Public Class EmploFile
             Catch
             End Try
 
-            ' Builds "01/MM/yyyy" and parses it with CDate, which uses the current culture. So the
-            ' first field is read as the day only in a day-first culture. For month 3 the text is
-            ' "01/03/" and then the year.
-            Me.SFromDate.Text = CDate("01" + "/" + DateAndTime.Month(Date.Today).ToString().PadLeft(2, "0"c) + "/" + CStr(DateAndTime.Year(Date.Today)))
+            ' Builds the first day of the current month from its year, month and day numbers, so
+            ' the result does not depend on the current culture's day and month order.
+            Me.SFromDate.Text = New Date(DateAndTime.Year(Date.Today), DateAndTime.Month(Date.Today), 1)
             ' The day part is the number of days in the current month, giving the month's last
-            ' day. For example, month 2 of a leap year gives "29/02/" and then the year. It is
-            ' parsed the same day-first way as the line above.
-            Me.SToDate.Text = CDate(CStr(System.DateTime.DaysInMonth(CInt(Date.Now.Year), CInt(Date.Now.Month))) + "/" + DateAndTime.Month(Date.Today).ToString().PadLeft(2, "0"c) + "/" + CStr(DateAndTime.Year(Date.Today)))
+            ' day. For example, month 2 of a leap year gives day 29. It is built the same way as
+            ' the line above.
+            Me.SToDate.Text = New Date(DateAndTime.Year(Date.Today), DateAndTime.Month(Date.Today), System.DateTime.DaysInMonth(CInt(Date.Now.Year), CInt(Date.Now.Month)))
 
             ' The related lists and documents are filled only when this flag is set. Otherwise
             ' they stay as the designer left them.
