@@ -12,6 +12,8 @@ Partial Public Class EmploFile
     ''' return a key column.
     ''' </summary>
     Sub save_docs_changes()
+        ' A new file, or one whose documents were never listed, has no table to save.
+        If DataSet1doc.Tables.Count = 0 Then Exit Sub
         Try
             Dim ds As New DataSet
             Dim dsCh As New DataSet
@@ -32,18 +34,19 @@ Partial Public Class EmploFile
                 dsCh = ds.GetChanges(DataRowState.Deleted)
                 If Not dsCh Is Nothing Then da.Update(dsCh.Tables(0))
                 ' Runs only after all three updates succeed. Any failure jumps to the Catch, which
-                ' shows no message, so DataSet1doc keeps its pending changes.
+                ' shows a message, so DataSet1doc keeps its pending changes.
                 DataSet1doc.AcceptChanges()
             End If
         Catch ex As Exception
+            msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
         End Try
     End Sub
 
     Private Sub GID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles GID.KeyPress
-        ' Only digits, Backspace and "." get through. Any other key is dropped by setting Handled.
-        ' The same filter is repeated in every numeric field below.
-        If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) AndAlso e.KeyChar <> "." Then
+        ' Only digits and Backspace get through. Any other key is dropped by setting Handled.
+        ' The numeric fields below use the same filter, with "." let through as well.
+        If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
     End Sub
@@ -149,8 +152,8 @@ Partial Public Class EmploFile
         ofd.RestoreDirectory = True
         ofd.ShowDialog()
         TxtPhoto.Text = ofd.FileName
-        ' Image.FromFile keeps the file open for as long as the image is in use.
-        Photo.Image = Image.FromFile(TxtPhoto.Text)
+        ' The file is read into memory, so it is not kept open or locked while the image is shown.
+        Photo.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(TxtPhoto.Text)))
     End Sub
 
     Private Sub DTP3_ValueChanged(sender As Object, e As EventArgs) Handles DTP3.ValueChanged
@@ -575,7 +578,9 @@ Partial Public Class EmploFile
                 Conn.Open()
                 ' ExecuteNonQuery returns the row count. A nonzero count reads as True, so
                 ' deeldocs and the refresh run only when a row was deleted.
-                If cmd.ExecuteNonQuery Then
+                Dim deleted As Boolean = cmd.ExecuteNonQuery
+                Conn.Close()
+                If deleted Then
                     Call deeldocs("Contract", Contrct_ContractID.Text)
                     msgbox_save2n("تم حذف العقد الذي اخترته بجميع ملحقاته")
                     Call fill_EmploContracts()
