@@ -56,11 +56,16 @@ Partial Public Class EmploFile
         SalaryAll.Text = NZ(Val(SalaryBasic.Text)) + NZ(Val(SalaryHousing.Text)) + NZ(Val(SalaryTransportation.Text)) + NZ(Val(SalaryFood.Text)) + NZ(Val(SalaryContact.Text)) + NZ(Val(SalaryOther.Text))
     End Sub
 
+    Private SalaryTransportationBase As Double
+    Private SalaryTransportationResult As String
+
     Private Sub SalaryTransportationPer_Leave(sender As Object, e As EventArgs) Handles SalaryTransportationPer.Leave
         ' This replaces the transportation amount with the given percent of its own current value,
-        ' then re-totals. For example, 1000 at 25 becomes 250. Leaving this box again applies the
-        ' percent to the already reduced amount.
-        SalaryTransportation.Text = NZ(SalaryTransportation.Text) * NZ(SalaryTransportationPer.Text) / 100
+        ' then re-totals. For example, 1000 at 25 becomes 250. Leaving this box again reapplies the
+        ' percent to the amount it started from.
+        If SalaryTransportation.Text <> SalaryTransportationResult Then SalaryTransportationBase = NZ(SalaryTransportation.Text)
+        SalaryTransportation.Text = SalaryTransportationBase * NZ(SalaryTransportationPer.Text) / 100
+        SalaryTransportationResult = SalaryTransportation.Text
         SalaryAll.Text = NZ(Val(SalaryBasic.Text)) + NZ(Val(SalaryHousing.Text)) + NZ(Val(SalaryTransportation.Text)) + NZ(Val(SalaryFood.Text)) + NZ(Val(SalaryContact.Text)) + NZ(Val(SalaryOther.Text))
     End Sub
 
