@@ -36,6 +36,7 @@ Partial Public Class EmploFile
                 ' was actually deleted. If the row was already gone (count 0), nothing further
                 ' happens and no message is shown.
                 If cmd_deel_.ExecuteNonQuery Then
+                    Conn.Close()
                     ' Documents are removed by category name and the record's ID from list column
                     ' 1, not by oto. Overtime_OvertimeID must therefore still belong to the row
                     ' whose oto was just deleted.
@@ -43,6 +44,7 @@ Partial Public Class EmploFile
                     msgbox_save2n("تم حذف الإضافي الذي اخترته بجميع ملحقاته")
                     fill_list_Overtime()
                 End If
+                Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Call Conn.Close()
@@ -75,12 +77,14 @@ Partial Public Class EmploFile
                 Conn.Open()
 
                 If cmd_deel_.ExecuteNonQuery Then
+                    Conn.Close()
                     ' As with overtime, documents are matched on the absence ID, not the oto key
                     ' used in the DELETE.
                     deeldocs("Absence", Absence_AbsenceID.Text)
                     msgbox_save2n("تم حذف الغياب الذي اخترتها بجميع ملحقاته")
                     fill_list_Absence()
                 End If
+                Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Call Conn.Close()
@@ -325,6 +329,7 @@ Partial Public Class EmploFile
                 Conn.Open()
 
                 If cmd_deel_.ExecuteNonQuery Then
+                    Conn.Close()
                     ' Custody documents are removed by category name and CustodyID, taken from the
                     ' same selected row as Custody_oto.
                     deeldocs("Custody", Custody_CustodyID.Text)
@@ -332,6 +337,7 @@ Partial Public Class EmploFile
 
                     fill_list_Custody()
                 End If
+                Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Call Conn.Close()
@@ -364,6 +370,7 @@ Partial Public Class EmploFile
                 Conn.Open()
 
                 If cmd_deel_.ExecuteNonQuery Then
+                    Conn.Close()
 
                     ' Decision documents are removed by category name and DecisionID, taken from
                     ' the same selected row as Decision_oto.
@@ -372,6 +379,7 @@ Partial Public Class EmploFile
 
                     fill_list_Decision()
                 End If
+                Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Call Conn.Close()
@@ -565,11 +573,13 @@ Partial Public Class EmploFile
                 Conn.Open()
 
                 If cmd_deel_.ExecuteNonQuery Then
-                    deeldocs("Custody", Punishment_PunishmentID.Text)
+                    Conn.Close()
+                    deeldocs("Punishment", Punishment_PunishmentID.Text)
                     msgbox_save2n("تم حذف السجل الذي اخترته بجميع ملحقاته")
 
                     fill_list_Punishment()
                 End If
+                Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Call Conn.Close()
@@ -603,6 +613,7 @@ Partial Public Class EmploFile
                 Conn.Open()
 
                 If cmd_deel_.ExecuteNonQuery Then
+                    Conn.Close()
                     ' Reward documents are removed by category name and RewardID, taken from the
                     ' same selected row as Reward_oto.
                     deeldocs("Reward", Reward_RewardID.Text)
@@ -610,6 +621,7 @@ Partial Public Class EmploFile
 
                     fill_list_Reward()
                 End If
+                Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Call Conn.Close()
