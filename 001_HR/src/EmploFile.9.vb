@@ -237,11 +237,13 @@ Partial Public Class EmploFile
                 ' attached documents are removed and the list refreshed only when a row was
                 ' deleted.
                 If cmd_maxid.ExecuteNonQuery() Then
+                    Conn.Close()
                     ' Attached documents are keyed by the type name and the LoanID, not by oto.
                     deeldocs("Loan", Loan_LoanID.Text)
                     msgbox_save2n("تم حذف السجل الذي اخترته بجميع ملحقاته")
                     fill_list_Loan()
                 End If
+                Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
@@ -271,10 +273,12 @@ Partial Public Class EmploFile
                 cmd_maxid.Parameters.AddWithValue("@oto", PaymentHousing_oto.Text)
                 Conn.Open()
                 If cmd_maxid.ExecuteNonQuery() Then
+                    Conn.Close()
                     deeldocs("PaymentHousing", PaymentHousing_PaymentHousingID.Text)
                     msgbox_save2n("تم حذف السجل الذي اخترته بجميع ملحقاته")
                     fill_list_PaymentHousing()
                 End If
+                Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
@@ -332,10 +336,10 @@ Partial Public Class EmploFile
                 ' and then a credit of 300 gives 700.
                 DebitM = DebitM + Val(Dset.Tables(0).Rows(i)("LoanDebitM").ToString)
                 CreditD = CreditD + Val(Dset.Tables(0).Rows(i)("LoanCreditD").ToString)
-                CurrentLoanBalance.Text = DebitM - CreditD
 
                 ListLoan.EndUpdate()
             Next
+            CurrentLoanBalance.Text = DebitM - CreditD
             Conn.Close()
         Catch ex As Exception
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
@@ -423,7 +427,7 @@ Partial Public Class EmploFile
             ' in the Catch with the generic message. The bounds are sent as MM/dd/yyyy text, and
             ' the server converts them.
             hala = Format(CDate(SFromDate.Text), "MM/dd/yyyy")
-            hala1 = Format(CDate(SToDate.Text), "MM/dd/yyyy")
+            hala1 = Format(CDate(SToDate.Text).AddDays(1), "MM/dd/yyyy")
             Conn.Open()
             Dim cmd As SqlCommand
             Dim adapter As SqlDataAdapter
@@ -439,7 +443,7 @@ Partial Public Class EmploFile
                     SQLstr = SQLstr + " and CheckType ='O'"
                 End If
             End If
-            SQLstr = SQLstr & " and CheckTime >=@FromDate and   CheckTime <=@ToDate"
+            SQLstr = SQLstr & " and CheckTime >=@FromDate and   CheckTime <@ToDate"
             ' ImageIndex 2 sorts newest first and 1 sorts oldest first. Any other index adds no
             ' ORDER BY, so rows come in whatever order the server returns.
             If atoz.ImageIndex = 2 Then
