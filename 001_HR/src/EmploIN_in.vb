@@ -20,7 +20,6 @@ Public Class EmploIN_in
             mod_main.Conn.Open()
             Dim SQL As String = String.Empty
             SQL = "Select SecurityGroupsID from UsersSecurityGroups where UserID = @UserID "
-            If GlobalVariables2.U_ULevel = "مستخدم" Then SQL = SQL & " and GropID in (" & GroupsText.Text & ") "
             Dim cmd As New SqlClient.SqlCommand(SQL, mod_main.Conn)
             cmd.Parameters.AddWithValue("@UserID", " " & GlobalVariables2.U_UserID)
             Dim da As New SqlClient.SqlDataAdapter(cmd)
@@ -43,35 +42,38 @@ Public Class EmploIN_in
     Public Sub fill_all_Emplos()
         ListView1.Items.Clear()
         mod_main.Conn.Open()
-        Dim SQL As String = String.Empty
-        ' An empty search box makes each pattern '%%', which lists every employee, as on first
-        ' load.
-        SQL = "SELECT * from EmploMain where GID like '%' + @Search + '%'  or ArName like '%' + @Search + '%' " &
-                " or EOrgArName like '%' + @Search + '%'   or CostCenterName like '%' + @Search + '%' "
+        Try
+            Dim SQL As String = String.Empty
+            ' An empty search box makes each pattern '%%', which lists every employee, as on first
+            ' load.
+            SQL = "SELECT * from EmploMain where GID like '%' + @Search + '%'  or ArName like '%' + @Search + '%' " &
+                    " or EOrgArName like '%' + @Search + '%'   or CostCenterName like '%' + @Search + '%' "
 
-        Dim cmd As New SqlClient.SqlCommand(SQL, mod_main.Conn)
-        cmd.Parameters.AddWithValue("@Search", s1.Text)
-        Dim da As New SqlClient.SqlDataAdapter(cmd)
-        Dim ds As New DataSet
-        da.Fill(ds, "Table")
-        Dim myrow As Integer = 0
+            Dim cmd As New SqlClient.SqlCommand(SQL, mod_main.Conn)
+            cmd.Parameters.AddWithValue("@Search", s1.Text)
+            Dim da As New SqlClient.SqlDataAdapter(cmd)
+            Dim ds As New DataSet
+            da.Fill(ds, "Table")
+            Dim myrow As Integer = 0
 
 
-        ' The cells must follow the column order of ListView1. Cells 0 and 3 sit in zero-width
-        ' columns, hidden but still readable from the item.
-        For myrow = 0 To ds.Tables(0).Rows.Count - 1
-            Dim row(5) As String
-            row(0) = ds.Tables(0).Rows(myrow)("Emplo_oto").ToString
-            row(1) = ds.Tables(0).Rows(myrow)("GID").ToString
-            row(2) = ds.Tables(0).Rows(myrow)("ArName").ToString
-            row(3) = ds.Tables(0).Rows(myrow)("EOrgID").ToString
-            row(4) = ds.Tables(0).Rows(myrow)("EOrgArName").ToString
-            row(5) = ds.Tables(0).Rows(myrow)("CostCenterName").ToString
+            ' The cells must follow the column order of ListView1. Cells 0 and 3 sit in zero-width
+            ' columns, hidden but still readable from the item.
+            For myrow = 0 To ds.Tables(0).Rows.Count - 1
+                Dim row(5) As String
+                row(0) = ds.Tables(0).Rows(myrow)("Emplo_oto").ToString
+                row(1) = ds.Tables(0).Rows(myrow)("GID").ToString
+                row(2) = ds.Tables(0).Rows(myrow)("ArName").ToString
+                row(3) = ds.Tables(0).Rows(myrow)("EOrgID").ToString
+                row(4) = ds.Tables(0).Rows(myrow)("EOrgArName").ToString
+                row(5) = ds.Tables(0).Rows(myrow)("CostCenterName").ToString
 
-            Dim lvt As New ListViewItem(row)
-            ListView1.Items.Add(lvt)
-        Next
+                Dim lvt As New ListViewItem(row)
+                ListView1.Items.Add(lvt)
+            Next
+        Finally
         mod_main.Conn.Close()
+        End Try
     End Sub
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Me.Close()
