@@ -10,7 +10,7 @@ Partial Public Class EmploVacations
             Dim selctstr As String = "SELECT max(CONVERT(INT, VacationID)) as VacationID FROM EmploVacations"
             Dim Cmd As New SqlCommand(selctstr, Conn)
             ' Conn must be closed on entry, because Open throws on an open connection. That error
-            ' is swallowed and the catch closes the connection.
+            ' is reported and the catch closes the connection.
             Conn.Open()
             Dim rder As SqlDataReader
             rder = Cmd.ExecuteReader
@@ -22,6 +22,7 @@ Partial Public Class EmploVacations
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
     Public Sub maxid_VacationEmploSeq()
@@ -40,6 +41,7 @@ Partial Public Class EmploVacations
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
     Public Sub t_Open_EmploVacation()
