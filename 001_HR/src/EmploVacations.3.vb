@@ -172,11 +172,11 @@ Partial Public Class EmploVacations
                 ' A nonzero row count converts to True. A zero count skips the read-back and the
                 ' switch to edit mode.
                 If (RowsEf) Then
-                    ' The same command and open connection are reused to read back the largest
-                    ' oto, which is kept in oto.Text as the key for later updates (WHERE
-                    ' oto=@oto). The insert parameters stay attached but the SELECT does not use
-                    ' them.
-                    ActualResultsInsert.CommandText = "SELECT MAX(oto) FROM EmploVacations"
+                    ' The same command and open connection are reused to read back the oto this
+                    ' session just inserted (@@IDENTITY), which is kept in oto.Text as the key for
+                    ' later updates (WHERE oto=@oto). The insert parameters stay attached but the
+                    ' SELECT does not use them.
+                    ActualResultsInsert.CommandText = "SELECT @@IDENTITY"
                     oto.Text = ActualResultsInsert.ExecuteScalar
                     msgbox_save2n("تم الحفظ  بنجاح ")
                     Conn.Close()
