@@ -236,7 +236,11 @@ Partial Public Class EmploVacations
         Conn2.Open()
         Dim readerf As SqlClient.SqlDataReader = cmdf.ExecuteReader()
 
-        readerf.Read()
+        If Not readerf.Read() Then
+            readerf.Close()
+            Conn2.Close()
+            Exit Sub
+        End If
 
         V_FileSalaryBasic = readerf.Item("SalaryBasic").ToString
         V_FileSalaryHousing = readerf.Item("SalaryHousing").ToString
