@@ -9,30 +9,33 @@ Public Class Emplo_in
         ' Conn is shared, so it is closed first; Open throws if the connection is already open.
         If Conn.State = ConnectionState.Open Then Conn.Close()
         Conn.Open()
-        Dim sel As String = String.Empty
-        sel = "SELECT * from EmploMain where   GID like @s1 or ArName like @s1 "
-        Dim cmd As SqlCommand = New SqlCommand(sel, Conn)
-        ' One parameter serves both LIKE tests; the % wrappers match the text anywhere in GID or
-        ' ArName.
-        cmd.Parameters.AddWithValue("@s1", "%" + s1.Text + "%")
-        Dim ad As SqlDataAdapter = New SqlDataAdapter(cmd)
-        Dim ds As DataSet = New DataSet
-        ad.Fill(ds, "Table")
-        Dim i As Integer = 0
+        Try
+            Dim sel As String = String.Empty
+            sel = "SELECT * from EmploMain where   GID like @s1 or ArName like @s1 "
+            Dim cmd As SqlCommand = New SqlCommand(sel, Conn)
+            ' One parameter serves both LIKE tests; the % wrappers match the text anywhere in GID or
+            ' ArName.
+            cmd.Parameters.AddWithValue("@s1", "%" + s1.Text + "%")
+            Dim ad As SqlDataAdapter = New SqlDataAdapter(cmd)
+            Dim ds As DataSet = New DataSet
+            ad.Fill(ds, "Table")
+            Dim i As Integer = 0
 
-        For i = 0 To ds.Tables(0).Rows.Count - 1
-            ' Array order must match the column order; index 0 fills the zero-width otoL column,
-            ' so Emplo_oto stays on each row without being shown.
-            Dim arr(4) As String
-            arr(0) = ds.Tables(0).Rows(i)("Emplo_oto").ToString()
-            arr(1) = ds.Tables(0).Rows(i)("GID").ToString()
-            arr(2) = ds.Tables(0).Rows(i)("ArName").ToString()
-            arr(3) = ds.Tables(0).Rows(i)("CostCenterID").ToString()
-            arr(4) = ds.Tables(0).Rows(i)("CostCenterName").ToString()
-            Dim lvi As ListViewItem = New ListViewItem(arr)
-            ListView1.Items.Add(lvi)
-        Next
+            For i = 0 To ds.Tables(0).Rows.Count - 1
+                ' Array order must match the column order; index 0 fills the zero-width otoL column,
+                ' so Emplo_oto stays on each row without being shown.
+                Dim arr(4) As String
+                arr(0) = ds.Tables(0).Rows(i)("Emplo_oto").ToString()
+                arr(1) = ds.Tables(0).Rows(i)("GID").ToString()
+                arr(2) = ds.Tables(0).Rows(i)("ArName").ToString()
+                arr(3) = ds.Tables(0).Rows(i)("CostCenterID").ToString()
+                arr(4) = ds.Tables(0).Rows(i)("CostCenterName").ToString()
+                Dim lvi As ListViewItem = New ListViewItem(arr)
+                ListView1.Items.Add(lvi)
+            Next
+        Finally
         Conn.Close()
+        End Try
 
     End Sub
 
@@ -70,7 +73,7 @@ Public Class Emplo_in
         On Error Resume Next
 
         If e.KeyCode = Keys.Up Then
-            If ListView1.FocusedItem.Index = 0 Then
+            If ListView1.FocusedItem IsNot Nothing AndAlso ListView1.FocusedItem.Index = 0 Then
                 ' Only this f.Text value sends focus back to GovSpending; any other value leaves
                 ' focus here.
                 Select Case f.Text
