@@ -394,17 +394,22 @@ Public Class FinCommutation
             If Not IsDBNull(FindValue("Deptid", "Dept", "Deptid", lvi.SubItems(0).Text)) Then
                 Continue For
             End If
+            Try
 
-            Dim sql As String = "INSERT INTO Dept (Deptid,DeptName,SupDeptid)values (@Deptid,@DeptName,@SupDeptid)"
-            Dim cmd As New SqlCommand(sql, Conn)
-            cmd.Parameters.Add("@Deptid", SqlDbType.Int).Value = lvi.SubItems(0).Text
-            cmd.Parameters.Add("@DeptName", SqlDbType.NVarChar).Value = lvi.SubItems(1).Text
-            cmd.Parameters.Add("@SupDeptid", SqlDbType.Int).Value = lvi.SubItems(2).Text
+                Dim sql As String = "INSERT INTO Dept (Deptid,DeptName,SupDeptid)values (@Deptid,@DeptName,@SupDeptid)"
+                Dim cmd As New SqlCommand(sql, Conn)
+                cmd.Parameters.Add("@Deptid", SqlDbType.Int).Value = lvi.SubItems(0).Text
+                cmd.Parameters.Add("@DeptName", SqlDbType.NVarChar).Value = lvi.SubItems(1).Text
+                cmd.Parameters.Add("@SupDeptid", SqlDbType.Int).Value = lvi.SubItems(2).Text
 
-            Conn.Open()
-            Dim RowsAffected As Integer = cmd.ExecuteNonQuery()
-            If RowsAffected <> 0 Then Conn.Close()
-            Conn.Close()
+                Conn.Open()
+                Dim RowsAffected As Integer = cmd.ExecuteNonQuery()
+                If RowsAffected <> 0 Then Conn.Close()
+                Conn.Close()
+            Catch ex As Exception
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                Conn.Close()
+            End Try
         Next
         fill_orgFin()
     End Sub
