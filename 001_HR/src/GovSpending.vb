@@ -207,13 +207,13 @@ Public Class GovSpending
     End Function
 
     ''' <summary>
-    ''' LIKE '%...%' accepts any name containing the typed text, and an empty box becomes '%%',
-    ''' which matches every row. Doubling single quotes keeps a name with an apostrophe inside the
+    ''' The name must equal the typed text, so part of a name or an empty box finds no other
+    ''' employee. Doubling single quotes keeps a name with an apostrophe inside the
     ''' SQL string. With no match, EmploGIDS keeps its previous value.
     ''' </summary>
     Sub leave_code()
-        If NZ(DLookup("GID", "EmploMain", "ArName like '%" & ArNameS.Text.Replace("'", "''") & "%'")) <> 0 Then
-            EmploGIDS.Text = DLookup("GID", "EmploMain", "ArName like '%" & ArNameS.Text.Replace("'", "''") & "%'")
+        If NZ(DLookup("GID", "EmploMain", "ArName = '" & ArNameS.Text.Replace("'", "''") & "'")) <> 0 Then
+            EmploGIDS.Text = DLookup("GID", "EmploMain", "ArName = '" & ArNameS.Text.Replace("'", "''") & "'")
         End If
 
     End Sub
@@ -428,7 +428,8 @@ Public Class GovSpending
                 hala2.Text = "عرض"
             Catch ex As Exception
                 Conn.Close()
-
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى" & " " & "An unknown error occurred while storing the data. Please check and try again ")
+                Exit Sub
 
             End Try
             '--
@@ -493,6 +494,8 @@ Public Class GovSpending
                 End If
             Next
         Catch
+            Conn.Close()
+            Throw
         End Try
         '------
     End Sub
@@ -607,16 +610,18 @@ Public Class GovSpending
             dg.DataSource = DSet2
             dg.DataMember = "EmploGrovSpendingSub"
         Catch ex As SqlException
+            Conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "SQL Error")
         Catch ex As Exception
+            Conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
         GovSpendingCount.Text = dg.RowCount
 
         Dim i As Integer = dg.RowCount - 1
         For x = 0 To i
-            ' Cells(0) is the hidden oto_sub column.
-            dg.Rows(x).Cells(0).Value = x + 1
+            ' S is the visible row number column.
+            dg.Rows(x).Cells("S").Value = x + 1
 
         Next
         dg.ClearSelection()
@@ -765,8 +770,8 @@ Public Class GovSpending
         If e.RowIndex >= 0 Then
             e.Paint(e.CellBounds, DataGridViewPaintParts.All)
             Dim bmp = My.Resources.delete
-            Dim ic As Icon = Icon.FromHandle(bmp.GetHicon)
-            e.Graphics.DrawIcon(ic, e.CellBounds.Left + 9, e.CellBounds.Top + 3)
+            e.Graphics.DrawImage(bmp, e.CellBounds.Left + 9, e.CellBounds.Top + 3, bmp.Width, bmp.Height)
+            bmp.Dispose()
             e.Handled = True
         End If
     End Sub
