@@ -52,36 +52,38 @@ Public Class Position_in
         ' already open.
         Conn.Open()
 
-        Dim dts As String = String.Empty
-        dts = "SELECT * from PropStructure where PositionName like '%' + @PositionName + '%' "
+        Try
+            Dim dts As String = String.Empty
+            dts = "SELECT * from PropStructure where PositionName like '%' + @PositionName + '%' "
 
-        Dim objCommand As SqlCommand = New SqlCommand(dts, Conn)
-        ' An empty s1 gives '%%' and matches every row. Any % or _ the user types acts as a LIKE
-        ' wildcard.
-        objCommand.Parameters.AddWithValue("@PositionName", s1.Text)
-        Dim objDataAdapter As SqlDataAdapter = New SqlDataAdapter(objCommand)
+            Dim objCommand As SqlCommand = New SqlCommand(dts, Conn)
+            ' An empty s1 gives '%%' and matches every row. Any % or _ the user types acts as a LIKE
+            ' wildcard.
+            objCommand.Parameters.AddWithValue("@PositionName", s1.Text)
+            Dim objDataAdapter As SqlDataAdapter = New SqlDataAdapter(objCommand)
 
-        Dim objDataSet As DataSet = New DataSet()
-        objDataAdapter.Fill(objDataSet, "Table")
-        Dim p, cd As Integer
+            Dim objDataSet As DataSet = New DataSet()
+            objDataAdapter.Fill(objDataSet, "Table")
+            Dim p, cd As Integer
 
-        p = 0
-        cd = objDataSet.Tables(0).Rows.Count - 1
-        For p = 0 To cd
-            Dim lviRow(4) As String
-            lviRow(0) = objDataSet.Tables(0).Rows(p).Item("ST_oto").ToString()
-            lviRow(1) = objDataSet.Tables(0).Rows(p).Item("PositionID").ToString()
-            lviRow(2) = objDataSet.Tables(0).Rows(p).Item("PositionName").ToString()
-            lviRow(3) = NZ(DLookup("PositionName", "PropStructure", "PositionID='" & objDataSet.Tables(0).Rows(p).Item("PositionPerID").ToString() & "'"))
-            lviRow(4) = objDataSet.Tables(0).Rows(p).Item("PositionPerID").ToString()
+            p = 0
+            cd = objDataSet.Tables(0).Rows.Count - 1
+            For p = 0 To cd
+                Dim lviRow(4) As String
+                lviRow(0) = objDataSet.Tables(0).Rows(p).Item("ST_oto").ToString()
+                lviRow(1) = objDataSet.Tables(0).Rows(p).Item("PositionID").ToString()
+                lviRow(2) = objDataSet.Tables(0).Rows(p).Item("PositionName").ToString()
+                lviRow(3) = NZ(DLookup("PositionName", "PropStructure", "PositionID='" & objDataSet.Tables(0).Rows(p).Item("PositionPerID").ToString() & "'"))
+                lviRow(4) = objDataSet.Tables(0).Rows(p).Item("PositionPerID").ToString()
 
-            Dim ltRow As ListViewItem
-            ltRow = New ListViewItem(lviRow)
-            ListView1.Items.Add(ltRow)
+                Dim ltRow As ListViewItem
+                ltRow = New ListViewItem(lviRow)
+                ListView1.Items.Add(ltRow)
 
-        Next
-
-        Conn.Close()
+            Next
+        Finally
+            Conn.Close()
+        End Try
 
 
     End Sub
@@ -104,8 +106,8 @@ Public Class Position_in
     Private Sub ListView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView1.KeyPress
         If e.KeyChar = Chr(13) Then
             Me.DialogResult = DialogResult.OK
+            Me.Close()
         End If
-        Me.Close()
     End Sub
 
     Private Sub s1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles s1.KeyDown
