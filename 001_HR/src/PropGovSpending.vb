@@ -142,7 +142,7 @@ Public Class PropGovSpending
 
     Private Sub VacationID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles PropGovID.KeyPress
         ' Filters typed keys only. Pasted text is not checked.
-        If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) AndAlso e.KeyChar <> ChrW(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
     End Sub
