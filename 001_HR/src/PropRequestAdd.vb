@@ -280,6 +280,7 @@ Public Class PropRequestAdd
             Dim ds2 As New DataSet
             Dim cmd1 As SqlCommand
             Dim da1 As SqlDataAdapter
+            Dim tr As SqlTransaction = Nothing
 
             '**        حذف المسارات المرتبطة بالطلب
             Try
@@ -287,17 +288,19 @@ Public Class PropRequestAdd
                 cmd1 = New SqlCommand
                 cmd1.Connection = Conn
                 cmd1.CommandType = CommandType.Text
-                ' Delete then reinsert: each command commits on its own, so if an insert fails
-                ' after the delete, the stored path holds only the rows inserted before it. Errors
-                ' in both blocks are swallowed without a message.
+                ' Delete then reinsert run in one transaction, so if an insert fails after the
+                ' delete, closing the connection rolls everything back and the stored path stays
+                ' as it was. Errors in both blocks show the error message.
                 cmd1.CommandText = "DELETE FROM PropRequestSub WHERE RequestID=@RequestID"
                 cmd1.Parameters.AddWithValue("@RequestID", RequestID.Text)
                 Conn.Open()
+                tr = Conn.BeginTransaction()
+                cmd1.Transaction = tr
                 cmd1.ExecuteNonQuery()
-                Conn.Close()
             Catch
                 Conn.Close()
-
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                Exit Sub
             End Try
             '**       اضافة خطوات المسار
             Try
@@ -340,14 +343,15 @@ Public Class PropRequestAdd
                         cmd.Parameters.Add("@EmailToNext", SqlDbType.Bit).Value = "True"
                     End If
 
-                    Conn.Open()
+                    cmd.Transaction = tr
                     cmd.ExecuteNonQuery()
-                    Conn.Close()
 
                 Next
+                tr.Commit()
+                Conn.Close()
             Catch ex As Exception
                 Conn.Close()
-
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             End Try
         End If
     End Sub
