@@ -140,7 +140,7 @@ Public Class PropsSecurityGroups
     End Sub
     Private Sub VacationID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecurityGroupsID.KeyPress
         ' Chr(8) is backspace, which keeps deleting possible.
-        If Not IsNumeric(e.KeyChar) AndAlso Not e.KeyChar = Chr(8) AndAlso Not e.KeyChar = "." Then
+        If Not IsNumeric(e.KeyChar) AndAlso Not e.KeyChar = Chr(8) Then
             e.Handled = True
         End If
     End Sub
