@@ -172,6 +172,7 @@ Public Class PupUpAttention
             contorolform.Att_Count.Text = CInt(contorolform.ListEmploCount.Text) + CInt(contorolform.listCarCout.Text)
         Catch ex As Exception
             Conn.Close()
+            msgbox_f0(ex.Message)
         End Try
 
     End Sub
@@ -198,7 +199,7 @@ Public Class PupUpAttention
         End If
 
         ' m_GID is set only by selecting a row, so an empty value means nothing is selected.
-        If String.IsNullOrEmpty(m_GID.Text) Then
+        If String.IsNullOrEmpty(m_GID.Text) OrElse Me.ListView1.SelectedItems.Count = 0 Then
             msgbox_f0("يرجى اختيار ملف تنبيه ")
             Exit Sub
         End If
@@ -212,7 +213,6 @@ Public Class PupUpAttention
         model_frm.EndDate.Text = Me.ListView1.SelectedItems(0).SubItems(8).Text
         model_frm.Stu.Text = Me.ListView1.SelectedItems(0).SubItems(9).Text
         model_frm.Dayes.Text = Me.ListView1.SelectedItems(0).SubItems(10).Text
-        model_frm.KindNumber.Text = Me.ListView1.SelectedItems(0).SubItems(11).Text
         model_frm.TblName.Text = Me.ListView1.SelectedItems(0).SubItems(13).Text
         model_frm.Show()
 
@@ -252,6 +252,7 @@ Public Class PupUpAttention
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Dim newtable As New DataTable()
         FromListView(newtable, Me.ListView1)
+        dsa.Tables.Clear()
         dsa.Tables.Add(newtable)
         print_report()
     End Sub
