@@ -134,13 +134,13 @@ Public Class PupUpCarsAttention
 
                     ' The text is converted to a number for each comparison; the colours follow
                     ' the status text: 0 blue, positive green, negative red.
-                    If ListView1.Items(IAA).SubItems.Item(9).Text = 0 Then
+                    If Val(ListView1.Items(IAA).SubItems.Item(9).Text) = 0 Then
                         ListView1.Items(IAA).SubItems.Item(9).BackColor = Color.RoyalBlue
                         ListView1.Items(IAA).SubItems.Item(9).ForeColor = Color.White
-                    ElseIf ListView1.Items(IAA).SubItems.Item(9).Text > 0 Then
+                    ElseIf Val(ListView1.Items(IAA).SubItems.Item(9).Text) > 0 Then
                         ListView1.Items(IAA).SubItems.Item(9).BackColor = Color.SeaGreen
                         ListView1.Items(IAA).SubItems.Item(9).ForeColor = Color.White
-                    ElseIf ListView1.Items(IAA).SubItems.Item(9).Text < 0 Then
+                    ElseIf Val(ListView1.Items(IAA).SubItems.Item(9).Text) < 0 Then
                         ListView1.Items(IAA).SubItems.Item(9).BackColor = Color.IndianRed
                         ListView1.Items(IAA).SubItems.Item(9).ForeColor = Color.White
                     End If
@@ -236,6 +236,7 @@ Public Class PupUpCarsAttention
         FromListView(table, ListView1)
         ' A DataSet names an unnamed table "Table1" when it is its first, which matches the
         ' report's "table1" data member.
+        dsa = New DataSet
         dsa.Tables.Add(table)
 
         print_report()
