@@ -38,6 +38,8 @@ Partial Public Class Request
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
+            RequestID.Text = String.Empty
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "General Error")
 
         End Try
 
