@@ -91,7 +91,12 @@ Partial Public Class Request
 
 
             Conn.Open()
-            Dim recInsert = cmdinsert.ExecuteNonQuery()
+            Dim recInsert As Integer
+            Try
+                recInsert = cmdinsert.ExecuteNonQuery()
+            Finally
+                Conn.Close()
+            End Try
             If recInsert Then
                 Conn.Close()
                 add_Aproves()
@@ -432,8 +437,9 @@ Partial Public Class Request
 
         Catch ex As SqlException
             MsgBox(ex.ToString)
-
+        Finally
             Conn.Close()
+            Conn2.Close()
         End Try
     End Sub
 
