@@ -336,7 +336,11 @@ Partial Public Class Request
         Conn.Open()
         Dim drpun1 As SqlClient.SqlDataReader
         drpun1 = cmdpun1.ExecuteReader()
-        drpun1.Read()
+        If Not drpun1.Read() Then
+            drpun1.Close()
+            Conn.Close()
+            Exit Sub
+        End If
 
         Dim G_PropSanctionsPunishment1 As String = drpun1.Item("Punishment1").ToString
         Dim G_PropSanctionsPunishment1DayCut1 As Decimal = drpun1.Item("Punishment1DayCut1").ToString
