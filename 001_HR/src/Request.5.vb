@@ -57,13 +57,16 @@ Partial Public Class Request
             ' InsertInEmploFile opens Conn itself, so the connection must be closed before it
             ' runs. Opening an already open SqlConnection throws. When no row is updated, nothing
             ' is copied or mailed and the form stays open.
-            If (cmd.ExecuteNonQuery() <> 0) Then
+            Try
+                If (cmd.ExecuteNonQuery() <> 0) Then
+                    Conn.Close()
+                    InsertInEmploFile()
+                    mail_to_next()
+                    Close()
+                End If
+            Finally
                 Conn.Close()
-                InsertInEmploFile()
-                mail_to_next()
-                Close()
-            End If
-            Conn.Close()
+            End Try
             ' This refresh runs in both outcomes, so the request list and its row count reflect
             ' the stored state even when the update touched no row.
             RequestControl.fill_gor_in()
@@ -204,12 +207,14 @@ Partial Public Class Request
                         cmd.Parameters.Add("@DateCreated", SqlDbType.DateTime).Value = DateTime.Now()
 
                         Conn.Open()
-                        If (cmd.ExecuteNonQuery() <> 0) Then
-                            msgbox_save2n("تم حفظة نسخة في ملف الموظف ")
+                        Try
+                            If (cmd.ExecuteNonQuery() <> 0) Then
+                                msgbox_save2n("تم حفظة نسخة في ملف الموظف ")
+                                Conn.Close()
+                            End If
+                        Finally
                             Conn.Close()
-                        End If
-
-                        Conn.Close()
+                        End Try
                     Else
                         Dim UpdateStr As String
                         UpdateStr = "UPDATE EmploPunishment SET EmploGID=@EmploGID
@@ -331,6 +336,7 @@ Partial Public Class Request
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton3.CheckedChanged
+        If Not RadioButton3.Checked Then Return
         ' Request types whose name contains this word use the penalty layout; all others use the
         ' normal one. Both set ReportViewChek, so a preview follows the export.
         If RequestType.Text.Contains("جزاء") Then
