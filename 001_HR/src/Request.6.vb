@@ -189,6 +189,7 @@ Partial Public Class Request
         ' C_EmailToNext stays False if the lookup above failed, so no approver mail goes out then.
         If C_EmailToNext = "True" Then
             '2-EmailToNext=true then will find the next position ID
+            Dim NextFound As Boolean = False
 
             Try
                 Dim strSQL As String = "SELECT * FROM RequestAproves where RequestID = @RequestID" & " and AproveOrder = @AproveOrder"
@@ -203,19 +204,20 @@ Partial Public Class Request
                 Next_AproveOrder = dr("AproveOrder").ToString
                 Next_AprovePositionID = dr("AprovePositionID").ToString
                 Next_AprovePositionName = dr("AprovePositionName").ToString
+                NextFound = True
                 dr.Close()
                 Conn.Close()
             Catch ex As Exception
                 Conn.Close()
             End Try
             '3-Find the oto depend on PositionID that has been found in step2
-            Next_AproveEmail = NZ(DLookup("EMail", "EmploMain", "PositionID='" & Next_AprovePositionID & "'"))
+            If NextFound Then Next_AproveEmail = NZ(DLookup("EMail", "EmploMain", "PositionID='" & Next_AprovePositionID & "'"))
 
             '4-if there is oto then the system will send the email
             MailSubject = "مرفق  " & RequestType.Text & " رقم: " & RequestID.Text & " للموظف " & RequestEmploGID.Text & " : " & RequestEmploArName.Text
             MessageBody = "<br>عناية : " & Next_AprovePositionName & " نأمل الاطلاع وإبداء الرأي المناسب  <br>"
             EobjMail = Next_AproveEmail
-            elook()
+            If Next_AproveEmail <> "" Then elook()
 
         End If
 
