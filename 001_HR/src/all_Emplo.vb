@@ -476,14 +476,19 @@ Public Class All_Emplo
             cmd.CommandType = CommandType.Text
             cmd.CommandText = "DELETE FROM EmploMain WHERE Emplo_oto = @Emplo_oto"
             cmd.Parameters.AddWithValue("@Emplo_oto", m_Emplo_oto.Text)
+            Dim rowsDeleted As Integer
             Conn.Open()
+            Try
+                rowsDeleted = cmd.ExecuteNonQuery()
+            Finally
+                Conn.Close()
+            End Try
 
             ' The nonzero row count from ExecuteNonQuery converts to True. When no main row
             ' matched, the child tables are left as they are and no message is shown.
-            If cmd.ExecuteNonQuery() Then
-                ' Conn is closed before the child deletes because each of them opens the same
-                ' shared connection itself and would fail if it were still open.
-                Conn.Close()
+            If rowsDeleted Then
+                ' Conn is already closed here, because each child delete opens the same shared
+                ' connection itself and would fail if it were still open.
                 ' Documents, absences and contracts are matched by m_GID (the file number), not by
                 ' Emplo_oto, so the selection must set both.
                 Call dell_sub_docs()
