@@ -16,7 +16,7 @@ Public Class cls_handerrors
 
         My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\Test.txt", newline, True)
 
-        Dim st As New StackTrace(True)
+        Dim st As New StackTrace(ex, True)
 
         Dim i As Int32 = st.FrameCount
         If i > 2 Then
@@ -28,7 +28,7 @@ Public Class cls_handerrors
 
                 Dim methodName As String = sf.GetMethod.Name
 
-                Dim column As String = sf.GetFileLineNumber().ToString()
+                Dim column As String = sf.GetFileColumnNumber().ToString()
 
                 Dim filename As String = sf.GetMethod.DeclaringType.Name
 
@@ -46,14 +46,14 @@ Public Class cls_handerrors
             End While
         Else
             i = 0
-            While i < st.FrameCount - 1
+            While i < st.FrameCount
                 Dim sf As New StackFrame
 
                 sf = st.GetFrame(i)
 
                 Dim methodName As String = sf.GetMethod.Name
 
-                Dim column As String = sf.GetFileLineNumber().ToString()
+                Dim column As String = sf.GetFileColumnNumber().ToString()
 
                 Dim filename As String = sf.GetMethod.DeclaringType.Name
 
@@ -135,9 +135,9 @@ Public Class cls_handerrors
         Dim ex As Exception = DirectCast(args.ExceptionObject, Exception)
         Dim newline As String = vbNewLine & "un handle exception=======================================================================================" & vbNewLine
 
-        My.Computer.FileSystem.WriteAllText("C:\Test.txt", newline, True)
+        My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\Test.txt", newline, True)
 
-        Dim st As New StackTrace(True)
+        Dim st As New StackTrace(ex, True)
 
         Dim i As Int32 = st.FrameCount
         If i > 2 Then
@@ -148,7 +148,7 @@ Public Class cls_handerrors
                 sf = st.GetFrame(i)
                 Dim methodName As String = sf.GetMethod.Name
 
-                Dim column As String = sf.GetFileLineNumber().ToString()
+                Dim column As String = sf.GetFileColumnNumber().ToString()
 
                 Dim filename As String = sf.GetMethod.DeclaringType.Name
 
@@ -166,13 +166,13 @@ Public Class cls_handerrors
             End While
         Else
             i = 0
-            While i < st.FrameCount - 1
+            While i < st.FrameCount
                 Dim sf As New StackFrame
 
                 sf = st.GetFrame(i)
 
                 Dim methodName As String = sf.GetMethod.Name
-                Dim column As String = sf.GetFileLineNumber().ToString()
+                Dim column As String = sf.GetFileColumnNumber().ToString()
                 Dim filename As String = sf.GetMethod.DeclaringType.Name
                 Dim line As String = sf.GetFileLineNumber
 
@@ -187,7 +187,7 @@ Public Class cls_handerrors
                 i += 1
             End While
         End If
-        My.Computer.FileSystem.WriteAllText("C:\Test.txt", newline, True)
+        My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\Test.txt", newline, True)
         MsgBox("حدث خطا مل بالبرنامج")
     End Sub
 
