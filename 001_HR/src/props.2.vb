@@ -44,10 +44,10 @@ Partial Public Class props
                 cmd.Parameters.AddWithValue("@oto", PropDocKind_oto.Text)
                 Conn.Open()
                 Dim n As Integer = cmd.ExecuteNonQuery()
+                Conn.Close()
                 ' ExecuteNonQuery returns the number of rows affected. Any nonzero count is True,
                 ' so the message and list reload follow only when a row was removed.
                 If n Then
-                    Conn.Close()
                     msgbox_save2n("تم حذف السجل الذي اخترته بجميع ملحقاته")
                     fill_ListDoc()
                 End If
@@ -139,8 +139,8 @@ Partial Public Class props
                 cmd.Parameters.AddWithValue("@oto", PropGovSpending_oto.Text)
                 Conn.Open()
                 Dim n As Integer = cmd.ExecuteNonQuery()
+                Conn.Close()
                 If n Then
-                    Conn.Close()
                     msgbox_save2n("تم حذف السجل الذي اخترته بجميع ملحقاته")
                     fill_PropGovSpending()
                 End If
@@ -220,8 +220,8 @@ Partial Public Class props
                     cmd.Parameters.Add("@Degree", SqlDbType.Int).Value = Degree.Text
                     Conn.Open()
                     Dim n As Integer = cmd.ExecuteNonQuery
+                    Conn.Close()
                     If n Then
-                        Conn.Close()
                         msgbox_save2n("تم التحديث بنجاح..")
                     End If
             End Select
@@ -260,9 +260,9 @@ Partial Public Class props
                 cmd.Parameters.AddWithValue("@PositionID", PositionID.Text)
                 Conn.Open()
                 Dim n As Integer = cmd.ExecuteNonQuery()
+                Conn.Close()
                 If n Then
                     msgbox_save2n("تم حذف المجلدات التي اخترتها")
-                    Conn.Close()
                 End If
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
@@ -304,6 +304,7 @@ Partial Public Class props
 
     Private Sub Tool3_Click(sender As Object, e As EventArgs) Handles Tool3.Click
         tree2_text_clear()
+        If TreeList2.FocusedNode Is Nothing Then Exit Sub
         Dim id As Object = TreeList2.FocusedNode(TreeList2.KeyFieldName)
         PositionID.Text = NZ(Dmax2022("PositionID", "PropStructure")) + 1
         ' A new child position: its parent is the node focused in the tree.
@@ -460,7 +461,7 @@ Partial Public Class props
             msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
             Exit Sub
         End If
-        If String.IsNullOrEmpty(Request_ID.Text) Then
+        If String.IsNullOrEmpty(Request_ID.Text) OrElse ListPropRequest.SelectedItems.Count = 0 Then
             msgbox_f0("يرجى اختيار طلب للتعديل عليه ")
         Else
             PropRequestAdd.hala.Text = ("edit")
@@ -482,6 +483,10 @@ Partial Public Class props
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
         If GlobalVariables2.U_ULevel = "مستخدم" Then
             msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+            Exit Sub
+        End If
+        If ListPropRequest.SelectedItems.Count = 0 Then
+            msgbox_f0("يرجى اختيار طلب للحذف ")
             Exit Sub
         End If
         ' Requests named "توقيع جزاء", or linked to a table, are never deleted from here.
@@ -583,8 +588,8 @@ Partial Public Class props
                 cmd.Parameters.AddWithValue("@oto", EmploStatus_oto.Text)
                 Conn.Open()
                 Dim n As Integer = cmd.ExecuteNonQuery()
+                Conn.Close()
                 If n Then
-                    Conn.Close()
                     msgbox_save2n("تم حذف الحالة التي اخترتها")
                     fill_EmploStatus()
                 End If
