@@ -13,11 +13,14 @@ Partial Public Class props
     Inherits System.Windows.Forms.Form
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem1.Click
+        If TreeList1.FocusedNode Is Nothing Then
+            msgbox_f0("يرجى اختيار عنصر من الشجرة أولاً")
+            Exit Sub
+        End If
         tree_text_clear()
         Dim pid As Object
         Dim xID As Object
-        ' The parent ID is read from the focused node's key field, so a node must be focused or
-        ' this line throws.
+        ' The parent ID is read from the focused node's key field.
         pid = TreeList1.FocusedNode(TreeList1.KeyFieldName)
         ' The new number is one more than what Dmax2022 returns for OrgID in OrganStructure after
         ' NZ; for example, 41 gives 42.
