@@ -26,6 +26,8 @@ Public Class sms_temp
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            Conn.Close()
         End Try
     End Sub
 
@@ -48,8 +50,8 @@ Public Class sms_temp
                 ' painting over it.
                 e.Paint(e.CellBounds, DataGridViewPaintParts.All)
                 Dim Icon1 As Bitmap = My.Resources.delete
-                Dim ico As Icon = Icon.FromHandle(Icon1.GetHicon)
-                e.Graphics.DrawIcon(ico, e.CellBounds.Left + 9, e.CellBounds.Top + 3)
+                e.Graphics.DrawImage(Icon1, e.CellBounds.Left + 9, e.CellBounds.Top + 3, Icon1.Width, Icon1.Height)
+                Icon1.Dispose()
                 e.Handled = True
             End If
         End If
