@@ -60,7 +60,7 @@ Partial Public Class userscontrol
                     End With
                 Next A
             Catch ex As Exception
-
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
             End Try
         End If
@@ -128,8 +128,8 @@ Partial Public Class userscontrol
 
                 Dim corsh7 As ListViewItem = New ListViewItem(array_int)
                 logs.Items.Add(corsh7)
-                ' This lets the form repaint while a long log is loaded row by row.
-                Application.DoEvents()
+                ' This repaints the list while a long log is loaded row by row.
+                logs.Update()
             Next i
             Conn.Close()
         Catch ex As Exception
