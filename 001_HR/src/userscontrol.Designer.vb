@@ -1694,11 +1694,11 @@ Partial Class userscontrol
         Me.EmploVacationsAdd.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.EmploVacationsAdd.AutoSize = True
         Me.EmploVacationsAdd.Font = New System.Drawing.Font("Tahoma", 9.0!)
-        Me.EmploVacationsAdd.Location = New System.Drawing.Point(502, 172)
+        Me.EmploVacationsAdd.Location = New System.Drawing.Point(564, 172)
         Me.EmploVacationsAdd.Name = "EmploVacationsAdd"
         Me.EmploVacationsAdd.Size = New System.Drawing.Size(54, 18)
-        Me.EmploVacationsAdd.TabIndex = 217
-        Me.EmploVacationsAdd.Text = "تعديل"
+        Me.EmploVacationsAdd.TabIndex = 216
+        Me.EmploVacationsAdd.Text = "إضافة"
         Me.EmploVacationsAdd.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.EmploVacationsAdd.UseVisualStyleBackColor = True
         '
@@ -1707,11 +1707,11 @@ Partial Class userscontrol
         Me.EmploVacationsEdit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.EmploVacationsEdit.AutoSize = True
         Me.EmploVacationsEdit.Font = New System.Drawing.Font("Tahoma", 9.0!)
-        Me.EmploVacationsEdit.Location = New System.Drawing.Point(564, 172)
+        Me.EmploVacationsEdit.Location = New System.Drawing.Point(502, 172)
         Me.EmploVacationsEdit.Name = "EmploVacationsEdit"
         Me.EmploVacationsEdit.Size = New System.Drawing.Size(54, 18)
-        Me.EmploVacationsEdit.TabIndex = 216
-        Me.EmploVacationsEdit.Text = "إضافة"
+        Me.EmploVacationsEdit.TabIndex = 217
+        Me.EmploVacationsEdit.Text = "تعديل"
         Me.EmploVacationsEdit.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.EmploVacationsEdit.UseVisualStyleBackColor = True
         '
