@@ -171,10 +171,10 @@ Public Class CarsAndLicen
                 Dim i As Integer = cmdA.ExecuteNonQuery
                 ' Zero affected rows gives no message and leaves the form in new mode.
                 If i <> 0 Then
-                    ' The highest oto is taken as the key of the row just inserted. The edit
-                    ' branch later updates by that oto, so oto must hold the real key before the
-                    ' mode switches to edit.
-                    cmdA.CommandText = "SELECT MAX(oto) FROM CarsAndLicenses"
+                    ' The oto this session just inserted (@@IDENTITY) is taken as the key of the
+                    ' row. The edit branch later updates by that oto, so oto must hold the real key
+                    ' before the mode switches to edit.
+                    cmdA.CommandText = "SELECT @@IDENTITY"
                     oto.Text = cmdA.ExecuteScalar
                     msgbox_save2n("تم الحفظ  بنجاح ")
                     Conn.Close()

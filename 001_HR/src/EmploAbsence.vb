@@ -174,7 +174,7 @@ Public Class EmploAbsence
                 Conn.Open()
                 If cmd.ExecuteNonQuery() <> 0 Then
                     ' oto is read back so a second click updates this row instead of adding another.
-                    cmd.CommandText = "SELECT MAX(oto) FROM EmploAbsence"
+                    cmd.CommandText = "SELECT @@IDENTITY"
                     oto.Text = cmd.ExecuteScalar
                     Conn.Close()
                     msgbox_save2n("تم الحفظ  بنجاح ")

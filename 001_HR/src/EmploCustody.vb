@@ -157,7 +157,7 @@ Public Class EmploCustody
                 Conn.Open()
                 If cmd.ExecuteNonQuery() <> 0 Then
                     ' oto is read back so a second click updates this row instead of adding another.
-                    cmd.CommandText = "SELECT MAX(oto) FROM EmploCustody"
+                    cmd.CommandText = "SELECT @@IDENTITY"
                     oto.Text = cmd.ExecuteScalar
                     Conn.Close()
                     msgbox_save2n("تم الحفظ  بنجاح ")

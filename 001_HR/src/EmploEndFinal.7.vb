@@ -288,7 +288,7 @@ Partial Public Class EmploEndFinal
                 Conn.Open()
                 If cmd.ExecuteNonQuery() <> 0 Then
                     ' oto is read back so a second click updates this row instead of adding another.
-                    cmd.CommandText = "SELECT MAX(oto) FROM EmploEndFinal"
+                    cmd.CommandText = "SELECT @@IDENTITY"
                     oto.Text = cmd.ExecuteScalar
                     Conn.Close()
                     save_desc()
