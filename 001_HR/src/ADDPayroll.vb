@@ -41,15 +41,14 @@ Partial Public Class ADDPayroll
     Dim DaysInMOnth As Integer
 
     ''' <summary>
-    ''' The salary parts are whole numbers. Converting a fractional amount into them rounds half to
-    ''' even, so 2500.5 becomes 2500 and 2501.5 becomes 2502.
+    ''' The salary parts keep their fractions, so 2500.5 stays 2500.5.
     ''' </summary>
-    Dim FileSalaryBasic As Integer
-    Dim FileSalaryHousing As Integer
-    Dim FileSalaryTransportation As Integer
-    Dim FileSalaryFood As Integer
-    Dim FileSalaryContact As Integer
-    Dim FileSalaryOther As Integer
+    Dim FileSalaryBasic As Decimal
+    Dim FileSalaryHousing As Decimal
+    Dim FileSalaryTransportation As Decimal
+    Dim FileSalaryFood As Decimal
+    Dim FileSalaryContact As Decimal
+    Dim FileSalaryOther As Decimal
     ''' <summary>
     ''' The year and month start at zero, which is not a valid year or month.
     ''' </summary>

@@ -65,10 +65,10 @@ Partial Public Class EmploEndFinal
     Dim txt_FileNameUniques, txt_FileName, fill_full_Path As String
 
     ''' <summary>
-    ''' All seven are Integer and start at 0. A fractional amount assigned here is rounded to the
-    ''' nearest whole number, with ties going to even, so 2.5 becomes 2 and 3.5 becomes 4.
+    ''' The six salary parts are Decimal, so a fractional amount is kept; V_VacationLessYears is
+    ''' Integer. All seven start at 0.
     ''' </summary>
-    Dim V_FileSalaryBasic, V_FileSalaryHousing, V_FileSalaryTransportation, V_FileSalaryFood, V_FileSalaryContact, V_FileSalaryOther, V_VacationLessYears As Integer
+    Dim V_FileSalaryBasic, V_FileSalaryHousing, V_FileSalaryTransportation, V_FileSalaryFood, V_FileSalaryContact, V_FileSalaryOther As Decimal, V_VacationLessYears As Integer
 
     ''' <summary>
     ''' This is one Boolean per allowance, named to match V_FileSalaryHousing through
@@ -84,13 +84,13 @@ Partial Public Class EmploEndFinal
 
 
     ''' <summary>
-    ''' These are whole-number fields, so day counts and the salary total cannot carry fractions.
+    ''' The day counts are whole-number fields; the salary total is Decimal like the parts it adds.
     ''' </summary>
-    Dim V_VacationFor5year, V_VacationForAfter5year, V_NormalVacationTakenBefor, TotalSalaryForVacation As Integer
+    Dim V_VacationFor5year, V_VacationForAfter5year, V_NormalVacationTakenBefor As Integer, TotalSalaryForVacation As Decimal
 
     ''' <summary>
-    ''' This is Decimal while TotalSalaryForVacation is Integer, so a per-day share keeps its
-    ''' fraction. For example, 1000 / 30 stored here is 33.33…, where an Integer would hold 33.
+    ''' This is Decimal, so a per-day share keeps its fraction. For example, 1000 / 30 stored here
+    ''' is 33.33…, where an Integer would hold 33.
     ''' </summary>
     Dim SallaryFoDayForVacation As Decimal
 
@@ -110,14 +110,14 @@ Partial Public Class EmploEndFinal
 
 
     ''' <summary>
-    ''' V_EndServiceAdvancePaymentr is Integer like the totals beside it, so an advance with a
-    ''' fractional part is rounded when stored.
+    ''' V_EndServiceAdvancePaymentr is Integer like the day counts beside it, so an advance with a
+    ''' fractional part is rounded when stored. TotalSalaryForEnd is Decimal like the salary parts.
     ''' </summary>
-    Dim V_EndFor5year, V_EndForAfter5year, V_EndServiceAdvancePaymentr, TotalSalaryForEnd As Integer
+    Dim V_EndFor5year, V_EndForAfter5year, V_EndServiceAdvancePaymentr As Integer, TotalSalaryForEnd As Decimal
 
     ''' <summary>
-    ''' This is Decimal for the same reason as SallaryFoDayForVacation: a per-day share of the
-    ''' Integer TotalSalaryForEnd keeps its fraction.
+    ''' This is Decimal for the same reason as SallaryFoDayForVacation: a per-day share of
+    ''' TotalSalaryForEnd keeps its fraction.
     ''' </summary>
     Dim SallaryFoDayForEnd As Decimal
 

@@ -36,15 +36,14 @@ Partial Public Class EmploVacations
     Dim txt_FileName As String
     Dim fill_full_Path As String
     ''' <summary>
-    ''' The salary parts are Integer, so they hold whole amounts only, and any fractional value
-    ''' converted into them is rounded to the nearest even number.
+    ''' The salary parts are Decimal, so a fractional amount is kept.
     ''' </summary>
-    Dim V_FileSalaryBasic As Integer
-    Dim V_FileSalaryHousing As Integer
-    Dim V_FileSalaryTransportation As Integer
-    Dim V_FileSalaryFood As Integer
-    Dim V_FileSalaryContact As Integer
-    Dim V_FileSalaryOther As Integer
+    Dim V_FileSalaryBasic As Decimal
+    Dim V_FileSalaryHousing As Decimal
+    Dim V_FileSalaryTransportation As Decimal
+    Dim V_FileSalaryFood As Decimal
+    Dim V_FileSalaryContact As Decimal
+    Dim V_FileSalaryOther As Decimal
     Dim V_VacationLessYears As Integer
     ''' <summary>
     ''' These flags default to False until set, so no salary part beyond the basic one is counted
@@ -64,10 +63,9 @@ Partial Public Class EmploVacations
     Dim V_VacationForAfter5year As Integer
     Dim V_NormalVacationTakenBefor As Integer
 
-    Dim TotalSalaryForVacation As Integer
+    Dim TotalSalaryForVacation As Decimal
     ''' <summary>
-    ''' The per-day amount is Decimal while the total is Integer, so fractions survive only if the
-    ''' division is done in Decimal.
+    ''' The per-day amount is Decimal, like the total it divides, so its fraction is kept.
     ''' </summary>
     Dim SallaryFoDayForVacation As Decimal
 
