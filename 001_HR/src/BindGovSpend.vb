@@ -28,8 +28,12 @@ Public Class BindGovSpend
     End Sub
     Sub fill_alle_Emplo()
         ListView1.Items.Clear()
-        ' CDate throws when either box does not hold a valid date, so both must be filled before a
-        ' search. The dates go to the server as text in month/day/year order.
+        ' An empty or partly filled box stops the search here, as CDate would throw on it. The
+        ' dates go to the server as text in month/day/year order.
+        If Not IsDate(DateFrom.Text) Or Not IsDate(DateTo.Text) Then
+            Msgbox_f0("يرجى إدخال التاريخ بشكل صحيح ")
+            Exit Sub
+        End If
         Dim DFrom = Format(CDate(DateFrom.Text), "MM/dd/yyyy")
         Dim DTo = Format(CDate(DateTo.Text), "MM/dd/yyyy")
         Dim Str$ = String.Empty
@@ -417,9 +421,10 @@ Public Class BindGovSpend
     End Sub
 
     Private Sub S_MonthName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles S_MonthName.SelectedIndexChanged
+        S_MonthID.Text = ""
         On Error Resume Next
         ' A name with no match gives an empty ID, which Button3_Click then refuses. If the lookup
-        ' throws, On Error Resume Next leaves the previous ID in place.
+        ' throws, the ID cleared above stays empty and is refused the same way.
         S_MonthID.Text = Convert.ToString(ScalarWithParam("SELECT PropMonthID FROM propMonthes WHERE PropMonthName=@PropMonthName", "@PropMonthName", S_MonthName.Text))
     End Sub
 
@@ -462,6 +467,7 @@ Public Class BindGovSpend
         ds2 = New DataSet
         ds2.Clear()
         da2.Fill(ds2, "Table1")
+        coo.Text = "0"
         For i = 0 To ds2.Tables(0).Rows.Count - 1
             Dim ITEM(10) As String
             ' Column 0 holds the hidden oto key that Button2_Click_2 uses to delete. The order
@@ -503,8 +509,8 @@ Public Class BindGovSpend
                 cmd.Parameters.AddWithValue("@oto", EmploBindSpend_oto.Text)
                 Conn.Open()
                 Dim p As Integer = cmd.ExecuteNonQuery
+                Conn.Close()
                 If p <> 0 Then
-                    Conn.Close()
                     msgbox_save2n("تم حذف التحميل الذي اخترته بجميع ملحقاته")
                     fill_BindsSpend()
                 End If
