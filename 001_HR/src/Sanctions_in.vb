@@ -70,13 +70,13 @@ Public Class Sanctions_in
   End Sub
 
   ''' <summary>
-  ''' Only Enter sets OK. Any other key press still closes the form without that result.
+  ''' Only Enter sets OK and closes the form. Any other key press leaves it open.
   ''' </summary>
   Private Sub ListView1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ListView1.KeyPress
     If e.KeyChar = vbCr Then
       Me.DialogResult = DialogResult.OK
+      Me.Close()
     End If
-    Me.Close()
   End Sub
 
   Private Sub s1_KeyDown(sender As Object, e As KeyEventArgs) Handles s1.KeyDown
