@@ -460,9 +460,9 @@ Public Class CarsAndLicen
     End Sub
 
     Private Sub VacationID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CALID.KeyPress
-        ' Only digits, backspace and "." get through. Pasted text is not filtered here.
+        ' Only digits and backspace get through. Pasted text is not filtered here.
         If Not IsNumeric(e.KeyChar) Then
-            If e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "." Then
+            If e.KeyChar <> ControlChars.Back Then
                 e.Handled = True
             End If
         End If
@@ -509,7 +509,7 @@ Public Class CarsAndLicen
 
     Private Sub AttentionDays_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CALAttentionDays.KeyPress
         If Not IsNumeric(e.KeyChar) Then
-            If e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "." Then
+            If e.KeyChar <> ControlChars.Back Then
                 e.Handled = True
             End If
         End If
