@@ -424,16 +424,16 @@ Partial Public Class EmploFile
         If e.ColumnIndex() = 0 AndAlso e.RowIndex >= 0 Then
             e.Paint(e.CellBounds, DataGridViewPaintParts.All)
             Dim image As Bitmap = My.Resources.delete
-            Dim newImage As Icon = Icon.FromHandle(image.GetHicon)
-            e.Graphics.DrawIcon(newImage, e.CellBounds.Left + 9, e.CellBounds.Top + 3)
+            e.Graphics.DrawImage(image, e.CellBounds.Left + 9, e.CellBounds.Top + 3, image.Width, image.Height)
+            image.Dispose()
             e.Handled = True
         End If
 
         If e.ColumnIndex() = 4 AndAlso e.RowIndex >= 0 Then
             e.Paint(e.CellBounds, DataGridViewPaintParts.All)
             Dim image As Bitmap = My.Resources.view
-            Dim newImage As Icon = Icon.FromHandle(image.GetHicon)
-            e.Graphics.DrawIcon(newImage, e.CellBounds.Left + 22, e.CellBounds.Top + 3)
+            e.Graphics.DrawImage(image, e.CellBounds.Left + 22, e.CellBounds.Top + 3, image.Width, image.Height)
+            image.Dispose()
             e.Handled = True
         End If
     End Sub
@@ -453,7 +453,12 @@ Partial Public Class EmploFile
 
 
         Dim Reader As SqlDataReader = cmd.ExecuteReader
-        Reader.Read()
+        If Not Reader.Read() Then
+            txt_FileNameUniques.Text = ""
+            OldFileName.Text = ""
+            Conn.Close()
+            Exit Sub
+        End If
         txt_autoId.Text = Reader("autoId").ToString
         txt_FileName.Text = Reader("FileName").ToString
         txt_exctenseions.Text = Reader("exctenseions").ToString
