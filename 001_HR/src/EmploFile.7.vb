@@ -7,9 +7,10 @@ Partial Public Class EmploFile
 
 
     ''' <summary>
-    ''' Removes every Tb_Files row attached to one record, keyed by table name and record id. Any
-    ''' failure is swallowed and the connection is closed, so the caller gets no sign that the files
-    ''' were left behind.
+    ''' Removes every Tb_Files row attached to one record, keyed as attach_docs stores them: the
+    ''' record's kind in folder2, its id in doc_Id and this file's GID in id_ky. Any failure is
+    ''' swallowed and the connection is closed, so the caller gets no sign that the files were left
+    ''' behind.
     ''' </summary>
     Sub deeldocs(tbl As String, id_ky As String)
         Dim SQLstr As String
@@ -20,9 +21,10 @@ Partial Public Class EmploFile
             command = New SqlClient.SqlCommand
             command.Connection = Conn
             command.CommandType = CommandType.Text
-            command.CommandText = "DELETE  FROM Tb_Files WHERE table_name=@tbl and id_ky=@id_ky"
+            command.CommandText = "DELETE  FROM Tb_Files WHERE folder1='Emplo' and folder2=@tbl and doc_Id=@id_ky and id_ky=@gid"
             command.Parameters.AddWithValue("@tbl", tbl)
             command.Parameters.AddWithValue("@id_ky", id_ky)
+            command.Parameters.AddWithValue("@gid", GID.Text)
 
 
             ' Conn is shared across the form. If it is already open, Open throws and nothing is
@@ -433,7 +435,7 @@ Partial Public Class EmploFile
                     ' deeldocs opens the same shared connection itself. Attached files are removed
                     ' only when at least one vacation row was deleted, and they are looked up by
                     ' VacationID, not by oto.
-                    Call deeldocs("Vacations", Vacation_VacationID.Text)
+                    Call deeldocs("Vacation", Vacation_VacationID.Text)
                     msgbox_save2n("تم حذف الاجازة الذي اخترتها بجميع ملحقاتها")
                     Call fill_list_Vacations()
 
