@@ -164,6 +164,39 @@ Public Class PayrollTests
         Assert.Equal({0D, 75D, 4050D}, insurance("92006"))
         f.Close()
     End Sub
+
+    ''' <summary>Hired on the month's first day, the whole month is paid: 30 days in the seed's 30-day mode, as for one hired before it.</summary>
+    <Fact> Public Sub HireOnTheFirstDayIsPaidTheWholeMonth()
+        SignIn()
+        Employee(92008, "مقيم")
+        Exec("UPDATE EmploMain SET HiringDate='2025-03-01' WHERE GID=92008")
+        Dim f = PayrollForMarch()
+        f.S_GID.Text = "92008"
+        f.Button2.PerformClick()
+        f.RadioButton4.Checked = True
+        f.SimpleButton1.PerformClick()
+        Assert.Equal("30", f.PayrollInDayes.Text)
+        Assert.Equal(4050D, CDec(f.PayrollTotalSalary.Text))
+        f.Close()
+    End Sub
+
+    ''' <summary>A vacation from before April to after it is deducted: April's 30 days are vacation, none is paid.</summary>
+    <Fact> Public Sub VacationCoveringTheMonthIsDeducted()
+        SignIn()
+        Employee(92009, "مقيم")
+        Exec("INSERT INTO EmploVacations (EmploGID, ArName, VacationID, VacationCalculationID, VacationFromDate, VacationToDate) VALUES (92009, N'موظف رواتب 92009', 920091, 1, '2025-03-20', '2025-05-05')")
+        Dim f As New ADDPayroll
+        f.Show()
+        f.S_Year.SelectedItem = "2025"
+        f.S_MonthName.SelectedItem = "أبريل"
+        f.S_GID.Text = "92009"
+        f.Button2.PerformClick()
+        f.RadioButton4.Checked = True
+        f.SimpleButton1.PerformClick()
+        Assert.Equal("30", f.VacDayesCout.Text)
+        Assert.Equal("0", f.PayrollInDayes.Text)
+        f.Close()
+    End Sub
 End Class
 
 ''' <summary>Fee vouchers (GovSpending from AllGovSpending), their search and print, and loading them onto a payroll month (BindGovSpend).</summary>
@@ -190,6 +223,10 @@ Public Class GovSpendingTests
         Assert.Equal(CDec(BodyID), CDec(Scalar("SELECT GovID FROM EmploGrovSpendingSub WHERE EmploGID=92002 AND GovSpendingIDMain=" & id & " AND GovSpendingCut=300 AND CostCenterID=" & SiteID)))
         g.Close()
 
+        ' Searched with the date boxes still empty, the list says so instead of throwing.
+        Shown.Clear()
+        Answering(Sub() l.Button9.PerformClick())
+        Assert.Contains(Shown, Function(s) s.Contains("يرجى إدخال التاريخ بشكل صحيح"))
         l.DateFrom.Text = "01/03/2025"
         l.DateTo.Text = "31/03/2025"
         l.S_GID.Text = "92002"
@@ -258,6 +295,47 @@ Public Class EndFinalTests
         l.Button9.PerformClick()
         Assert.Equal(name, l.ListView1.Items.Cast(Of ListViewItem).Single().SubItems(6).Text)
         l.Close()
+    End Sub
+
+    ''' <summary>A new settlement of the employee, the month's salary computed up to target.</summary>
+    Private Shared Function MonthUpTo(name As String, target As String) As EmploEndFinal
+        Dim e As New EmploEndFinal With {.MdiParent = MainWindow()}
+        e.Show()
+        Choosing(Of EmploIN_in)(Sub() e.Button6.PerformClick(), PickEmployee(name))
+        e.EndTargetDate.Text = target
+        e.SimpleButton1.PerformClick()
+        Return e
+    End Function
+
+    ''' <summary>A February target in the seed's 30-day mode: 20 of the month's 30 days are paid.</summary>
+    <Fact> Public Sub FebruaryTargetIsComputed()
+        SignIn()
+        Dim e = MonthUpTo(Employee(92010, "مقيم"), "20/02/2025")
+        Assert.Equal("20", e.PayrollInDayes.Text)
+        Assert.Equal(2700D, CDec(e.PayrollNet.Text))
+        e.Close()
+    End Sub
+
+    ''' <summary>A vacation of 18-25 March with the target the 20th: only its 3 days up to the target are deducted, the days after the target once.</summary>
+    <Fact> Public Sub VacationPastTheTargetCountsItsDaysUpToIt()
+        SignIn()
+        Dim name = Employee(92011, "مقيم")
+        Exec("INSERT INTO EmploVacations (EmploGID, ArName, VacationID, VacationCalculationID, VacationFromDate, VacationToDate) VALUES (92011, @p0, 920111, 1, '2025-03-18', '2025-03-25')", name)
+        Dim e = MonthUpTo(name, "20/03/2025")
+        Assert.Equal("3", e.VacDayesCout.Text)
+        Assert.Equal("17", e.PayrollInDayes.Text)
+        e.Close()
+    End Sub
+
+    ''' <summary>A housing allowance of 750.5 is paid as 750.5, not rounded.</summary>
+    <Fact> Public Sub SalaryPartKeepsItsFraction()
+        SignIn()
+        Dim name = Employee(92012, "مقيم")
+        Exec("UPDATE EmploMain SET SalaryHousing=750.5 WHERE GID=92012")
+        Dim e = MonthUpTo(name, "30/03/2025")
+        Assert.Equal(750.5D, CDec(e.PayrollSalaryHousing.Text))
+        Assert.Equal(4050.5D, CDec(e.PayrollNet.Text))
+        e.Close()
     End Sub
 End Class
 
