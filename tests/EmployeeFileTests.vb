@@ -50,7 +50,7 @@ Public MustInherit Class EmployeeFileSteps
     End Sub
 End Class
 
-''' <summary>EmploFile NavP1: position and site pickers, photo clear, ID card print.</summary>
+''' <summary>EmploFile NavP1: position and site pickers, photo clear, ID card print; NavP2: the transport allowance percent.</summary>
 Public Class EmploFileBasicTabTests
     Inherits EmployeeFileSteps
     <Fact> Public Sub PickedPositionIsSaved()
@@ -98,6 +98,21 @@ Public Class EmploFileBasicTabTests
         file.Button37.PerformClick()
         Answering(Sub() file.Button4.PerformClick())
         Assert.IsType(Of DBNull)(Scalar("SELECT Photo FROM EmploMain WHERE GID=94003"))
+        file.Close()
+    End Sub
+
+    ''' <summary>NavP2: leaving the transport percent box twice applies the percent once to the typed amount (1000 at 25 is 250 both times).</summary>
+    <Fact> Public Sub TransportPercentAppliedOnceOnSecondLeave()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94235, "موظف ملف 94235")
+        file.NavigationPane1.SelectedPage = file.NavP2
+        file.SalaryTransportation.Text = "1000"
+        file.SalaryTransportationPer.Text = "25"
+        Dim leave = GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        leave.Invoke(file.SalaryTransportationPer, {EventArgs.Empty})
+        Assert.Equal(250D, CDec(file.SalaryTransportation.Text))
+        leave.Invoke(file.SalaryTransportationPer, {EventArgs.Empty})
+        Assert.Equal(250D, CDec(file.SalaryTransportation.Text))
         file.Close()
     End Sub
 
@@ -429,6 +444,39 @@ Public Class EmploFileRecordTabsTests
         Assert.True(Shows(list, "سلفة 94017"))
     End Sub
 
+    ''' <summary>Deleting the employee's only loan leaves no loan listed and a balance of 0, not the deleted loan's 1000.</summary>
+    <Fact> Public Sub DeletingLastLoanClearsBalance()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94233, "موظف ملف 94233")
+        Exec("INSERT INTO EmploLoans (EmploGID, ArName, LoanID, LoanEmploSeq, LoanType, LoanDebitM, LoanMemo) VALUES (94233, N'موظف ملف 94233', 942330, 1, N'سلفة', 1000, N'سلفة 94233')")
+        file.NavigationPane1.SelectedPage = file.NavP10
+        Answering(Sub() file.Button52.PerformClick())
+        Assert.Equal(1000D, CDec(file.CurrentLoanBalance.Text))
+        SelectRow(file.ListLoan, "سلفة 94233")
+        Answering(Sub() file.Button55.PerformClick())
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM EmploLoans WHERE EmploGID=94233")))
+        Assert.Equal(0, file.ListLoan.Items.Count)
+        Assert.Equal(0D, CDec(file.CurrentLoanBalance.Text))
+        file.Close()
+    End Sub
+
+    ''' <summary>A selected loan deleted elsewhere first: the file's delete finds no row, leaves the shared connection closed, and the next refresh lists the loans.</summary>
+    <Fact> Public Sub LoanDeletedElsewhereLeavesFileWorking()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94234, "موظف ملف 94234")
+        Exec("INSERT INTO EmploLoans (EmploGID, ArName, LoanID, LoanEmploSeq, LoanType, LoanDebitM, LoanMemo) VALUES (94234, N'موظف ملف 94234', 942340, 1, N'سلفة', 1000, N'سلفة 94234')")
+        file.NavigationPane1.SelectedPage = file.NavP10
+        Answering(Sub() file.Button52.PerformClick())
+        SelectRow(file.ListLoan, "سلفة 94234")
+        Exec("DELETE FROM EmploLoans WHERE EmploGID=94234")
+        Answering(Sub() file.Button55.PerformClick())
+        Assert.Equal(ConnectionState.Closed, HR.mod_main.Conn.State)
+        Exec("INSERT INTO EmploLoans (EmploGID, ArName, LoanID, LoanEmploSeq, LoanType, LoanDebitM, LoanMemo) VALUES (94234, N'موظف ملف 94234', 942341, 2, N'سلفة', 500, N'سلفة ثانية 94234')")
+        Answering(Sub() file.Button52.PerformClick())
+        Assert.True(Shows(file.ListLoan, "سلفة ثانية 94234"))
+        file.Close()
+    End Sub
+
     <Fact> Public Sub HousingPaymentAddedShows()
         SignIn()
         Dim list = Added(Of EmploPaymentHousing)(94018, Function(f) f.NavP10, Function(f) f.Button50,
@@ -457,6 +505,19 @@ Public Class EmploFileLedgerTabsTests
         file.SToDate.Text = "31/03/2026"
         Answering(Sub() file.Button2.PerformClick())
         Assert.Equal({"دخول", "خروج"}, file.ListPCheckinout.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text).OrderBy(Function(s) s = "خروج").ToArray())
+        file.Close()
+    End Sub
+
+    ''' <summary>A punch made during the range's last day is listed: the range takes that whole day.</summary>
+    <Fact> Public Sub AttendanceListsPunchOfLastDay()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94231, "موظف ملف 94231")
+        Exec("INSERT INTO Checkinout (Userid, CheckTime, CheckType) VALUES (94231, '2026-03-31T17:00:00', 'O')")
+        file.NavigationPane1.SelectedPage = file.NavP11
+        file.SFromDate.Text = "01/03/2026"
+        file.SToDate.Text = "31/03/2026"
+        Answering(Sub() file.Button2.PerformClick())
+        Assert.Equal(1, file.ListPCheckinout.Items.Count)
         file.Close()
     End Sub
 
@@ -516,6 +577,22 @@ Public Class EmploFileLedgerTabsTests
         Answering(Sub() file.Button59.PerformClick())
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM EmploPayroll WHERE EmploGID=94021")))
         Assert.Equal(0, file.ListPayroll.Items.Count)
+        file.Close()
+    End Sub
+
+    ''' <summary>The documents attached to a payroll, stored under its PayrollID (not the employee number), go with it.</summary>
+    <Fact> Public Sub PayrollDeleteRemovesItsDocuments()
+        SignIn()
+        Dim file As EmploFile = SaveNewEmployee(94232, "موظف ملف 94232")
+        SeedPayroll(94232)
+        Exec("UPDATE EmploPayroll SET PayrollID=942320 WHERE EmploGID=94232")
+        Exec("INSERT INTO Tb_Files (doc_Id, id_ky, folder1, folder2, FileName, FileNameUnique, exctenseions, inout) VALUES (942320, '94232', 'Emplo', 'Payroll', N'مسير 94232', 'u94232', '.pdf', 'in')")
+        file.NavigationPane1.SelectedPage = file.NavP12
+        Answering(Sub() file.Button56.PerformClick())
+        SelectRow(file.ListPayroll, "94232")
+        Answering(Sub() file.Button59.PerformClick())
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM EmploPayroll WHERE EmploGID=94232")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Tb_Files WHERE id_ky='94232'")))
         file.Close()
     End Sub
 

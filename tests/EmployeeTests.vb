@@ -200,6 +200,47 @@ Public Class BulkInputTests
         Assert.Equal(4D, CDec(Scalar("SELECT OvertimeHours FROM EmploOvertime WHERE EmploGID=91007")))
         Assert.Equal(New Date(2026, 3, 5), CDate(Scalar("SELECT OvertimeDate FROM EmploOvertime WHERE EmploGID=91007")))
     End Sub
+
+    ''' <summary>Day 30 with February is past the month's end: the row is added, and posted, with day 1.</summary>
+    <Fact> Public Sub Day30OfFebruaryBecomesDay1()
+        SignIn()
+        SaveNewEmployee(91011, "موظف مجمع 91011").Close()
+        Dim m As g_mainform = MainWindow()
+        Answering(Sub() m.BulkInputMenu.PerformClick())
+        Dim b As BulkInput = Global.HR.My.MyProject.Forms.BulkInput
+        b.ArNameS.Text = "مجمع 91011"
+        Answering(Sub() b.But7.PerformClick(), DialogResult.OK)
+        b.S_Year.SelectedItem = "2026"
+        b.S_MonthName.SelectedIndex = 1
+        b.S_Day.Text = "30"
+        b.AbsenceDaysS.Text = "1"
+        Answering(Sub() b.SimpleButton2.PerformClick())
+        Assert.Equal(1, b.dg.RowCount)
+        Answering(Sub() b.Button4.PerformClick())
+        Assert.Equal(New Date(2026, 2, 1), CDate(Scalar("SELECT AbsenceFromDate FROM EmploAbsence WHERE EmploGID=91011")))
+    End Sub
+
+    ''' <summary>A row whose absence box was emptied (overtime only) does not keep the next row's absence from being posted.</summary>
+    <Fact> Public Sub EmptyAbsenceCellKeepsLaterRows()
+        SignIn()
+        SaveNewEmployee(91012, "موظف مجمع 91012").Close()
+        Dim m As g_mainform = MainWindow()
+        Answering(Sub() m.BulkInputMenu.PerformClick())
+        Dim b As BulkInput = Global.HR.My.MyProject.Forms.BulkInput
+        b.S_Year.SelectedItem = "2026"
+        b.S_MonthName.SelectedIndex = 2
+        For Each row In {New String() {"5", "", "3"}, New String() {"6", "2", "0"}}
+            b.ArNameS.Text = "مجمع 91012"
+            Answering(Sub() b.But7.PerformClick(), DialogResult.OK)
+            b.S_Day.Text = row(0)
+            b.AbsenceDaysS.Text = row(1)
+            b.OvertimeHoursS.Text = row(2)
+            Answering(Sub() b.SimpleButton2.PerformClick())
+        Next
+        Answering(Sub() b.Button4.PerformClick())
+        Assert.Equal(2D, CDec(Scalar("SELECT AbsenceDays FROM EmploAbsence WHERE EmploGID=91012")))
+        Assert.Equal(3D, CDec(Scalar("SELECT OvertimeHours FROM EmploOvertime WHERE EmploGID=91012")))
+    End Sub
 End Class
 
 ''' <summary>Mod2: the lookups and the date check the employee forms rest on.</summary>
