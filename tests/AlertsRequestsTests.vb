@@ -125,7 +125,7 @@ Public MustInherit Class AlertsSeed
     End Function
 End Class
 
-''' <summary>All_Attention: a due document searched, its employee's file opened, the list printed.</summary>
+''' <summary>All_Attention: a due document searched, its employee's file and its details opened, the list printed.</summary>
 Public Class AllAttentionTests
     Inherits AlertsSeed
     Private Shared Function SearchDue(gid As Integer) As All_Attention
@@ -177,9 +177,20 @@ Public Class AllAttentionTests
         preview.Close()
         f.Close()
     End Sub
+
+    ''' <summary>The details (Button2) of a selected alert show its document number, not the row key.</summary>
+    <Fact> Public Sub DetailsShowDocumentNumberOfSelectedAlert()
+        Dim f = SearchDue(95004)
+        f.ListView1.Items(0).Selected = True
+        Answering(Sub() f.Button2.PerformClick())
+        Dim edit = Newest(Of EmploAttEit)()
+        Assert.Equal("ID95004", edit.KindNumber.Text)
+        edit.Close()
+        f.Close()
+    End Sub
 End Class
 
-''' <summary>PupUpAttention (menu): a contract due within the alert days set in its form listed and counted; the listed rows printed with their work site.</summary>
+''' <summary>PupUpAttention (menu): a contract due within the alert days set in its form listed and counted; the listed rows printed with their work site; an alert's details opened.</summary>
 Public Class EmploPopupTests
     Inherits EmployeeFileSteps
     Private Shared Function Popup() As PupUpAttention
@@ -220,6 +231,20 @@ Public Class EmploPopupTests
         Assert.Equal(p.ListView1.Items.Count, lines.Where(Function(l) l.Contains("متبقى") OrElse l.Contains("مضى") OrElse l.Contains("اليوم")).Count())
         Assert.Contains(lines, Function(l) l.Contains("موظف تنبيه طباعة 95222") AndAlso l.Contains("موقع 95222"))
         Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Close()
+        p.Close()
+    End Sub
+
+    ''' <summary>The details (Button2) of a selected alert show its document number, not the row key.</summary>
+    <Fact> Public Sub DetailsShowDocumentNumberOfSelectedAlert()
+        SignIn()
+        SaveNewEmployee(95223, "موظف تنبيه تفاصيل 95223").Close()
+        Exec("INSERT INTO EmploAttention (EmploGID, ArName, AttentionID, AttentionType, AttentionNum, AttentionToDate, AttentionDays) VALUES (95223, N'موظف تنبيه تفاصيل 95223', 95223, N'الهوية', N'ID95223', @p0, 10)", Date.Today.AddDays(3))
+        Dim p = Popup()
+        p.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "95223").Selected = True
+        Answering(Sub() p.Button2.PerformClick())
+        Dim edit = Newest(Of EmploAttEit)()
+        Assert.Equal("ID95223", edit.KindNumber.Text)
+        edit.Close()
         p.Close()
     End Sub
 End Class
@@ -274,7 +299,7 @@ Public Class CarsPopupTests
     End Sub
 End Class
 
-''' <summary>All_CarsAndLicen: deleting a car with its documents, printing the list.</summary>
+''' <summary>All_CarsAndLicen: deleting a car with its documents, printing the list (again after another search).</summary>
 Public Class AllCarsTests
     Inherits AlertsSeed
     <Fact> Public Sub DeleteAsksThenRemovesCarAndItsDocuments()
@@ -305,6 +330,24 @@ Public Class AllCarsTests
         Assert.IsType(Of CarsAll_01)(preview.Report)
         Assert.Contains(LinesOf(preview), Function(l) l.Contains(number) AndAlso l.Contains("تويوتا " & number))
         preview.Close()
+        list.Close()
+    End Sub
+
+    ''' <summary>Printing again after another search shows the new search's car, not the first print's.</summary>
+    <Fact> Public Sub SecondPrintShowsTheNewSearch()
+        SignIn()
+        Dim first = Unique("R"), second = Unique("S")
+        Dim list = CarList(first)
+        CarsTests.AddCar(list, second).Close()
+        For Each number In {first, second}
+            FindCar(list, number)
+            Answering(Sub() list.Button6.PerformClick())
+            Dim preview = Newest(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+            Dim lines = LinesOf(preview)
+            preview.Close()
+            Assert.Contains(lines, Function(l) l.Contains(number))
+            Assert.DoesNotContain(lines, Function(l) l.Contains(If(number = first, second, first)))
+        Next
         list.Close()
     End Sub
 End Class

@@ -283,6 +283,32 @@ Public Class PropsListsTests
         f.Close()
     End Sub
 
+    ''' <summary>Button29: a path whose new step was typed, not picked (so it has no position id), is not saved; the stored path stays whole.</summary>
+    <Fact> Public Sub PathWithAnUnpickedStepKeepsTheStoredPath()
+        SignIn()
+        Exec("DELETE FROM PropRequest WHERE RequestID=96011")
+        Exec("DELETE FROM PropRequestSub WHERE RequestID=96011")
+        Exec("INSERT INTO PropRequest (RequestID, RequestType, RequestName) VALUES (96011, N'داخلي', N'طلب 96011')")
+        Exec("INSERT INTO PropRequestSub (RequestID, RequestStep, PositionID, PositionName, PositionPerID, SMSToMe, SMSToNext, EmailToNext)" &
+             " VALUES (96011, 1, 1000, N'مقدم الطلب', 0, 0, 0, 0), (96011, 2, 1001, N'المدير المباشر', 0, 0, 0, 0)")
+        Dim f = OpenProps(Function(p) p.Nav12)
+        f.Button28.PerformClick()
+        f.ListPropRequest.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "96011").Selected = True
+        Answering(Sub() f.Button29.PerformClick())
+        Dim r = Newest(Of PropRequestAdd)()
+        ' The second step is removed and a new one typed in the position box in its place.
+        r.ListPropRequestSub.Items(1).Selected = True
+        r.Button2.PerformClick()
+        r.AddPositionName.Text = "مدير القسم"
+        r.Button3.PerformClick()
+        Shown.Clear()
+        Answering(Sub() r.Button4.PerformClick())
+        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM PropRequestSub WHERE RequestID=96011"))
+        Assert.Equal(1001, Scalar("SELECT PositionID FROM PropRequestSub WHERE RequestStep=2 AND RequestID=96011"))
+        Assert.Contains(Shown, Function(s) s.Contains("حدث خطأ غير معروف"))
+        f.Close()
+    End Sub
+
     ''' <summary>userscontrol refuses a second user with a name already taken.</summary>
     <Fact> Public Sub TakenUserNameIsRefused()
         SignIn()
@@ -325,6 +351,29 @@ Public Class UsersControlTests
             SignInFromLock("admin", "admin")
         End Try
         Assert.Equal("مسئول نظام", U_ULevel)
+    End Sub
+
+    ''' <summary>The box labelled "إضافة" in the vacations row of the rights page grants adding vacations, not editing them.</summary>
+    <Fact> Public Sub VacationsAddBoxGrantsAdd()
+        SignIn()
+        Dim name = "u96106" & Date.Now.Ticks Mod 100000
+        Dim f = OpenProps(Function(p) p.Nav7)
+        Dim u = NewUser(f, name, 1)
+        u.XTabCl1.SelectedTabPage = u.Page2
+        Dim row = u.Page2.Controls.OfType(Of Label)().Single(Function(l) l.Text = "الأجازات")
+        ' The page has two columns of rows: the row's boxes are those on its line nearest its label.
+        u.Page2.Controls.OfType(Of CheckBox)().Where(Function(c) c.Text = "إضافة" AndAlso c.Top >= row.Top AndAlso c.Bottom <= row.Bottom).
+            OrderBy(Function(c) Math.Abs(c.Left - row.Left)).First().Checked = True
+        Answering(Sub() u.Button2.PerformClick())
+        f.Close()
+        Try
+            SignInFromLock(name, "pw" & name)
+            Assert.Equal(name, U_UserName)
+            Assert.True(U_EmploVacationsAdd)
+            Assert.False(U_EmploVacationsEdit)
+        Finally
+            SignInFromLock("admin", "admin")
+        End Try
     End Sub
 
     ''' <summary>The main window's Lock menu (g_mainform.sign_in), its Admin window answered once with these; its wrong-user message answered, a refused sign-in is cancelled.</summary>

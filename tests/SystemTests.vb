@@ -167,7 +167,7 @@ Public Class UserRightsTests
     End Sub
 End Class
 
-''' <summary>Request: a request type with its approval path (PropRequestAdd), then a request saved with its steps and mailed.</summary>
+''' <summary>Request: a request type with its approval path (PropRequestAdd), then a request saved with its steps; with a next step, mailed to its holder.</summary>
 Public Class RequestTests
     Inherits SystemSteps
     <Fact> Public Sub SavedRequestGetsApprovalStepsAndIsMailed()
@@ -193,6 +193,56 @@ Public Class RequestTests
         path.Close()
 
         Dim outbox = IO.Path.Combine(IO.Path.GetTempPath(), Unique("outbox"))
+        Dim f = SaveRequest(typeName, outbox)
+        Assert.Equal(CStr(typeId), f.RequestTypeID.Text)
+        Dim id = f.RequestID.Text
+        Assert.Equal(typeName, Scalar("SELECT RequestType FROM RequestMain WHERE RequestID=" & id))
+        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM RequestAproves WHERE RequestID=" & id))
+        Assert.Equal("إنشاء", Scalar("SELECT AproveCase FROM RequestAproves WHERE AproveOrder=0 AND RequestID=" & id))
+        Assert.Equal(1000, Scalar("SELECT AprovePositionID FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
+        ' Its only step has no next approver, so nothing is mailed.
+        Assert.False(IO.Directory.Exists(outbox))
+        f.Close()
+    End Sub
+
+    ''' <summary>A second step's position held by an employee: step 1 (mail to next ticked) mails him the request.</summary>
+    <Fact> Public Sub RequestIsMailedToTheNextStepsHolder()
+        SignIn()
+        Scalar("DELETE FROM PropStructure WHERE PositionID=99301")
+        Scalar("INSERT INTO PropStructure (PositionID, PositionPerID, PositionName) VALUES (99301, 0, N'مدير 99301')")
+        Scalar("DELETE FROM EmploMain WHERE GID=99301")
+        Scalar("INSERT INTO EmploMain (GID, ArName, PositionID, EMail) VALUES (99301, N'موظف 99301', 99301, N'm99301@example.com')")
+        Dim typeName = Unique("طلب عهدة ")
+        Dim path As New PropRequestAdd
+        path.maxid_PropRequestID()
+        path.Show()
+        path.RequestType.Text = "داخلي"
+        path.RequestName.Text = typeName
+        For Each position In {"1000", "99301"}
+            Choosing(Of Position_in)(Sub() path.Button16.PerformClick(),
+                                     Sub(p)
+                                         p.s1.Text = "مدير 99301"
+                                         p.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = position).Selected = True
+                                         p.DialogResult = DialogResult.OK
+                                     End Sub)
+            path.EmailToNextS.Checked = position = "1000"
+            path.Button3.PerformClick()
+        Next
+        Answering(Sub() path.Button4.PerformClick())
+        path.Close()
+
+        Dim outbox = IO.Path.Combine(IO.Path.GetTempPath(), Unique("outbox"))
+        Dim f = SaveRequest(typeName, outbox)
+        Dim id = f.RequestID.Text
+        Assert.Equal(99301, Scalar("SELECT AprovePositionID FROM RequestAproves WHERE AproveOrder=2 AND RequestID=" & id))
+        Dim sent = IO.File.ReadAllText(IO.Directory.GetFiles(outbox, "message.txt", IO.SearchOption.AllDirectories).Single())
+        Assert.Contains("To: m99301@example.com", sent)
+        Assert.Contains("Request" & id & ".pdf", sent)
+        f.Close()
+    End Sub
+
+    ''' <summary>A new request of this type saved through Request's own button, its mail going to outbox.</summary>
+    Private Shared Function SaveRequest(typeName As String, outbox As String) As Request
         Dim before = Environment.GetEnvironmentVariable("HR_OUTBOX")
         Environment.SetEnvironmentVariable("HR_OUTBOX", outbox)
         Dim f As New Request
@@ -202,7 +252,6 @@ Public Class RequestTests
         f.Show()
         f.lok_docs()
         f.RequestType.Text = typeName
-        Assert.Equal(CStr(typeId), f.RequestTypeID.Text)
         f.RequestDate.Text = Date.Today.ToString("dd/MM/yyyy")
         f.RequestText.Text = "نص الطلب"
         Try
@@ -210,16 +259,8 @@ Public Class RequestTests
         Finally
             Environment.SetEnvironmentVariable("HR_OUTBOX", before)
         End Try
-        Dim id = f.RequestID.Text
-        Assert.Equal(typeName, Scalar("SELECT RequestType FROM RequestMain WHERE RequestID=" & id))
-        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM RequestAproves WHERE RequestID=" & id))
-        Assert.Equal("إنشاء", Scalar("SELECT AproveCase FROM RequestAproves WHERE AproveOrder=0 AND RequestID=" & id))
-        Assert.Equal(1000, Scalar("SELECT AprovePositionID FROM RequestAproves WHERE AproveOrder=1 AND RequestID=" & id))
-        Dim sent = IO.Directory.GetFiles(outbox, "message.txt", IO.SearchOption.AllDirectories)
-        Assert.Single(sent)
-        Assert.Contains("Request" & id & ".pdf", IO.File.ReadAllText(sent(0)))
-        f.Close()
-    End Sub
+        Return f
+    End Function
 End Class
 
 ''' <summary>PupUpAttention: an employee document falling due is listed by the start-up pop-up and counted on contorolform.</summary>
