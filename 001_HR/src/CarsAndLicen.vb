@@ -171,10 +171,10 @@ Public Class CarsAndLicen
                 Dim i As Integer = cmdA.ExecuteNonQuery
                 ' Zero affected rows gives no message and leaves the form in new mode.
                 If i <> 0 Then
-                    ' The highest oto is taken as the key of the row just inserted. The edit
-                    ' branch later updates by that oto, so oto must hold the real key before the
-                    ' mode switches to edit.
-                    cmdA.CommandText = "SELECT MAX(oto) FROM CarsAndLicenses"
+                    ' The oto this session just inserted (@@IDENTITY) is taken as the key of the
+                    ' row. The edit branch later updates by that oto, so oto must hold the real key
+                    ' before the mode switches to edit.
+                    cmdA.CommandText = "SELECT @@IDENTITY"
                     oto.Text = cmdA.ExecuteScalar
                     msgbox_save2n("تم الحفظ  بنجاح ")
                     Conn.Close()
@@ -460,9 +460,9 @@ Public Class CarsAndLicen
     End Sub
 
     Private Sub VacationID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CALID.KeyPress
-        ' Only digits, backspace and "." get through. Pasted text is not filtered here.
+        ' Only digits and backspace get through. Pasted text is not filtered here.
         If Not IsNumeric(e.KeyChar) Then
-            If e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "." Then
+            If e.KeyChar <> ControlChars.Back Then
                 e.Handled = True
             End If
         End If
@@ -509,7 +509,7 @@ Public Class CarsAndLicen
 
     Private Sub AttentionDays_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CALAttentionDays.KeyPress
         If Not IsNumeric(e.KeyChar) Then
-            If e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "." Then
+            If e.KeyChar <> ControlChars.Back Then
                 e.Handled = True
             End If
         End If

@@ -288,7 +288,7 @@ Partial Public Class EmploEndFinal
                 Conn.Open()
                 If cmd.ExecuteNonQuery() <> 0 Then
                     ' oto is read back so a second click updates this row instead of adding another.
-                    cmd.CommandText = "SELECT MAX(oto) FROM EmploEndFinal"
+                    cmd.CommandText = "SELECT @@IDENTITY"
                     oto.Text = cmd.ExecuteScalar
                     Conn.Close()
                     save_desc()
@@ -353,12 +353,8 @@ Partial Public Class EmploEndFinal
         Next
     End Sub
 
-    ''' <summary>
-    ''' dell_desc leaves Conn open when there was no line to delete, so it is closed before add_desc.
-    ''' </summary>
     Sub save_desc()
         dell_desc()
-        Conn.Close()
         add_desc()
     End Sub
 

@@ -7,9 +7,10 @@ Partial Public Class EmploFile
 
 
     ''' <summary>
-    ''' Removes every Tb_Files row attached to one record, keyed by table name and record id. Any
-    ''' failure is swallowed and the connection is closed, so the caller gets no sign that the files
-    ''' were left behind.
+    ''' Removes every Tb_Files row attached to one record, keyed as attach_docs stores them: the
+    ''' record's kind in folder2, its id in doc_Id and this file's GID in id_ky. Any failure is
+    ''' swallowed and the connection is closed, so the caller gets no sign that the files were left
+    ''' behind.
     ''' </summary>
     Sub deeldocs(tbl As String, id_ky As String)
         Dim SQLstr As String
@@ -20,9 +21,10 @@ Partial Public Class EmploFile
             command = New SqlClient.SqlCommand
             command.Connection = Conn
             command.CommandType = CommandType.Text
-            command.CommandText = "DELETE  FROM Tb_Files WHERE table_name=@tbl and id_ky=@id_ky"
+            command.CommandText = "DELETE  FROM Tb_Files WHERE folder1='Emplo' and folder2=@tbl and doc_Id=@id_ky and id_ky=@gid"
             command.Parameters.AddWithValue("@tbl", tbl)
             command.Parameters.AddWithValue("@id_ky", id_ky)
+            command.Parameters.AddWithValue("@gid", GID.Text)
 
 
             ' Conn is shared across the form. If it is already open, Open throws and nothing is
@@ -56,11 +58,16 @@ Partial Public Class EmploFile
         SalaryAll.Text = NZ(Val(SalaryBasic.Text)) + NZ(Val(SalaryHousing.Text)) + NZ(Val(SalaryTransportation.Text)) + NZ(Val(SalaryFood.Text)) + NZ(Val(SalaryContact.Text)) + NZ(Val(SalaryOther.Text))
     End Sub
 
+    Private SalaryTransportationBase As Double
+    Private SalaryTransportationResult As String
+
     Private Sub SalaryTransportationPer_Leave(sender As Object, e As EventArgs) Handles SalaryTransportationPer.Leave
         ' This replaces the transportation amount with the given percent of its own current value,
-        ' then re-totals. For example, 1000 at 25 becomes 250. Leaving this box again applies the
-        ' percent to the already reduced amount.
-        SalaryTransportation.Text = NZ(SalaryTransportation.Text) * NZ(SalaryTransportationPer.Text) / 100
+        ' then re-totals. For example, 1000 at 25 becomes 250. Leaving this box again reapplies the
+        ' percent to the amount it started from.
+        If SalaryTransportation.Text <> SalaryTransportationResult Then SalaryTransportationBase = NZ(SalaryTransportation.Text)
+        SalaryTransportation.Text = SalaryTransportationBase * NZ(SalaryTransportationPer.Text) / 100
+        SalaryTransportationResult = SalaryTransportation.Text
         SalaryAll.Text = NZ(Val(SalaryBasic.Text)) + NZ(Val(SalaryHousing.Text)) + NZ(Val(SalaryTransportation.Text)) + NZ(Val(SalaryFood.Text)) + NZ(Val(SalaryContact.Text)) + NZ(Val(SalaryOther.Text))
     End Sub
 
@@ -428,7 +435,7 @@ Partial Public Class EmploFile
                     ' deeldocs opens the same shared connection itself. Attached files are removed
                     ' only when at least one vacation row was deleted, and they are looked up by
                     ' VacationID, not by oto.
-                    Call deeldocs("Vacations", Vacation_VacationID.Text)
+                    Call deeldocs("Vacation", Vacation_VacationID.Text)
                     msgbox_save2n("تم حذف الاجازة الذي اخترتها بجميع ملحقاتها")
                     Call fill_list_Vacations()
 
