@@ -489,24 +489,24 @@ Partial Public Class EmploFile
                 ' Seven columns, in the order the ListView expects. Contract_oto and
                 ' Contrct_ContractID read columns 0 and 1.
                 Dim item(6) As String
-                item(0) = CStr(dt.Tables(0).Rows(i).Item("oto").ToString())
-                item(1) = CStr(dt.Tables(0).Rows(i).Item("ContractID").ToString())
-                item(2) = CStr(dt.Tables(0).Rows(i).Item("ContractType").ToString())
+                item(0) = dt.Tables(0).Rows(i).Item("oto").ToString()
+                item(1) = dt.Tables(0).Rows(i).Item("ContractID").ToString()
+                item(2) = dt.Tables(0).Rows(i).Item("ContractType").ToString()
                 ' Empty dates stay empty. Other dates go through CDate and are shown in the
                 ' current culture's date format.
-                If String.IsNullOrEmpty(CStr(dt.Tables(0).Rows(i).Item("ContractFromDate").ToString())) Then
-                    item(3) = CStr(dt.Tables(0).Rows(i).Item("ContractFromDate").ToString())
+                If String.IsNullOrEmpty(dt.Tables(0).Rows(i).Item("ContractFromDate").ToString()) Then
+                    item(3) = dt.Tables(0).Rows(i).Item("ContractFromDate").ToString()
                 Else
-                    item(3) = CDate(CStr(dt.Tables(0).Rows(i).Item("ContractFromDate").ToString()))
+                    item(3) = CDate(dt.Tables(0).Rows(i).Item("ContractFromDate").ToString())
                 End If
-                If String.IsNullOrEmpty(CStr(dt.Tables(0).Rows(i).Item("ContractToDate").ToString())) Then
-                    item(4) = CStr(dt.Tables(0).Rows(i).Item("ContractToDate").ToString())
+                If String.IsNullOrEmpty(dt.Tables(0).Rows(i).Item("ContractToDate").ToString()) Then
+                    item(4) = dt.Tables(0).Rows(i).Item("ContractToDate").ToString()
                 Else
-                    item(4) = CDate(CStr(dt.Tables(0).Rows(i).Item("ContractToDate").ToString()))
+                    item(4) = CDate(dt.Tables(0).Rows(i).Item("ContractToDate").ToString())
                 End If
 
-                item(5) = CStr(dt.Tables(0).Rows(i).Item("ContractDuration").ToString())
-                item(6) = CStr(dt.Tables(0).Rows(i).Item("ContractMemom").ToString())
+                item(5) = dt.Tables(0).Rows(i).Item("ContractDuration").ToString()
+                item(6) = dt.Tables(0).Rows(i).Item("ContractMemom").ToString()
 
                 Dim lvi As New ListViewItem(item)
                 ListContract.Items.Add(lvi)

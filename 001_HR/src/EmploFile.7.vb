@@ -126,17 +126,17 @@ Partial Public Class EmploFile
 
             For I = 0 To ds.Tables(0).Rows.Count - 1 Step 1
                 Dim dataArray(10) As String
-                dataArray(0) = CStr(ds.Tables(0).Rows(I).Item("oto").ToString)
+                dataArray(0) = ds.Tables(0).Rows(I).Item("oto").ToString
                 ' Column 1 is a fixed type label rather than a database column.
                 dataArray(1) = "بيان أجازة"
-                dataArray(2) = CStr(ds.Tables(0).Rows(I).Item("VacationID").ToString)
+                dataArray(2) = ds.Tables(0).Rows(I).Item("VacationID").ToString
                 ' An empty date is kept as an empty string. Otherwise the value is re-parsed with
                 ' CDate and stored back as text in the current culture's date format.
-                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationEditDate").ToString) Then dataArray(3) = CStr(ds.Tables(0).Rows(I).Item("VacationEditDate").ToString) Else dataArray(3) = CDate(ds.Tables(0).Rows(I).Item("VacationEditDate").ToString)
-                dataArray(4) = CStr(ds.Tables(0).Rows(I).Item("NormalVacationBalanceCut").ToString)
+                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationEditDate").ToString) Then dataArray(3) = ds.Tables(0).Rows(I).Item("VacationEditDate").ToString Else dataArray(3) = CDate(ds.Tables(0).Rows(I).Item("VacationEditDate").ToString)
+                dataArray(4) = ds.Tables(0).Rows(I).Item("NormalVacationBalanceCut").ToString
 
-                dataArray(5) = CStr(ds.Tables(0).Rows(I).Item("EndVacationAmount").ToString)
-                dataArray(6) = CStr(ds.Tables(0).Rows(I).Item("MoveToPayRoll").ToString)
+                dataArray(5) = ds.Tables(0).Rows(I).Item("EndVacationAmount").ToString
+                dataArray(6) = ds.Tables(0).Rows(I).Item("MoveToPayRoll").ToString
 
 
                 Dim myListItem As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem(dataArray)
@@ -184,17 +184,17 @@ Partial Public Class EmploFile
 
             For I = 0 To ds.Tables(0).Rows.Count - 1 Step 1
                 Dim dataArray(10) As String
-                dataArray(0) = CStr(ds.Tables(0).Rows(I).Item("oto").ToString)
-                dataArray(1) = CStr(ds.Tables(0).Rows(I).Item("VacationID").ToString)
-                dataArray(2) = CStr(ds.Tables(0).Rows(I).Item("VacationEmploSeq").ToString)
-                dataArray(3) = CStr(ds.Tables(0).Rows(I).Item("VacationTtype").ToString)
-                dataArray(4) = CStr(ds.Tables(0).Rows(I).Item("VacationCalculation").ToString)
+                dataArray(0) = ds.Tables(0).Rows(I).Item("oto").ToString
+                dataArray(1) = ds.Tables(0).Rows(I).Item("VacationID").ToString
+                dataArray(2) = ds.Tables(0).Rows(I).Item("VacationEmploSeq").ToString
+                dataArray(3) = ds.Tables(0).Rows(I).Item("VacationTtype").ToString
+                dataArray(4) = ds.Tables(0).Rows(I).Item("VacationCalculation").ToString
 
-                dataArray(5) = CStr(ds.Tables(0).Rows(I).Item("VacationDays").ToString)
-                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationFromDate").ToString) Then dataArray(6) = CStr(ds.Tables(0).Rows(I).Item("VacationFromDate").ToString) Else dataArray(6) = CDate(ds.Tables(0).Rows(I).Item("VacationFromDate").ToString)
-                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationToDate").ToString) Then dataArray(7) = CStr(ds.Tables(0).Rows(I).Item("VacationToDate").ToString) Else dataArray(7) = CDate(ds.Tables(0).Rows(I).Item("VacationToDate").ToString)
+                dataArray(5) = ds.Tables(0).Rows(I).Item("VacationDays").ToString
+                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationFromDate").ToString) Then dataArray(6) = ds.Tables(0).Rows(I).Item("VacationFromDate").ToString Else dataArray(6) = CDate(ds.Tables(0).Rows(I).Item("VacationFromDate").ToString)
+                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationToDate").ToString) Then dataArray(7) = ds.Tables(0).Rows(I).Item("VacationToDate").ToString Else dataArray(7) = CDate(ds.Tables(0).Rows(I).Item("VacationToDate").ToString)
                 If (ds.Tables(0).Rows(I).Item("VacationReturn").ToString = "False") Then dataArray(8) = "لا" Else dataArray(8) = "نعم"
-                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationReturnDate").ToString) Then dataArray(9) = CStr(ds.Tables(0).Rows(I).Item("VacationReturnDate").ToString) Else dataArray(9) = CDate(ds.Tables(0).Rows(I).Item("VacationReturnDate").ToString)
+                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("VacationReturnDate").ToString) Then dataArray(9) = ds.Tables(0).Rows(I).Item("VacationReturnDate").ToString Else dataArray(9) = CDate(ds.Tables(0).Rows(I).Item("VacationReturnDate").ToString)
 
                 Dim myListItem As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem(dataArray)
                 ListVacations.Items.Add(myListItem)
@@ -242,18 +242,18 @@ Partial Public Class EmploFile
 
             For I = 0 To ds.Tables(0).Rows.Count - 1 Step 1
                 Dim dataArray(10) As String
-                dataArray(0) = CStr(ds.Tables(0).Rows(I).Item("oto").ToString)
-                dataArray(1) = CStr(ds.Tables(0).Rows(I).Item("OvertimeID").ToString)
-                dataArray(2) = CStr(ds.Tables(0).Rows(I).Item("OvertimeEmploSeq").ToString)
-                dataArray(3) = CStr(ds.Tables(0).Rows(I).Item("OvertimeTtype").ToString)
+                dataArray(0) = ds.Tables(0).Rows(I).Item("oto").ToString
+                dataArray(1) = ds.Tables(0).Rows(I).Item("OvertimeID").ToString
+                dataArray(2) = ds.Tables(0).Rows(I).Item("OvertimeEmploSeq").ToString
+                dataArray(3) = ds.Tables(0).Rows(I).Item("OvertimeTtype").ToString
 
                 ' An empty overtime date stays empty. Any other value is reformatted through CDate
                 ' and fails the whole load if it does not parse.
-                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("OvertimeDate").ToString) Then dataArray(4) = CStr(ds.Tables(0).Rows(I).Item("OvertimeDate").ToString) Else dataArray(4) = CDate(ds.Tables(0).Rows(I).Item("OvertimeDate").ToString)
+                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("OvertimeDate").ToString) Then dataArray(4) = ds.Tables(0).Rows(I).Item("OvertimeDate").ToString Else dataArray(4) = CDate(ds.Tables(0).Rows(I).Item("OvertimeDate").ToString)
 
-                dataArray(5) = CStr(ds.Tables(0).Rows(I).Item("OvertimeHours").ToString)
+                dataArray(5) = ds.Tables(0).Rows(I).Item("OvertimeHours").ToString
 
-                dataArray(6) = CStr(ds.Tables(0).Rows(I).Item("OvertimeMemo").ToString)
+                dataArray(6) = ds.Tables(0).Rows(I).Item("OvertimeMemo").ToString
 
 
                 Dim myListItem As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem(dataArray)
@@ -301,20 +301,20 @@ Partial Public Class EmploFile
 
             For I = 0 To ds.Tables(0).Rows.Count - 1 Step 1
                 Dim dataArray(10) As String
-                dataArray(0) = CStr(ds.Tables(0).Rows(I).Item("oto").ToString)
-                dataArray(1) = CStr(ds.Tables(0).Rows(I).Item("AbsenceID").ToString)
-                dataArray(2) = CStr(ds.Tables(0).Rows(I).Item("AbsenceEmploSeq").ToString)
-                dataArray(3) = CStr(ds.Tables(0).Rows(I).Item("AbsenceTtype").ToString)
-                dataArray(4) = CStr(ds.Tables(0).Rows(I).Item("AbsenceCalculation").ToString)
+                dataArray(0) = ds.Tables(0).Rows(I).Item("oto").ToString
+                dataArray(1) = ds.Tables(0).Rows(I).Item("AbsenceID").ToString
+                dataArray(2) = ds.Tables(0).Rows(I).Item("AbsenceEmploSeq").ToString
+                dataArray(3) = ds.Tables(0).Rows(I).Item("AbsenceTtype").ToString
+                dataArray(4) = ds.Tables(0).Rows(I).Item("AbsenceCalculation").ToString
 
-                dataArray(5) = CStr(ds.Tables(0).Rows(I).Item("AbsenceDays").ToString)
+                dataArray(5) = ds.Tables(0).Rows(I).Item("AbsenceDays").ToString
                 ' An unparsable from or to date throws, and the catch stops the load, so the rows
                 ' already added stay and the rest are not listed.
-                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("AbsenceFromDate").ToString) Then dataArray(6) = CStr(ds.Tables(0).Rows(I).Item("AbsenceFromDate").ToString) Else dataArray(6) = CDate(ds.Tables(0).Rows(I).Item("AbsenceFromDate").ToString)
-                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("AbsenceToDate").ToString) Then dataArray(7) = CStr(ds.Tables(0).Rows(I).Item("AbsenceToDate").ToString) Else dataArray(7) = CDate(ds.Tables(0).Rows(I).Item("AbsenceToDate").ToString)
+                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("AbsenceFromDate").ToString) Then dataArray(6) = ds.Tables(0).Rows(I).Item("AbsenceFromDate").ToString Else dataArray(6) = CDate(ds.Tables(0).Rows(I).Item("AbsenceFromDate").ToString)
+                If String.IsNullOrEmpty(ds.Tables(0).Rows(I).Item("AbsenceToDate").ToString) Then dataArray(7) = ds.Tables(0).Rows(I).Item("AbsenceToDate").ToString Else dataArray(7) = CDate(ds.Tables(0).Rows(I).Item("AbsenceToDate").ToString)
 
 
-                dataArray(8) = CStr(ds.Tables(0).Rows(I).Item("AbsenceMemo").ToString)
+                dataArray(8) = ds.Tables(0).Rows(I).Item("AbsenceMemo").ToString
 
 
                 Dim myListItem As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem(dataArray)
