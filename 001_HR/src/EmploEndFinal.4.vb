@@ -5,7 +5,6 @@ Partial Public Class EmploEndFinal
     Inherits System.Windows.Forms.Form
 
     Sub Account()
-        Dim co As Boolean = True
 
         ' The outstanding balance is total debits minus total credits for the employee.
         PayrollTotalLoans.Text = NZ(Dsum("LoanDebitM", "EmploLoans", "EmploGID='" & SqlTextLiteral(EmploGID.Text) & "'")) - NZ(Dsum("LoanCreditD", "EmploLoans", "EmploGID='" & SqlTextLiteral(EmploGID.Text) & "'"))
@@ -232,7 +231,7 @@ Partial Public Class EmploEndFinal
         OvertimeSalaryFood = CBool(dr("OvertimeSalaryFood").ToString)
         OvertimeSalaryContact = CBool(dr("OvertimeSalaryContact").ToString)
         OvertimeSalaryOther = CBool(dr("OvertimeSalaryOther").ToString)
-        DailyOvertimeSalary = CDec(CDec(SalaryBasic) + IIf(OvertimeSalaryHousing = True, SalaryHousing, 0) + IIf(OvertimeSalaryTransportation = True, SalaryTransportation, 0) + IIf(OvertimeSalaryFood = True, SalaryFood, 0) + IIf(OvertimeSalaryContact = True, SalaryContact, 0) + IIf(OvertimeSalaryOther = True, SalaryOther, 0))
+        DailyOvertimeSalary = CDec(SalaryBasic + IIf(OvertimeSalaryHousing = True, SalaryHousing, 0) + IIf(OvertimeSalaryTransportation = True, SalaryTransportation, 0) + IIf(OvertimeSalaryFood = True, SalaryFood, 0) + IIf(OvertimeSalaryContact = True, SalaryContact, 0) + IIf(OvertimeSalaryOther = True, SalaryOther, 0))
 
         OvertimeHours = NZ(Dsum("OvertimeHours", "EmploOvertime", "EmploGID='" & SqlTextLiteral(EmploGID.Text) & "' and Year(OvertimeDate)='" & MyYear & "' and Month(OvertimeDate)='" & MyMonth & "'"))
         PayrollOvertimeHours.Text = OvertimeHours
@@ -245,7 +244,7 @@ Partial Public Class EmploEndFinal
         ' 156.25 + 62.5 = 218.75.
         If G_PropOvertimeDivision = False Then
             PayrollOvertimeAmount.Text = OvertimeHours * HourOvertimeSalary * Val(OvertimeAverage)
-        ElseIf G_PropOvertimeDivision = co Then
+        ElseIf G_PropOvertimeDivision = True Then
             PayrollOvertimeAmount.Text = (OvertimeHours * HourOvertimeSalary)
             PayrollOvertimeAmount.Text = Val(PayrollOvertimeAmount.Text) + (OvertimeHours * HourOvertimeSalaryNonAffect * (Val(OvertimeAverage) - 1))
         End If
@@ -256,7 +255,7 @@ Partial Public Class EmploEndFinal
         AbsenceSalaryFood = CBool(dr("AbsenceSalaryFood").ToString)
         AbsenceSalaryContact = CBool(dr("AbsenceSalaryContact").ToString)
         AbsenceSalaryOther = CBool(dr("AbsenceSalaryOther").ToString)
-        DailyAbsenceSalary = CDec(CDec(SalaryBasic) + IIf(AbsenceSalaryHousing = True, SalaryHousing, 0) + IIf(AbsenceSalaryTransportation = True, SalaryTransportation, 0) + IIf(AbsenceSalaryFood = True, SalaryFood, 0) + IIf(AbsenceSalaryContact = True, SalaryContact, 0) + IIf(AbsenceSalaryOther = True, SalaryOther, 0))
+        DailyAbsenceSalary = CDec(SalaryBasic + IIf(AbsenceSalaryHousing = True, SalaryHousing, 0) + IIf(AbsenceSalaryTransportation = True, SalaryTransportation, 0) + IIf(AbsenceSalaryFood = True, SalaryFood, 0) + IIf(AbsenceSalaryContact = True, SalaryContact, 0) + IIf(AbsenceSalaryOther = True, SalaryOther, 0))
 
         AbsenceDays = NZ(Dsum("AbsenceDays", "EmploAbsence", "EmploGID='" & SqlTextLiteral(EmploGID.Text) & "' and Year(AbsenceFromDate)='" & MyYear & "' and Month(AbsenceFromDate)='" & MyMonth & "' and AbsenceCalculationID='1'"))
         PayrollEmploAbsenceDay.Text = AbsenceDays
