@@ -368,7 +368,6 @@ Partial Public Class ADDPayroll
     Private Sub PayrollInDayes_KeyUp(sender As Object, e As KeyEventArgs) Handles PayrollInDayes.KeyUp
         Dim myTextbox As TextBox
         myTextbox = sender
-        Dim my_result As String = myTextbox.Name
 
         ' An emptied box goes back to "0" so it still reads as a number.
         If String.IsNullOrEmpty(myTextbox.Text) = True Then

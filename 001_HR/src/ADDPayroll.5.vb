@@ -288,8 +288,6 @@ Partial Public Class ADDPayroll
     Private Sub PayrollEmploAbsenceDay_KeyUp(sender As Object, e As KeyEventArgs) Handles PayrollEmploAbsenceDay.KeyUp
         Dim msk As TextBox
         msk = sender
-        Dim n As String
-        n = msk.Name
         If String.IsNullOrEmpty(msk.Text) Then
             msk.Text = "0"
         End If
@@ -297,8 +295,6 @@ Partial Public Class ADDPayroll
     Private Sub PayrollPunishment_KeyUp(sender As Object, e As KeyEventArgs) Handles PayrollPunishment.KeyUp
         Dim msk As TextBox
         msk = sender
-        Dim n As String
-        n = msk.Name
         If String.IsNullOrEmpty(msk.Text) Then
             msk.Text = "0"
         End If
@@ -306,8 +302,6 @@ Partial Public Class ADDPayroll
     Private Sub PayrollDelay_KeyUp(sender As Object, e As KeyEventArgs) Handles PayrollDelay.KeyUp
         Dim msk As TextBox
         msk = sender
-        Dim n As String
-        n = msk.Name
         If String.IsNullOrEmpty(msk.Text) Then
             msk.Text = "0"
         End If
@@ -315,8 +309,6 @@ Partial Public Class ADDPayroll
     Private Sub PayrollLoans_KeyUp(sender As Object, e As KeyEventArgs) Handles PayrollLoans.KeyUp
         Dim msk As TextBox
         msk = sender
-        Dim n As String
-        n = msk.Name
         If String.IsNullOrEmpty(msk.Text) Then
             msk.Text = "0"
         End If
@@ -336,8 +328,6 @@ Partial Public Class ADDPayroll
     Private Sub PayrollTotalLoans_KeyUp(sender As Object, e As KeyEventArgs) Handles PayrollTotalLoans.KeyUp
         Dim msk As TextBox
         msk = sender
-        Dim n As String
-        n = msk.Name
         If String.IsNullOrEmpty(msk.Text) Then
             msk.Text = "0"
         End If

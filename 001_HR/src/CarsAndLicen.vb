@@ -266,7 +266,6 @@ Public Class CarsAndLicen
 
     Private Sub ContractSalaryBasic_KeyUp(sender As Object, e As KeyEventArgs)
         Dim ss As TextBox = CType(sender, TextBox)
-        Dim txtName As String = ss.Name
         If String.IsNullOrEmpty(ss.Text) Then
 
             ss.Text = "0"
@@ -318,7 +317,6 @@ Public Class CarsAndLicen
             For Each fila As String In fileDialog.FileNames
                 Dim vgf As String = System.Guid.NewGuid().ToString()
                 Dim Source_Location As String
-                Dim Destination_Location As String
                 Dim ext As String = IO.Path.GetExtension(fila)
 
                 vgf = Source_Location & "\" & vgf & ext

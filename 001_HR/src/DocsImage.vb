@@ -427,8 +427,6 @@ Public Class DocsImage
 
         On Error Resume Next
         If Trim(txt_FileNameUniques.Text) = "" Then Exit Sub
-        Dim extension As String
-        extension = System.IO.Path.GetExtension(txt_FileNameUniques.Text)
         ' Opens the temp copy with the program that Windows associates with its extension.
         Process.Start(txt_FileNameUniques.Text)
 

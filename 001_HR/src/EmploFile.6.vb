@@ -272,7 +272,6 @@ Partial Public Class EmploFile
 
     Private Sub SalaryBasic_KeyUp(sender As Object, e As KeyEventArgs) Handles SalaryBasic.KeyUp
         Dim TB As TextBox = sender
-        Dim Name As String = TB.Name
 
         ' Puts "0" back when the field is emptied, so arithmetic on SalaryBasic never meets blank
         ' text.

@@ -372,7 +372,6 @@ Partial Public Class EmploVacations
     ''' </summary>
     Private Sub ContractSalaryBasic_KeyUp(sender As Object, e As KeyEventArgs)
         Dim ContractSalaryBasicTXT As TextBox = CType(sender, TextBox)
-        Dim NamesTXTa As String = ContractSalaryBasicTXT.Name
         If String.IsNullOrEmpty(ContractSalaryBasicTXT.Text) Then
             ContractSalaryBasicTXT.Text = "0"
         End If

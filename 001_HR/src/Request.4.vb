@@ -47,7 +47,6 @@ Partial Public Class Request
     Private Sub ContractSalaryBasic_KeyUp(sender As Object, e As KeyEventArgs)
         Dim txt As TextBox
         txt = CType(sender, TextBox)
-        Dim txtname As String = txt.Name
         If String.IsNullOrEmpty(txt.Text) Then
             txt.Text = "0"
         End If
