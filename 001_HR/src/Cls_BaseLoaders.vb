@@ -21,7 +21,7 @@ Public Class Cls_BaseLoaders
         End Set
     End Property
     Private _MedicaPlucLanguage As Int32
-    Public Property MedicaPlucLanguageuage() As Int32
+    Public Property MedicaPlucLanguage() As Int32
         Get
             Return _MedicaPlucLanguage
         End Get
