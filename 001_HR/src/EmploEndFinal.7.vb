@@ -1,5 +1,5 @@
 ''' <summary>
-''' The form's missing handlers: Load fills the combos, Button6 picks the employee, Button5 computes
+''' The form's handlers: Load fills the combos, Button6 picks the employee, Button5 computes
 ''' the balances up to the target date, SimpleButton1 the salary of the settlement month (Account),
 ''' Button2 saves the settlement and its lines, Button16/Button17 attach and show its documents.
 ''' </summary>
