@@ -24,13 +24,13 @@ case "${1:-test}" in
     done
     exit $rc ;;
   hr)
-    build 001_HR/src/HR.vbproj
+    build HR/src/HR.vbproj
     build stubs/Scanner/Scanner.vbproj
     stubs/SqlServer/start-db.sh
     stubs/Printer/start-printer.sh
     mono bin/HR.exe ;;
   conn)
-    build 002_ConnectionStringDialogTest/src/ConnectionStringDialogTest.vbproj
+    build ConnectionStringDialogTest/src/ConnectionStringDialogTest.vbproj
     stubs/SqlServer/start-db.sh
     mono bin/ConnectionStringDialogTest.exe ;;
   *) echo "usage: $0 [test|hr|conn]"; exit 2 ;;

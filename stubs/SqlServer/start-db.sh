@@ -1,5 +1,5 @@
 #!/bin/bash
-# Stand-in for SQL Server: starts PostgreSQL (private cluster), creates AspEmplo from 001_HR/db/AspEmplo.sql when
+# Stand-in for SQL Server: starts PostgreSQL (private cluster), creates AspEmplo from HR/db/AspEmplo.sql when
 # missing, and starts the TDS stand-in on 127.0.0.1:1433. Safe to run again.
 #   start-db.sh            start everything (nothing happens for parts already running)
 #   start-db.sh --fresh [NAME]   also drop and recreate database NAME (default AspEmplo) from the schema
@@ -12,7 +12,7 @@ PGDATA=${HR_PGDATA:-/tmp/hr-pg}
 PGPORT=${HR_PGPORT:-5433}
 SQLPORT=${HR_SQLPORT:-1433}
 SQLPASSWORD=${HR_SQLPASSWORD:-HrSql2024}
-SCHEMA=${HR_SCHEMA:-$ROOT/001_HR/db/AspEmplo.sql}
+SCHEMA=${HR_SCHEMA:-$ROOT/HR/db/AspEmplo.sql}
 BIN=$HERE/bin/standin
 LOG=$PGDATA/standin.log
 FRESH=""

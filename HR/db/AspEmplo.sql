@@ -1,4 +1,4 @@
--- AspEmplo database schema (SQL Server T-SQL) for the HR program in 001_HR/src.
+-- AspEmplo database schema (SQL Server T-SQL) for the HR program in HR/src.
 -- Tables, views and the seed rows the program needs to start. Column names are spelled as the code spells them.
 -- Loaded by the SQL Server stand-in (stubs/SqlServer) or by sqlcmd on a real server.
 
