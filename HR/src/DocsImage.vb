@@ -169,9 +169,7 @@ Public Class DocsImage
         Conn.Open()
         Dim red = comman.ExecuteReader
 
-        Dim found As Boolean
-        found = red.Read()
-        If Not found Then
+        If Not red.Read() Then
             txt_FileNameUniques.Text = ""
             OldFileName.Text = ""
             Conn.Close()

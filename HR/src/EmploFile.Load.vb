@@ -26,19 +26,11 @@ Partial Public Class EmploFile
         ' The months also pass PropMonthID as the last argument, so their values are IDs rather
         ' than month names.
         Mod2.ComboBoxData_non_orderby(Me.SearchMonth, "propMonthes", "PropMonthName", "PropMonthID")
-        ' From here to the end of Load, a runtime error is shown to the user and the next step runs.
-        ' The list fills above are not covered, so an exception there ends Load before the connect
-        ' and cleanup steps.
-        Try
-            ' The result of connect drives nothing here, and the lists above are filled before this
-            ' call.
-            If cls_general.connect(My.MySettings.Default.contodb) = False Then
-            End If
-        Catch ex As Exception
-            System.Windows.Forms.MessageBox.Show(ex.Message)
-        End Try
-        ' This runs whether connect returned False or threw, because each step reports its own
-        ' error.
+        ' An exception in the list fills above ends Load before the connect and cleanup steps.
+        ' connect catches its own errors and returns False, which drives nothing here.
+        If cls_general.connect(My.MySettings.Default.contodb) = False Then
+        End If
+        ' This runs whether or not connect succeeded; an error in it is shown to the user.
         Try
             Call DeleteFiles()
         Catch ex As Exception

@@ -72,7 +72,7 @@ Public Class EmploIN_in
                 ListView1.Items.Add(lvt)
             Next
         Finally
-        mod_main.Conn.Close()
+            mod_main.Conn.Close()
         End Try
     End Sub
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click

@@ -34,7 +34,7 @@ Public Class Emplo_in
                 ListView1.Items.Add(lvi)
             Next
         Finally
-        Conn.Close()
+            Conn.Close()
         End Try
 
     End Sub
