@@ -218,7 +218,7 @@ Partial Public Class EmploFile
     ''' Deletes the selected loan. Only a Yes on the confirmation goes ahead.
     ''' </summary>
     Private Sub Button55_Click(sender As Object, e As EventArgs) Handles Button55.Click
-        If U_ULevel = "مستخدم" And U_EmploPaymentHousingDell = False Then msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية") : Exit Sub '// عزل هذا الجزء عن باقي الأجزاء \\'
+        If U_ULevel = "مستخدم" And U_EmploLoansDell = False Then msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية") : Exit Sub '// عزل هذا الجزء عن باقي الأجزاء \\'
         If String.IsNullOrEmpty(Loan_oto.Text) Then msgbox_f0("يرجى اختيار عهدة للحذف ") : Exit Sub
         msgbox_30("هل أنت متأكد من هذا الإجراء")
         If msgbox_3.DialogResult = DialogResult.Yes Then
