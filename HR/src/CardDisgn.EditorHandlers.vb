@@ -72,22 +72,25 @@ Partial Public Class CardDisgn
         If vi.Checked = True Then viw()
     End Sub
     ''' <summary>
-    ''' This shifts every element by the new PlusToTop value, not by the change from the old value.
-    ''' For example, if LogoTop is 20 and PlusToTop is set to 5, LogoTop becomes 25. If PlusToTop is
-    ''' then set to 3, LogoTop becomes 28, not 23.
+    ''' This shifts every element by the change from PlusToTop's last value, kept in PlusToTopLast.
+    ''' For example, if LogoTop is 20 and PlusToTop goes from 5 to 8, LogoTop becomes 23. If PlusToTop
+    ''' then goes back to 5, LogoTop is 20 again.
     ''' </summary>
+    Dim PlusToTopLast As Decimal
     Private Sub PlusToTop_EditValueChanged(sender As Object, e As EventArgs) Handles PlusToTop.EditValueChanged
-        LogoTop.EditValue += PlusToTop.EditValue
-        MemoTop.EditValue += PlusToTop.EditValue
+        Dim added = PlusToTop.EditValue - PlusToTopLast
+        PlusToTopLast = PlusToTop.EditValue
+        LogoTop.EditValue += added
+        MemoTop.EditValue += added
         ' EmploPhotoTop, SignTop, IDTop and GIDTop each handle EditValueChanged. While vi is
         ' checked, each of these additions redraws once before the final viw below.
-        EmploPhotoTop.EditValue += PlusToTop.EditValue
-        EmploNameTop.EditValue += PlusToTop.EditValue
-        EmploJobTop.EditValue += PlusToTop.EditValue
-        SignNameTop.EditValue += PlusToTop.EditValue
-        SignTop.EditValue += PlusToTop.EditValue
-        IDTop.EditValue += PlusToTop.EditValue
-        GIDTop.EditValue += PlusToTop.EditValue
+        EmploPhotoTop.EditValue += added
+        EmploNameTop.EditValue += added
+        EmploJobTop.EditValue += added
+        SignNameTop.EditValue += added
+        SignTop.EditValue += added
+        IDTop.EditValue += added
+        GIDTop.EditValue += added
         ' This redraw covers the elements whose Top editors have no change handler in this form.
         If vi.Checked = True Then viw()
     End Sub
