@@ -254,6 +254,7 @@ Partial Public Class EmploFile
             End If
             Conn.Close()
         Catch ex As Exception
+            Conn.Close()
             MsgBox(ex.ToString)
         End Try
 
@@ -313,6 +314,7 @@ Partial Public Class EmploFile
     ''' </summary>
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
 
         If DataGridView1.Columns.Item(e.ColumnIndex).Name = "col4" Then
             Dim RowImg As DataGridViewRow
@@ -515,8 +517,9 @@ Partial Public Class EmploFile
 
     End Sub
     ''' <summary>
-    ''' "out" rows open from the archive folder by rebuilt name, and "in" rows open the WorkTemp
-    ''' copy. Any other flag does nothing. The file opens with its shell association.
+    ''' "out" rows open from the archive folder by rebuilt name (GetRow may have made the name a
+    ''' full WorkTemp path, so only its file name is kept), and "in" rows open the WorkTemp copy.
+    ''' Any other flag does nothing. The file opens with its shell association.
     ''' </summary>
     Private Sub open_out_Click(sender As Object, e As EventArgs) Handles open_out.Click
         If Trim(txt_FileNameUniques.Text) = "" Then
@@ -527,7 +530,7 @@ Partial Public Class EmploFile
         Dim file_open As String
 
         If filesave.Text = "out" Then
-            file_open = u_arch_path_g & "\" & txt_FileNameUniques.Text & txt_exctenseions.Text
+            file_open = u_arch_path_g & "\" & Path.GetFileNameWithoutExtension(txt_FileNameUniques.Text) & txt_exctenseions.Text
             Process.Start(file_open)
         ElseIf filesave.Text = "in" Then
             Dim ext As String = Path.GetExtension(txt_FileNameUniques.Text)
