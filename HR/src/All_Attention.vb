@@ -143,6 +143,10 @@ Public Class All_Attention
                 MySql = MySql & " and KindNumber like '%' + @IDNumber + '%' and TblKind ='الهوية' "
             End If
 
+            ' Any choice but "الكل" keeps only the alerts that end within the typed range.
+            If SearchIn.Text <> "الكل" Then
+                MySql = MySql & " and EndDate >= @DateFrom and EndDate <= @DateTo"
+            End If
 
 
 
@@ -166,6 +170,8 @@ Public Class All_Attention
             cmd.Parameters.AddWithValue("@EOrgID", S_EOrgID.Text)
             cmd.Parameters.AddWithValue("@EmploStatus", S_EmploStatus.Text)
             cmd.Parameters.AddWithValue("@PassportNumber", S_PassportNumber.Text)
+            cmd.Parameters.AddWithValue("@DateFrom", FROMday1)
+            cmd.Parameters.AddWithValue("@DateTo", To2day1)
             da = New SqlDataAdapter(cmd)
             ds.Clear()
 

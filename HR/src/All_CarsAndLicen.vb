@@ -66,6 +66,10 @@ Public Class All_CarsAndLicen
             If Not (String.IsNullOrEmpty(S2_CALName.Text)) Then
                 SQLstr = SQLstr & " and CALName =@CALName2"
             End If
+            ' Any choice but "الكل" keeps only the items that end within the typed range.
+            If SearchIn.Text <> "الكل" Then
+                SQLstr = SQLstr & " and CALEndDate >= @DateFrom and CALEndDate <= @DateTo"
+            End If
 
             ' atoz.ImageIndex 1 means ascending and 2 means descending. Any other tar value leaves
             ' the result unordered.
@@ -89,7 +93,7 @@ Public Class All_CarsAndLicen
             End Select
 
 
-            ' All six parameters are always added, and the ones whose clause was not appended are
+            ' All eight parameters are always added, and the ones whose clause was not appended are
             ' declared but never referenced by the query.
             cmd = New SqlCommand(SQLstr, Conn)
             cmd.Parameters.AddWithValue("@CALType", S_CALType.Text)
@@ -98,6 +102,8 @@ Public Class All_CarsAndLicen
             cmd.Parameters.AddWithValue("@CALSPNumber", S_CALSPNumber.Text)
             cmd.Parameters.AddWithValue("@CALOner", S_CALOner.Text)
             cmd.Parameters.AddWithValue("@CALName2", S2_CALName.Text)
+            cmd.Parameters.AddWithValue("@DateFrom", If(IsDate(DateFrom.Text), CDate(DateFrom.Text), Date.MinValue))
+            cmd.Parameters.AddWithValue("@DateTo", If(IsDate(DateTo.Text), CDate(DateTo.Text), Date.MinValue))
             da = New SqlDataAdapter(cmd)
             ' Clearing first keeps a repeated search from appending to the previous result.
             ds.Clear()
