@@ -145,6 +145,7 @@ Public Class SendEMail1
         ' lookup, and a trailing ";" adds one empty entry that is still looked up and inserted.
         Dim re() As String = ReseverEmail.Text.Split(";"c)
         Dim re2 As String = ""
+        Dim failed As Boolean = False
         For x As Int32 = 0 To re.Length - 1
             re2 = re(x)
             from_u_nom = emplo_id
@@ -154,8 +155,8 @@ Public Class SendEMail1
             to_edara = DLookup("edara", "hikal", "u_nom='" & Replace(to_u_nom, "'", "''") & "'")
             to_kesm_name = DLookup("kesm_name", "hikal", "u_nom='" & Replace(to_u_nom, "'", "''") & "'")
             to_emplo_name = DLookup("emplo_name", "hikal", "u_nom='" & Replace(to_u_nom, "'", "''") & "'")
-            ' A failed insert for one recipient is swallowed and the loop goes on, so the success
-            ' message below shows even when rows were not written.
+            ' A failed insert for one recipient is noted and the loop goes on; the message below
+            ' then reports the failure instead of success.
             Try
                 Dim insertCommand As String
                 insertCommand = "INSERT INTO mail_out" _
@@ -185,9 +186,10 @@ Public Class SendEMail1
                 Conn.Close()
             Catch ex As Exception
                 Conn.Close()
+                failed = True
             End Try
         Next
-        msgbox_save2n("تم التوثيق بنجاح")
+        If failed Then msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ") Else msgbox_save2n("تم التوثيق بنجاح")
     End Sub
 
     Private Sub Btclose_Click(sender As Object, e As EventArgs)
@@ -256,7 +258,7 @@ Public Class SendEMail1
                 For i As Integer = 0 To DataGrid1.Rows.Count - 2
                     mail_body_table.AppendLine("<tr>")
                     For Each cell As DataGridViewCell In DataGrid1.Rows(i).Cells
-                        mail_body_table.AppendLine("<td align='center' valign='middle'>" & cell.Value.ToString & "</td>")
+                        mail_body_table.AppendLine("<td align='center' valign='middle'>" & NZ(cell.Value, "") & "</td>")
                     Next cell
                     mail_body_table.AppendLine("</tr>")
                 Next
