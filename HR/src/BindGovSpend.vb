@@ -295,10 +295,17 @@ Public Class BindGovSpend
         Msgbox_30(" هل بالتأكيد تريد تحميل الرسوم عللى ملفات الموظفين ؟ .... هل أنت متأكد من هذا الإجراء")
         If msgbox_3.DialogResult = DialogResult.Yes Then
             For Each I As ListViewItem In ListView1.Items
-                ' Only rows with a positive remaining balance are posted. The balances are the
-                ' ones computed at the last search and are not recomputed between rows or after
-                ' this loop, so another click posts against the same figures.
-                If Val(I.SubItems(8).Text) > 0 Then
+                ' Only rows with a positive remaining balance, not yet posted for this year and
+                ' month, are posted. The balances are the ones computed at the last search; the
+                ' search runs again after this loop, so another click sees the new figures.
+                Dim posted As New SqlCommand("SELECT COUNT(*) FROM EmploBindSpend WHERE GovSpendingIDSub=@GovSpendingIDSub and BindYear=@BindYear and BindMonth=@BindMonth", Conn)
+                posted.Parameters.AddWithValue("@GovSpendingIDSub", I.SubItems(2).Text)
+                posted.Parameters.AddWithValue("@BindYear", S_Year.Text)
+                posted.Parameters.AddWithValue("@BindMonth", S_MonthID.Text)
+                Conn.Open()
+                Dim postedCount As Integer = posted.ExecuteScalar()
+                Conn.Close()
+                If Val(I.SubItems(8).Text) > 0 And postedCount = 0 Then
                     ' This is called once per row, so every inserted row gets its own BindID, the
                     ' current maximum plus one.
                     maxid_EmploBindSpend()
@@ -342,6 +349,7 @@ Public Class BindGovSpend
                     Conn.Close()
                 End If
             Next
+            Button9.PerformClick()
         End If
     End Sub
 
