@@ -134,6 +134,10 @@ Partial Public Class EmploFile
             Me.PositionID.DataBindings.Add("Text", myData, "EmploMain.PositionID")
             Me.PositionName.DataBindings.Add("Text", myData, "EmploMain.PositionName")
             Me.Owner.DataBindings.Add("Text", myData, "EmploMain.Owner")
+            ' The stored transportation amount has its percent applied already: leaving the percent
+            ' box keeps it, and a new percent applies to the amount it came from.
+            SalaryTransportationResult = SalaryTransportation.Text
+            If Val(SalaryTransportationPer.Text) <> 0 Then SalaryTransportationBase = Val(SalaryTransportation.Text) * 100 / Val(SalaryTransportationPer.Text)
 
             ' Read after the bindings so the text comes from the loaded record. A date that can't
             ' be computed leaves the label as it was and doesn't stop the load.

@@ -65,8 +65,8 @@ Partial Public Class EmploFile
         ' This replaces the transportation amount with the given percent of its own current value,
         ' then re-totals. For example, 1000 at 25 becomes 250. Leaving this box again reapplies the
         ' percent to the amount it started from.
-        If SalaryTransportation.Text <> SalaryTransportationResult Then SalaryTransportationBase = NZ(SalaryTransportation.Text)
-        SalaryTransportation.Text = SalaryTransportationBase * NZ(SalaryTransportationPer.Text) / 100
+        If SalaryTransportation.Text <> SalaryTransportationResult Then SalaryTransportationBase = Val(SalaryTransportation.Text)
+        SalaryTransportation.Text = SalaryTransportationBase * Val(SalaryTransportationPer.Text) / 100
         SalaryTransportationResult = SalaryTransportation.Text
         SalaryAll.Text = NZ(Val(SalaryBasic.Text)) + NZ(Val(SalaryHousing.Text)) + NZ(Val(SalaryTransportation.Text)) + NZ(Val(SalaryFood.Text)) + NZ(Val(SalaryContact.Text)) + NZ(Val(SalaryOther.Text))
     End Sub
