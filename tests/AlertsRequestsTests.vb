@@ -154,6 +154,14 @@ Public Class AllAttentionTests
         Assert.Equal("متبقى", row.SubItems(9).Text)
         Assert.Equal("10", row.SubItems(10).Text)
         Assert.Equal("1", f.coo.Text)
+        ' Searched for alerts ending within a range, only one that ends in it is listed.
+        f.SearchIn.SelectedIndex = 1
+        f.DateTo.Text = Date.Today.AddDays(5).ToString("dd/MM/yyyy")
+        Answering(Sub() f.Button9.PerformClick())
+        Assert.Equal(0, f.ListView1.Items.Count)
+        f.DateTo.Text = Date.Today.AddDays(10).ToString("dd/MM/yyyy")
+        Answering(Sub() f.Button9.PerformClick())
+        Assert.Equal(1, f.ListView1.Items.Count)
         f.Close()
     End Sub
 
@@ -752,6 +760,12 @@ Public Class CardDesignTests
         Dim main = MainWindow()
         Answering(Sub() main.CardDisgnMenu.PerformClick())
         Dim f = HR.My.MyProject.Forms.CardDisgn
+        ' Raising "زيادة للكل" by 1 twice moves each element down by 2 in all.
+        Dim top = f.LogoTop.Value
+        f.PlusToTop.EditValue = f.PlusToTop.Value + 1
+        f.PlusToTop.EditValue = f.PlusToTop.Value + 1
+        Assert.Equal(top + 2, f.LogoTop.Value)
+        f.PlusToTop.EditValue = f.PlusToTop.Value - 2
         Dim old = f.CardWidth.Value
         Dim width = If(old = 340D, 341D, 340D)
         f.CardWidth.Focus()

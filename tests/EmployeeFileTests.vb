@@ -101,7 +101,7 @@ Public Class EmploFileBasicTabTests
         file.Close()
     End Sub
 
-    ''' <summary>NavP2: leaving the transport percent box twice applies the percent once to the typed amount (1000 at 25 is 250 both times).</summary>
+    ''' <summary>NavP2: leaving the transport percent box twice applies the percent once to the typed amount (1000 at 25 is 250 both times), also after the file is saved and opened again.</summary>
     <Fact> Public Sub TransportPercentAppliedOnceOnSecondLeave()
         SignIn()
         Dim file As EmploFile = SaveNewEmployee(94235, "موظف ملف 94235")
@@ -113,6 +113,24 @@ Public Class EmploFileBasicTabTests
         Assert.Equal(250D, CDec(file.SalaryTransportation.Text))
         leave.Invoke(file.SalaryTransportationPer, {EventArgs.Empty})
         Assert.Equal(250D, CDec(file.SalaryTransportation.Text))
+        ' Saved and opened again, leaving the box keeps 250, and 50 applies to the 1000 it came from.
+        Answering(Sub() file.Button4.PerformClick())
+        file.Close()
+        Dim list = OpenAllEmplo()
+        SearchAndSelect(list, "موظف ملف 94235")
+        Answering(Sub() list.Button2.PerformClick())
+        list.Close()
+        file = Newest(Of EmploFile)()
+        file.NavigationPane1.SelectedPage = file.NavP2
+        leave.Invoke(file.SalaryTransportationPer, {EventArgs.Empty})
+        Assert.Equal(250D, CDec(file.SalaryTransportation.Text))
+        file.SalaryTransportationPer.Text = "50"
+        leave.Invoke(file.SalaryTransportationPer, {EventArgs.Empty})
+        Assert.Equal(500D, CDec(file.SalaryTransportation.Text))
+        ' A cleared percent counts as 0.
+        file.SalaryTransportationPer.Text = ""
+        leave.Invoke(file.SalaryTransportationPer, {EventArgs.Empty})
+        Assert.Equal(0D, CDec(file.SalaryTransportation.Text))
         file.Close()
     End Sub
 
@@ -453,6 +471,17 @@ Public Class EmploFileRecordTabsTests
         Answering(Sub() file.Button52.PerformClick())
         Assert.Equal(1000D, CDec(file.CurrentLoanBalance.Text))
         SelectRow(file.ListLoan, "سلفة 94233")
+        ' A مستخدم who may delete housing payments but not loans is refused the loan's delete.
+        Dim level = U_ULevel, housing = U_EmploPaymentHousingDell, loans = U_EmploLoansDell
+        U_ULevel = "مستخدم" : U_EmploPaymentHousingDell = True : U_EmploLoansDell = False
+        Shown.Clear()
+        Try
+            Answering(Sub() file.Button55.PerformClick())
+        Finally
+            U_ULevel = level : U_EmploPaymentHousingDell = housing : U_EmploLoansDell = loans
+        End Try
+        Assert.Contains(Shown, Function(s) s.Contains("ليس لديك صلاحية"))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploLoans WHERE EmploGID=94233")))
         Answering(Sub() file.Button55.PerformClick())
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM EmploLoans WHERE EmploGID=94233")))
         Assert.Equal(0, file.ListLoan.Items.Count)

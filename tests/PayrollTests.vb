@@ -258,6 +258,10 @@ Public Class GovSpendingTests
         Answering(Sub() b.Button3.PerformClick())
         ' The month's cut is loaded, not the whole remaining balance.
         Assert.Equal(300D, CDec(Scalar("SELECT AmountCutD FROM EmploBindSpend WHERE EmploGID=92003 AND BindYear=2025 AND BindMonth=3")))
+        ' The list shows the new balance, and loading the same month again adds nothing.
+        Assert.Equal(600D, CDec(b.ListView1.Items.Cast(Of ListViewItem).Single().SubItems(8).Text))
+        Answering(Sub() b.Button3.PerformClick())
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM EmploBindSpend WHERE EmploGID=92003 AND BindYear=2025 AND BindMonth=3")))
         b.Close()
     End Sub
 End Class

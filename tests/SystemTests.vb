@@ -81,6 +81,10 @@ Public Class CarsTests
         Assert.IsType(Of CarsAll_01Gr)(preview.Report)
         Assert.Contains(preview.Report.RenderedPages.SelectMany(Function(p) p), Function(l) l.Contains(number))
         CloseAll(Of DevExpress.XtraReports.UI.ReportPreviewForm)()
+        ' A range that ends before the car's end date does not list it.
+        list.DateTo.Text = Date.Today.AddDays(5).ToString("dd/MM/yyyy")
+        Answering(Sub() list.Button9.PerformClick())
+        Assert.Equal(0, list.ListView1.Items.Count)
         list.Close()
     End Sub
 
